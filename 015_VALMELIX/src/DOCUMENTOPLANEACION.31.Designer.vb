@@ -1,0 +1,53 @@
+Partial Class documentoPlaneacion
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents tlbarBtnImpresion As Infragistics.Win.Misc.UltraButton
+    Public WithEvents tlbarBtnAprobar As Infragistics.Win.Misc.UltraButton
+    Public WithEvents tlbarBtnGrabar As Infragistics.Win.Misc.UltraButton
+    Public WithEvents tlbarBtnNuevo As Infragistics.Win.Misc.UltraButton
+    Public WithEvents tlbarBtnCopiarDocumento As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarCargaExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarCargaImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents DS_Auxiliar As VALMELIX.DS_Auxiliar
+    Friend WithEvents btnEditarVehiculoExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarContenedorExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarEquipoImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarNavieraImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarVehiculoImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarContenedorImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarManiobristaImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarAAImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarRecintoImpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarEquipoExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarNavieraExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarManiobristaExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarAAExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnEditarRecintoExpo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraTabPageControl45 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl46 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents lblTerminoCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmbTerminoCargaCEnt As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txtNumericPctAlmacenCEnt As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtNumericCantidadFFCCCEnt As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtnumericCantidadCamionesCEnt As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtNumericPTCFFCCCEnt As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtNumericPTCCamionesCent As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtNumericGanchosTotalesCEnt As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtNumericToneladasTotalCEnt As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents dtpFechaFinOperacionCEnt As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents dtpFechaDeIniOperacionCEnt As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents lblFechaFinOpCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFechaInicioOpCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotTonCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblCamionesCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFFCCCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel70 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblAlmacenCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblPorcCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblCantCEnt As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTerminoCSal As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmbTerminoCargaCSal As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txtNumericPctAlmacenCSal As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtNumericCantidadFFCCCSal As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtnumericCantidadCamionesCSal As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+End Class

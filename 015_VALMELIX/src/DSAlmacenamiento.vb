@@ -1,0 +1,2 @@
+Partial Class DSAlmacenamiento
+End Class

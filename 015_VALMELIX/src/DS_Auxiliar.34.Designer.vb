@@ -1,0 +1,589 @@
+Partial Public Class DS_Auxiliar
+    Inherits Global.System.Data.DataSet
+    
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class VEHICULOSCSALDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnCANTIDAD As Global.System.Data.DataColumn
+        
+        Private columnGANCHOS As Global.System.Data.DataColumn
+        
+        Private columnNIDAREA As Global.System.Data.DataColumn
+        
+        Private columnNIDMARCA As Global.System.Data.DataColumn
+        
+        Private columnNIDMODELO As Global.System.Data.DataColumn
+        
+        Private columnNIDPRODUCTO As Global.System.Data.DataColumn
+        
+        Private columnNIDPUERTO As Global.System.Data.DataColumn
+        
+        Private columnPESO As Global.System.Data.DataColumn
+        
+        Private columnNAREA As Global.System.Data.DataColumn
+        
+        Private columnNMARCA As Global.System.Data.DataColumn
+        
+        Private columnNMODELO As Global.System.Data.DataColumn
+        
+        Private columnNPRODUCTO As Global.System.Data.DataColumn
+        
+        Private columnNPUERTO As Global.System.Data.DataColumn
+        
+        Private columnNIDEMPRESA As Global.System.Data.DataColumn
+        
+        Private columnNEMPRESA As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VEHICULOSCSAL"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CANTIDADColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCANTIDAD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GANCHOSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGANCHOS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDAREAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNIDAREA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDMARCAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNIDMARCA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDMODELOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNIDMODELO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDPRODUCTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNIDPRODUCTO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDPUERTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNIDPUERTO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PESOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPESO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NAREAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAREA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NMARCAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNMARCA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NMODELOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNMODELO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NPRODUCTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNPRODUCTO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NPUERTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNPUERTO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDEMPRESAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNIDEMPRESA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NEMPRESAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNEMPRESA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VEHICULOSCSALRow
+            Get
+                Return CType(Me.Rows(index),VEHICULOSCSALRow)
+            End Get
+        End Property
+        
+        Public Event VEHICULOSCSALRowChanging As VEHICULOSCSALRowChangeEventHandler
+        
+        Public Event VEHICULOSCSALRowChanged As VEHICULOSCSALRowChangeEventHandler
+        
+        Public Event VEHICULOSCSALRowDeleting As VEHICULOSCSALRowChangeEventHandler
+        
+        Public Event VEHICULOSCSALRowDeleted As VEHICULOSCSALRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddVEHICULOSCSALRow(ByVal row As VEHICULOSCSALRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddVEHICULOSCSALRow( _
+                    ByVal CANTIDAD As String,  _
+                    ByVal GANCHOS As String,  _
+                    ByVal NIDAREA As String,  _
+                    ByVal NIDMARCA As String,  _
+                    ByVal NIDMODELO As String,  _
+                    ByVal NIDPRODUCTO As String,  _
+                    ByVal NIDPUERTO As String,  _
+                    ByVal PESO As String,  _
+                    ByVal NAREA As String,  _
+                    ByVal NMARCA As String,  _
+                    ByVal NMODELO As String,  _
+                    ByVal NPRODUCTO As String,  _
+                    ByVal NPUERTO As String,  _
+                    ByVal NIDEMPRESA As Decimal,  _
+                    ByVal NEMPRESA As String) As VEHICULOSCSALRow
+            Dim rowVEHICULOSCSALRow As VEHICULOSCSALRow = CType(Me.NewRow,VEHICULOSCSALRow)
+            Dim columnValuesArray() As Object = New Object() {CANTIDAD, GANCHOS, NIDAREA, NIDMARCA, NIDMODELO, NIDPRODUCTO, NIDPUERTO, PESO, NAREA, NMARCA, NMODELO, NPRODUCTO, NPUERTO, NIDEMPRESA, NEMPRESA}
+            rowVEHICULOSCSALRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVEHICULOSCSALRow)
+            Return rowVEHICULOSCSALRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VEHICULOSCSALDataTable = CType(MyBase.Clone,VEHICULOSCSALDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VEHICULOSCSALDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnCANTIDAD = MyBase.Columns("CANTIDAD")
+            Me.columnGANCHOS = MyBase.Columns("GANCHOS")
+            Me.columnNIDAREA = MyBase.Columns("NIDAREA")
+            Me.columnNIDMARCA = MyBase.Columns("NIDMARCA")
+            Me.columnNIDMODELO = MyBase.Columns("NIDMODELO")
+            Me.columnNIDPRODUCTO = MyBase.Columns("NIDPRODUCTO")
+            Me.columnNIDPUERTO = MyBase.Columns("NIDPUERTO")
+            Me.columnPESO = MyBase.Columns("PESO")
+            Me.columnNAREA = MyBase.Columns("NAREA")
+            Me.columnNMARCA = MyBase.Columns("NMARCA")
+            Me.columnNMODELO = MyBase.Columns("NMODELO")
+            Me.columnNPRODUCTO = MyBase.Columns("NPRODUCTO")
+            Me.columnNPUERTO = MyBase.Columns("NPUERTO")
+            Me.columnNIDEMPRESA = MyBase.Columns("NIDEMPRESA")
+            Me.columnNEMPRESA = MyBase.Columns("NEMPRESA")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCANTIDAD = New Global.System.Data.DataColumn("CANTIDAD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCANTIDAD)
+            Me.columnGANCHOS = New Global.System.Data.DataColumn("GANCHOS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGANCHOS)
+            Me.columnNIDAREA = New Global.System.Data.DataColumn("NIDAREA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNIDAREA)
+            Me.columnNIDMARCA = New Global.System.Data.DataColumn("NIDMARCA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNIDMARCA)
+            Me.columnNIDMODELO = New Global.System.Data.DataColumn("NIDMODELO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNIDMODELO)
+            Me.columnNIDPRODUCTO = New Global.System.Data.DataColumn("NIDPRODUCTO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNIDPRODUCTO)
+            Me.columnNIDPUERTO = New Global.System.Data.DataColumn("NIDPUERTO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNIDPUERTO)
+            Me.columnPESO = New Global.System.Data.DataColumn("PESO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPESO)
+            Me.columnNAREA = New Global.System.Data.DataColumn("NAREA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAREA)
+            Me.columnNMARCA = New Global.System.Data.DataColumn("NMARCA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNMARCA)
+            Me.columnNMODELO = New Global.System.Data.DataColumn("NMODELO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNMODELO)
+            Me.columnNPRODUCTO = New Global.System.Data.DataColumn("NPRODUCTO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNPRODUCTO)
+            Me.columnNPUERTO = New Global.System.Data.DataColumn("NPUERTO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNPUERTO)
+            Me.columnNIDEMPRESA = New Global.System.Data.DataColumn("NIDEMPRESA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNIDEMPRESA)
+            Me.columnNEMPRESA = New Global.System.Data.DataColumn("NEMPRESA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNEMPRESA)
+            Me.columnCANTIDAD.Caption = "Cantidad"
+            Me.columnGANCHOS.Caption = "Ganchos"
+            Me.columnPESO.Caption = "Peso"
+            Me.columnNAREA.Caption = "Area"
+            Me.columnNMARCA.Caption = "Marca"
+            Me.columnNMODELO.Caption = "Modelo"
+            Me.columnNPRODUCTO.Caption = "Producto"
+            Me.columnNPUERTO.Caption = "Puerto"
+            Me.columnNEMPRESA.Caption = "Recinto"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewVEHICULOSCSALRow() As VEHICULOSCSALRow
+            Return CType(Me.NewRow,VEHICULOSCSALRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VEHICULOSCSALRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VEHICULOSCSALRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.VEHICULOSCSALRowChangedEvent) Is Nothing) Then
+                RaiseEvent VEHICULOSCSALRowChanged(Me, New VEHICULOSCSALRowChangeEvent(CType(e.Row,VEHICULOSCSALRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.VEHICULOSCSALRowChangingEvent) Is Nothing) Then
+                RaiseEvent VEHICULOSCSALRowChanging(Me, New VEHICULOSCSALRowChangeEvent(CType(e.Row,VEHICULOSCSALRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.VEHICULOSCSALRowDeletedEvent) Is Nothing) Then
+                RaiseEvent VEHICULOSCSALRowDeleted(Me, New VEHICULOSCSALRowChangeEvent(CType(e.Row,VEHICULOSCSALRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.VEHICULOSCSALRowDeletingEvent) Is Nothing) Then
+                RaiseEvent VEHICULOSCSALRowDeleting(Me, New VEHICULOSCSALRowChangeEvent(CType(e.Row,VEHICULOSCSALRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveVEHICULOSCSALRow(ByVal row As VEHICULOSCSALRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DS_Auxiliar = New DS_Auxiliar
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "VEHICULOSCSALDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class RECINTOSCENTDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnNID As Global.System.Data.DataColumn
+        
+        Private columnNOMBRE As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RECINTOSCENT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NOMBREColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNOMBRE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As RECINTOSCENTRow
+            Get
+                Return CType(Me.Rows(index),RECINTOSCENTRow)
+            End Get
+        End Property
+        
+        Public Event RECINTOSCENTRowChanging As RECINTOSCENTRowChangeEventHandler
+        
+        Public Event RECINTOSCENTRowChanged As RECINTOSCENTRowChangeEventHandler
+        
+        Public Event RECINTOSCENTRowDeleting As RECINTOSCENTRowChangeEventHandler
+        
+        Public Event RECINTOSCENTRowDeleted As RECINTOSCENTRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddRECINTOSCENTRow(ByVal row As RECINTOSCENTRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddRECINTOSCENTRow(ByVal NID As String, ByVal NOMBRE As String) As RECINTOSCENTRow
+            Dim rowRECINTOSCENTRow As RECINTOSCENTRow = CType(Me.NewRow,RECINTOSCENTRow)
+            Dim columnValuesArray() As Object = New Object() {NID, NOMBRE}
+            rowRECINTOSCENTRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowRECINTOSCENTRow)
+            Return rowRECINTOSCENTRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As RECINTOSCENTDataTable = CType(MyBase.Clone,RECINTOSCENTDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New RECINTOSCENTDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnNID = MyBase.Columns("NID")
+            Me.columnNOMBRE = MyBase.Columns("NOMBRE")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnNID = New Global.System.Data.DataColumn("NID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNID)
+            Me.columnNOMBRE = New Global.System.Data.DataColumn("NOMBRE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNOMBRE)
+            Me.columnNOMBRE.Caption = "Recinto"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewRECINTOSCENTRow() As RECINTOSCENTRow
+            Return CType(Me.NewRow,RECINTOSCENTRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New RECINTOSCENTRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(RECINTOSCENTRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.RECINTOSCENTRowChangedEvent) Is Nothing) Then
+                RaiseEvent RECINTOSCENTRowChanged(Me, New RECINTOSCENTRowChangeEvent(CType(e.Row,RECINTOSCENTRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.RECINTOSCENTRowChangingEvent) Is Nothing) Then
+                RaiseEvent RECINTOSCENTRowChanging(Me, New RECINTOSCENTRowChangeEvent(CType(e.Row,RECINTOSCENTRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+End Class

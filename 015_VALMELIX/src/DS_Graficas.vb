@@ -1,0 +1,2 @@
+Partial Class DS_Graficas
+End Class

@@ -1,0 +1,6 @@
+Partial Class DS_configuracionLocal
+    Partial Class directoriosDataTable
+
+    End Class
+
+End Class

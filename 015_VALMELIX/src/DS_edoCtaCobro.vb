@@ -1,0 +1,7 @@
+Partial Class DS_edoCtaCobro
+
+    Partial Public Class MERCANCIA_EDOCTADataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class DS_edoCtaMercancia
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class documentoAvisoArribo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpCuerpo1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents lblNombreBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblCaladoBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblEsloraBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTRBBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblBanderaBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblLetraBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnBuscarBuque As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents lblTRNBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblMangaBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnOperDerecha As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnOperIzquierda As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnManIzquierda As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnManDerecha As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpCuerpo3 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents lblFechaEstimadaArribo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFechaEstimadaPartida As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnBuscarPaisOrigen As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtPais_Origen As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblDatoPPOrigen As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblPaisOrigen As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtFacturar_A As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblFacturar As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnBuscarPuertoDestino As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents lblPuertoDestino As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtPuerto_Destino As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents btnBuscarPaisDestino As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtPais_Destino As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblPaisDestino As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblDatoPPDestino As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnBuscarPuertoOrigen As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents lblPuertoOrigen As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtPuerto_Origen As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents grpCuerpo2 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents tabPageOperaciones As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tabPageManiobristas As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents grpBarraDeBotones As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnAutoasignar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnIncidencias As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnRechazar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnCerrar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnImpresion As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnAprobar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnNuevo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnGrabar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpEncabezado As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents dtpFechaDeCreacion As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents txtEstado As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblEstadoDocumento As Infragistics.Win.Misc.UltraLabel
+End Class

@@ -1,0 +1,61 @@
+Partial Class documentoFormatoUnico
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpEncabezado As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txtEstado As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblEstado As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtEmisor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblEmisor As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFechaDeCreacion As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtCodigo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblCodigo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents dtpFechaDeCreacion As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents grpCuerpoInfo2 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnNuevo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnGrabar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpBarraDeBotones As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnRechazar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnCerrar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnImpresion As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnAprobar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnIncidencias As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents toolTipGeneral As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
+    Friend WithEvents tlbarBtnAutoasignar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpCuerpoDeColecciones As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents utabPersonal As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents errorProviderDocumento As System.Windows.Forms.ErrorProvider
+    Friend WithEvents tlbarBtnDer As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnIzq As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnCopiarDocumento As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents utabVehiculos As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tlbarBtnDesHacer As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpDatosGenerales As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents lblNumeroEmpresa As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtNidEmpresa As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents cmbTipo_De_Solicitud As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents chkAbrirPlantilla As System.Windows.Forms.CheckBox
+    Friend WithEvents chkGuardarPlantilla As System.Windows.Forms.CheckBox
+    Friend WithEvents grpCuerpoInfo1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents optTipo_De_Tramite As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents cmbTipo_De_Empresa As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txtRazon_Social_Solicitante As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblRazonSocial As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtEmpresaProveedora As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblEmpresaProveedora As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtMotivoActividad As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblMotivoActividad As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFinVigencia As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblInicioVigencia As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents dtpFechaFinVigencia As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents dtpFechaInicioVigencia As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents lblVigenciaDelPermiso As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents grpCuerpo4 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents lblEtiqueta1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblNumeroDeCredenciales As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtCantidadEntregada As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents btnNumeroMas As Infragistics.Win.Misc.UltraButton
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class documentoModProgramacion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpEncabezado As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txtEstado As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel26 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtEmisor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel27 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel28 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtCodigo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel29 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents dtpFechaDeCreacion As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents grpCuerpo As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txtCalado As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtViaje As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblViaje As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtBuque As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblBuque As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmbTipoDeOperacion As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents dtpFechaEstimadaArribo As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents UltraLabel17 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtComentarios As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents btnBuscarPilotos As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtPilotos As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnBuscarRemolcadores As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtRemolcadores As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnBuscarMuelle As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtMuelle As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents tlbarBtnNuevo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnGrabar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpBarraDeBotones As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnRechazar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnCerrar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnImpresion As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnAprobar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnIncidencias As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tooTipGeneral As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
+    Friend WithEvents txtIdBuque As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtIdPiloto As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtIdRemolcador As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtIdMuelle As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents dtpFechaEstimadaPartida As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents btnBuscarBuque As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnBuscarViajePorBuque As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnAutoasignar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpCuerpo2 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+End Class

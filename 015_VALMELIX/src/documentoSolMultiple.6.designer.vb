@@ -1,0 +1,64 @@
+Partial Class documentoSolMultiple
+	Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpEncabezado As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txtEstado As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblEstado As Infragistics.Win.Misc.UltraLabel
+	Friend WithEvents txtEmisor As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents lblEmisor As Infragistics.Win.Misc.UltraLabel
+	Friend WithEvents lblFechaDeCreacion As Infragistics.Win.Misc.UltraLabel
+	Friend WithEvents txtCodigo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents lblCodigo As Infragistics.Win.Misc.UltraLabel
+	Friend WithEvents dtpFechaDeCreacion As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents grpCuerpo As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnNuevo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnGrabar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpBarraDeBotones As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnRechazar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnCerrar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnImpresion As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnAprobar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents tlbarBtnIncidencias As Infragistics.Win.Misc.UltraButton
+	Friend WithEvents tooTipGeneral As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
+	Friend WithEvents tlbarBtnAutoasignar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents errorProviderDocumento As System.Windows.Forms.ErrorProvider
+	Friend WithEvents tlbarBtnDer As Infragistics.Win.Misc.UltraButton
+	Friend WithEvents tlbarBtnIzq As Infragistics.Win.Misc.UltraButton
+	Friend WithEvents tlbarBtnCopiarDocumento As Infragistics.Win.Misc.UltraButton
+	Friend WithEvents lblRegistro As System.Windows.Forms.Label
+	Friend WithEvents lblBooking As System.Windows.Forms.Label
+	Friend WithEvents txtRegistro As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents txtBooking As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents lblPedimento As System.Windows.Forms.Label
+	Friend WithEvents txtPedimento As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents Catalogos As VALMELIX.Catalogos
+	Friend WithEvents RECINTOSBindingSource As System.Windows.Forms.BindingSource
+	Friend WithEvents cmbRegimen As Infragistics.Win.UltraWinGrid.UltraCombo
+	Friend WithEvents REGIMENESBindingSource As System.Windows.Forms.BindingSource
+	Friend WithEvents grpCuerpoInfo As Infragistics.Win.Misc.UltraGroupBox
+	Friend WithEvents lblFechaFolio As System.Windows.Forms.Label
+	Friend WithEvents lblFolioEntrada As System.Windows.Forms.Label
+	Friend WithEvents dtpFechaFolio As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+	Friend WithEvents txtFolioEntrada As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents grpCuerpoPuertos As Infragistics.Win.Misc.UltraGroupBox
+	Friend WithEvents btnBuscarPuertoDescarga As Infragistics.Win.Misc.UltraButton
+	Friend WithEvents btnBuscarPuertoDestino As Infragistics.Win.Misc.UltraButton
+	Friend WithEvents lblPuertoDescarga As System.Windows.Forms.Label
+	Friend WithEvents lblPuertoDestino As System.Windows.Forms.Label
+	Friend WithEvents lblNombrePuertoDescarga As System.Windows.Forms.Label
+	Friend WithEvents lblNombrePuertoDestino As System.Windows.Forms.Label
+	Friend WithEvents txtPuertoDescarga As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents txtPuertoDestino As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents grpCuerpoCliente As Infragistics.Win.Misc.UltraGroupBox
+	Friend WithEvents txtDireccion As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents lblCiudadCP As System.Windows.Forms.Label
+	Friend WithEvents lblDireccion As System.Windows.Forms.Label
+	Friend WithEvents lblCliente As System.Windows.Forms.Label
+	Friend WithEvents txtCp As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents txtCiudad As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents txtNombreCliente As Infragistics.Win.UltraWinEditors.UltraTextEditor
+	Friend WithEvents btnBuscarCliente As Infragistics.Win.Misc.UltraButton
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class documentoSolMultipleMercancias
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpBarraDeBotones As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents tlbarBtnCerrar As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents grpCuerpoContenedor As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents statBar As Infragistics.Win.UltraWinStatusBar.UltraStatusBar
+    Friend WithEvents lblNumCont As System.Windows.Forms.Label
+    Friend WithEvents txtNumCont As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblSello As System.Windows.Forms.Label
+    Friend WithEvents txtSello As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblTara As System.Windows.Forms.Label
+    Friend WithEvents txtTara As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents lblTrafico As System.Windows.Forms.Label
+    Friend WithEvents cmbTrafico As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents lblEstado As System.Windows.Forms.Label
+    Friend WithEvents cmbEstado As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents txtCapacidad As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblTipoM3 As System.Windows.Forms.Label
+    Friend WithEvents cmbTipoM3 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents grpCuerpoVehiculos As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txtPeso As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents lblPeso As System.Windows.Forms.Label
+    Friend WithEvents lblMarca As System.Windows.Forms.Label
+    Friend WithEvents txtMarca As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblVin As System.Windows.Forms.Label
+    Friend WithEvents txtVin As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblModelo As System.Windows.Forms.Label
+    Friend WithEvents txtModelo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents TIPOSCONTENEDORBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Catalogos As VALMELIX.Catalogos
+    Friend WithEvents utabFiles As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents lblAyudaLayoutV As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblAyudaLayoutC As System.Windows.Forms.LinkLabel
+    Friend WithEvents btnCargarInformacion As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents pbarProgreso As Infragistics.Win.UltraWinProgressBar.UltraProgressBar
+    Friend WithEvents btnLocalizarArchivo As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtArchivo As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblEtiquetaDeArchivo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents grpCuerpo2 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents utabVehiculos As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents cmbRecintoOrigen As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmbRecintoDestino As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents gridMercancias As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents odlgTextFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents grpCuerpoCarga As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents lblEmbalaje As System.Windows.Forms.Label
+    Friend WithEvents cmbEmbalaje As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txtDescripcionDeLaMercancia As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblDescripMercancia As System.Windows.Forms.Label
+    Friend WithEvents lblCS_Peso As System.Windows.Forms.Label
+    Friend WithEvents lblCS_UN As System.Windows.Forms.Label
+    Friend WithEvents txtCS_Un As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtCS_Peso As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents lblCS_Cantidad As System.Windows.Forms.Label
+    Friend WithEvents txtCS_Cantidad As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents lblCS_Imo As System.Windows.Forms.Label
+    Friend WithEvents lblCS_Voluminoso As System.Windows.Forms.Label
+    Friend WithEvents cmbCS_Voluminoso As Infragistics.Win.UltraWinEditors.UltraComboEditor
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class rpproforma_almacenaje
+End Class

@@ -1,0 +1,78 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class rptatracados
+	Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+	
+	Public Overrides Property ResourceName() As String
+		Get
+			Return "rptatracados.rpt"
+		End Get
+		Set
+			'Do nothing
+		End Set
+	End Property
+	
+	Public Overrides Property NewGenerator() As Boolean
+		Get
+			Return true
+		End Get
+		Set
+			'Do nothing
+		End Set
+	End Property
+	
+	Public Overrides Property FullResourceName() As String
+		Get
+			Return "VALMELIX.rptatracados.rpt"
+		End Get
+		Set
+			'Do nothing
+		End Set
+	End Property
+	
+	<Global.System.ComponentModel.Browsable(False), _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), _
+	 Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+	Public ReadOnly Property Section1() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(0)
+		End Get
+	End Property
+	
+	<Global.System.ComponentModel.Browsable(False), _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), _
+	 Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+	Public ReadOnly Property Section2() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(1)
+		End Get
+	End Property
+	
+	<Global.System.ComponentModel.Browsable(False), _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), _
+	 Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+	Public ReadOnly Property Section3() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(2)
+		End Get
+	End Property
+	
+	<Global.System.ComponentModel.Browsable(False), _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), _
+	 Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+	Public ReadOnly Property Section4() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(3)
+		End Get
+	End Property
+	
+	<Global.System.ComponentModel.Browsable(False), _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), _
+	 Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+	Public ReadOnly Property Section5() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(4)
+		End Get
+	End Property
+End Class
