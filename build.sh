@@ -1,0 +1,36 @@
+#!/usr/bin/env bash
+# One entry point: ./build.sh [build|test|valmelix|backend|actualizaAdmin|actualiza]
+set -euo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+CONF=${CONF:-Debug}
+
+build() { dotnet build VALMELIX.sln -c "$CONF" -nologo -v q -clp:ErrorsOnly; }
+
+# Runs one test assembly with xunit's console runner under Mono; prints its totals line.
+runner() {
+  local exe; exe=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+  mono "$exe" "$1" -noshadow -parallel none
+}
+
+xrun() { if [ -z "${DISPLAY:-}" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; else "$@"; fi; }
+
+case "${1:-test}" in
+  build) build ;;
+  test)
+    build
+    passed=0; failed=0; status=0
+    for dll in tests/CsTests/bin/$CONF/CsTests.dll tests/VbTests/bin/$CONF/VbTests.dll; do
+      [ -f "$dll" ] || continue
+      out=$(xrun bash -c "$(declare -f runner); runner $dll" 2>&1) || status=1
+      echo "$out"
+      line=$(echo "$out" | grep -E "=== TEST EXECUTION SUMMARY ===" -A20 | grep -E "Total: " | tail -1 || true)
+      p=$(echo "$line" | sed -nE 's/.*Total: ([0-9]+), Errors: [0-9]+, Failed: ([0-9]+), Skipped: ([0-9]+).*/\1 \2 \3/p')
+      [ -n "$p" ] || { status=1; continue; }
+      set -- $p; passed=$((passed + $1 - $2 - $3)); failed=$((failed + $2))
+    done
+    echo "$passed passed, $failed failed"
+    [ "$failed" -eq 0 ] && [ "$status" -eq 0 ]
+    ;;
+  *) echo "usage: $0 [build|test]"; exit 2 ;;
+esac
