@@ -1,0 +1,42 @@
+Option Strict Off
+Option Explicit On
+
+''' <summary>
+''' Typed wrapper over the CrFormatoUnico.rpt layout: the single format printed by documentoFormatoUnico.
+''' The .rpt was not shipped; the Crystal Reports stand-in shows the data and parameter values
+''' the caller hands the report.
+''' </summary>
+Public Class CrFormatoUnico
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CrFormatoUnico.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "VALMELIX.CrFormatoUnico.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,42 @@
+Option Strict Off
+Option Explicit On
+
+''' <summary>
+''' Typed wrapper over the CrModProgramacion.rpt layout: the schedule change printed by documentoModProgramacion.
+''' The .rpt was not shipped; the Crystal Reports stand-in shows the data and parameter values
+''' the caller hands the report.
+''' </summary>
+Public Class CrModProgramacion
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CrModProgramacion.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "VALMELIX.CrModProgramacion.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+End Class
