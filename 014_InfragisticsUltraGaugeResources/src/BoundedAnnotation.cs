@@ -2,6 +2,7 @@ namespace Infragistics.UltraGauge.Resources
 {
 	using System.ComponentModel;
 	using System.Drawing;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// Defines behavior of an annotaion whose bounds and appearance can be configured.

@@ -2,6 +2,7 @@ namespace Infragistics.UltraGauge.Resources
 {
 	using System.ComponentModel;
 	using System.Drawing;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// An annotation synchronized over time which is rendered as a box.

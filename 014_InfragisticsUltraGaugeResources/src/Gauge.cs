@@ -2,6 +2,7 @@ namespace Infragistics.UltraGauge.Resources
 {
 	using System.ComponentModel;
 	using System.Drawing;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// Represents the root of a gauge addressable by the application.

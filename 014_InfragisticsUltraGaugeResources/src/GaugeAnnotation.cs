@@ -2,6 +2,7 @@ namespace Infragistics.UltraGauge.Resources {
 	using System;
 	using System.ComponentModel;
 	using System.Drawing;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// Defines behavior of an annotation that can be added to a gauge and rendered.

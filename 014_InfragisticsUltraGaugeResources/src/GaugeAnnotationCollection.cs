@@ -2,6 +2,7 @@ namespace Infragistics.UltraGauge.Resources
 {
 	using System.Drawing.Design;
 	using System.ComponentModel;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// Defines collection of annotations to be rendered in the gauge.

@@ -2,6 +2,7 @@ namespace Infragistics.UltraGauge.Resources
 {
 	using System;
 	using System.ComponentModel;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// Abstract base class for all gauge effects such as <see cref="ShadowGaugeEffect"/>

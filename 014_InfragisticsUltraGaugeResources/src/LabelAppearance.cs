@@ -1,6 +1,7 @@
 namespace Infragistics.UltraGauge.Resources {
 	using System.ComponentModel;
 	using System.Drawing;
+	using Infragistics.Win.UltraWinGauge;
 
 	/// <summary>
 	/// Defines settings for a label.

@@ -8,7 +8,6 @@ using Infragistics.Win.UltraWinGauge;
 
 namespace Infragistics.UltraGauge.Resources
 {
-    using Infragistics.Shared.Serialization;
 
 	/// <summary>
 	/// An Indicator that fills a given area based on the percent of the range completed and can

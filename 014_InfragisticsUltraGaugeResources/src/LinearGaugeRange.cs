@@ -5,7 +5,6 @@ using Infragistics.Win.UltraWinGauge;
 
 namespace Infragistics.UltraGauge.Resources
 {
-    using Infragistics.Shared.Serialization;
 
 	/// <summary>
 	/// An object that defines a specific range of values in continua. Ranges are used to

@@ -360,7 +360,7 @@ namespace Infragistics.UltraGauge.Resources
 				Rectangle scaleBounds = this.GetScaleBounds( gaugeBounds );
 				Array majorTickmarkValues;
 				
-				if ( LinearTickmarkZPosition.BelowMarkers == this.MajorTickmarks.ZPosition )
+				if ( LinearTickmarkZPosition.AboveMarkers == this.MajorTickmarks.ZPosition )
 				{
 					majorTickmarkValues = this.Axis.GetTickmarkValues(
 						this.MajorTickmarks.Frequency, 
@@ -373,7 +373,7 @@ namespace Infragistics.UltraGauge.Resources
 					majorTickmarkValues = null;
 				}
 
-				if ( LinearTickmarkZPosition.BelowMarkers == this.MinorTickmarks.ZPosition )
+				if ( LinearTickmarkZPosition.AboveMarkers == this.MinorTickmarks.ZPosition )
 				{
 					Array minorTickmarkValues = this.Axis.GetTickmarkValues(
 						this.MinorTickmarks.Frequency, 
@@ -385,7 +385,7 @@ namespace Infragistics.UltraGauge.Resources
 						minorTickmarkValues, gauge.Orientation );
 				}
 
-				if ( LinearTickmarkZPosition.BelowMarkers == this.Labels.ZPosition )
+				if ( LinearTickmarkZPosition.AboveMarkers == this.Labels.ZPosition )
 				{
 					Array majorLabelValues = this.Axis.GetTickmarkValues(
 						this.Labels.Frequency, this.Labels.PostInitial, this.Labels.PreTerminal );

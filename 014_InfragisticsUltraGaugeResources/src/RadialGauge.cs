@@ -166,10 +166,10 @@ namespace Infragistics.UltraGauge.Resources
 				switch ( Dial.BoundsMeasure )
 				{
 						// The Bounds rectangle is specified as a percent
-					case Infragistics.Win.UltraWinGauge.Measure.Percent:
+					case Measure.Percent:
 						dialBounds = Geometry.ResolvePixelBounds( RenderBounds, Dial.Bounds );
 						break;
-					case Infragistics.Win.UltraWinGauge.Measure.Pixels:
+					case Measure.Pixels:
 					default:
 						{
 							// The Bounds rectangle is specified in pixels, and is the extent of the maximum Dial size.

@@ -1,9 +1,9 @@
 using System.ComponentModel;
 using System.Drawing;
+using Infragistics.Win.UltraWinGauge;
 
 namespace Infragistics.UltraGauge.Resources
 {
-    using Infragistics.Shared.Serialization;
     /// <summary>
     /// An Indicator that fills a given area based on the percent of the range completed and can
     /// be styled like a bar or like a bulb-and-tube to mimic a thermometer.

@@ -2,7 +2,6 @@ using System.ComponentModel;
 
 namespace Infragistics.UltraGauge.Resources
 {
-    using Infragistics.Shared.Serialization;
     /// <summary>
     /// Base class for instantiable objects that are rendered atop a radial gauge to display values.
     /// </summary>

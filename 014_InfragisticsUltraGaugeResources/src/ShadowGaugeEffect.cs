@@ -1,5 +1,7 @@
 namespace Infragistics.UltraGauge.Resources
 {
+	using Infragistics.Win.UltraWinGauge;
+
 	/// <summary>
 	/// Gauge effect used to add dropshadows to a gauge, metric, panel or to a collection of primitives.
 	/// </summary>

@@ -9,6 +9,7 @@ using Infragistics.Shared;
 using Infragistics.Win;
 using System.Runtime.CompilerServices;
 using Infragistics.UltraGauge.Resources;
+using Infragistics.UltraGauge.Resources.Serialization;
 using System.Reflection;
 using System.Drawing.Imaging;
 using System.Drawing.Drawing2D;
