@@ -1,0 +1,113 @@
+' Stand-in for the port's business server: the EdiCatalogos service (namespace http://wsprocesos/, data types in
+' http://wsclases), as 010's WSEDIV2Catalogos.EdiCatalogos proxy calls it: the catalogs the client keeps in
+' catalogos.xml and the vessel calls (scheduled, berthed, anchored, by voyage or vessel).
+Public Module EdiCatalogos
+
+    Private Const PROGRAMADOS As String = "vid feta heta buque nombuque paisbuque registro muelle eslora calado dc descripcarga toneladas origendestino nommaniobrista naviera nomnaviera fetf hetf ffondeo hfondeo fatraque hatraque manga turnos horasoperadas termino productividad_carga productividad_vehiculo productividad_contenedor muelle_planeado nidmuelle"
+
+    ''' <summary>Catalog operation -> (section of datos.xml, fields of the proxy's class in its order).</summary>
+    Private ReadOnly Catalogos As New Dictionary(Of String, String()) From {
+        {"Muelles", {"muelles", "muelle nombre longitud profundidad area excentoatraque excentocabotaje excentopuerto excentodesc obs muelleref status tipomuelle coord indicemuelle cbaja"}},
+        {"Paises", {"paises", "pais nom_pais paism3"}},
+        {"Marca", {"marcas", "marca desc_marca"}},
+        {"Modelo", {"modelos", "marca modelo desc_modelo"}},
+        {"Pilotos", {"pilotos", "piloto nompiloto"}},
+        {"Remolcadores", {"remolcadores", "remolcador nomremolcador"}},
+        {"Tipos_Contenedor", {"tiposcontenedor", "tipocont desctipocont tipocontm3 desctipocontm3 tara capacidad"}},
+        {"Demoras", {"demoras", "Demora DescDemora"}},
+        {"Sucesos", {"sucesos", "Demora Suceso DescSuceso Deducible"}},
+        {"Imos", {"imos", "nidimo# descripcion"}},
+        {"ImosDivision", {"imosdivision", "nid# nidimo# nidimodivision# descripcion"}}}
+
+    Public Function Atender(ByVal p As Peticion) As Object
+        Select Case p.Operacion
+            Case "Empresas" : Return Empresas(p.P("pRol"))
+            Case "Buques"
+                Dim desde As Decimal = If(p.P("sActualiza") = "N", Num(p.P("nBuque")), -1D)
+                Return Tabla("buques").Where(Function(b) Num(b.@buque) > desde).Select(Function(b) Obj("r", NsClases, "buque desc_buque pais nom_pais tipo_buq calado eslora ganchos trb manga puntal num_serie numeral trn mmsi",
+                    Function(c) If(c = "nom_pais", Buscar("paises", "pais", b.@pais)?.@nom_pais, b.Attribute(c)?.Value))).ToList()
+            Case "Puertos"
+                Return Tabla("puertos").Where(Function(x) Num(x.@puerto) > Num(p.P("nPuerto"))).Select(Function(x) Obj("r", NsClases, "pais puerto nom_puerto puertom3", De(x))).ToList()
+            Case "Maniobristas"
+                Return EmpresasConRol("3").Select(Function(e) Obj("r", NsClases, "maniobrista nom_corto nom_largo", Function(c) If(c = "maniobrista", e.@sip_maniobrista, If(c = "nom_corto", e.@corto, e.@nombre)))).ToList()
+            Case "RolesEmpresa", "RolesUsuario"
+                Return Tabla("roles").Where(Function(r) r.@de = If(p.Operacion = "RolesEmpresa", "E", "U")).Select(Function(r) Obj("r", NsClases, "nid nombre cbaja", De(r))).ToList()
+            Case "buquesProgramados" : Return Escalas(Function(e) e.@estado = "P", PROGRAMADOS)
+            Case "buquesAtracados" : Return Escalas(Function(e) e.@estado = "A", "vid buque nombuque muellepro ffondeo fatraque bandera nompais eslora calado descripcarga tons paisorigen paisdestino naviera registro enmienda manga etf DC Maniobrista")
+            Case "buquesFondeados" : Return Escalas(Function(e) e.@estado = "F", "vid feta heta buque nombuque paisbuque registro muelle eslora calado dc descripcarga toneladas origendestino nommaniobrista naviera nomnaviera ffondeo hfondeo causa tmanifiesto tplaneacion")
+            Case "buquesProgramadosPorBuque"
+                ' "B" looks up the vessel's calls still in port; "V" (and "", as the voyage boxes call it) one voyage.
+                Dim id As String = If(p.P("pIdBuque"), "").Trim()
+                If p.P("pTipoConsulta") = "B" Then Return Escalas(Function(e) e.@buque = id AndAlso e.@estado <> "X" AndAlso e.@estado <> "H", PROGRAMADOS)
+                Return Escalas(Function(e) e.@vid = id, PROGRAMADOS)
+        End Select
+        If Catalogos.ContainsKey(p.Operacion) Then
+            Return Tabla(Catalogos(p.Operacion)(0)).Select(Function(r) Obj("r", NsClases, Catalogos(p.Operacion)(1), De(r))).ToList()
+        End If
+        Throw New NotSupportedException("EdiCatalogos." & p.Operacion & " no está en este servidor")
+    End Function
+
+    ''' <summary>
+    ''' Companies holding the role (8 pilots, 9 tugs, 11 shipping lines, 3 stevedores ...; "0", as the EMPRESAS
+    ''' catalog asks, every company), the fields the client decodes encoded.
+    ''' </summary>
+    Private Function Empresas(ByVal rol As String) As List(Of XElement)
+        rol = If(rol, "").Trim()
+        Return If(rol = "0" OrElse rol = "", Tabla("empresas"), EmpresasConRol(rol)).Select(Function(e) Obj("r", NsClases, "nid nombre recinto sip_patente sip_naviera sip_maniobrista identificacion",
+            Function(c)
+                Select Case c
+                    Case "identificacion" : Return e.@rfc
+                    Case "sip_patente" : Return Cif(e.@patente)
+                    Case Else : Return Cif(e.Attribute(c)?.Value)
+                End Select
+            End Function)).ToList()
+    End Function
+
+    Private Function Escalas(ByVal filtro As Func(Of XElement, Boolean), ByVal campos As String) As List(Of XElement)
+        Return Tabla("escalas").Where(filtro).OrderBy(Function(e) e.@eta).Select(Function(e) Obj("r", NsClases, campos, Function(c) Escala(e, c))).ToList()
+    End Function
+
+    ''' <summary>One field of a vessel call as the Programados/Atracados/Fondeados classes name it; dates dd/MM/yyyy, hours HH:mm.</summary>
+    Public Function Escala(ByVal e As XElement, ByVal campo As String) As String
+        Dim b As XElement = Buscar("buques", "buque", e.@buque)
+        Dim naviera As XElement = ControlEJB.EmpresaDeNaviera(e.@naviera)
+        Select Case campo
+            Case "vid", "buque", "naviera", "calado", "causa", "toneladas", "tons"
+                Return If(e.Attribute(If(campo = "tons", "toneladas", campo))?.Value, If(b?.Attribute(campo)?.Value, ""))
+            Case "nombuque" : Return If(CStr(b?.@desc_buque), "")
+            Case "paisbuque", "nompais", "bandera" : Return If(CStr(Buscar("paises", "pais", b?.@pais)?.@nom_pais), "")
+            Case "registro" : Return If(CStr(b?.@numeral), "")
+            Case "eslora", "manga" : Return If(b?.Attribute(campo)?.Value, "")
+            Case "muelle", "muellepro" : Return If(CStr(Buscar("muelles", "muelle", e.@muelle)?.@nombre), "")
+            Case "nidmuelle" : Return If(CStr(e.@muelle), "")
+            Case "muelle_planeado" : Return If(CStr(Buscar("muelles", "muelle", e.@muelleplaneado)?.@nombre), "")
+            Case "dc", "DC" : Return If(CStr(e.@dc), "")
+            Case "descripcarga" : Return If(CStr(e.@carga), "")
+            Case "origendestino", "paisorigen" : Return NombrePuerto(e.@origen)
+            Case "paisdestino" : Return NombrePuerto(e.@destino)
+            Case "nommaniobrista", "Maniobrista" : Return If(CStr(Buscar("empresas", "sip_maniobrista", e.@maniobrista)?.@nombre), "")
+            Case "nomnaviera" : Return If(CStr(naviera?.@nombre), "")
+            Case "feta", "heta" : Return Parte(e.@eta, campo)
+            Case "fetf", "hetf", "etf" : Return Parte(e.@etf, campo)
+            Case "ffondeo", "hfondeo" : Return Parte(e.@fondeo, campo)
+            Case "fatraque", "hatraque" : Return Parte(e.@atraque, campo)
+            Case "tmanifiesto" : Return If(Tabla("mercancias").Any(Function(m) m.@vid = e.@vid), "S", "N")
+            Case "tplaneacion" : Return If(TodosLosDocumentos().Any(Function(d) d.@tipo = "7" AndAlso DelCuerpo(d, "nidviaje") = e.@vid), "S", "N")
+            Case "enmienda" : Return "0"
+            Case Else : Return ""
+        End Select
+    End Function
+
+    Private Function NombrePuerto(ByVal puerto As String) As String
+        Dim x As XElement = Buscar("puertos", "puerto", puerto)
+        Return If(x Is Nothing, "", x.@nom_puerto & "-" & x.@pais)
+    End Function
+
+    ''' <summary>The date (dd/MM/yyyy) or hour (HH:mm, for fields starting with h) of a stored date.</summary>
+    Private Function Parte(ByVal valor As String, ByVal campo As String) As String
+        Dim f As Date? = Fecha(valor)
+        If Not f.HasValue Then Return ""
+        Return f.Value.ToString(If(campo.StartsWith("h"), "HH:mm", "dd/MM/yyyy"), CultureInfo.InvariantCulture)
+    End Function
+
+End Module
