@@ -368,7 +368,7 @@ Public Class frmActualizador
         Try
 
             Dim fz As New ICSharpCode.SharpZipLib.Zip.FastZip
-            fz.ExtractZip(zipFile, UnzipToFolder, CType(-1, FastZip.Overwrite), Nothing, "", "", True)
+            fz.ExtractZip(zipFile, UnzipToFolder, FastZip.Overwrite.Always, Nothing, "", "", True)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -506,6 +506,8 @@ Public Class frmActualizador
         End Try
 
     End Function
+    ' Pe.Framework.Version is in no folder and no registry: GetVersionesDLLs, which nothing calls, stays out of the build.
+#If PeFrameworkVersion Then
     Private Function GetVersionesDLLs() As WebReference.ClsControlVersiones()
         Dim sFiles() As String
         Dim sFileLauncher() As String
@@ -552,6 +554,7 @@ Public Class frmActualizador
 
         Return pControlVersiones
     End Function
+#End If
     Private Function GetProxy() As System.Net.WebProxy
         Try
             Dim dsTempConfigLocal As New DataSet

@@ -1,0 +1,202 @@
+// Stand-in for the Infragistics Windows Forms controls: text and number editors, each a TextBox that holds its
+// Value (the text, or the number it reads as), raises ValueChanged and the edit-mode events, and takes its
+// Appearance.
+using System;
+using System.ComponentModel;
+using System.Drawing;
+using System.Globalization;
+using System.Windows.Forms;
+
+namespace Infragistics.Win.UltraWinEditors
+{
+    public enum NumericType { Integer, Double, Decimal }
+
+    /// <summary>What the Infragistics editors share: Value, ValueChanged, edit-mode events, Appearance.</summary>
+    public abstract class TextEditorBase : TextBox, ISupportInitialize
+    {
+        // The designer brackets its settings with BeginInit/EndInit; they apply as they are made.
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+
+        private readonly AppearanceSlot appearance;
+        private readonly AppearanceSlot nullTextAppearance;
+        private bool inEdit;
+        private string nullText;
+
+        protected TextEditorBase()
+        {
+            appearance = new AppearanceSlot(a => a.ApplyTo(this));
+            nullTextAppearance = new AppearanceSlot(a => Invalidate());
+        }
+
+        public event EventHandler ValueChanged;
+        public event CancelEventHandler BeforeEnterEditMode;
+        public event EventHandler AfterEnterEditMode;
+        public event CancelEventHandler BeforeExitEditMode;
+        public event EventHandler AfterExitEditMode;
+
+        public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
+        public Appearance NullTextAppearance { get { return nullTextAppearance.Value; } set { nullTextAppearance.Value = value; } }
+        public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
+        public DefaultableBoolean UseOsThemes { get; set; }
+        public DefaultableBoolean UseAppStyling { get; set; }
+        public bool ShowOverflowIndicator { get; set; }
+        public string MaskInput { get; set; }
+        public string FormatString { get; set; }
+        public IFormatProvider FormatProvider { get; set; }
+
+        /// <summary>Shown in grey while the editor is empty and not focused.</summary>
+        public string NullText
+        {
+            get { return nullText ?? ""; }
+            set { nullText = value; Invalidate(); }
+        }
+
+        public bool IsInEditMode { get { return inEdit; } }
+
+        /// <summary>The editor's value; Nothing/DBNull clear it.</summary>
+        public abstract object Value { get; set; }
+
+        protected override void OnTextChanged(EventArgs e)
+        {
+            base.OnTextChanged(e);
+            if (ValueChanged != null) ValueChanged(this, EventArgs.Empty);
+        }
+
+        protected override void OnEnter(EventArgs e)
+        {
+            CancelEventArgs c = new CancelEventArgs();
+            if (BeforeEnterEditMode != null) BeforeEnterEditMode(this, c);
+            if (!c.Cancel)
+            {
+                inEdit = true;
+                if (AfterEnterEditMode != null) AfterEnterEditMode(this, EventArgs.Empty);
+            }
+            base.OnEnter(e);
+            Invalidate();
+        }
+
+        protected override void OnLeave(EventArgs e)
+        {
+            if (inEdit)
+            {
+                CancelEventArgs c = new CancelEventArgs();
+                if (BeforeExitEditMode != null) BeforeExitEditMode(this, c);
+                inEdit = false;
+                OnExitEditMode();
+                if (AfterExitEditMode != null) AfterExitEditMode(this, EventArgs.Empty);
+            }
+            base.OnLeave(e);
+            Invalidate();
+        }
+
+        /// <summary>Called on leaving the editor, to tidy what was typed.</summary>
+        protected virtual void OnExitEditMode() { }
+
+        protected override void WndProc(ref Message m)
+        {
+            base.WndProc(ref m);
+            // WM_PAINT: the null text over an empty, unfocused editor.
+            if (m.Msg == 0x000F && Text.Length == 0 && !Focused && !string.IsNullOrEmpty(nullText))
+            {
+                using (Graphics g = CreateGraphics())
+                {
+                    Color c = nullTextAppearance.HasValue && nullTextAppearance.Value.HasForeColor ? nullTextAppearance.Value.ForeColor : SystemColors.GrayText;
+                    TextRenderer.DrawText(g, nullText, Font, ClientRectangle, c, TextFormatFlags.Left | TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis);
+                }
+            }
+        }
+    }
+
+    /// <summary>A text box: Value is its text.</summary>
+    public class UltraTextEditor : TextEditorBase
+    {
+        public override object Value
+        {
+            get { return Text; }
+            set { Text = value == null || value is DBNull ? "" : Convert.ToString(value); }
+        }
+    }
+
+    /// <summary>A number box: Value is the number typed (0 when empty, or DBNull with Nullable).</summary>
+    public class UltraNumericEditor : TextEditorBase
+    {
+        private NumericType numericType = NumericType.Integer;
+
+        public UltraNumericEditor()
+        {
+            TextAlign = HorizontalAlignment.Right;
+        }
+
+        public NumericType NumericType { get { return numericType; } set { numericType = value; } }
+        public object MinValue { get; set; }
+        public object MaxValue { get; set; }
+        public bool Nullable { get; set; }
+        public bool SpinButtonDisplayStyle { get; set; }
+
+        private CultureInfo Culture { get { return FormatProvider as CultureInfo ?? CultureInfo.CurrentCulture; } }
+
+        public override object Value
+        {
+            get
+            {
+                string t = Text.Trim();
+                if (t == "") return Nullable ? (object)DBNull.Value : Typed(0m);
+                decimal d;
+                if (!decimal.TryParse(t, NumberStyles.Any, Culture, out d)) return Nullable ? (object)DBNull.Value : Typed(0m);
+                return Typed(d);
+            }
+            set
+            {
+                if (value == null || value is DBNull || (value is string && ((string)value).Trim() == "")) { Text = ""; return; }
+                decimal d = Convert.ToDecimal(value, Culture);
+                Text = Show(d);
+            }
+        }
+
+        private object Typed(decimal d)
+        {
+            switch (numericType)
+            {
+                case NumericType.Double: return (double)d;
+                case NumericType.Decimal: return d;
+                default: return (int)Math.Round(d);
+            }
+        }
+
+        private string Show(decimal d)
+        {
+            if (numericType == NumericType.Integer) return Math.Round(d).ToString(Culture);
+            return d.ToString(Culture);
+        }
+
+        /// <summary>Allows only digits, one decimal separator (not for integers) and a leading minus.</summary>
+        protected override void OnKeyPress(KeyPressEventArgs e)
+        {
+            string sep = Culture.NumberFormat.NumberDecimalSeparator;
+            char c = e.KeyChar;
+            if (!char.IsControl(c) && !char.IsDigit(c))
+            {
+                bool ok = (c.ToString() == sep && numericType != NumericType.Integer && !Text.Contains(sep))
+                       || (c == '-' && SelectionStart == 0 && !Text.Contains("-") && !(MinValue != null && Convert.ToDecimal(MinValue) >= 0));
+                if (!ok) e.Handled = true;
+            }
+            base.OnKeyPress(e);
+        }
+
+        /// <summary>On leaving, a number outside MinValue..MaxValue is brought within it.</summary>
+        protected override void OnExitEditMode()
+        {
+            decimal d;
+            if (!decimal.TryParse(Text.Trim(), NumberStyles.Any, Culture, out d)) return;
+            if (MinValue != null && d < Convert.ToDecimal(MinValue)) Value = MinValue;
+            else if (MaxValue != null && d > Convert.ToDecimal(MaxValue)) Value = MaxValue;
+        }
+    }
+
+    /// <summary>A money box: Value is the amount (a Decimal).</summary>
+    public class UltraCurrencyEditor : UltraNumericEditor
+    {
+        public UltraCurrencyEditor() { NumericType = NumericType.Decimal; }
+    }
+}

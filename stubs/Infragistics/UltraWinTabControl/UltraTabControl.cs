@@ -1,0 +1,300 @@
+// Stand-in for the Infragistics Windows Forms controls: UltraTabControl, a TabControl whose tabs (UltraTab) show
+// their UltraTabPageControl; hiding a tab takes its page out of the strip.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Windows.Forms;
+
+namespace Infragistics.Win.UltraWinTabs
+{
+    public enum TabOrientation { Default, TopLeft, TopRight, BottomLeft, BottomRight, LeftTop, LeftBottom, RightTop, RightBottom }
+    public enum TextOrientation { Default, Horizontal, Vertical, VerticalLeftFacing, VerticalRightFacing }
+}
+
+namespace Infragistics.Win.UltraWinTabControl
+{
+    using Infragistics.Win.UltraWinTabs;
+
+    public enum ViewStyle { Default, Standard, Office2003, VisualStudio2005, Office2007, Office2010, VisualStudio2008, Windows7 }
+
+    /// <summary>The page (a panel) a tab shows.</summary>
+    public class UltraTabPageControl : Panel
+    {
+        public UltraTab Tab { get; internal set; }
+    }
+
+    /// <summary>Controls shown on every page (kept apart; the forms leave it empty).</summary>
+    public class UltraTabSharedControlsPage : Panel
+    {
+    }
+
+    public class UltraTab
+    {
+        private string text = "";
+        private bool visible = true;
+        private bool enabled = true;
+        private UltraTabPageControl page;
+        private readonly AppearanceSlot appearance;
+        private readonly AppearanceSlot hotTrack;
+
+        public UltraTab()
+        {
+            appearance = new AppearanceSlot(a => { });
+            hotTrack = new AppearanceSlot(a => { });
+            Key = "";
+        }
+
+        public UltraTab(string key, string text) : this()
+        {
+            Key = key;
+            this.text = text ?? "";
+        }
+
+        public string Key { get; set; }
+        public object Tag { get; set; }
+        public bool AllowMoving { get; set; }
+        public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
+        public Appearance HotTrackAppearance { get { return hotTrack.Value; } set { hotTrack.Value = value; } }
+        public Appearance SelectedAppearance { get; set; }
+        public UltraTabControl TabControl { get; internal set; }
+        internal TabPage Host { get; set; }
+
+        public int Index { get { return TabControl == null ? -1 : TabControl.Tabs.IndexOf(this); } }
+
+        public string Text
+        {
+            get { return text; }
+            set { text = value ?? ""; if (Host != null) Host.Text = text; }
+        }
+
+        public UltraTabPageControl TabPage
+        {
+            get { return page; }
+            set
+            {
+                page = value;
+                if (value != null) value.Tab = this;
+                if (TabControl != null) TabControl.Place(this);
+            }
+        }
+
+        public bool Visible
+        {
+            get { return visible; }
+            set
+            {
+                if (visible == value) return;
+                visible = value;
+                if (TabControl != null) TabControl.ShowTab(this);
+            }
+        }
+
+        /// <summary>A disabled tab's page does not take input.</summary>
+        public bool Enabled
+        {
+            get { return enabled; }
+            set { enabled = value; if (Host != null) Host.Enabled = value; }
+        }
+
+        public bool Selected
+        {
+            get { return TabControl != null && TabControl.SelectedTab == this; }
+            set { if (value && TabControl != null) TabControl.SelectedTab = this; }
+        }
+
+        public bool Active { get { return Selected; } }
+
+        public override string ToString() { return text; }
+    }
+
+    public class UltraTabsCollection : IEnumerable<UltraTab>, IEnumerable
+    {
+        private readonly List<UltraTab> items = new List<UltraTab>();
+        private readonly UltraTabControl owner;
+
+        internal UltraTabsCollection(UltraTabControl owner) { this.owner = owner; }
+
+        public int Count { get { return items.Count; } }
+        public UltraTab this[int index] { get { return items[index]; } }
+
+        public UltraTab this[string key]
+        {
+            get
+            {
+                UltraTab t = items.Find(x => string.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase));
+                if (t == null) throw new ArgumentException("No tab has the key '" + key + "'.", "key");
+                return t;
+            }
+        }
+
+        public bool Exists(string key) { return items.Exists(x => string.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase)); }
+
+        public int IndexOf(UltraTab tab) { return items.IndexOf(tab); }
+
+        public void AddRange(UltraTab[] tabs)
+        {
+            foreach (UltraTab t in tabs) Add(t);
+        }
+
+        public UltraTab Add(UltraTab tab)
+        {
+            items.Add(tab);
+            tab.TabControl = owner;
+            owner.Place(tab);
+            return tab;
+        }
+
+        public UltraTab Add(string key, string text) { return Add(new UltraTab(key, text)); }
+
+        public IEnumerator<UltraTab> GetEnumerator() { return items.GetEnumerator(); }
+        IEnumerator IEnumerable.GetEnumerator() { return items.GetEnumerator(); }
+    }
+
+    public class SelectedTabChangedEventArgs : EventArgs
+    {
+        public SelectedTabChangedEventArgs(UltraTab previousSelectedTab, UltraTab tab)
+        {
+            PreviousSelectedTab = previousSelectedTab;
+            Tab = tab;
+        }
+
+        public UltraTab PreviousSelectedTab { get; private set; }
+        public UltraTab Tab { get; private set; }
+    }
+
+    public delegate void SelectedTabChangedEventHandler(object sender, SelectedTabChangedEventArgs e);
+
+    public class UltraTabControl : TabControl, ISupportInitialize
+    {
+        // The designer brackets its settings with BeginInit/EndInit; they apply as they are made.
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+
+        private readonly UltraTabsCollection tabs;
+        private readonly List<Control> pending = new List<Control>();
+        private readonly AppearanceSlot appearance;
+        private UltraTab lastSelected;
+        private TabOrientation orientation;
+
+        public UltraTabControl()
+        {
+            tabs = new UltraTabsCollection(this);
+            appearance = new AppearanceSlot(a => a.ApplyTo(this));
+        }
+
+        public event SelectedTabChangedEventHandler SelectedTabChanged;
+
+        public UltraTabsCollection Tabs { get { return tabs; } }
+        public UltraTabSharedControlsPage SharedControlsPage { get; set; }
+        public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
+        public Appearance ActiveTabAppearance { get; set; }
+        public Appearance SelectedTabAppearance { get; set; }
+        public Appearance ClientAreaAppearance { get; set; }
+        public ViewStyle ViewStyle { get; set; }
+        public TextOrientation TextOrientation { get; set; }
+        public DefaultableBoolean UseOsThemes { get; set; }
+
+        public TabOrientation TabOrientation
+        {
+            get { return orientation; }
+            set
+            {
+                orientation = value;
+                string s = value.ToString();
+                Alignment = s.StartsWith("Bottom") ? TabAlignment.Bottom : s.StartsWith("Left") ? TabAlignment.Left
+                          : s.StartsWith("Right") ? TabAlignment.Right : TabAlignment.Top;
+            }
+        }
+
+        public new UltraTab SelectedTab
+        {
+            get { return base.SelectedTab == null ? null : Find(base.SelectedTab); }
+            set { if (value != null && value.Host != null && TabPages.Contains(value.Host)) base.SelectedTab = value.Host; }
+        }
+
+        public UltraTab ActiveTab { get { return SelectedTab; } set { SelectedTab = value; } }
+
+        private UltraTab Find(TabPage host)
+        {
+            foreach (UltraTab t in tabs) if (t.Host == host) return t;
+            return null;
+        }
+
+        /// <summary>Puts (or refreshes) the tab's page in the strip.</summary>
+        internal void Place(UltraTab tab)
+        {
+            if (tab.TabControl != this || tabs.IndexOf(tab) < 0) return;
+            if (tab.Host == null)
+            {
+                tab.Host = new TabPage(tab.Text);
+                tab.Host.UseVisualStyleBackColor = true;
+                tab.Host.Enabled = tab.Enabled;
+            }
+            UltraTabPageControl page = tab.TabPage;
+            if (page != null && page.Parent != tab.Host)
+            {
+                pending.Remove(page);
+                page.Dock = DockStyle.Fill;
+                tab.Host.Controls.Add(page);
+            }
+            ShowTab(tab);
+        }
+
+        /// <summary>Shows a visible tab at its place among the visible tabs; hides one that is not.</summary>
+        internal void ShowTab(UltraTab tab)
+        {
+            if (tab.Host == null) return;
+            bool shown = TabPages.Contains(tab.Host);
+            if (tab.Visible && !shown)
+            {
+                int at = 0;
+                foreach (UltraTab t in tabs)
+                {
+                    if (t == tab) break;
+                    if (t.Host != null && TabPages.Contains(t.Host)) at++;
+                }
+                TabPages.Insert(at, tab.Host);
+            }
+            else if (!tab.Visible && shown)
+            {
+                TabPages.Remove(tab.Host);
+            }
+        }
+
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            base.OnSelectedIndexChanged(e);
+            UltraTab now = SelectedTab;
+            if (now == lastSelected) return;
+            UltraTab before = lastSelected;
+            lastSelected = now;
+            if (SelectedTabChanged != null) SelectedTabChanged(this, new SelectedTabChangedEventArgs(before, now));
+        }
+
+        protected override Control.ControlCollection CreateControlsInstance()
+        {
+            return new PageControls(this);
+        }
+
+        /// <summary>Takes the designer's page controls aside until their tab places them.</summary>
+        private class PageControls : TabControl.ControlCollection
+        {
+            private readonly UltraTabControl owner;
+
+            public PageControls(UltraTabControl owner) : base(owner) { this.owner = owner; }
+
+            public override void Add(Control value)
+            {
+                if (value is UltraTabPageControl || value is UltraTabSharedControlsPage)
+                {
+                    if (!owner.pending.Contains(value)) owner.pending.Add(value);
+                    UltraTabPageControl p = value as UltraTabPageControl;
+                    if (p != null && p.Tab != null && p.Tab.TabControl == owner) owner.Place(p.Tab);
+                    return;
+                }
+                base.Add(value);
+            }
+        }
+    }
+}
