@@ -5,7 +5,7 @@ Partial Public Class Catalogos
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tablePUERTOS = CType(MyBase.Tables("PUERTOS"),PUERTOSDataTable )
         If (initTable = true) Then
             If (Not (Me.tablePUERTOS) Is Nothing) Then

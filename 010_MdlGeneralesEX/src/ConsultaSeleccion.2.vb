@@ -53,6 +53,7 @@ Partial Public Class ConsultaSeleccion
             bindingCatalogo.DataMember = gstrCatalogo
 
         ElseIf pstrTipoDS = "CATALOGOS" Then
+            If pstrOrigen <> "WS" AndAlso existeArchivo(Application.StartupPath & "\catalogos.xml") Then DS_CATALOGOS.ReadXml(Application.StartupPath & "\catalogos.xml", XmlReadMode.IgnoreSchema)
             Me.bindingCatalogo.DataSource = DS_CATALOGOS
         Else
             actualizaDataSet(pstrTipoDS, pstrCatalogo, pobjFiltro)

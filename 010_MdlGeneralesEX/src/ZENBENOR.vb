@@ -9,4 +9,10 @@ Public Interface ZENBENOR
     Sub obtenerDocumento(ByVal nid As Integer)
     Function ValidaCampos() As Integer
     Function actualizacionDeDocumento() As Boolean
+    Sub Nuevo()
+    Sub Aprobar()
+    Sub Copiar()
+    Sub Rechazar()
+    Sub imprimirDocumento()
+    Sub Imprimir()
 End Interface

@@ -92,8 +92,8 @@ Public Class clDocumento1
     ''' Inserts the document with transaction "I" through the service for its tipodocumento. A type
     ''' not listed here leaves resultado empty.
     ''' </summary>
-    Public Function generarDocumento(ByVal pobjDocumento As inDocumento) As String
-        Dim objDocumento As Object
+    Public Function generarDocumento(ByVal pobjDocumento As Object) As String
+        Dim objDocumento As Object = pobjDocumento
         Dim objValidaUsuario As New MdlGeneralesEX.WSEDIV2ControlEJB.ClsValidaUsuario
         Dim resultado As String = ""
         Dim objCifrado As New MdlGeneralesEX.WSEDIV2ControlEJB.ClsCifrado

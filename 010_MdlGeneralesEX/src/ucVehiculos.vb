@@ -33,7 +33,7 @@ Public Class ucVehiculos
             Renglon = Vehiculos1.Tables("vehiculos").NewRow
             Renglon.Item("Placa") = xpersona(0).nombrePer
             Renglon.Item("Marca") = xpersona(0).appaternoPer
-            Renglon.Item("Modelo") = xpersona(0).appaternoPer
+            Renglon.Item("Modelo") = xpersona(0).vehiculo
             Renglon.Item("Serie") = xpersona(0).apmaternoPer
             ' Toneladas holds 1 or 0, which the grid shows through the hidden chkgrid check
             ' editor.

@@ -1048,30 +1048,6 @@ Namespace WSEDIV2ControlEJB
         End Property
     End Class
     
-    ''' <summary>
-    ''' Holder with a single string, sent as ClsCifrado_3 in Planeacion_Integracion and as
-    ''' ClsCifrado_4 in PlaneacionDocumento. A Nothing PCifrado is written as a nil element inside
-    ''' it, and a Nothing holder is written as a nil element in place of the whole object.
-    ''' </summary>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4927"),  _
-     System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ediejbcontrol/")>  _
-    Public Class ClsCifrado
-        
-        Private pCifradoField As String
-        
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Property PCifrado() As String
-            Get
-                Return Me.pCifradoField
-            End Get
-            Set
-                Me.pCifradoField = value
-            End Set
-        End Property
-    End Class
     
     ''' <summary>
     ''' String reply for PlaneacionDocumento. Its content is passed through as text, and no status

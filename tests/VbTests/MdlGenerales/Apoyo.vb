@@ -1,0 +1,115 @@
+Imports System.Diagnostics
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+Imports System.Windows.Forms
+Imports MdlGeneralesEX
+
+Namespace VbTests.MdlGenerales
+
+    ''' <summary>
+    ''' The backend stand-in on a free local port with a data folder of its own, the library's
+    ''' services pointed at it and the session opened as the seed's administrator (as the login does).
+    ''' </summary>
+    Public Class Servidor
+        Implements IDisposable
+
+        Public ReadOnly Datos As String = Path.Combine(Path.GetTempPath(), "mdlgenerales-" & Guid.NewGuid().ToString("N"))
+        Public ReadOnly Url As String
+        Private ReadOnly proceso As Process
+
+        Public Sub New()
+            Dim sonda As New TcpListener(IPAddress.Loopback, 0)
+            sonda.Start()
+            Dim puerto As Integer = CType(sonda.LocalEndpoint, IPEndPoint).Port
+            sonda.Stop()
+            Url = "http://127.0.0.1:" & puerto & "/"
+            Dim exe As String = BuscarBackend()
+            Dim mono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+            proceso = New Process()
+            proceso.StartInfo = New ProcessStartInfo(If(mono, "mono", exe), If(mono, """" & exe & """ ", "") & "--port " & puerto & " --data """ & Datos & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Dim listo As New ManualResetEvent(False)
+            AddHandler proceso.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing AndAlso e.Data.StartsWith("listening") Then listo.Set()
+            proceso.Start()
+            proceso.BeginOutputReadLine()
+            If Not listo.WaitOne(60000) Then Throw New InvalidOperationException("el servidor no inició")
+            Mod_valmelix.WS_WSEDIV2Control.Url = Url & "EdiControl"
+            Mod_valmelix.WS_WSEDIV2ControlEJB.Url = Url & "ControlEJB"
+            Mod_valmelix.WS_WSEDIV2Catalogos.Url = Url & "EdiCatalogos"
+            Mod_valmelix.WS_WSEDIV2CatalogosEJB.Url = Url & "CatalogosEJB"
+            Iniciar("admin", "admin123")
+        End Sub
+
+        ''' <summary>The login's steps: ValidaUsuarios with the encoded name and password, then the decoded user.</summary>
+        Public Sub Iniciar(ByVal usuario As String, ByVal clave As String)
+            Dim respuesta As Object = Mod_valmelix.WS_WSEDIV2Control.ValidaUsuarios(MdlGeneralesEX.mdlGenerales.Encriptado(usuario, ""), MdlGeneralesEX.mdlGenerales.Encriptado(clave, ""))
+            Mod_valmelix.PAR_ValidaUsuario = CType(MdlGeneralesEX.mdlGenerales.DesEncriptaClaseValidaUsuario(respuesta, ""), WSEDIV2Control.ValidaUsuario)
+            Mod_valmelix.PAR_DatosUsuario = Mod_valmelix.PAR_ValidaUsuario
+            Mod_valmelix.PAR_ClsValidaUsuario.nidempresa = Mod_valmelix.PAR_ValidaUsuario.nidempresa
+            Mod_valmelix.PAR_ClsValidaUsuario.nidusuario = Mod_valmelix.PAR_ValidaUsuario.nidusuario
+            Mod_valmelix.PAR_ControlMensajes = New clControlMensajes().ActualizaControlMensajes()
+        End Sub
+
+        Private Shared Function BuscarBackend() As String
+            Dim carpeta As String = Path.GetDirectoryName(GetType(Servidor).Assembly.Location)
+            Do While carpeta IsNot Nothing
+                Dim exe As String = Path.Combine(carpeta, "stubs", "Backend", "bin", "Debug", "Backend.exe")
+                If File.Exists(exe) Then Return exe
+                carpeta = Path.GetDirectoryName(carpeta)
+            Loop
+            Throw New FileNotFoundException("Backend.exe")
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Not proceso.HasExited Then proceso.Kill()
+            proceso.WaitForExit()
+            If Directory.Exists(Datos) Then Directory.Delete(Datos, True)
+        End Sub
+    End Class
+
+    ''' <summary>Drives the library's modal windows from the test: runs an action on them once shown.</summary>
+    Public Module Ventanas
+
+        ''' <summary>Once the message loop idles with a T shown, runs pAccion on it (which must close it).</summary>
+        Public Sub AlMostrarse(Of T As Form)(ByVal pAccion As Action(Of T))
+            Dim manejador As EventHandler = Nothing
+            manejador = Sub(s, e)
+                            For Each forma As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                If TypeOf forma Is T AndAlso forma.Visible Then
+                                    RemoveHandler Application.Idle, manejador
+                                    pAccion(CType(forma, T))
+                                    Return
+                                End If
+                            Next
+                        End Sub
+            AddHandler Application.Idle, manejador
+        End Sub
+
+        ''' <summary>Runs pPrueba with the working folder of the library (Application.StartupPath) holding the files given, and removes them after.</summary>
+        Public Sub EnLaCarpetaDelPrograma(ByVal pArchivos As String(), ByVal pPrueba As Action)
+            Dim respaldos As New Dictionary(Of String, Byte())
+            Dim carpetas As New List(Of String)
+            For Each nombre As String In pArchivos
+                Dim ruta As String = Path.Combine(Application.StartupPath, nombre)
+                If File.Exists(ruta) Then respaldos(ruta) = File.ReadAllBytes(ruta)
+                If Directory.Exists(ruta) Then carpetas.Add(ruta)
+            Next
+            Try
+                pPrueba()
+            Finally
+                For Each nombre As String In pArchivos
+                    Dim ruta As String = Path.Combine(Application.StartupPath, nombre)
+                    If respaldos.ContainsKey(ruta) Then
+                        File.WriteAllBytes(ruta, respaldos(ruta))
+                    ElseIf File.Exists(ruta) Then
+                        File.Delete(ruta)
+                    ElseIf Directory.Exists(ruta) AndAlso Not carpetas.Contains(ruta) Then
+                        Directory.Delete(ruta, True)
+                    End If
+                Next
+            End Try
+        End Sub
+
+    End Module
+
+End Namespace
