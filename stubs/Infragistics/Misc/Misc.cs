@@ -7,16 +7,11 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.Misc
 {
-    public enum GroupBoxBorderStyle
-    {
-        Default, None, ApplicationModal, ButtonSpec, Custom, Etched, Formatted, HeaderLine, IdeMenuBar, MaxSurround,
-        Office2003, Office2003Ribbon, Office2007RibbonGroup, RaisedInner, Rectangular1, Rectangular3D,
-        RectangularSolid, Rounded, Rounded3B, Rounded4, RoundedSharp, RoundedSolid, Style3D, Tab, VistaInline
-    }
+    public enum GroupBoxBorderStyle { Default, None, ApplicationModal, ButtonSpec, Custom, Etched, Formatted, HeaderLine, IdeMenuBar, MaxSurround, Office2003, Office2003Ribbon, Office2007RibbonGroup, RaisedInner, Rectangular1, Rectangular3D, RectangularSolid, Rounded, Rounded3B, Rounded4, RoundedSharp, RoundedSolid, Style3D, Tab, VistaInline }
 
-    public enum GroupBoxCaptionAlignment { Default, Near, Center, Far }
+    public enum GroupBoxCaptionAlignment { Default, Near, Center }
 
-    public enum GroupBoxHeaderPosition { Default, TopInsideBorder, TopOnBorder, TopOutsideBorder, BottomInsideBorder, BottomOnBorder, BottomOutsideBorder, LeftInsideBorder, LeftOnBorder, RightInsideBorder, RightOnBorder }
+    public enum GroupBoxHeaderPosition { Default, TopOnBorder, BottomOnBorder }
 
     public enum GroupBoxViewStyle { Default, Standard, XP, XPThemed, Office2003, VisualStudio2005, Office2007 }
 
@@ -40,11 +35,7 @@ namespace Infragistics.Win.Misc
 
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public Appearance HotTrackAppearance { get { return hotTrack.Value; } set { hotTrack.Value = value; } }
-        public Appearance PressedAppearance { get; set; }
         public DefaultableBoolean UseOsThemes { get; set; }
-        public DefaultableBoolean UseFlatMode { get; set; }
-        public bool ShowFocusRect { get; set; }
-        public bool ShowOutline { get; set; }
 
         public UIElementButtonStyle ButtonStyle
         {
@@ -188,18 +179,15 @@ namespace Infragistics.Win.Misc
 
         private readonly AppearanceSlot appearance;
         private readonly AppearanceSlot headerAppearance;
-        private readonly AppearanceSlot contentAppearance;
 
         public UltraGroupBox()
         {
             appearance = new AppearanceSlot(a => a.ApplyTo(this));
             headerAppearance = new AppearanceSlot(a => { if (a.HasForeColor) ForeColor = a.ForeColor; });
-            contentAppearance = new AppearanceSlot(a => { if (a.HasBackColor) BackColor = a.BackColor; });
         }
 
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public Appearance HeaderAppearance { get { return headerAppearance.Value; } set { headerAppearance.Value = value; } }
-        public Appearance ContentAreaAppearance { get { return contentAppearance.Value; } set { contentAppearance.Value = value; } }
         public GroupBoxBorderStyle BorderStyle { get; set; }
         public GroupBoxCaptionAlignment CaptionAlignment { get; set; }
         public UIElementBorderStyle HeaderBorderStyle { get; set; }

@@ -12,9 +12,7 @@ namespace Infragistics.Win.UltraWinDataSource
     {
         public UltraDataColumn(string key) { Key = key; DataType = typeof(string); }
         public string Key { get; set; }
-        public Type DataType { get; set; }
-        public object DefaultValue { get; set; }
-        public DefaultableBoolean ReadOnly { get; set; }
+        internal Type DataType { get; set; }
     }
 
     public class UltraDataColumnsCollection : IEnumerable<UltraDataColumn>, IEnumerable
@@ -22,18 +20,6 @@ namespace Infragistics.Win.UltraWinDataSource
         private readonly List<UltraDataColumn> items = new List<UltraDataColumn>();
         private readonly UltraDataBand band;
         internal UltraDataColumnsCollection(UltraDataBand band) { this.band = band; }
-        public int Count { get { return items.Count; } }
-        public UltraDataColumn this[int index] { get { return items[index]; } }
-        public UltraDataColumn this[string key] { get { return items.Find(c => string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase)); } }
-
-        public UltraDataColumn Add(string key)
-        {
-            UltraDataColumn c = new UltraDataColumn(key);
-            items.Add(c);
-            band.Changed();
-            return c;
-        }
-
         public void AddRange(object[] columns)
         {
             foreach (object o in columns) items.Add((UltraDataColumn)o);
@@ -80,9 +66,6 @@ namespace Infragistics.Win.UltraWinDataSource
         public UltraDataSource(IContainer container) : this() { if (container != null) container.Add(this); }
 
         public UltraDataBand Band { get { return band; } }
-
-        /// <summary>The rows, as a table with the band's columns.</summary>
-        public DataRowCollection Rows { get { return table.Rows; } }
 
         internal void SchemaChanged()
         {

@@ -78,6 +78,17 @@ namespace Infragistics.Win.UltraWinEditors
             }
         }
 
+        /// <summary>The date as shown; "" when empty. Setting "" empties it.</summary>
+        public override string Text
+        {
+            get { return isNull ? "" : base.Text; }
+            set
+            {
+                if (string.IsNullOrEmpty(value) || value.Trim() == "") Value = null;
+                else Value = value;
+            }
+        }
+
         /// <summary>The date (today's when empty).</summary>
         public DateTime DateTime
         {
@@ -104,11 +115,13 @@ namespace Infragistics.Win.UltraWinEditors
             {
                 Format = DateTimePickerFormat.Custom;
                 CustomFormat = nullText == "" ? " " : "'" + nullText.Replace("'", "") + "'";
+                Invalidate();
                 return;
             }
             string f = !string.IsNullOrEmpty(formatString) ? formatString : ToNetFormat(maskInput);
             if (string.IsNullOrEmpty(f)) Format = DateTimePickerFormat.Short;
             else { Format = DateTimePickerFormat.Custom; CustomFormat = f; }
+            Invalidate();
         }
 
         /// <summary>"dd/mm/yyyy hh:mm:ss" to "dd/MM/yyyy HH:mm:ss" (mm after hh means minutes).</summary>
@@ -172,8 +185,6 @@ namespace Infragistics.Win.UltraWinEditors
             appearance = new AppearanceSlot(a => a.ApplyTo(this));
         }
 
-        public event EventHandler ValueChanged;
-
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public UIElementButtonStyle ButtonStyle { get; set; }
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
@@ -185,13 +196,6 @@ namespace Infragistics.Win.UltraWinEditors
             set { Checked = value != null && !(value is DBNull) && Convert.ToBoolean(value); }
         }
 
-        public object Value { get { return CheckedValue; } set { CheckedValue = value; } }
-
-        protected override void OnCheckedChanged(EventArgs e)
-        {
-            base.OnCheckedChanged(e);
-            if (ValueChanged != null) ValueChanged(this, EventArgs.Empty);
-        }
     }
 
     /// <summary>A panel of radio buttons, one per item; Value is the DataValue of the checked one.</summary>
@@ -240,16 +244,16 @@ namespace Infragistics.Win.UltraWinEditors
             set { valueList.SelectedItem = value == null || value is DBNull ? null : Items.FindByDataValue(value); }
         }
 
-        public int CheckedIndex
+        /// <summary>The checked item's text ("" when none); setting it checks the item with that text.</summary>
+        public override string Text
         {
-            get { return valueList.SelectedIndex; }
-            set { valueList.SelectedIndex = value; }
-        }
-
-        public ValueListItem CheckedItem
-        {
-            get { return valueList.SelectedItem; }
-            set { valueList.SelectedItem = value; }
+            get { return valueList.SelectedItem == null ? "" : valueList.SelectedItem.DisplayText; }
+            set
+            {
+                ValueListItem found = null;
+                foreach (ValueListItem i in Items) if (i.DisplayText == value) { found = i; break; }
+                valueList.SelectedItem = found;
+            }
         }
 
         private void Rebuild()
@@ -355,12 +359,6 @@ namespace Infragistics.Win.UltraWinEditors
         public new ValueListItemsCollection Items { get { return items; } }
 
         public int TextLength { get { return Text.Length; } }
-
-        public ValueListItem SelectedItem
-        {
-            get { return base.DataSource == null ? base.SelectedItem as ValueListItem : null; }
-            set { base.SelectedItem = value; }
-        }
 
         private void Fill()
         {

@@ -31,15 +31,12 @@ namespace Infragistics.Win.UltraWinEditors
 
         public event EventHandler ValueChanged;
         public event CancelEventHandler BeforeEnterEditMode;
-        public event EventHandler AfterEnterEditMode;
-        public event CancelEventHandler BeforeExitEditMode;
         public event EventHandler AfterExitEditMode;
 
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public Appearance NullTextAppearance { get { return nullTextAppearance.Value; } set { nullTextAppearance.Value = value; } }
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
         public DefaultableBoolean UseOsThemes { get; set; }
-        public DefaultableBoolean UseAppStyling { get; set; }
         public bool ShowOverflowIndicator { get; set; }
         public string MaskInput { get; set; }
         public string FormatString { get; set; }
@@ -51,8 +48,6 @@ namespace Infragistics.Win.UltraWinEditors
             get { return nullText ?? ""; }
             set { nullText = value; Invalidate(); }
         }
-
-        public bool IsInEditMode { get { return inEdit; } }
 
         /// <summary>The editor's value; Nothing/DBNull clear it.</summary>
         public abstract object Value { get; set; }
@@ -67,11 +62,7 @@ namespace Infragistics.Win.UltraWinEditors
         {
             CancelEventArgs c = new CancelEventArgs();
             if (BeforeEnterEditMode != null) BeforeEnterEditMode(this, c);
-            if (!c.Cancel)
-            {
-                inEdit = true;
-                if (AfterEnterEditMode != null) AfterEnterEditMode(this, EventArgs.Empty);
-            }
+            if (!c.Cancel) inEdit = true;
             base.OnEnter(e);
             Invalidate();
         }
@@ -80,8 +71,6 @@ namespace Infragistics.Win.UltraWinEditors
         {
             if (inEdit)
             {
-                CancelEventArgs c = new CancelEventArgs();
-                if (BeforeExitEditMode != null) BeforeExitEditMode(this, c);
                 inEdit = false;
                 OnExitEditMode();
                 if (AfterExitEditMode != null) AfterExitEditMode(this, EventArgs.Empty);
@@ -118,7 +107,7 @@ namespace Infragistics.Win.UltraWinEditors
         }
     }
 
-    /// <summary>A number box: Value is the number typed (0 when empty, or DBNull with Nullable).</summary>
+    /// <summary>A number box: Value is the number typed (0 when empty, or Nothing with Nullable).</summary>
     public class UltraNumericEditor : TextEditorBase
     {
         private NumericType numericType = NumericType.Integer;
@@ -132,7 +121,6 @@ namespace Infragistics.Win.UltraWinEditors
         public object MinValue { get; set; }
         public object MaxValue { get; set; }
         public bool Nullable { get; set; }
-        public bool SpinButtonDisplayStyle { get; set; }
 
         private CultureInfo Culture { get { return FormatProvider as CultureInfo ?? CultureInfo.CurrentCulture; } }
 
@@ -141,9 +129,9 @@ namespace Infragistics.Win.UltraWinEditors
             get
             {
                 string t = Text.Trim();
-                if (t == "") return Nullable ? (object)DBNull.Value : Typed(0m);
+                if (t == "") return Nullable ? null : Typed(0m);
                 decimal d;
-                if (!decimal.TryParse(t, NumberStyles.Any, Culture, out d)) return Nullable ? (object)DBNull.Value : Typed(0m);
+                if (!decimal.TryParse(t, NumberStyles.Any, Culture, out d)) return Nullable ? null : Typed(0m);
                 return Typed(d);
             }
             set

@@ -6,9 +6,8 @@ namespace Infragistics.Win.UltraWinExplorerBar
 {
     public class UltraExplorerBarItem
     {
-        public UltraExplorerBarItem(string key) { Key = key; Text = key; }
+        public UltraExplorerBarItem(string key) { Key = key; }
         public string Key { get; private set; }
-        public string Text { get; set; }
     }
 
     public class ItemEventArgs : EventArgs

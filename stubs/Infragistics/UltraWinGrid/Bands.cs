@@ -36,8 +36,6 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public bool Exists(string key) { return Find(key) != null; }
-
         internal UltraGridBand Find(string key)
         {
             foreach (UltraGridBand b in items)
@@ -85,11 +83,6 @@ namespace Infragistics.Win.UltraWinGrid
         internal int ParentIndex { get; private set; }
         internal UltraGridLayout Layout { get; set; }
 
-        public UltraGridBand ParentBand
-        {
-            get { return Layout != null && ParentIndex >= 0 && ParentIndex < Layout.Bands.Count ? Layout.Bands[ParentIndex] : null; }
-        }
-
         public ColumnsCollection Columns { get { return columns; } }
         public UltraGridOverride Override { get { return over; } }
         public BandHeader Header { get { return header; } }
@@ -132,8 +125,6 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public bool Exists(string key) { return Find(key) != null; }
-
         internal UltraGridColumn Find(string key)
         {
             foreach (UltraGridColumn c in items)
@@ -147,7 +138,7 @@ namespace Infragistics.Win.UltraWinGrid
             foreach (object o in range) Add((UltraGridColumn)o);
         }
 
-        public UltraGridColumn Add(string key)
+        internal UltraGridColumn Add(string key)
         {
             UltraGridColumn c = Find(key);
             return c ?? Add(new UltraGridColumn(key));
@@ -203,10 +194,13 @@ namespace Infragistics.Win.UltraWinGrid
         internal DataGridViewColumn View { get; set; }
 
         /// <summary>The field's type, once the data is bound.</summary>
-        public Type DataType { get; internal set; }
+        internal Type DataType { get; set; }
 
         public bool Hidden { get { return Get(false); } set { Set(value); } }
         public int Width { get { return View != null ? View.Width : Get(0); } set { Set(value); } }
+
+        /// <summary>The width the program gave (0 when none).</summary>
+        internal int GivenWidth { get { return Get(0, "Width"); } }
         public Activation CellActivation { get { return Get(Activation.AllowEdit); } set { Set(value); } }
         public ColumnStyle Style { get { return Get<ColumnStyle>(); } set { Set(value); } }
         public string Format { get { return Get<string>(null); } set { Set(value); } }
@@ -224,10 +218,11 @@ namespace Infragistics.Win.UltraWinGrid
         public AllowRowSummaries AllowRowSummaries { get { return Get<AllowRowSummaries>(); } set { Set(value); } }
         public Appearance CellAppearance { get { return GetAppearance(); } set { Set(value); } }
 
-        /// <summary>A control editing the column's cells: an UltraCombo lists the values to choose from.</summary>
+        /// <summary>
+        /// A control editing the column's cells: an UltraCombo lists the values to choose from, an
+        /// UltraCheckEditor makes them check boxes.
+        /// </summary>
         public Control EditorControl { get { return Get<Control>(); } set { Set(value); } }
-
-        public ValueList ValueList { get { return Get<ValueList>(); } set { Set(value); } }
 
         protected override void OnChanged(string name)
         {

@@ -19,7 +19,7 @@ namespace Infragistics.Win.UltraWinGrid
         public object CompareValue { get; private set; }
 
         /// <summary>True when the value meets the condition.</summary>
-        public bool MeetsCriteria(object value)
+        internal bool MeetsCriteria(object value)
         {
             string s = value == null || value is DBNull ? "" : Convert.ToString(value);
             string c = CompareValue == null || CompareValue is DBNull ? "" : Convert.ToString(CompareValue);
@@ -43,6 +43,44 @@ namespace Infragistics.Win.UltraWinGrid
                 case FilterComparisionOperator.DoesNotContain: return s.IndexOf(c, StringComparison.OrdinalIgnoreCase) < 0;
                 default: return true;
             }
+        }
+
+        /// <summary>The condition as a DataView filter expression on the column; Nothing when it has none.</summary>
+        internal string Expression(string column)
+        {
+            string col = "[" + column.Replace("]", "\\]") + "]";
+            string text = "CONVERT(" + col + ", 'System.String')";
+            string v = Literal(CompareValue);
+            string sv = "'" + (CompareValue == null ? "" : Convert.ToString(CompareValue)).Replace("'", "''") + "'";
+            string raw = (CompareValue == null ? "" : Convert.ToString(CompareValue)).Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]");
+            switch (ComparisionOperator)
+            {
+                case FilterComparisionOperator.Equals: return col + " = " + v;
+                case FilterComparisionOperator.NotEquals: return col + " <> " + v;
+                case FilterComparisionOperator.LessThan: return col + " < " + v;
+                case FilterComparisionOperator.LessThanOrEqualTo: return col + " <= " + v;
+                case FilterComparisionOperator.GreaterThan: return col + " > " + v;
+                case FilterComparisionOperator.GreaterThanOrEqualTo: return col + " >= " + v;
+                case FilterComparisionOperator.Like: return text + " LIKE " + sv;
+                case FilterComparisionOperator.NotLike: return "NOT " + text + " LIKE " + sv;
+                case FilterComparisionOperator.StartsWith: return text + " LIKE '" + raw + "%'";
+                case FilterComparisionOperator.DoesNotStartWith: return "NOT " + text + " LIKE '" + raw + "%'";
+                case FilterComparisionOperator.EndsWith: return text + " LIKE '%" + raw + "'";
+                case FilterComparisionOperator.DoesNotEndWith: return "NOT " + text + " LIKE '%" + raw + "'";
+                case FilterComparisionOperator.Contains: return text + " LIKE '%" + raw + "%'";
+                case FilterComparisionOperator.DoesNotContain: return "NOT " + text + " LIKE '%" + raw + "%'";
+                default: return null;
+            }
+        }
+
+        private static string Literal(object v)
+        {
+            if (v == null || v is DBNull) return "NULL";
+            if (v is DateTime) return "#" + ((DateTime)v).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "#";
+            if (v is bool) return (bool)v ? "TRUE" : "FALSE";
+            if (v is byte || v is short || v is int || v is long || v is float || v is double || v is decimal)
+                return Convert.ToString(v, System.Globalization.CultureInfo.InvariantCulture);
+            return "'" + Convert.ToString(v).Replace("'", "''") + "'";
         }
 
         private int Compare(object value, string s, string c)
@@ -73,21 +111,13 @@ namespace Infragistics.Win.UltraWinGrid
             return f;
         }
 
-        public void Clear()
-        {
-            items.Clear();
-            owner.Changed();
-        }
-
         internal IEnumerable<FilterCondition> All { get { return items; } }
     }
 
-    public enum FilterLogicalOperator { And, Or }
-
-    /// <summary>The conditions on one column; with several, all must hold (And) or one (Or).</summary>
+    /// <summary>The conditions on one column; with several, all must hold.</summary>
     public class ColumnFilter
     {
-        private readonly FilterConditionsCollection conditions;
+        internal readonly FilterConditionsCollection conditions;
         private readonly UltraGridBand band;
 
         internal ColumnFilter(UltraGridBand band, string key)
@@ -99,22 +129,35 @@ namespace Infragistics.Win.UltraWinGrid
 
         public string Key { get; private set; }
         public FilterConditionsCollection FilterConditions { get { return conditions; } }
-        public FilterLogicalOperator LogicalOperator { get; set; }
-
-        public void ClearFilterConditions() { conditions.Clear(); }
-
         internal void Changed() { band.FiltersChanged(); }
+
+        /// <summary>
+        /// The filters as a DataView RowFilter expression ("" for none); Nothing when a condition has no
+        /// expression form (regular expressions).
+        /// </summary>
+        internal static string RowFilter(List<ColumnFilter> filters)
+        {
+            List<string> all = new List<string>();
+            foreach (ColumnFilter f in filters)
+            {
+                List<string> parts = new List<string>();
+                foreach (FilterCondition c in f.conditions.All)
+                {
+                    string e = c.Expression(f.Key);
+                    if (e == null) return null;
+                    parts.Add(e);
+                }
+                if (parts.Count > 0)
+                    all.Add("(" + string.Join(" AND ", parts.ToArray()) + ")");
+            }
+            return string.Join(" AND ", all.ToArray());
+        }
 
         internal bool Passes(object value)
         {
-            if (conditions.Count == 0) return true;
             foreach (FilterCondition c in conditions.All)
-            {
-                bool ok = c.MeetsCriteria(value);
-                if (LogicalOperator == FilterLogicalOperator.Or && ok) return true;
-                if (LogicalOperator == FilterLogicalOperator.And && !ok) return false;
-            }
-            return LogicalOperator == FilterLogicalOperator.And;
+                if (!c.MeetsCriteria(value)) return false;
+            return true;
         }
     }
 
@@ -133,11 +176,6 @@ namespace Infragistics.Win.UltraWinGrid
                 if (!items.TryGetValue(key, out f)) items[key] = f = new ColumnFilter(band, key);
                 return f;
             }
-        }
-
-        public void ClearAllFilters()
-        {
-            foreach (ColumnFilter f in items.Values) f.FilterConditions.Clear();
         }
 
         internal IEnumerable<ColumnFilter> All { get { return items.Values; } }

@@ -93,16 +93,13 @@ namespace Infragistics.Win.UltraWinGrid
     public class ColScrollRegion
     {
         public ColScrollRegion(int extent) { Extent = extent; }
-        public int Extent { get; set; }
+        internal int Extent { get; private set; }
     }
 
-    public class ColScrollRegionsCollection : IEnumerable
+    public class ColScrollRegionsCollection
     {
         private readonly List<ColScrollRegion> items = new List<ColScrollRegion>();
-        public int Count { get { return items.Count; } }
-        public ColScrollRegion this[int index] { get { return items[index]; } }
         public ColScrollRegion Add(ColScrollRegion region) { items.Add(region); return region; }
-        public IEnumerator GetEnumerator() { return items.GetEnumerator(); }
     }
 
     /// <summary>What the designer serialises bands through: the bands in order, the first the root.</summary>
@@ -130,9 +127,6 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         internal IGridHost Host { get; private set; }
-
-        /// <summary>The grid or combo this layout belongs to.</summary>
-        public object Grid { get { return Host; } }
 
         public UltraGridOverride Override { get { return over; } }
         public BandsCollection Bands { get { return bands; } }

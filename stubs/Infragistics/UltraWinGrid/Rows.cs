@@ -17,14 +17,12 @@ namespace Infragistics.Win.UltraWinGrid
         private readonly Func<int> count;
         private readonly Func<int, UltraGridRow> item;
 
-        internal RowsCollection(UltraGridBand band, Func<int> count, Func<int, UltraGridRow> item)
+        internal RowsCollection(Func<int> count, Func<int, UltraGridRow> item)
         {
-            Band = band;
             this.count = count;
             this.item = item;
         }
 
-        public UltraGridBand Band { get; private set; }
         public int Count { get { return count(); } }
 
         public UltraGridRow this[int index]
@@ -50,12 +48,10 @@ namespace Infragistics.Win.UltraWinGrid
     {
         internal UltraGridChildBand(UltraGridRow parent, UltraGridBand band, IList list)
         {
-            ParentRow = parent;
             Band = band;
-            Rows = new RowsCollection(band, () => list.Count, i => new UltraGridRow(parent.Host, band, list[i], null, parent));
+            Rows = new RowsCollection(() => list.Count, i => new UltraGridRow(parent.Host, band, list[i], null));
         }
 
-        public UltraGridRow ParentRow { get; private set; }
         public UltraGridBand Band { get; private set; }
         public RowsCollection Rows { get; private set; }
         public string Key { get { return Band.Key; } }
@@ -92,23 +88,21 @@ namespace Infragistics.Win.UltraWinGrid
         private PropertyDescriptorCollection props;
         private AppearanceSlot appearance;
 
-        internal UltraGridRow(IGridHost host, UltraGridBand band, object listObject, DataGridViewRow view, UltraGridRow parent)
+        internal UltraGridRow(IGridHost host, UltraGridBand band, object listObject, DataGridViewRow view)
         {
             Host = host;
             Band = band;
             this.listObject = listObject;
             this.view = view;
-            ParentRow = parent;
         }
 
         internal IGridHost Host { get; private set; }
         internal DataGridViewRow View { get { return view; } }
 
         public UltraGridBand Band { get; private set; }
-        public UltraGridRow ParentRow { get; private set; }
 
         /// <summary>The item of the list this row shows (a DataRowView for tables).</summary>
-        public object ListObject { get { return view != null && view.DataBoundItem != null ? view.DataBoundItem : listObject; } }
+        internal object ListObject { get { return view != null && view.DataBoundItem != null ? view.DataBoundItem : listObject; } }
 
         public int Index
         {
@@ -118,19 +112,6 @@ namespace Infragistics.Win.UltraWinGrid
                 return -1;
             }
         }
-
-        public int ListIndex
-        {
-            get
-            {
-                UltraGrid g = Host as UltraGrid;
-                if (g != null && view != null) return g.ListIndexOf(view);
-                return -1;
-            }
-        }
-
-        public bool IsAddRow { get { return view != null && view.IsNewRow; } }
-        public bool IsDataRow { get { return true; } }
 
         public CellsCollection Cells { get { return new CellsCollection(this); } }
 
@@ -308,13 +289,6 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridCell this[string key] { get { return new UltraGridCell(row, row.Column(key)); } }
 
         public UltraGridCell this[UltraGridColumn column] { get { return new UltraGridCell(row, column); } }
-
-        public bool Exists(string key)
-        {
-            foreach (UltraGridColumn c in Columns())
-                if (string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase)) return true;
-            return false;
-        }
 
         public IEnumerator<UltraGridCell> GetEnumerator()
         {

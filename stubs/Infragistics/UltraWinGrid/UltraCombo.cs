@@ -30,13 +30,11 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         public event EventHandler ValueChanged;
-        public event InitializeLayoutEventHandler InitializeLayout;
 
         public UltraGridLayout DisplayLayout { get { return layout; } }
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
         public DefaultableBoolean UseOsThemes { get; set; }
-        public DefaultableBoolean UseAppStyling { get; set; }
         public bool LimitToList { get; set; }
         public bool AutoEdit { get; set; }
         public string NullText { get; set; }
@@ -80,20 +78,7 @@ namespace Infragistics.Win.UltraWinGrid
         public void DataBind() { Bind(); }
 
         /// <summary>The list shown: the DataMember table of a DataSet (its first table without one), or the source.</summary>
-        internal object ListSource()
-        {
-            object ds = dataSource;
-            if (ds == null) return null;
-            DataSet set = ds as DataSet;
-            if (set != null)
-            {
-                if (dataMember != "" && set.Tables.Contains(dataMember)) return set.Tables[dataMember];
-                return set.Tables.Count > 0 ? set.Tables[0] : null;
-            }
-            if (dataMember != "")
-                return ListBindingHelper.GetList(ds, dataMember);
-            return ds;
-        }
+        internal object ListSource() { return ListHelper.List(dataSource, dataMember); }
 
         private void Bind()
         {
@@ -101,7 +86,7 @@ namespace Infragistics.Win.UltraWinGrid
             try
             {
                 object list = ListSource();
-                PropertyDescriptorCollection props = list == null ? null : ListBindingHelper.GetListItemProperties(list);
+                PropertyDescriptorCollection props = ListHelper.Fields(list);
                 base.DataSource = null;
                 if (list == null) return;
                 string display = displayMember, value = valueMember;
@@ -113,11 +98,10 @@ namespace Infragistics.Win.UltraWinGrid
                 SelectedIndex = -1;
                 UltraGridBand band = layout.Bands[0];
                 foreach (PropertyDescriptor pd in props)
-                    if (band.Columns.Find(pd.Name) == null && !(typeof(IList).IsAssignableFrom(pd.PropertyType) && pd.PropertyType != typeof(byte[])))
+                    if (band.Columns.Find(pd.Name) == null && !ListHelper.IsChildList(pd))
                         band.Columns.Add(pd.Name).DataType = pd.PropertyType;
             }
             finally { binding = false; }
-            if (InitializeLayout != null && dataSource != null) InitializeLayout(this, new InitializeLayoutEventArgs(layout));
             RaiseValueChanged();
         }
 
@@ -151,18 +135,9 @@ namespace Infragistics.Win.UltraWinGrid
         /// <summary>The chosen row, with its cells.</summary>
         public UltraGridRow SelectedRow
         {
-            get { return SelectedIndex < 0 ? null : new UltraGridRow(this, layout.Bands[0], SelectedItem, null, null); }
+            get { return SelectedIndex < 0 ? null : new UltraGridRow(this, layout.Bands[0], SelectedItem, null); }
             set { SelectedIndex = value == null ? -1 : Items.IndexOf(value.ListObject); }
         }
-
-        public UltraGridRow ActiveRow { get { return SelectedRow; } set { SelectedRow = value; } }
-
-        public RowsCollection Rows
-        {
-            get { return new RowsCollection(layout.Bands[0], () => Items.Count, i => new UltraGridRow(this, layout.Bands[0], Items[i], null, null)); }
-        }
-
-        public bool IsItemInList() { return SelectedIndex >= 0; }
 
         protected override void OnSelectedIndexChanged(EventArgs e)
         {

@@ -11,24 +11,6 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinGrid
 {
-    /// <summary>The selected rows of a grid.</summary>
-    public class SelectedRowsCollection : IEnumerable<UltraGridRow>, IEnumerable
-    {
-        private readonly List<UltraGridRow> rows;
-        internal SelectedRowsCollection(List<UltraGridRow> rows) { this.rows = rows; }
-        public int Count { get { return rows.Count; } }
-        public UltraGridRow this[int index] { get { return rows[index]; } }
-        public IEnumerator<UltraGridRow> GetEnumerator() { return rows.GetEnumerator(); }
-        IEnumerator IEnumerable.GetEnumerator() { return rows.GetEnumerator(); }
-    }
-
-    public class Selected
-    {
-        private readonly UltraGrid grid;
-        internal Selected(UltraGrid grid) { this.grid = grid; }
-        public SelectedRowsCollection Rows { get { return new SelectedRowsCollection(grid.SelectedGridRows()); } }
-    }
-
     public class UltraGrid : DataGridView, IGridHost
     {
         private readonly UltraGridLayout layout;
@@ -41,6 +23,8 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGrid()
         {
             layout = new UltraGridLayout(this);
+            // The columns are made from the band's columns, in their order (see MakeColumns).
+            AutoGenerateColumns = false;
             AllowUserToAddRows = false;
             AllowUserToDeleteRows = true;
             BackgroundColor = SystemColors.Window;
@@ -50,17 +34,12 @@ namespace Infragistics.Win.UltraWinGrid
         public event DoubleClickRowEventHandler DoubleClickRow;
         public event DoubleClickCellEventHandler DoubleClickCell;
         public event InitializeLayoutEventHandler InitializeLayout;
-        public event InitializeRowEventHandler InitializeRow;
         public event CellEventHandler CellChange;
-        public event CellEventHandler AfterCellUpdate;
-        public event CellEventHandler ClickCellButton;
-        public event EventHandler AfterRowActivate;
 
         public UltraGridLayout DisplayLayout { get { return layout; } }
 
         public DefaultableBoolean UseOsThemes { get; set; }
         public DefaultableBoolean UseFlatMode { get; set; }
-        public DefaultableBoolean UseAppStyling { get; set; }
 
         /// <summary>A DataSet (its DataMember table, else its first table), DataTable, DataView, list or binding source.</summary>
         [AttributeProvider(typeof(IListSource))]
@@ -81,7 +60,7 @@ namespace Infragistics.Win.UltraWinGrid
         /// <summary>The rows of the root band, in the order shown.</summary>
         public new RowsCollection Rows
         {
-            get { return new RowsCollection(layout.Bands[0], DataRowCount, i => GridRow(base.Rows[i])); }
+            get { return new RowsCollection(DataRowCount, i => GridRow(base.Rows[i])); }
         }
 
         public UltraGridRow ActiveRow
@@ -110,8 +89,6 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public Selected Selected { get { return new Selected(this); } }
-
         /// <summary>Deletes the selected rows (the active row when none is selected).</summary>
         public void DeleteSelectedRows() { DeleteSelectedRows(false); }
 
@@ -123,17 +100,6 @@ namespace Infragistics.Win.UltraWinGrid
             if (displayPrompt && MessageBox.Show("Delete the " + rows.Count + " selected row(s)?", "Delete rows", MessageBoxButtons.YesNo) != DialogResult.Yes)
                 return;
             foreach (UltraGridRow r in rows) DeleteRow(r.View);
-        }
-
-        /// <summary>Ends the edit in progress and writes it to the data.</summary>
-        public void UpdateData()
-        {
-            EndEdit();
-            if (BindingContext != null && base.DataSource != null)
-            {
-                try { BindingContext[base.DataSource, base.DataMember].EndCurrentEdit(); }
-                catch (ArgumentException) { }
-            }
         }
 
         // ---- rows ----
@@ -149,7 +115,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             UltraGridRow r;
             if (!rowCache.TryGetValue(view, out r))
-                rowCache[view] = r = new UltraGridRow(this, layout.Bands[0], view.DataBoundItem, view, null);
+                rowCache[view] = r = new UltraGridRow(this, layout.Bands[0], view.DataBoundItem, view);
             return r;
         }
 
@@ -165,13 +131,6 @@ namespace Infragistics.Win.UltraWinGrid
             seen.Sort();
             foreach (int i in seen) list.Add(GridRow(base.Rows[i]));
             return list;
-        }
-
-        internal int ListIndexOf(DataGridViewRow view)
-        {
-            if (view.DataBoundItem == null || BindingContext == null || base.DataSource == null) return view.Index;
-            IList list = ((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).List;
-            return list.IndexOf(view.DataBoundItem);
         }
 
         /// <summary>Removes a row's item from the bound list (a table row is marked deleted).</summary>
@@ -201,105 +160,120 @@ namespace Infragistics.Win.UltraWinGrid
             string dm = dataMember;
             DataSet set = ds as DataSet;
             if (set != null && dm == "" && set.Tables.Count > 0) dm = set.Tables[0].TableName;
-            base.DataSource = null;
-            base.DataMember = dm;
-            base.DataSource = ds;
+            Detach();
 
             UltraGridBand band = layout.Bands[0];
+            foreach (UltraGridColumn c in band.Columns) c.DataType = null;
             if (ds != null)
             {
-                string name = ListName(ds, dm);
+                string name = ListHelper.Name(ds, dm);
                 if (band.Key == "" || layout.Bands.Find(name) == null && !IsDesignerBand(band)) band.Key = name;
-                PropertyDescriptorCollection props;
-                try { props = ListBindingHelper.GetListItemProperties(ds, dm, null); }
-                catch (ArgumentException) { props = new PropertyDescriptorCollection(null); }
-                foreach (PropertyDescriptor pd in props)
+                foreach (PropertyDescriptor pd in ListHelper.Fields(ListHelper.List(ds, dm)))
                 {
-                    if (typeof(IList).IsAssignableFrom(pd.PropertyType) && pd.PropertyType != typeof(byte[])) continue;
+                    if (ListHelper.IsChildList(pd)) continue;
                     UltraGridColumn c = band.Columns.Find(pd.Name) ?? band.Columns.Add(pd.Name);
                     c.DataType = pd.PropertyType;
                 }
             }
-            LinkColumns();
+            MakeColumns();
+            Attach(ds, dm);
+            ApplyLayout();
+            ApplySort();
+            ApplyFilters();
             if (ds != null && InitializeLayout != null) InitializeLayout(this, new InitializeLayoutEventArgs(layout));
-            RaiseInitializeRows();
+        }
+
+        private void Detach()
+        {
+            base.DataSource = null;
+            base.DataMember = "";
+        }
+
+        /// <summary>Binds the rows (the columns are made first); the member after the source, or Mono binds nothing.</summary>
+        private void Attach(object ds, string dm)
+        {
+            base.DataSource = ds;
+            if (!string.IsNullOrEmpty(dm)) base.DataMember = dm;
+        }
+
+        /// <summary>Makes the columns again, with the rows bound anew (the active row is kept).</summary>
+        private void RemakeColumns()
+        {
+            object ds = base.DataSource;
+            string dm = base.DataMember;
+            int active = CurrentCell != null ? CurrentCell.RowIndex : -1;
+            Detach();
+            MakeColumns();
+            Attach(ds, dm);
+            ApplyLayout();
+            ApplySort();
+            if (active >= 0 && active < DataRowCount()) ActiveRow = GridRow(base.Rows[active]);
         }
 
         private static bool IsDesignerBand(UltraGridBand band) { return band.Columns.Count > 0; }
 
-        private static string ListName(object ds, string dm)
-        {
-            if (!string.IsNullOrEmpty(dm)) return dm.Substring(dm.LastIndexOf('.') + 1);
-            DataTable t = ds as DataTable;
-            if (t != null) return t.TableName;
-            DataView v = ds as DataView;
-            if (v != null && v.Table != null) return v.Table.TableName;
-            return ListBindingHelper.GetListName(ds, null);
-        }
-
-        /// <summary>Ties each DataGridView column to its band column and applies the settings.</summary>
-        private void LinkColumns()
+        /// <summary>
+        /// Makes the DataGridView's columns: one per field of the bound list that the root band has, in the
+        /// order of the headers' VisiblePosition, of the kind the column asks for (check box for Boolean fields
+        /// or the CheckBox style or an UltraCheckEditor, drop-down list for an UltraCombo editor, text otherwise).
+        /// </summary>
+        private void MakeColumns()
         {
             UltraGridBand band = layout.Bands[0];
-            foreach (UltraGridColumn c in band.Columns) c.View = null;
-            foreach (DataGridViewColumn v in Columns)
+            List<UltraGridColumn> cols = new List<UltraGridColumn>();
+            foreach (UltraGridColumn c in band.Columns)
             {
-                string key = string.IsNullOrEmpty(v.DataPropertyName) ? v.Name : v.DataPropertyName;
-                UltraGridColumn c = band.Columns.Find(key) ?? band.Columns.Add(key);
-                c.View = v;
-                ApplyColumn(c);
+                c.View = null;
+                if (c.DataType != null) cols.Add(c);
             }
-            ApplyOrder();
-            ApplyLayout();
-            ApplySort();
-            ApplyFilters();
-        }
-
-        protected override void OnColumnAdded(DataGridViewColumnEventArgs e)
-        {
-            base.OnColumnAdded(e);
-            if (applying) return;
-            DataGridViewColumn v = e.Column;
-            string key = string.IsNullOrEmpty(v.DataPropertyName) ? v.Name : v.DataPropertyName;
-            UltraGridBand band = layout.Bands[0];
-            UltraGridColumn c = band.Columns.Find(key) ?? band.Columns.Add(key);
-            c.View = v;
-            ApplyColumn(c);
+            cols.Sort((a, b) =>
+            {
+                int pa = a.Header.VisiblePosition < 0 ? int.MaxValue : a.Header.VisiblePosition;
+                int pb = b.Header.VisiblePosition < 0 ? int.MaxValue : b.Header.VisiblePosition;
+                return pa != pb ? pa.CompareTo(pb) : a.Index.CompareTo(b.Index);
+            });
+            applying = true;
+            try
+            {
+                CurrentCell = null;
+                Columns.Clear();
+                List<DataGridViewColumn> views = new List<DataGridViewColumn>();
+                foreach (UltraGridColumn c in cols)
+                {
+                    DataGridViewColumn v;
+                    if (c.EditorControl is UltraCombo) v = new DataGridViewComboBoxColumn { DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
+                    else if (c.DataType == typeof(bool) || c.Style == ColumnStyle.CheckBox || c.EditorControl is UltraWinEditors.UltraCheckEditor) v = new DataGridViewCheckBoxColumn();
+                    else v = new DataGridViewTextBoxColumn();
+                    v.Name = c.Key;
+                    v.DataPropertyName = c.Key;
+                    v.HeaderText = c.Key;
+                    v.ValueType = c.DataType;
+                    c.View = v;
+                    views.Add(v);
+                }
+                Columns.AddRange(views.ToArray());
+            }
+            finally { applying = false; }
+            foreach (UltraGridColumn c in cols) ApplyColumn(c);
+            rowCache.Clear();
         }
 
         protected override void OnDataBindingComplete(DataGridViewBindingCompleteEventArgs e)
         {
             base.OnDataBindingComplete(e);
-            if (applying) return;
             rowCache.Clear();
-            if (e.ListChangedType == ListChangedType.Reset)
-            {
-                ApplyOrder();
-                ApplySort();
-            }
-            ApplyFilters();
+            if (applying) return;
+            if (sortPending) ApplySort();
+            if (e.ListChangedType == ListChangedType.Reset && appliedFilter == null) ApplyFilters();
         }
 
-        protected override void OnBindingContextChanged(EventArgs e)
+        protected override void OnRowsRemoved(DataGridViewRowsRemovedEventArgs e)
         {
-            base.OnBindingContextChanged(e);
-            if (!applying && Columns.Count > 0) LinkColumns();
+            base.OnRowsRemoved(e);
+            rowCache.Clear();
         }
 
-        private void RaiseInitializeRows()
-        {
-            if (InitializeRow == null) return;
-            int n = DataRowCount();
-            for (int i = 0; i < n; i++) InitializeRow(this, new InitializeRowEventArgs(GridRow(base.Rows[i]), false));
-        }
-
-        protected override void OnRowsAdded(DataGridViewRowsAddedEventArgs e)
-        {
-            base.OnRowsAdded(e);
-            if (InitializeRow == null || applying) return;
-            for (int i = e.RowIndex; i < e.RowIndex + e.RowCount && i < base.Rows.Count; i++)
-                if (!base.Rows[i].IsNewRow) InitializeRow(this, new InitializeRowEventArgs(GridRow(base.Rows[i]), false));
-        }
+        private bool sortPending;
 
         internal UltraGridColumn ColumnOf(DataGridViewColumn v)
         {
@@ -319,9 +293,16 @@ namespace Infragistics.Win.UltraWinGrid
         void IGridHost.ColumnChanged(UltraGridColumn column, string setting)
         {
             if (column.Band != null && column.Band.Index != 0) return;
-            if (setting == "Header.VisiblePosition") ApplyOrder();
+            if (setting == "Header.VisiblePosition" || setting == "Style" || setting == "EditorControl")
+            {
+                if (column.View != null) RemakeColumns();
+            }
             else if (setting == "SortIndicator") ApplySort();
-            else ApplyColumn(column);
+            else
+            {
+                ApplyColumn(column);
+                FitColumns();
+            }
         }
 
         private T Resolve<T>(string name, T fallback)
@@ -399,16 +380,7 @@ namespace Infragistics.Win.UltraWinGrid
             if (layout.IsSet("Appearance") && layout.Appearance.HasBackColor && layout.Appearance.BackColorAlpha != Alpha.Transparent)
                 BackgroundColor = layout.Appearance.BackColor;
 
-            switch (layout.AutoFitStyle)
-            {
-                case AutoFitStyle.ResizeAllColumns: AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill; break;
-                default: AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None; break;
-            }
-            if (layout.AutoFitStyle == AutoFitStyle.ExtendLastColumn)
-            {
-                DataGridViewColumn last = Columns.GetLastColumn(DataGridViewElementStates.Visible, DataGridViewElementStates.None);
-                if (last != null) last.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill;
-            }
+            FitColumns();
             switch (layout.Scrollbars)
             {
                 case Scrollbars.None: ScrollBars = ScrollBars.None; break;
@@ -416,6 +388,54 @@ namespace Infragistics.Win.UltraWinGrid
                 case Scrollbars.Vertical: ScrollBars = ScrollBars.Vertical; break;
                 default: ScrollBars = ScrollBars.Both; break;
             }
+        }
+
+        private bool fitting;
+
+        /// <summary>
+        /// AutoFitStyle: ResizeAllColumns shares the width among the shown columns as their widths stand;
+        /// ExtendLastColumn widens the last shown column to the grid's edge.
+        /// </summary>
+        private void FitColumns()
+        {
+            AutoFitStyle fit = layout.AutoFitStyle;
+            if (fit == AutoFitStyle.None || fitting) return;
+            List<DataGridViewColumn> shown = new List<DataGridViewColumn>();
+            foreach (DataGridViewColumn c in Columns) if (c.Visible) shown.Add(c);
+            if (shown.Count == 0) return;
+            shown.Sort((a, b) => a.DisplayIndex.CompareTo(b.DisplayIndex));
+            int room = ClientSize.Width - (RowHeadersVisible ? RowHeadersWidth : 0) - SystemInformation.VerticalScrollBarWidth - 2;
+            if (room <= 0) return;
+            fitting = true;
+            try
+            {
+                if (fit == AutoFitStyle.ExtendLastColumn)
+                {
+                    int others = 0;
+                    for (int i = 0; i < shown.Count - 1; i++) others += shown[i].Width;
+                    DataGridViewColumn last = shown[shown.Count - 1];
+                    if (room - others > last.MinimumWidth) last.Width = room - others;
+                }
+                else
+                {
+                    int total = 0;
+                    foreach (DataGridViewColumn c in shown) total += c.Width;
+                    int used = 0;
+                    for (int i = 0; i < shown.Count; i++)
+                    {
+                        int w = i == shown.Count - 1 ? room - used : (int)((long)shown[i].Width * room / Math.Max(total, 1));
+                        shown[i].Width = Math.Max(shown[i].MinimumWidth, w);
+                        used += shown[i].Width;
+                    }
+                }
+            }
+            finally { fitting = false; }
+        }
+
+        protected override void OnSizeChanged(EventArgs e)
+        {
+            base.OnSizeChanged(e);
+            FitColumns();
         }
 
         private static DataGridViewCellStyle Merge(DataGridViewCellStyle basis, DataGridViewCellStyle over)
@@ -437,13 +457,13 @@ namespace Infragistics.Win.UltraWinGrid
             applying = true;
             try
             {
-                if (c.EditorControl is UltraCombo || c.ValueList != null) v = UseListColumn(c, v);
+                if (v is DataGridViewComboBoxColumn) FillListColumn(c, (DataGridViewComboBoxColumn)v);
                 if (v.Visible == c.Hidden)
                 {
                     if (c.Hidden && CurrentCell != null && CurrentCell.ColumnIndex == v.Index) CurrentCell = null;
                     v.Visible = !c.Hidden;
                 }
-                if (c.IsSet("Width") && c.Width > 0) v.Width = c.Width;
+                if (c.GivenWidth > 0) v.Width = c.GivenWidth;
                 if (c.Header.Caption != null) v.HeaderText = c.Header.Caption;
                 if (c.IsSet("CellActivation") && !ReadOnly) v.ReadOnly = c.CellActivation != Activation.AllowEdit;
                 if (c.Format != null) v.DefaultCellStyle.Format = c.Format;
@@ -463,70 +483,24 @@ namespace Infragistics.Win.UltraWinGrid
             finally { applying = false; }
         }
 
-        /// <summary>A column edited with an UltraCombo or a ValueList becomes a drop-down list column.</summary>
-        private DataGridViewColumn UseListColumn(UltraGridColumn c, DataGridViewColumn v)
+        /// <summary>The choices of a drop-down list column: the UltraCombo's rows.</summary>
+        private static void FillListColumn(UltraGridColumn c, DataGridViewComboBoxColumn cb)
         {
-            DataGridViewComboBoxColumn cb = v as DataGridViewComboBoxColumn;
-            if (cb == null)
+            UltraCombo combo = (UltraCombo)c.EditorControl;
+            object list = combo.ListSource();
+            if (list != null && cb.DataSource != list)
             {
-                cb = new DataGridViewComboBoxColumn();
-                cb.Name = v.Name;
-                cb.DataPropertyName = v.DataPropertyName;
-                cb.HeaderText = v.HeaderText;
-                cb.Width = v.Width;
-                cb.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing;
-                int index = v.Index;
-                int display = v.DisplayIndex;
-                Columns.RemoveAt(index);
-                Columns.Insert(index, cb);
-                cb.DisplayIndex = display;
-                c.View = cb;
+                cb.ValueMember = combo.ValueMember;
+                cb.DisplayMember = string.IsNullOrEmpty(combo.DisplayMember) ? combo.ValueMember : combo.DisplayMember;
+                cb.DataSource = list;
             }
-            UltraCombo combo = c.EditorControl as UltraCombo;
-            if (combo != null)
-            {
-                object list = combo.ListSource();
-                if (list != null && cb.DataSource != list)
-                {
-                    cb.ValueMember = combo.ValueMember;
-                    cb.DisplayMember = string.IsNullOrEmpty(combo.DisplayMember) ? combo.ValueMember : combo.DisplayMember;
-                    cb.DataSource = list;
-                }
-            }
-            else if (c.ValueList != null)
-            {
-                cb.Items.Clear();
-                cb.ValueMember = "DataValue";
-                cb.DisplayMember = "DisplayText";
-                foreach (ValueListItem i in c.ValueList.ValueListItems) cb.Items.Add(i);
-            }
-            return cb;
-        }
-
-        /// <summary>Columns in the order of their headers' VisiblePosition.</summary>
-        private void ApplyOrder()
-        {
-            List<UltraGridColumn> cols = new List<UltraGridColumn>();
-            foreach (UltraGridColumn c in layout.Bands[0].Columns)
-                if (c.View != null && c.View.DataGridView == this) cols.Add(c);
-            if (cols.Count == 0) return;
-            cols.Sort((a, b) =>
-            {
-                int pa = a.Header.VisiblePosition < 0 ? int.MaxValue : a.Header.VisiblePosition;
-                int pb = b.Header.VisiblePosition < 0 ? int.MaxValue : b.Header.VisiblePosition;
-                return pa != pb ? pa.CompareTo(pb) : a.View.Index.CompareTo(b.View.Index);
-            });
-            applying = true;
-            try
-            {
-                for (int i = 0; i < cols.Count; i++) cols[i].View.DisplayIndex = i;
-            }
-            finally { applying = false; }
         }
 
         private void ApplySort()
         {
+            sortPending = true;
             if (!(ListSupportsSorting())) return;
+            sortPending = false;
             foreach (UltraGridColumn c in layout.Bands[0].Columns)
             {
                 if (c.View == null || c.View.DataGridView != this) continue;
@@ -549,47 +523,64 @@ namespace Infragistics.Win.UltraWinGrid
             catch (ArgumentException) { return false; }
         }
 
-        /// <summary>Hides the rows that fail the band's column filters.</summary>
+        /// <summary>
+        /// Applies the band's column filters: a table's view gets the matching RowFilter; other lists hide the
+        /// rows that fail.
+        /// </summary>
         private void ApplyFilters()
         {
             UltraGridBand band = layout.Bands[0];
             List<ColumnFilter> active = new List<ColumnFilter>();
             foreach (ColumnFilter f in band.ColumnFilters.All)
                 if (f.FilterConditions.Count > 0) active.Add(f);
-            int n = DataRowCount();
-            if (n == 0) return;
-            DataGridViewRow current = CurrentRow;
-            bool needMove = false;
-            CurrencyManager cm = null;
-            try { if (BindingContext != null && base.DataSource != null) cm = (CurrencyManager)BindingContext[base.DataSource, base.DataMember]; }
-            catch (ArgumentException) { }
-            if (cm != null) cm.SuspendBinding();
-            try
+            DataView view = BoundList() as DataView;
+            if (view != null)
             {
-                for (int i = 0; i < n; i++)
+                string expr = ColumnFilter.RowFilter(active);
+                if (expr != null)
                 {
-                    DataGridViewRow r = base.Rows[i];
-                    bool show = true;
-                    if (active.Count > 0)
-                    {
-                        UltraGridRow gr = GridRow(r);
-                        foreach (ColumnFilter f in active)
-                        {
-                            UltraGridColumn col = band.Columns.Find(f.Key);
-                            if (col != null && !f.Passes(gr.GetValue(col))) { show = false; break; }
-                        }
-                    }
-                    if (r.Visible != show)
-                    {
-                        if (!show && r == current) { CurrentCell = null; needMove = true; }
-                        r.Visible = show;
-                    }
+                    // A RowFilter the program set itself stays until a column filter is given.
+                    if ((expr != "" || appliedFilter != null) && view.RowFilter != expr) view.RowFilter = expr;
+                    appliedFilter = expr == "" ? null : expr;
+                    return;
                 }
             }
-            finally { if (cm != null) cm.ResumeBinding(); }
-            if (needMove)
-                for (int i = 0; i < n; i++)
-                    if (base.Rows[i].Visible) { ActiveRow = GridRow(base.Rows[i]); break; }
+            int n = DataRowCount();
+            if (n == 0 || active.Count == 0 && !anyHidden) return;
+            bool[] show = new bool[n];
+            int firstShown = -1;
+            for (int i = 0; i < n; i++)
+            {
+                show[i] = true;
+                UltraGridRow gr = GridRow(base.Rows[i]);
+                foreach (ColumnFilter f in active)
+                {
+                    UltraGridColumn col = band.Columns.Find(f.Key);
+                    if (col != null && !f.Passes(gr.GetValue(col))) { show[i] = false; break; }
+                }
+                if (show[i] && firstShown < 0) firstShown = i;
+            }
+            // The row at the list's position cannot be hidden: move to a row that stays.
+            if (firstShown >= 0 && CurrentRow != null && CurrentRow.Index >= 0 && CurrentRow.Index < n && !show[CurrentRow.Index])
+                ActiveRow = GridRow(base.Rows[firstShown]);
+            anyHidden = false;
+            for (int i = 0; i < n; i++)
+            {
+                DataGridViewRow r = base.Rows[i];
+                bool keep = show[i] || (CurrentRow != null && CurrentRow.Index == i && firstShown < 0);
+                if (r.Visible != keep) r.Visible = keep;
+                anyHidden |= !keep;
+            }
+        }
+
+        private bool anyHidden;
+        private string appliedFilter;
+
+        private IList BoundList()
+        {
+            if (base.DataSource == null || BindingContext == null) return null;
+            try { return ((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).List; }
+            catch (ArgumentException) { return null; }
         }
 
         // ---- events ----
@@ -605,16 +596,7 @@ namespace Infragistics.Win.UltraWinGrid
                 if (col != null) DoubleClickCell(this, new DoubleClickCellEventArgs(new UltraGridCell(row, col)));
             }
             if (DoubleClickRow != null)
-                DoubleClickRow(this, new DoubleClickRowEventArgs(row, e.ColumnIndex < 0 ? RowArea.RowSelector : RowArea.Cell));
-        }
-
-        protected override void OnCellContentClick(DataGridViewCellEventArgs e)
-        {
-            base.OnCellContentClick(e);
-            if (ClickCellButton == null || e.RowIndex < 0 || e.ColumnIndex < 0) return;
-            if (!(Columns[e.ColumnIndex] is DataGridViewButtonColumn)) return;
-            UltraGridColumn col = ColumnOf(Columns[e.ColumnIndex]);
-            if (col != null) ClickCellButton(this, new CellEventArgs(new UltraGridCell(GridRow(base.Rows[e.RowIndex]), col)));
+                DoubleClickRow(this, new DoubleClickRowEventArgs(row));
         }
 
         protected override void OnEditingControlShowing(DataGridViewEditingControlShowingEventArgs e)
@@ -643,18 +625,49 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        protected override void OnCellValueChanged(DataGridViewCellEventArgs e)
+        // Mono's DataGridView fails when a sorted list moves the row it is leaving (its sort field was edited):
+        // the row's edit is written before the grid moves to another row, so the list moves it while the grid
+        // stands still.
+        protected override bool ProcessDialogKey(Keys keyData)
         {
-            base.OnCellValueChanged(e);
-            if (AfterCellUpdate == null || applying || e.RowIndex < 0 || e.ColumnIndex < 0) return;
-            UltraGridColumn col = ColumnOf(Columns[e.ColumnIndex]);
-            if (col != null) AfterCellUpdate(this, new CellEventArgs(new UltraGridCell(GridRow(base.Rows[e.RowIndex]), col)));
+            Keys k = keyData & Keys.KeyCode;
+            if (k == Keys.Enter || k == Keys.Tab || k == Keys.Up || k == Keys.Down) EndRowEdit();
+            return base.ProcessDialogKey(keyData);
         }
 
-        protected override void OnCurrentCellChanged(EventArgs e)
+        protected override void OnMouseDown(MouseEventArgs e)
         {
-            base.OnCurrentCellChanged(e);
-            if (AfterRowActivate != null && CurrentCell != null) AfterRowActivate(this, EventArgs.Empty);
+            HitTestInfo hit = HitTest(e.X, e.Y);
+            if (CurrentCell != null && hit.RowIndex != CurrentCell.RowIndex) EndRowEdit();
+            base.OnMouseDown(e);
+        }
+
+        private void EndRowEdit()
+        {
+            if (!IsCurrentCellInEditMode || CurrentRow == null || CurrentRow.IsNewRow || base.DataSource == null) return;
+            if (!EndEdit()) return;
+            try { ((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).EndCurrentEdit(); }
+            catch (ArgumentException) { }
+        }
+
+        /// <summary>A drop-down list column shows the text of its value's row (Mono's grid shows the value itself).</summary>
+        protected override void OnCellFormatting(DataGridViewCellFormattingEventArgs e)
+        {
+            base.OnCellFormatting(e);
+            if (e.FormattingApplied || e.ColumnIndex < 0 || e.Value == null || e.Value is DBNull) return;
+            DataGridViewComboBoxColumn cb = Columns[e.ColumnIndex] as DataGridViewComboBoxColumn;
+            IList list = cb == null ? null : ListHelper.List(cb.DataSource, "") as IList;
+            if (list == null || string.IsNullOrEmpty(cb.ValueMember) || string.IsNullOrEmpty(cb.DisplayMember)) return;
+            PropertyDescriptorCollection fields = ListHelper.Fields(list);
+            PropertyDescriptor value = fields.Find(cb.ValueMember, true), display = fields.Find(cb.DisplayMember, true);
+            if (value == null || display == null) return;
+            foreach (object item in list)
+                if (ValueListItemsCollection.Same(value.GetValue(item), e.Value))
+                {
+                    e.Value = Convert.ToString(display.GetValue(item));
+                    e.FormattingApplied = true;
+                    return;
+                }
         }
 
         /// <summary>A value the column cannot hold is refused without the DataGridView's message box.</summary>

@@ -10,7 +10,7 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinMaskedEdit
 {
-    public enum EditAsType { UseSpecifiedMask, String, Integer, PositiveInteger, Double, PositiveDouble, Currency, Date, Time }
+    public enum EditAsType { UseSpecifiedMask, PositiveInteger }
 
     public abstract class SectionBase
     {

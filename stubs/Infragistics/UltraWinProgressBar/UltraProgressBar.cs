@@ -4,7 +4,7 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinProgressBar
 {
-    public enum ProgressBarStyle { Default, Continuous, Segmented, SegmentedPartial }
+    public enum ProgressBarStyle { Default, Continuous }
 
     public class UltraProgressBar : ProgressBar, ISupportInitialize
     {

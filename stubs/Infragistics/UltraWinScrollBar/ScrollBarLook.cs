@@ -2,8 +2,6 @@
 // bars are the Windows Forms ones).
 namespace Infragistics.Win.UltraWinScrollBar
 {
-    public enum ScrollBarViewStyle { Default, Standard, Office2007, Office2010 }
-
     public class ScrollBarLook : SettingsBag
     {
         public Appearance Appearance { get { return GetAppearance(); } set { Set(value); } }
@@ -11,6 +9,5 @@ namespace Infragistics.Win.UltraWinScrollBar
         public Appearance AppearanceVertical { get { return GetAppearance(); } set { Set(value); } }
         public Appearance TrackAppearanceHorizontal { get { return GetAppearance(); } set { Set(value); } }
         public Appearance TrackAppearanceVertical { get { return GetAppearance(); } set { Set(value); } }
-        public ScrollBarViewStyle ViewStyle { get { return Get<ScrollBarViewStyle>(); } set { Set(value); } }
     }
 }

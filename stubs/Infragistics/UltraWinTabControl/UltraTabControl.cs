@@ -8,8 +8,8 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinTabs
 {
-    public enum TabOrientation { Default, TopLeft, TopRight, BottomLeft, BottomRight, LeftTop, LeftBottom, RightTop, RightBottom }
-    public enum TextOrientation { Default, Horizontal, Vertical, VerticalLeftFacing, VerticalRightFacing }
+    public enum TabOrientation { Default, TopLeft, LeftTop }
+    public enum TextOrientation { Default, Horizontal }
 }
 
 namespace Infragistics.Win.UltraWinTabControl
@@ -56,7 +56,6 @@ namespace Infragistics.Win.UltraWinTabControl
         public bool AllowMoving { get; set; }
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public Appearance HotTrackAppearance { get { return hotTrack.Value; } set { hotTrack.Value = value; } }
-        public Appearance SelectedAppearance { get; set; }
         public UltraTabControl TabControl { get; internal set; }
         internal TabPage Host { get; set; }
 
@@ -190,7 +189,6 @@ namespace Infragistics.Win.UltraWinTabControl
         public Appearance Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public Appearance ActiveTabAppearance { get; set; }
         public Appearance SelectedTabAppearance { get; set; }
-        public Appearance ClientAreaAppearance { get; set; }
         public ViewStyle ViewStyle { get; set; }
         public TextOrientation TextOrientation { get; set; }
         public DefaultableBoolean UseOsThemes { get; set; }

@@ -58,8 +58,9 @@ namespace Infragistics.Win.UltraWinTabbedMdi
                     child.FormClosed += ChildClosed;
                     child.TextChanged -= ChildText;
                     child.TextChanged += ChildText;
-                    if (child.WindowState != FormWindowState.Maximized) child.WindowState = FormWindowState.Maximized;
                 }
+                Form active = mdiParent.ActiveMdiChild;
+                if (active != null && active.WindowState != FormWindowState.Maximized) active.WindowState = FormWindowState.Maximized;
                 strip.Height = strip.TabCount > 0 ? strip.GetTabRect(0).Height + 2 : 22;
                 strip.Visible = strip.TabCount > 0;
             }

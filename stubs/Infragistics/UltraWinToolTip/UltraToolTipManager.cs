@@ -11,8 +11,6 @@ namespace Infragistics.Win.UltraWinToolTip
 {
     public class UltraToolTipInfo
     {
-        public UltraToolTipInfo() { }
-
         public UltraToolTipInfo(string toolTipText, ToolTipImage toolTipImage, string toolTipTitle, DefaultableBoolean enabled)
         {
             ToolTipText = toolTipText;
@@ -62,27 +60,11 @@ namespace Infragistics.Win.UltraWinToolTip
         public ToolTipDisplayStyle DisplayStyle { get; set; }
         public Appearance Appearance { get; set; }
 
-        public int InitialDelay { get { return tip.InitialDelay; } set { tip.InitialDelay = value; } }
-        public int AutoPopDelay { get { return tip.AutoPopDelay; } set { tip.AutoPopDelay = value; } }
-
-        public bool Enabled { get { return tip.Active; } set { tip.Active = value; } }
-
         public void SetUltraToolTip(Control control, UltraToolTipInfo info)
         {
             if (info == null) { infos.Remove(control); tip.SetToolTip(control, null); return; }
             infos[control] = info;
             tip.SetToolTip(control, info.Enabled == DefaultableBoolean.False ? null : info.PlainText);
-        }
-
-        public UltraToolTipInfo GetUltraToolTip(Control control)
-        {
-            UltraToolTipInfo info;
-            if (!infos.TryGetValue(control, out info))
-            {
-                info = new UltraToolTipInfo();
-                infos[control] = info;
-            }
-            return info;
         }
 
         protected override void Dispose(bool disposing)

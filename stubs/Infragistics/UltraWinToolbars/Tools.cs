@@ -8,10 +8,10 @@ using System.Drawing;
 
 namespace Infragistics.Win.UltraWinToolbars
 {
-    public enum DockedPosition { Left, Right, Top, Bottom, Floating }
-    public enum RibbonToolSize { Default, ImageOnly, Normal, Large }
-    public enum ToolDisplayStyle { Default, ImageOnlyOnToolbars, TextOnlyInMenus, TextOnlyAlways, ImageAndText, DefaultForToolType }
-    public enum ToolbarStyle { Default, Office2000, OfficeXP, Office2003, VisualStudio2005, Office2007 }
+    public enum DockedPosition { Left, Right, Top, Bottom }
+    public enum RibbonToolSize { Default, Normal, Large }
+    public enum ToolDisplayStyle { Default, TextOnlyAlways, ImageAndText }
+    public enum ToolbarStyle { Default, Office2007 }
 
     public class AppearancesSettings : SettingsBag
     {
@@ -22,12 +22,10 @@ namespace Infragistics.Win.UltraWinToolbars
     public class SharedProps : SettingsBag
     {
         private readonly AppearancesSettings large = new AppearancesSettings();
-        private readonly AppearancesSettings small = new AppearancesSettings();
 
         internal SharedProps()
         {
             large.Changed += n => OnChanged("AppearancesLarge");
-            small.Changed += n => OnChanged("AppearancesSmall");
         }
 
         public string Caption { get { return Get(""); } set { Set(value); } }
@@ -39,10 +37,8 @@ namespace Infragistics.Win.UltraWinToolbars
         public ToolDisplayStyle DisplayStyle { get { return Get<ToolDisplayStyle>(); } set { Set(value); } }
         public object Tag { get { return Get<object>(); } set { Set(value); } }
         public AppearancesSettings AppearancesLarge { get { return large; } }
-        public AppearancesSettings AppearancesSmall { get { return small; } }
 
-        internal Image LargeImage { get { return large.IsSet("Appearance") ? large.Appearance.ImageObject : null; } }
-        internal Image SmallImage { get { return small.IsSet("Appearance") ? small.Appearance.ImageObject : null; } }
+        internal Image Image { get { return large.IsSet("Appearance") ? large.Appearance.ImageObject : null; } }
     }
 
     /// <summary>What belongs to one placement of a tool.</summary>
@@ -50,8 +46,6 @@ namespace Infragistics.Win.UltraWinToolbars
     {
         public RibbonToolSize MinimumSizeOnRibbon { get { return Get<RibbonToolSize>(); } set { Set(value); } }
         public RibbonToolSize PreferredSizeOnRibbon { get { return Get<RibbonToolSize>(); } set { Set(value); } }
-        public bool IsFirstInGroup { get { return Get(false); } set { Set(value); } }
-        public string Caption { get { return Get<string>(null); } set { Set(value); } }
     }
 
     public abstract class ToolBase
@@ -68,7 +62,6 @@ namespace Infragistics.Win.UltraWinToolbars
         public string Key { get; private set; }
 
         /// <summary>The manager the tool belongs to (set once it is placed).</summary>
-        public UltraToolbarsManager ToolbarsManager { get { return Manager; } }
         internal UltraToolbarsManager Manager { get; set; }
 
         /// <summary>The manager's tool of this key: the one whose SharedProps every instance shares.</summary>
@@ -91,23 +84,6 @@ namespace Infragistics.Win.UltraWinToolbars
     public class ButtonTool : ToolBase
     {
         public ButtonTool(string key) : base(key) { }
-    }
-
-    public class StateButtonTool : ToolBase
-    {
-        private bool isChecked;
-        public StateButtonTool(string key) : base(key) { }
-
-        public bool Checked
-        {
-            get { return isChecked; }
-            set { isChecked = value; if (Manager != null) Manager.ToolChanged(Key); }
-        }
-    }
-
-    public class LabelTool : ToolBase
-    {
-        public LabelTool(string key) : base(key) { }
     }
 
     /// <summary>A drop-down menu of tools.</summary>
@@ -147,8 +123,6 @@ namespace Infragistics.Win.UltraWinToolbars
             }
         }
 
-        public bool Exists(string key) { return Find(key) != null; }
-
         internal ToolBase Find(string key)
         {
             foreach (ToolBase t in items)
@@ -160,32 +134,6 @@ namespace Infragistics.Win.UltraWinToolbars
         {
             UltraToolbarsManager m = Manager();
             foreach (ToolBase t in tools) { if (m != null) t.Manager = m; items.Add(t); }
-            Changed();
-        }
-
-        public ToolBase Add(ToolBase tool)
-        {
-            AddRange(new[] { tool });
-            return tool;
-        }
-
-        public ToolBase AddTool(string key)
-        {
-            UltraToolbarsManager m = Manager();
-            ToolBase root = m != null ? m.Tools.Find(key) : null;
-            ToolBase t = root is PopupMenuTool ? new PopupMenuTool(key) : root is PopupGalleryTool ? (ToolBase)new PopupGalleryTool(key) : new ButtonTool(key);
-            return Add(t);
-        }
-
-        public void Remove(ToolBase tool)
-        {
-            items.Remove(tool);
-            Changed();
-        }
-
-        public void Clear()
-        {
-            items.Clear();
             Changed();
         }
 
@@ -218,10 +166,6 @@ namespace Infragistics.Win.UltraWinToolbars
     {
         private readonly ToolsCollection tools;
 
-        public RibbonGroup() : this("", "") { }
-
-        public RibbonGroup(string key) : this(key, key) { }
-
         public RibbonGroup(string key, string caption)
         {
             Key = key;
@@ -231,7 +175,6 @@ namespace Infragistics.Win.UltraWinToolbars
 
         public string Key { get; set; }
         public string Caption { get; set; }
-        public bool Visible { get; set; } = true;
         public ToolsCollection Tools { get { return tools; } }
         internal RibbonTab Tab { get; set; }
         UltraToolbarsManager IToolContainer.Manager { get { return Tab != null ? ((IToolContainer)Tab).Manager : null; } }
@@ -263,13 +206,6 @@ namespace Infragistics.Win.UltraWinToolbars
             tab.Changed();
         }
 
-        public RibbonGroup Add(string key)
-        {
-            RibbonGroup g = new RibbonGroup(key);
-            AddRange(new[] { g });
-            return g;
-        }
-
         public IEnumerator<RibbonGroup> GetEnumerator() { return items.GetEnumerator(); }
         IEnumerator IEnumerable.GetEnumerator() { return items.GetEnumerator(); }
     }
@@ -277,11 +213,6 @@ namespace Infragistics.Win.UltraWinToolbars
     public class RibbonTab : IToolContainer
     {
         private readonly RibbonGroupCollection groups;
-        private bool visible = true;
-
-        public RibbonTab() : this("", "") { }
-
-        public RibbonTab(string key) : this(key, key) { }
 
         public RibbonTab(string key, string caption)
         {
@@ -294,12 +225,6 @@ namespace Infragistics.Win.UltraWinToolbars
         public string Caption { get; set; }
         public RibbonGroupCollection Groups { get { return groups; } }
         internal Ribbon Ribbon { get; set; }
-
-        public bool Visible
-        {
-            get { return visible; }
-            set { visible = value; Changed(); }
-        }
 
         internal void Changed()
         {
@@ -329,22 +254,11 @@ namespace Infragistics.Win.UltraWinToolbars
             }
         }
 
-        public bool Exists(string key) { return items.Exists(x => string.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase)); }
-
         public void AddRange(RibbonTab[] tabs)
         {
             foreach (RibbonTab t in tabs) { t.Ribbon = ribbon; items.Add(t); }
             if (ribbon.Manager != null) ribbon.Manager.StructureChanged();
         }
-
-        public RibbonTab Add(string key)
-        {
-            RibbonTab t = new RibbonTab(key);
-            AddRange(new[] { t });
-            return t;
-        }
-
-        internal int IndexOf(RibbonTab tab) { return items.IndexOf(tab); }
 
         public IEnumerator<RibbonTab> GetEnumerator() { return items.GetEnumerator(); }
         IEnumerator IEnumerable.GetEnumerator() { return items.GetEnumerator(); }
@@ -363,7 +277,7 @@ namespace Infragistics.Win.UltraWinToolbars
         }
 
         public ToolsCollection NonInheritedTools { get { return tools; } }
-        public ToolsCollection Tools { get { return tools; } }
+        internal ToolsCollection Tools { get { return tools; } }
         UltraToolbarsManager IToolContainer.Manager { get { return manager; } }
     }
 
@@ -372,11 +286,9 @@ namespace Infragistics.Win.UltraWinToolbars
         internal ApplicationMenu(UltraToolbarsManager manager)
         {
             ToolAreaLeft = new ToolArea(manager);
-            ToolAreaRight = new ToolArea(manager);
         }
 
         public ToolArea ToolAreaLeft { get; private set; }
-        public ToolArea ToolAreaRight { get; private set; }
     }
 
     /// <summary>The ribbon: tabs of groups of tools.</summary>
@@ -391,7 +303,6 @@ namespace Infragistics.Win.UltraWinToolbars
             Manager = manager;
             tabs = new RibbonTabCollection(this);
             ApplicationMenu = new ApplicationMenu(manager);
-            QuickAccessToolbar = new ToolArea(manager);
         }
 
         internal UltraToolbarsManager Manager { get; private set; }
@@ -399,8 +310,6 @@ namespace Infragistics.Win.UltraWinToolbars
         public RibbonTabCollection Tabs { get { return tabs; } }
         public RibbonTabCollection NonInheritedRibbonTabs { get { return tabs; } }
         public ApplicationMenu ApplicationMenu { get; private set; }
-        public ToolArea QuickAccessToolbar { get; private set; }
-        public string Caption { get; set; }
 
         public bool Visible
         {
@@ -428,9 +337,6 @@ namespace Infragistics.Win.UltraWinToolbars
     public class UltraToolbar : IToolContainer
     {
         private readonly ToolsCollection tools;
-        private bool visible = true;
-
-        public UltraToolbar() : this("") { }
 
         public UltraToolbar(string key)
         {
@@ -443,18 +349,11 @@ namespace Infragistics.Win.UltraWinToolbars
         public string Text { get; set; }
         public int DockedColumn { get; set; }
         public int DockedRow { get; set; }
-        public DockedPosition DockedPosition { get; set; } = DockedPosition.Top;
-        public bool IsMainMenuBar { get; set; }
         public ToolsCollection NonInheritedTools { get { return tools; } }
-        public ToolsCollection Tools { get { return tools; } }
+        internal ToolsCollection Tools { get { return tools; } }
         internal UltraToolbarsManager Manager { get; set; }
         UltraToolbarsManager IToolContainer.Manager { get { return Manager; } }
 
-        public bool Visible
-        {
-            get { return visible; }
-            set { visible = value; if (Manager != null) Manager.StructureChanged(); }
-        }
     }
 
     public class UltraToolbarsCollection : IEnumerable<UltraToolbar>, IEnumerable
@@ -466,16 +365,6 @@ namespace Infragistics.Win.UltraWinToolbars
 
         public int Count { get { return items.Count; } }
         public UltraToolbar this[int index] { get { return items[index]; } }
-
-        public UltraToolbar this[string key]
-        {
-            get
-            {
-                UltraToolbar t = items.Find(x => string.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase));
-                if (t == null) throw new ArgumentException("No toolbar has the key '" + key + "'.", "key");
-                return t;
-            }
-        }
 
         public void AddRange(UltraToolbar[] toolbars)
         {

@@ -177,7 +177,7 @@ namespace Infragistics.Win.UltraWinToolbars
                 List<UltraToolbar> ordered = new List<UltraToolbar>(toolbars);
                 ordered.Sort((a, b) => a.DockedRow != b.DockedRow ? a.DockedRow.CompareTo(b.DockedRow) : a.DockedColumn.CompareTo(b.DockedColumn));
                 foreach (UltraToolbar tb in ordered)
-                    if (tb.Visible && tb.DockedPosition == DockedPosition.Top) strips.Add(BuildToolbar(tb));
+                    strips.Add(BuildToolbar(tb));
             }
             // Docked controls stack in reverse order of adding.
             for (int i = strips.Count - 1; i >= 0; i--)
@@ -231,7 +231,7 @@ namespace Infragistics.Win.UltraWinToolbars
             {
                 if (c == ribbonTabs && ribbon.IsMinimized) c.Height = TabHeaderHeight();
                 else if (c == ribbonTabs) c.Height = TabHeaderHeight() + RibbonPageHeight();
-                h += c.Visible ? c.Height : 0;
+                h += c.Height;
             }
             host.Height = h;
             UltraToolbarsDockArea top = TopArea();
@@ -245,17 +245,29 @@ namespace Infragistics.Win.UltraWinToolbars
             int h = 0;
             if (ribbonTabs != null)
                 foreach (TabPage p in ribbonTabs.TabPages)
-                    foreach (Control c in p.Controls) h = Math.Max(h, c.PreferredSize.Height);
+                    foreach (Control c in p.Controls) h = Math.Max(h, StripHeight(c as ToolStrip));
             return h + 8;
+        }
+
+        /// <summary>The height a strip needs for its tallest item.</summary>
+        private static int StripHeight(ToolStrip strip)
+        {
+            if (strip == null) return 0;
+            int text = strip.Font.Height;
+            int h = Math.Max(text, 16) + 10;
+            foreach (ToolStripItem i in strip.Items)
+                if (i.TextImageRelation == TextImageRelation.ImageAboveText)
+                    h = Math.Max(h, strip.ImageScalingSize.Height + text + 14);
+            return h + strip.Padding.Vertical;
         }
 
         private Control BuildRibbon()
         {
             ribbonTabs = new TabControl();
+            ribbonTabs.HandleCreated += (s, e) => SizeHost();
             ribbonTabs.Font = new Font(SystemFonts.MessageBoxFont ?? Control.DefaultFont, FontStyle.Regular);
             foreach (RibbonTab tab in ribbon.Tabs)
             {
-                if (!tab.Visible) continue;
                 TabPage page = new TabPage(string.IsNullOrEmpty(tab.Caption) ? tab.Key : tab.Caption);
                 page.Tag = tab;
                 page.BackColor = host.BackColor;
@@ -265,7 +277,6 @@ namespace Infragistics.Win.UltraWinToolbars
                 if (tab == ribbon.Tabs[0]) AddApplicationMenu(strip);
                 foreach (RibbonGroup g in tab.Groups)
                 {
-                    if (!g.Visible) continue;
                     if (!firstGroup || strip.Items.Count > 0) strip.Items.Add(new ToolStripSeparator());
                     firstGroup = false;
                     ToolStripLabel caption = new ToolStripLabel(g.Caption);
@@ -323,18 +334,9 @@ namespace Infragistics.Win.UltraWinToolbars
 
         private Control BuildToolbar(UltraToolbar tb)
         {
-            ToolStrip strip;
-            if (tb.IsMainMenuBar)
-            {
-                MenuStrip menu = new MenuStrip();
-                foreach (ToolBase t in tb.Tools) menu.Items.Add(MenuItem(t));
-                strip = menu;
-            }
-            else
-            {
-                strip = NewStrip();
-                foreach (ToolBase t in tb.Tools) strip.Items.Add(StripItem(t, false));
-            }
+            ToolStrip strip = NewStrip();
+            foreach (ToolBase t in tb.Tools) strip.Items.Add(StripItem(t, false));
+            strip.Height = Math.Max(StripHeight(strip), 25);
             strip.Text = tb.Text;
             return strip;
         }
@@ -363,8 +365,6 @@ namespace Infragistics.Win.UltraWinToolbars
             {
                 ToolStripButton b = new ToolStripButton();
                 b.Click += ItemClick;
-                StateButtonTool st = t as StateButtonTool;
-                if (st != null) b.CheckOnClick = true;
                 item = b;
             }
             if (large)
@@ -376,7 +376,6 @@ namespace Infragistics.Win.UltraWinToolbars
             {
                 item.ImageScaling = ToolStripItemImageScaling.None;
             }
-            item.AccessibleDescription = large ? "large" : "small";
             return Track(item, t);
         }
 
@@ -388,7 +387,6 @@ namespace Infragistics.Win.UltraWinToolbars
                 foreach (ToolBase s in menuTools) mi.DropDownItems.Add(MenuItem(s));
             else
                 mi.Click += ItemClick;
-            mi.AccessibleDescription = "small";
             return Track(mi, t);
         }
 
@@ -406,29 +404,23 @@ namespace Infragistics.Win.UltraWinToolbars
         private static void Show(ToolStripItem item, ToolBase t)
         {
             SharedProps sp = t.SharedProps;
-            string caption = t.InstanceProps.Caption ?? sp.Caption;
+            string caption = sp.Caption;
             item.Text = string.IsNullOrEmpty(caption) ? t.Key : caption;
             item.Enabled = sp.Enabled;
             item.Visible = sp.Visible;
             item.ToolTipText = string.IsNullOrEmpty(sp.ToolTipText) ? item.Text : sp.ToolTipText;
-            bool large = item.AccessibleDescription == "large";
-            Image img = large ? (sp.LargeImage ?? sp.SmallImage) : (sp.SmallImage ?? sp.LargeImage);
+            Image img = sp.Image;
             if (img != null) item.Image = img;
             if (!(item is ToolStripMenuItem))
             {
                 bool textOnly = sp.DisplayStyle == ToolDisplayStyle.TextOnlyAlways || img == null;
                 item.DisplayStyle = textOnly ? ToolStripItemDisplayStyle.Text : ToolStripItemDisplayStyle.ImageAndText;
             }
-            ToolStripButton b = item as ToolStripButton;
-            StateButtonTool st = t as StateButtonTool;
-            if (b != null && st != null) b.Checked = st.Checked;
         }
 
         private void ItemClick(object sender, EventArgs e)
         {
             ToolBase t = (ToolBase)((ToolStripItem)sender).Tag;
-            StateButtonTool st = t as StateButtonTool;
-            if (st != null) st.Checked = ((ToolStripButton)sender).Checked;
             if (ToolClick != null) ToolClick(this, new ToolClickEventArgs(t));
         }
 

@@ -28,7 +28,7 @@ namespace Infragistics.Win
     {
         private string name;
         private float sizeInPoints;
-        private DefaultableBoolean bold, italic, underline;
+        private DefaultableBoolean bold, italic;
 
         internal event EventHandler Changed;
 
@@ -36,17 +36,15 @@ namespace Infragistics.Win
         public float SizeInPoints { get { return sizeInPoints; } set { sizeInPoints = value; OnChanged(); } }
         public DefaultableBoolean Bold { get { return bold; } set { bold = value; OnChanged(); } }
         public DefaultableBoolean Italic { get { return italic; } set { italic = value; OnChanged(); } }
-        public DefaultableBoolean Underline { get { return underline; } set { underline = value; OnChanged(); } }
         public string BoldAsString { get { return bold.ToString(); } set { Bold = Parse(value); } }
         public string ItalicAsString { get { return italic.ToString(); } set { Italic = Parse(value); } }
-        public string UnderlineAsString { get { return underline.ToString(); } set { Underline = Parse(value); } }
 
         internal bool IsSet
         {
             get
             {
                 return !string.IsNullOrEmpty(name) || sizeInPoints > 0 || bold != DefaultableBoolean.Default
-                    || italic != DefaultableBoolean.Default || underline != DefaultableBoolean.Default;
+                    || italic != DefaultableBoolean.Default;
             }
         }
 
@@ -69,7 +67,6 @@ namespace Infragistics.Win
             FontStyle style = baseFont.Style;
             style = Flag(style, FontStyle.Bold, bold);
             style = Flag(style, FontStyle.Italic, italic);
-            style = Flag(style, FontStyle.Underline, underline);
             string family = string.IsNullOrEmpty(name) ? baseFont.FontFamily.Name : name;
             float size = sizeInPoints > 0 ? sizeInPoints : baseFont.SizeInPoints;
             if (family == baseFont.FontFamily.Name && size == baseFont.SizeInPoints && style == baseFont.Style)
@@ -87,7 +84,7 @@ namespace Infragistics.Win
     }
 
     /// <summary>Colours, font, images and alignment of an element.</summary>
-    public class Appearance : ICloneable
+    public class Appearance
     {
         private Color backColor = Color.Empty, backColor2 = Color.Empty, foreColor = Color.Empty;
         private Alpha backColorAlpha;
@@ -97,23 +94,14 @@ namespace Infragistics.Win
         private HAlign textHAlign, imageHAlign;
         private VAlign textVAlign, imageVAlign;
         private readonly FontData fontData = new FontData();
-        private Cursor cursor;
 
         public Appearance()
         {
             fontData.Changed += (s, e) => OnChanged();
         }
 
-        public Appearance(string key) : this()
-        {
-            Key = key;
-        }
-
         /// <summary>Raised whenever a setting changes, so the controls using it apply it again.</summary>
         public event EventHandler Changed;
-
-        public string Key { get; set; }
-        public object Tag { get; set; }
 
         public Color BackColor { get { return backColor; } set { backColor = value; OnChanged(); } }
         public Color BackColor2 { get { return backColor2; } set { backColor2 = value; OnChanged(); } }
@@ -128,13 +116,11 @@ namespace Infragistics.Win
         public Color BorderColor2 { get; set; }
         public Color BorderColor3DBase { get; set; }
         public Alpha ThemedElementAlpha { get; set; }
-        public Alpha ImageAlpha { get; set; }
         public Alpha ImageBackgroundAlpha { get; set; }
         public short AlphaLevel { get; set; }
         public TextTrimming TextTrimming { get; set; }
         public ImageBackgroundStretchMargins ImageBackgroundStretchMargins { get; set; }
         public Image ImageBackgroundDisabled { get; set; }
-        public Cursor Cursor { get { return cursor; } set { cursor = value; OnChanged(); } }
 
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public FontData FontData { get { return fontData; } }
@@ -156,13 +142,6 @@ namespace Infragistics.Win
         {
             get { return textVAlign.ToString(); }
             set { TextVAlign = string.IsNullOrEmpty(value) ? VAlign.Default : (VAlign)Enum.Parse(typeof(VAlign), value, true); }
-        }
-
-        public object Clone()
-        {
-            Appearance a = (Appearance)MemberwiseClone();
-            a.Changed = null;
-            return a;
         }
 
         protected void OnChanged()
@@ -228,7 +207,6 @@ namespace Infragistics.Win
             else if (HasBackColor) TrySetBackColor(c, backColor);
             if (HasForeColor) c.ForeColor = foreColor;
             if (fontData.IsSet) c.Font = fontData.Apply(c.Font);
-            if (cursor != null) c.Cursor = cursor;
             if (imageBackground != null && imageBackgroundStyle != ImageBackgroundStyle.Disabled)
             {
                 c.BackgroundImage = imageBackground;

@@ -8,19 +8,11 @@ namespace Infragistics.Win
 
     public enum DropDownStyle { Default, DropDown, DropDownList }
 
-    public enum EmbeddableElementDisplayStyle
-    {
-        Default, Standard, Office2000, OfficeXP, Office2003, VisualStudio2005, Office2007, WindowsVista,
-        Office2007Custom, System
-    }
+    public enum EmbeddableElementDisplayStyle { Default, Standard, Office2003, VisualStudio2005, Office2007, WindowsVista, Office2007Custom, System }
 
-    public enum GradientAlignment { Default, Element, Client, Container, Form }
+    public enum GradientAlignment { Default, Element }
 
-    public enum GradientStyle
-    {
-        Default, None, Vertical, Horizontal, BackwardDiagonal, ForwardDiagonal, Elliptical, Rectangular,
-        Circular, VerticalBump, HorizontalBump, GlassTop50
-    }
+    public enum GradientStyle { Default, None, Vertical, Horizontal, ForwardDiagonal, Elliptical, GlassTop50 }
 
     public enum HAlign { Default, Left, Center, Right }
 
@@ -30,27 +22,15 @@ namespace Infragistics.Win
 
     public enum ImageBackgroundStyle { Default, Centered, Stretched, Tiled, OnBorders, Disabled }
 
-    public enum TextTrimming { Default, None, Character, Word, EllipsisCharacter, EllipsisWord, EllipsisPath }
+    public enum TextTrimming { Default, Word, EllipsisCharacter, EllipsisWord }
 
-    public enum ToolTipImage { Default, None, Info, Warning, Error, Custom }
+    public enum ToolTipImage { Default, None }
 
-    public enum ToolTipTextStyle { Default, Raw, Formatted }
+    public enum ToolTipTextStyle { Default, Formatted }
 
-    public enum ToolTipDisplayStyle { Default, Standard, Office2007, WindowsVista, BalloonTip }
+    public enum ToolTipDisplayStyle { Default, WindowsVista }
 
-    public enum UIElementBorderStyle
-    {
-        Default, None, Dotted, Dashed, Solid, Inset, Raised, InsetSoft, RaisedSoft, Etched, Rounded1,
-        Rounded1Etched, Rounded4, Rounded4Thick, TwoColor, WindowsVista
-    }
+    public enum UIElementBorderStyle { Default, None, Dotted, Dashed, Solid, Inset, Raised, InsetSoft, RaisedSoft, Etched }
 
-    public enum UIElementButtonStyle
-    {
-        Default, AppStyling, Borderless, Borland, Button, Button3D, Button3DOld, ButtonFlat, ButtonSoft, ComboBox,
-        Flat, FlatBorder3D, FlatBorderless, Office2003, Office2003Button, Office2003ToolbarButton, Office2007Button,
-        Office2007RibbonButton, OfficeXPToolbarButton, Popup, PopupSoftBorderless, ScaleBackground, SplitButtonList,
-        SystemPaint, ToolbarButtonFlat3D, VistaButton, VistaSecondaryWindowsButton, WindowsNav, WindowsVista,
-        WindowsVistaButton, WindowsVistaToolbarButton, WindowsXP, WindowsXPButton, WindowsXPCommandButton,
-        WindowsXPToolbarButton
-    }
+    public enum UIElementButtonStyle { Default, AppStyling, Borderless, Borland, Button, Button3D, Button3DOld, ButtonFlat, ButtonSoft, ComboBox, Flat, FlatBorder3D, FlatBorderless, Office2003, Office2003Button, Office2003ToolbarButton, Office2007Button, Office2007RibbonButton, OfficeXPToolbarButton, Popup, PopupSoftBorderless, ScaleBackground, SplitButtonList, SystemPaint, ToolbarButtonFlat3D, VistaButton, VistaSecondaryWindowsButton, WindowsNav, WindowsVista, WindowsVistaButton, WindowsVistaToolbarButton, WindowsXP, WindowsXPButton, WindowsXPCommandButton, WindowsXPToolbarButton }
 }

@@ -37,7 +37,7 @@ namespace Infragistics.Win
     }
 
     /// <summary>The items of a list; tells its owner when it changes.</summary>
-    public class ValueListItemsCollection : IEnumerable<ValueListItem>, IList
+    public class ValueListItemsCollection : IEnumerable<ValueListItem>
     {
         private readonly List<ValueListItem> items = new List<ValueListItem>();
 
@@ -71,22 +71,10 @@ namespace Infragistics.Win
             OnChanged();
         }
 
-        public void Remove(ValueListItem item)
-        {
-            items.Remove(item);
-            Renumber();
-        }
-
-        public void RemoveAt(int index)
-        {
-            items.RemoveAt(index);
-            Renumber();
-        }
-
         public int IndexOf(ValueListItem item) { return items.IndexOf(item); }
 
         /// <summary>The first item whose value equals the given one (by value, or by text), else Nothing.</summary>
-        public ValueListItem FindByDataValue(object value)
+        internal ValueListItem FindByDataValue(object value)
         {
             foreach (ValueListItem i in items)
                 if (Same(i.DataValue, value)) return i;
@@ -101,12 +89,6 @@ namespace Infragistics.Win
             return string.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.Ordinal);
         }
 
-        private void Renumber()
-        {
-            for (int i = 0; i < items.Count; i++) items[i].Index = i;
-            OnChanged();
-        }
-
         private void OnChanged()
         {
             if (Changed != null) Changed(this, EventArgs.Empty);
@@ -114,19 +96,6 @@ namespace Infragistics.Win
 
         public IEnumerator<ValueListItem> GetEnumerator() { return items.GetEnumerator(); }
         IEnumerator IEnumerable.GetEnumerator() { return items.GetEnumerator(); }
-
-        // IList, so that designer code adding items as objects works too.
-        object IList.this[int index] { get { return items[index]; } set { throw new NotSupportedException(); } }
-        bool IList.IsReadOnly { get { return false; } }
-        bool IList.IsFixedSize { get { return false; } }
-        int IList.Add(object value) { Add(value as ValueListItem ?? new ValueListItem(value)); return items.Count - 1; }
-        bool IList.Contains(object value) { return items.Contains(value as ValueListItem); }
-        int IList.IndexOf(object value) { return items.IndexOf(value as ValueListItem); }
-        void IList.Insert(int index, object value) { throw new NotSupportedException(); }
-        void IList.Remove(object value) { Remove(value as ValueListItem); }
-        bool ICollection.IsSynchronized { get { return false; } }
-        object ICollection.SyncRoot { get { return items; } }
-        void ICollection.CopyTo(Array array, int index) { ((ICollection)items).CopyTo(array, index); }
     }
 
     /// <summary>A list of value/text items with one selected item.</summary>
@@ -135,15 +104,9 @@ namespace Infragistics.Win
         private readonly ValueListItemsCollection items = new ValueListItemsCollection();
         private ValueListItem selected;
 
-        public ValueList() { }
-
-        public ValueList(string key) { Key = key; }
-
         internal event EventHandler SelectedItemChanged;
 
-        public string Key { get; set; }
-
-        public ValueListItemsCollection ValueListItems { get { return items; } }
+        internal ValueListItemsCollection ValueListItems { get { return items; } }
 
         public ValueListItem SelectedItem
         {
@@ -154,12 +117,6 @@ namespace Infragistics.Win
                 selected = value;
                 if (SelectedItemChanged != null) SelectedItemChanged(this, EventArgs.Empty);
             }
-        }
-
-        public int SelectedIndex
-        {
-            get { return selected == null ? -1 : items.IndexOf(selected); }
-            set { SelectedItem = value < 0 || value >= items.Count ? null : items[value]; }
         }
     }
 }

@@ -31,11 +31,5 @@ namespace Infragistics.Win.AppStyling.Runtime
         public InboxControlStyler(IContainer container) { if (container != null) container.Add(this); }
 
         public void SetStyleSettings(Control control, InboxControlStyleSettings value) { settings[control] = value; }
-
-        public InboxControlStyleSettings GetStyleSettings(Control control)
-        {
-            InboxControlStyleSettings s;
-            return settings.TryGetValue(control, out s) ? s : null;
-        }
     }
 }
