@@ -156,6 +156,9 @@ Public Class DefaultForm
     ''' <summary>Enables the toolbar by the document's state and the user's role.</summary>
     Public Sub habilitaBotonesPorEstado(ByVal penEstadoDeDocto As mdlGenerales.enumEstadoDeDocumento, ByVal pRol As Integer, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pObjDocumento As Object)
         mdlGenerales.habilitaBotonesPorEstado(Me, penEstadoDeDocto, pRol, pTipoDocumento, pObjDocumento)
+        ' The customs screens keep a new document in Nuevo until it is first stored (their Guardar
+        ' creates it on Nuevo), so whoever may start one may also save it.
+        If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Nuevo Then BarraSuperior1.tlbarBtnGrabar.Enabled = validaPermisoDeCreacion(pTipoDocumento)
     End Sub
 
     ''' <summary>

@@ -364,4 +364,11 @@ Public Class clDocumentoAnexo
     Public Property nidarchivo As String
     Public Property nombrearchivo As String
     Public Property descripcion As String
+    Public Property archivo As Byte()
+    Public Property niddocumento As String
+    Public Property nidtipodearchivo As String
+    Public Property constanciaexpediente As String
+    Public Property longitud As String
+    Public Property prealta As String
+    Public Property transporte As String
 End Class

@@ -32,7 +32,8 @@ Partial Public Module mdlGenerales
         Rechazada_por_el_sistema = 1
         RegresadoPorSupervisor = 1
         Por_Corregir = 1
-        SINFIRMA_1 = 1
+        DEVUELTA_7 = 1
+        MODIFICACIONRECHAZADO_8 = 1
         ' 2: stored and on its way through the flow of signatures.
         PendienteDeAprobacion = 2
         CREADO_2 = 2
@@ -84,8 +85,6 @@ Partial Public Module mdlGenerales
         ' 5: cancelled.
         Cancelado = 5
         CONCLUIDO_6 = 6
-        DEVUELTA_7 = 7
-        MODIFICACIONRECHAZADO_8 = 8
         PREASIGNADO_9 = 9
         ' States the client gives a document by itself.
         Nuevo = 100
@@ -93,6 +92,7 @@ Partial Public Module mdlGenerales
         Recepcion = 100
         NuevoAGuardar = 101
         EN_CAPTURA = 101
+        SINFIRMA_1 = 101
         En_Creacion = 101
         PendienteDeAprobacionNoModificable = 102
         ErrorEnDocumento = 103
@@ -266,6 +266,24 @@ Partial Public Module mdlGenerales
 
     Public Enum enumTipoServicio
         Aprovechamiento = 1
+    End Enum
+
+    ' The permissions of the document list's columns (tieneElPermisoUsuario). The login's numbers
+    ' name the ribbon's tools up to 49; these come after them.
+    Public Enum permisoUsuario
+        ConsultalistadoBuquesProgramadosyAtracados = 50
+        ConsultaEmbarcaciones = 51
+        ConsultasdeSolicitudes = 52
+        ConsultaSolicituddeServicios = 53
+        ConsultadoSolicitudesdeAduana = 54
+        ConsultadeMovimientos = 55
+        ConsultadeJustificantesdeEntrada = 56
+        ConsultaSolicitudAduanaConcentrador = 57
+        ConsultalistadejustificantesdeEntrada = 58
+        ConsultaAtraquesAsignados = 59
+        ConsultaAtraquesfinalizados = 60
+        reporteDatosInicioFinOperaciones = 61
+        mantenimientoDeServicios = 62
     End Enum
 
 End Module

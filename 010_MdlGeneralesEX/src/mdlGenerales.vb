@@ -78,6 +78,20 @@ Partial Public Module mdlGenerales
         End Using
     End Function
 
+    ''' <summary>
+    ''' The pass phrase of the local configuration's ciphers (the signers' files and passwords in
+    ''' configuracionLocal.xml), handed out in a SecureString: the same phrase the signing window
+    ''' decrypts with.
+    ''' </summary>
+    Public Function secureString() As System.Security.SecureString
+        Dim clave As New System.Security.SecureString
+        For Each caracter As Char In "<CLAVE_DESCIFRADO>"
+            clave.AppendChar(caracter)
+        Next
+        clave.MakeReadOnly()
+        Return clave
+    End Function
+
     ''' <summary>The SHA-256 of a file as hexadecimal text (the fingerprint shown after signing).</summary>
     Public Function getFileSHA256(ByVal pstrArchivo As String) As String
         Using sha As System.Security.Cryptography.SHA256 = System.Security.Cryptography.SHA256.Create(), flujo As System.IO.FileStream = System.IO.File.OpenRead(pstrArchivo)
@@ -159,7 +173,8 @@ Partial Public Module mdlGenerales
         For Each control As Control In pForma.Controls
             If control.HasChildren AndAlso Not CStr(control.Tag).Equals("REQUERIDO") Then
                 If Not validaContenidos(control, pstrCampos) Then blnCompleto = False
-            ElseIf CStr(control.Tag).Equals("REQUERIDO") AndAlso control.Visible AndAlso control.Text.Trim = "" Then
+            ElseIf CStr(control.Tag).Equals("REQUERIDO") AndAlso control.Visible AndAlso _
+                If(TypeOf control Is Infragistics.Win.UltraWinGrid.UltraGrid, Not validaSiDataGridTieneInformacion(control), control.Text.Trim = "") Then
                 pstrCampos = pstrCampos & vbCrLf & control.Name
                 blnCompleto = False
             End If
@@ -170,6 +185,17 @@ Partial Public Module mdlGenerales
     Public Function validaSiDataGridTieneInformacion(ByVal pGrid As Object) As Boolean
         Return pGrid.Rows.Count > 0
     End Function
+
+    ''' <summary>Enables or disables every grid of the form.</summary>
+    Public Sub HabilitaDeshabilitaGrids(ByVal pForma As Control, ByVal pblnHabilitar As Boolean)
+        For Each control As Control In pForma.Controls
+            If TypeOf control Is Infragistics.Win.UltraWinGrid.UltraGrid Then
+                control.Enabled = pblnHabilitar
+            ElseIf control.HasChildren Then
+                HabilitaDeshabilitaGrids(control, pblnHabilitar)
+            End If
+        Next
+    End Sub
 
     Private Function esContenedor(ByVal pControl As Control) As Boolean
         Return TypeOf pControl Is GroupBox OrElse TypeOf pControl Is Panel OrElse TypeOf pControl Is TabControl _
@@ -196,6 +222,16 @@ Partial Public Module mdlGenerales
         If PAR_ValidaUsuario.DEmpresaRol IsNot Nothing Then
             For Each rol As WSEDIV2Control.EmpresaRoles In PAR_ValidaUsuario.DEmpresaRol
                 If rol IsNot Nothing AndAlso rol.nidrol = pRol Then Return "1"
+            Next
+        End If
+        Return "0"
+    End Function
+
+    ''' <summary>"1" when the session user holds the permission, else "0".</summary>
+    Public Function tieneElPermisoUsuario(ByVal pPermiso As permisoUsuario) As String
+        If PAR_ValidaUsuario.usuarioPermisos IsNot Nothing Then
+            For Each permiso As WSEDIV2Control.UsuarioRol In PAR_ValidaUsuario.usuarioPermisos
+                If permiso IsNot Nothing AndAlso permiso.nidpermisos = CStr(CInt(pPermiso)) Then Return "1"
             Next
         End If
         Return "0"
@@ -307,6 +343,20 @@ Partial Public Module mdlGenerales
         Next
     End Sub
 
+    ''' <summary>
+    ''' Enables the toolbar of a screen whose records are sent without a flow of signatures: after
+    ''' opening or sending one (BarraControlDeshacer) a new record can be started, while one is
+    ''' being written (BarraControlNuevo) it can be sent. Closing is always possible.
+    ''' </summary>
+    Public Sub habilitaBotonesSinFirma(ByVal pstrBarra As String, ByVal pForma As Control)
+        For Each strBoton As String In New String() {"Impresion", "Aprobar", "Rechazar", "Incidencias", "Autoasignar", "CopiarDocumento", "DesHacer"}
+            habilitaBoton(pForma, strBoton, False)
+        Next
+        habilitaBoton(pForma, "Nuevo", pstrBarra = PAR_ControlMensajes.BarraControlDeshacer)
+        habilitaBoton(pForma, "Grabar", pstrBarra = PAR_ControlMensajes.BarraControlNuevo)
+        habilitaBoton(pForma, "Cerrar", True)
+    End Sub
+
     ''' <summary>Who took the document: nidAutoasignadoActual of a ClsDocumento, nidautoasignado of the host's documents.</summary>
     Private Function obtenerAutoasignado(ByVal pObjDocumento As Object) As String
         If pObjDocumento Is Nothing Then Return ""
@@ -355,6 +405,34 @@ Partial Public Module mdlGenerales
         Return pValor
     End Function
 
+    ''' <summary>
+    ''' True for the customs documents with an entry and an exit (the kinds whose screens carry a
+    ''' movement type): an exit can be generated from their entry.
+    ''' </summary>
+    Public Function validaSiesDocumentoAduanaFlujoComplejo(ByVal pstrTipoDocumento As String) As Boolean
+        Select Case Val(pstrTipoDocumento)
+            Case enumTipoDocumento.EntradaEquipoComputo, enumTipoDocumento.EntradaSalidaEquipo, enumTipoDocumento.Avituallamiento, _
+                 enumTipoDocumento.MermasYDesperdicios, enumTipoDocumento.Sellos, enumTipoDocumento.SuministroCombustible, enumTipoDocumento.ContenedoresVacios
+                Return True
+        End Select
+        Return False
+    End Function
+
+    ''' <summary>True for the other customs documents, which are one request with no entry or exit.</summary>
+    Public Function validaSiesDocumentoAduanaFlujoSencillo(ByVal pstrTipoDocumento As String) As Boolean
+        Select Case Val(pstrTipoDocumento)
+            Case enumTipoDocumento.Etiquetados, enumTipoDocumento.Traspaleo, enumTipoDocumento.CambioConsiganacion, enumTipoDocumento.TomaMuestras, _
+                 enumTipoDocumento.RevisionEquipaje, enumTipoDocumento.EmbarqueyDesembarque, enumTipoDocumento.DespachoLugarDistinto
+                Return True
+        End Select
+        Return False
+    End Function
+
+    ''' <summary>A warning for the user, with the program's name as its title.</summary>
+    Public Sub muestraMensajeWarning(ByVal pstrMensaje As String)
+        MessageBox.Show(pstrMensaje, "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+    End Sub
+
 #End Region
 
 #Region "Archivos"
@@ -382,6 +460,21 @@ Partial Public Module mdlGenerales
     ''' <summary>The day of the year, the extension of the SAM M3 files.</summary>
     Public Function obtenerDiaJuliano() As Integer
         Return Date.Today.DayOfYear
+    End Function
+
+    ''' <summary>A date as the services take it in their filters: "dd/MM/yyyy", and " HH:mm" with pblnConHora.</summary>
+    Public Function fechaAString(ByVal pFecha As Date, ByVal pblnConHora As Boolean) As String
+        Return pFecha.ToString(If(pblnConHora, "dd/MM/yyyy HH:mm", "dd/MM/yyyy"), System.Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>Deletes a file: "1" when it is gone, "0" when it could not be deleted.</summary>
+    Public Function BorrarArchivo(ByVal pstrArchivo As String) As String
+        Try
+            System.IO.File.Delete(pstrArchivo)
+            Return "1"
+        Catch ex As Exception
+            Return "0"
+        End Try
     End Function
 
     ''' <summary>Downloads an attachment to PAR_DIRECTORIOROOT\ANEXOS and returns where it is.</summary>
@@ -415,9 +508,9 @@ Partial Public Module mdlGenerales
     ''' chooses (an empty collection when he closes it). With pblnMostrar False and a single row,
     ''' that row is chosen without showing the picker.
     ''' </summary>
-    Public Function busquedaEnCatalogo(ByVal pstrCatalogo As String, ByVal pstrOrigen As String, ByVal pstrFiltroID As String, ByVal pstrFiltroID2 As String, _
-                                       ByVal pstrTipoDS As String, ByVal pstrTipoConsulta As String, ByVal pstrParentID As String, ByVal pobjFiltro As Object, _
-                                       ByVal pblnMostrar As Boolean, ByVal pForma As Form) As Collection
+    Public Function busquedaEnCatalogo(ByVal pstrCatalogo As String, Optional ByVal pstrOrigen As String = "", Optional ByVal pstrFiltroID As String = "", Optional ByVal pstrFiltroID2 As String = "", _
+                                       Optional ByVal pstrTipoDS As String = "", Optional ByVal pstrTipoConsulta As String = "", Optional ByVal pstrParentID As String = "", Optional ByVal pobjFiltro As Object = Nothing, _
+                                       Optional ByVal pblnMostrar As Boolean = False, Optional ByVal pForma As Form = Nothing) As Collection
         Using frm As New ConsultaSeleccion
             frm.Init(pstrCatalogo, pstrOrigen, pstrFiltroID, pstrFiltroID2, pstrTipoDS, pstrTipoConsulta, pstrParentID, pobjFiltro)
             If Not pblnMostrar AndAlso frm.gintNumRegistros = 1 Then
@@ -503,10 +596,53 @@ Partial Public Module mdlGenerales
         Return ""
     End Function
 
-    ''' <summary>The customs agent of the catalog with the patent, or Nothing.</summary>
-    Public Function buscarAgenteAduanal(ByVal pCatalogos As Catalogos, ByVal pstrPatente As String) As DataRow
+    ''' <summary>The customs agent of the catalog with the patent, or Nothing (the host passes its own copy of the catalog set).</summary>
+    Public Function buscarAgenteAduanal(ByVal pCatalogos As DataSet, ByVal pstrPatente As String) As DataRow
         For Each renglon As DataRow In pCatalogos.Tables("AGENTE_ADUANAL").Rows
             If renglon("AG_ADUANAL").ToString.Trim.Equals(pstrPatente.Trim) Then Return renglon
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The description (DESC_EMBALAJE) of a packaging of the catalog, "" when it is not there.</summary>
+    Public Function buscarEmbalaje(ByVal pCatalogos As DataSet, ByVal pstrEmbalaje As String) As String
+        Dim renglon As Collection = buscarRenglon(pCatalogos, "EMBALAJES", pstrEmbalaje, "EMBALAJE")
+        Return If(renglon Is Nothing, "", CStr(renglon(2)))
+    End Function
+
+    ''' <summary>The name (NOM_PAIS) of the country of a port of the catalog, "" when either is not there.</summary>
+    Public Function buscarPais(ByVal pCatalogos As DataSet, ByVal pstrPuerto As String) As String
+        Dim puerto As Collection = buscarRenglon(pCatalogos, "PUERTOS", pstrPuerto, "PUERTO")
+        Dim pais As Collection = If(puerto Is Nothing, Nothing, buscarRenglon(pCatalogos, "PAISES", CStr(puerto(3)), "PAIS"))
+        Return If(pais Is Nothing, "", CStr(pais(2)))
+    End Function
+
+    ''' <summary>The shipping line whose pstrCampo is pstrValor: its values in column order (1 the key, 2 the name), or Nothing.</summary>
+    Public Function buscarNaviera(ByVal pCatalogos As DataSet, ByVal pstrValor As String, ByVal pstrCampo As String) As Collection
+        Return buscarRenglon(pCatalogos, "NAVIERAS", pstrValor, pstrCampo)
+    End Function
+
+    ''' <summary>The berth whose pstrCampo is pstrValor: its values in column order (1 the key, 2 the name), or Nothing.</summary>
+    Public Function buscarMuelle(ByVal pCatalogos As DataSet, ByVal pstrValor As String, ByVal pstrCampo As String) As Collection
+        Return buscarRenglon(pCatalogos, "MUELLES", pstrValor, pstrCampo)
+    End Function
+
+    ''' <summary>The stevedore company whose pstrCampo is pstrValor: its values in column order (1 the key, 2 the name), or Nothing.</summary>
+    Public Function buscarManiobrista(ByVal pCatalogos As DataSet, ByVal pstrValor As String, ByVal pstrCampo As String) As Collection
+        Return buscarRenglon(pCatalogos, "EMP_MANIOBRISTAS", pstrValor, pstrCampo)
+    End Function
+
+    ''' <summary>The values, in column order, of the first row of the table whose pstrCampo is pstrValor, or Nothing.</summary>
+    Private Function buscarRenglon(ByVal pCatalogos As DataSet, ByVal pstrTabla As String, ByVal pstrValor As String, ByVal pstrCampo As String) As Collection
+        If pCatalogos Is Nothing OrElse Not pCatalogos.Tables.Contains(pstrTabla) Then Return Nothing
+        For Each renglon As DataRow In pCatalogos.Tables(pstrTabla).Rows
+            If renglon(pstrCampo).ToString.Trim = If(pstrValor, "").Trim Then
+                Dim valores As New Collection
+                For Each valor As Object In renglon.ItemArray
+                    valores.Add(valor.ToString)
+                Next
+                Return valores
+            End If
         Next
         Return Nothing
     End Function

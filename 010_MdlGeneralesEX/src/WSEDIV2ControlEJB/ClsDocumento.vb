@@ -559,6 +559,8 @@ Namespace WSEDIV2ControlEJB
         
         Private aduanaMultipleMermaField As ClsAduanaMultipleMerma()
         
+        Private aduanaMultipleAvituallaField As ClsAduanaMultipleAvitualla()
+        
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public Property nid() As String
             Get
@@ -786,6 +788,16 @@ Namespace WSEDIV2ControlEJB
             End Get
             Set
                 Me.aduanaMultipleMermaField = value
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("aduanaMultipleAvitualla", IsNullable:=true)>  _
+        Public Property aduanaMultipleAvitualla() As ClsAduanaMultipleAvitualla()
+            Get
+                Return Me.aduanaMultipleAvituallaField
+            End Get
+            Set
+                Me.aduanaMultipleAvituallaField = value
             End Set
         End Property
     End Class

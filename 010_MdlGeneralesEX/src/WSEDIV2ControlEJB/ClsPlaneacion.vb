@@ -23,7 +23,7 @@ Xml.Serialization.XmlType([Namespace]:="http://ediejbcontrol/"), _
 System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4927"), _
 System.Diagnostics.DebuggerStepThrough(), _
 System.ComponentModel.DesignerCategoryAttribute("code")> _
-Public Class ClsPlaneacion
+Partial Public Class ClsPlaneacion
 
         ''' <summary>
         ''' No field has an initializer, so a new record holds Nothing everywhere. Serialized as is,

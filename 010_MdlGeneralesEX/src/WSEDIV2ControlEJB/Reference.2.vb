@@ -874,6 +874,8 @@ Namespace WSEDIV2ControlEJB
         
         Private folio_entradaField As System.Nullable(Of Long)
         
+        Private desc_buqueField As String
+        
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public Property peso() As System.Nullable(Of Double)
             Get
@@ -949,6 +951,16 @@ Namespace WSEDIV2ControlEJB
             End Get
             Set
                 Me.folio_entradaField = value
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Property desc_buque() As String
+            Get
+                Return Me.desc_buqueField
+            End Get
+            Set
+                Me.desc_buqueField = value
             End Set
         End Property
     End Class

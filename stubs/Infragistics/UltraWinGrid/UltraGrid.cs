@@ -46,8 +46,17 @@ namespace Infragistics.Win.UltraWinGrid
         public new object DataSource
         {
             get { return dataSource; }
-            set { dataSource = value; Bind(); }
+            set
+            {
+                BindingSource old = dataSource as BindingSource, bs = value as BindingSource;
+                if (old != null) { old.DataSourceChanged -= SourceChanged; old.DataMemberChanged -= SourceChanged; }
+                if (bs != null) { bs.DataSourceChanged += SourceChanged; bs.DataMemberChanged += SourceChanged; }
+                dataSource = value; Bind();
+            }
         }
+
+        /// <summary>A binding source that is given another source or member later binds the grid anew.</summary>
+        private void SourceChanged(object sender, EventArgs e) { Bind(); }
 
         public new string DataMember
         {

@@ -70,23 +70,57 @@ Namespace VbTests.MdlGenerales
     ''' <summary>Drives the library's modal windows from the test: runs an action on them once shown.</summary>
     Public Module Ventanas
 
-        ''' <summary>Once the message loop idles with a T shown, runs pAccion on it (which must close it).</summary>
-        Public Sub AlMostrarse(Of T As Form)(ByVal pAccion As Action(Of T))
+        ''' <summary>
+        ''' Runs pLlamada, which opens a modal T of the library, and pAccion on that T (which must close
+        ''' it) once the message loop idles with it shown. Only a T opened by pLlamada counts, not one that
+        ''' another test left open. An exception of pAccion closes the window and is thrown again after
+        ''' pLlamada returns: thrown through Mono's modal loop it would leave the other windows disabled
+        ''' and make every later ShowDialog return at once. The handler never outlives the call.
+        ''' </summary>
+        Public Sub AlMostrarse(Of T As Form)(ByVal pAccion As Action(Of T), ByVal pLlamada As Action)
+            Dim previas As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+            Dim fallo As Exception = Nothing
             Dim manejador As EventHandler = Nothing
             manejador = Sub(s, e)
                             For Each forma As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                If TypeOf forma Is T AndAlso forma.Visible Then
+                                If TypeOf forma Is T AndAlso forma.Visible AndAlso Not previas.Contains(forma) Then
                                     RemoveHandler Application.Idle, manejador
-                                    pAccion(CType(forma, T))
+                                    Try
+                                        pAccion(CType(forma, T))
+                                    Catch ex As Exception
+                                        fallo = ex
+                                        forma.Close()
+                                    End Try
                                     Return
                                 End If
                             Next
                         End Sub
             AddHandler Application.Idle, manejador
+            Try
+                pLlamada()
+            Finally
+                RemoveHandler Application.Idle, manejador
+            End Try
+            If fallo IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
         End Sub
 
-        ''' <summary>Runs pPrueba with the working folder of the library (Application.StartupPath) holding the files given, and removes them after.</summary>
+        ''' <summary>
+        ''' Runs pPrueba with the working folder of the library (Application.StartupPath) holding the files
+        ''' given, and removes them after. Under Mono that folder is the test runner's own, which every run
+        ''' on the machine shares: a run holds it through a local port (let go by the system even when the
+        ''' run is killed), so two runs never write catalogos.xml or ORIGINAL\ETQ-000001.xml at once.
+        ''' </summary>
         Public Sub EnLaCarpetaDelPrograma(ByVal pArchivos As String(), ByVal pPrueba As Action)
+            Dim turno As New TcpListener(IPAddress.Loopback, 47291)
+            Dim espera As Stopwatch = Stopwatch.StartNew()
+            Do
+                Try
+                    turno.Start()
+                    Exit Do
+                Catch ex As SocketException When espera.Elapsed.TotalMinutes < 3
+                    Thread.Sleep(200)
+                End Try
+            Loop
             Dim respaldos As New Dictionary(Of String, Byte())
             Dim carpetas As New List(Of String)
             For Each nombre As String In pArchivos
@@ -107,6 +141,7 @@ Namespace VbTests.MdlGenerales
                         Directory.Delete(ruta, True)
                     End If
                 Next
+                turno.Stop()
             End Try
         End Sub
 

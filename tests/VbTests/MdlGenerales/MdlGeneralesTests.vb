@@ -14,9 +14,10 @@ Namespace VbTests.MdlGenerales
                     Dim catalogos As New Catalogos
                     catalogos.Tables("AGENTE_ADUANAL").Rows.Add("3456", "Diego Ramírez Luna", "3456", "RALD700101AB1", "", "")
                     catalogos.WriteXml(Path.Combine(Application.StartupPath, "catalogos.xml"))
-                    AlMostrarse(Of ConsultaSeleccion)(Sub(forma) forma.seleccionaRegistro())
+                    Dim valores As Microsoft.VisualBasic.Collection = Nothing
 
-                    Dim valores As Microsoft.VisualBasic.Collection = MdlGeneralesEX.mdlGenerales.busquedaEnCatalogo("AGENTE_ADUANAL", "DS", "", "", "CATALOGOS", "", "", Nothing, True, Nothing)
+                    AlMostrarse(Of ConsultaSeleccion)(Sub(forma) forma.seleccionaRegistro(),
+                        Sub() valores = MdlGeneralesEX.mdlGenerales.busquedaEnCatalogo("AGENTE_ADUANAL", "DS", "", "", "CATALOGOS", "", "", Nothing, True, Nothing))
 
                     Assert.Equal(3, valores.Count)
                     Assert.Equal("3456", valores(1))
@@ -29,12 +30,12 @@ Namespace VbTests.MdlGenerales
             Dim archivo As String = Path.GetTempFileName()
             File.WriteAllText(archivo, "Relación de mercancía")
             Dim mostrado As String = Nothing
+
             AlMostrarse(Of documentoTexto)(Sub(forma)
                                                mostrado = forma.Controls.Find("txtTexto", True)(0).Text
                                                forma.Close()
-                                           End Sub)
-
-            MdlGeneralesEX.mdlGenerales.mostrarContenidoDeArchivo(Nothing, Nothing, archivo, "Contenido Archivo", True, "L", "")
+                                           End Sub,
+                                           Sub() MdlGeneralesEX.mdlGenerales.mostrarContenidoDeArchivo(Nothing, Nothing, archivo, "Contenido Archivo", True, "L", ""))
 
             File.Delete(archivo)
             Assert.Equal("Relación de mercancía", mostrado)
@@ -42,40 +43,40 @@ Namespace VbTests.MdlGenerales
 
         <Fact>
         Public Sub ImprimirDocumento_MuestraElReporteDelDocumento()
-            Dim forma As New DefaultForm
-            forma.gobjEJBDocumento.codigo_de_documento = "ETQ-000042"
-            forma.gobjEJBDocumento.fechacreacion = "2024-05-02 10:00:00"
+            Dim previas As FormaDeImpresion() = Application.OpenForms.OfType(Of FormaDeImpresion)().ToArray()
+            Using forma As New DefaultForm
+                forma.gobjEJBDocumento.codigo_de_documento = "ETQ-000042"
+                forma.gobjEJBDocumento.fechacreacion = "2024-05-02 10:00:00"
 
-            forma.imprimirDocumento()
+                forma.imprimirDocumento()
+            End Using
 
-            Dim impresion As FormaDeImpresion = Application.OpenForms.OfType(Of FormaDeImpresion)().Single()
-            Dim reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = impresion.CrystalReportViewer1.ReportSource
-            Dim texto As String = New StreamReader(reporte.ExportToStream(CrystalDecisions.Shared.ExportFormatType.Text)).ReadToEnd()
-            impresion.Close()
-            forma.Dispose()
-            Assert.Contains("ETQ-000042", texto)
+            Using impresion As FormaDeImpresion = Application.OpenForms.OfType(Of FormaDeImpresion)().Except(previas).Single()
+                Dim reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = impresion.CrystalReportViewer1.ReportSource
+                Assert.Contains("ETQ-000042", New StreamReader(reporte.ExportToStream(CrystalDecisions.Shared.ExportFormatType.Text)).ReadToEnd())
+            End Using
         End Sub
 
         <Fact>
         Public Sub UcArchivos_AgregaYQuitaArchivos()
             Dim control As New ucArchivos
-            Dim forma As New Form
-            forma.Controls.Add(control)
-            forma.Show()
-            Dim primero As New ClsArchivos With {.nid = "", .nombre = "factura.pdf", .descripcion = "/tmp/factura.pdf"}
-            Dim segundo As New ClsArchivos With {.nid = "", .nombre = "lista.txt", .descripcion = "/tmp/lista.txt"}
+            Using forma As New Form
+                forma.Controls.Add(control)
+                forma.Show()
+                Dim primero As New ClsArchivos With {.nid = "", .nombre = "factura.pdf", .descripcion = "/tmp/factura.pdf"}
+                Dim segundo As New ClsArchivos With {.nid = "", .nombre = "lista.txt", .descripcion = "/tmp/lista.txt"}
 
-            control.agregarArchivos(New ClsArchivos() {primero, segundo})
-            Assert.Equal(2, control.Cuantos)
-            Assert.Equal("/tmp/lista.txt", control.Descripcion(1))
+                control.agregarArchivos(New ClsArchivos() {primero, segundo})
+                Assert.Equal(2, control.Cuantos)
+                Assert.Equal("/tmp/lista.txt", control.Descripcion(1))
 
-            Dim grid As Infragistics.Win.UltraWinGrid.UltraGrid = control.Controls.Find("gridArchivos", True)(0)
-            grid.ActiveRow = grid.Rows(0)
-            CType(control.Controls.Find("btnBorrarArchivos", True)(0), Button).PerformClick()
+                Dim grid As Infragistics.Win.UltraWinGrid.UltraGrid = control.Controls.Find("gridArchivos", True)(0)
+                grid.ActiveRow = grid.Rows(0)
+                CType(control.Controls.Find("btnBorrarArchivos", True)(0), Button).PerformClick()
 
-            Assert.Equal(1, control.Cuantos)
-            Assert.Equal("/tmp/lista.txt", control.Descripcion(0))
-            forma.Close()
+                Assert.Equal(1, control.Cuantos)
+                Assert.Equal("/tmp/lista.txt", control.Descripcion(0))
+            End Using
         End Sub
 
         <Fact>
@@ -132,6 +133,10 @@ Namespace VbTests.MdlGenerales
             Assert.True(barra.tlbarBtnNuevo.Enabled)
             Assert.True(barra.tlbarBtnCopiarDocumento.Enabled)
             Assert.False(barra.tlbarBtnGrabar.Enabled)
+
+            forma.habilitaBotonesPorEstado(MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento.Nuevo, 2, MdlGeneralesEX.mdlGenerales.enumTipoDocumento.Sellos, New ClsDocumento)
+            Assert.True(barra.tlbarBtnGrabar.Enabled)
+            Assert.False(barra.tlbarBtnAprobar.Enabled)
             forma.Dispose()
         End Sub
 
@@ -215,18 +220,18 @@ Namespace VbTests.MdlGenerales
         <Fact>
         Public Sub UcVehiculos_BuscaLaPlaca()
             Dim control As New ucVehiculos
-            Dim forma As New Form
-            forma.Controls.Add(control)
-            forma.Show()
-            control.Controls.Find("TextBox1", True)(0).Text = "XA1234B"
+            Using forma As New Form
+                forma.Controls.Add(control)
+                forma.Show()
+                control.Controls.Find("TextBox1", True)(0).Text = "XA1234B"
 
-            CType(control.Controls.Find("btnLocalizarArchivo", True)(0), Button).PerformClick()
+                CType(control.Controls.Find("btnLocalizarArchivo", True)(0), Button).PerformClick()
 
-            Assert.Equal(1, control.Cuantos)
-            Assert.Equal("XA1234B", control.Placa(0))
-            Assert.Equal("Camiones Titán", control.Marca(0))
-            Assert.Equal("Tractocamión T-9", control.Modelo(0))
-            forma.Close()
+                Assert.Equal(1, control.Cuantos)
+                Assert.Equal("XA1234B", control.Placa(0))
+                Assert.Equal("Camiones Titán", control.Marca(0))
+                Assert.Equal("Tractocamión T-9", control.Modelo(0))
+            End Using
         End Sub
 
         <Fact>
@@ -242,13 +247,13 @@ Namespace VbTests.MdlGenerales
                     configuracion.WriteXml(Path.Combine(Application.StartupPath, "configuracionLocal.xml"))
                     Dim datos As New DS_docfirma
                     datos.ENCABEZADO.AddENCABEZADORow(datos.ENCABEZADO.NewENCABEZADORow())
+                    Dim firmado As Boolean
+
                     AlMostrarse(Of firmaGenerarFirma)(Sub(forma)
                                                           CType(forma.Controls.Find("tlbFirmar", True)(0), Button).PerformClick()
                                                           forma.Close()
-                                                      End Sub)
-                    Dim huella As String = ""
-
-                    Dim firmado As Boolean = MdlGeneralesEX.mdlGenerales.mostrarProcesoDeFirma(datos, documento.codigo & ".xml", "f" & documento.codigo & ".xml", Nothing, documento.nid, huella)
+                                                      End Sub,
+                                                      Sub() firmado = MdlGeneralesEX.mdlGenerales.mostrarProcesoDeFirma(datos, documento.codigo & ".xml", "f" & documento.codigo & ".xml", Nothing, documento.nid))
 
                     Assert.True(firmado)
                     Assert.True(File.Exists(Path.Combine(Application.StartupPath, "FIRMADO", "f" & documento.codigo & ".zip")))
