@@ -38,6 +38,9 @@ namespace Infragistics.Win.UltraWinEditors
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
         public DefaultableBoolean UseOsThemes { get; set; }
         public bool ShowOverflowIndicator { get; set; }
+        public ScrollBars Scrollbars { get { return ScrollBars; } set { ScrollBars = value; } }
+        public UltraWinMaskedEdit.MaskMode MaskClipMode { get; set; }
+        public UltraWinMaskedEdit.MaskMode MaskDisplayMode { get; set; }
         public string MaskInput { get; set; }
         public string FormatString { get; set; }
         public IFormatProvider FormatProvider { get; set; }

@@ -3,14 +3,14 @@
 namespace Infragistics.Win.UltraWinGrid
 {
     public enum Activation { AllowEdit, ActivateOnly, NoEdit, Disabled }
-    public enum AllowAddNew { Default, No, Yes, TemplateOnBottom, TemplateOnTop, FixedAddRowOnTop }
+    public enum AllowAddNew { Default, No, Yes, TemplateOnBottom, TemplateOnTop, TemplateOnTopWithTabRepeat, FixedAddRowOnTop }
     public enum AllowColMoving { Default, NotAllowed, WithinBand, WithinGroup }
     public enum AllowColSizing { Default, None, Free, Synchronized }
     public enum AllowColSwapping { Default, NotAllowed, WithinBand }
     public enum AllowRowSummaries { Default, False, True, BasedOnDataType, SingleSummary, SingleSummaryBasedOnDataType }
     public enum AutoFitStyle { None, ResizeAllColumns, ExtendLastColumn }
     public enum CellClickAction { Default, Edit, RowSelect, CellSelect, EditAndSelectText }
-    public enum CellDisplayStyle { Default, FullEditing }
+    public enum CellDisplayStyle { Default, FullEditing, PlainText }
     public enum ColumnAutoSizeMode { Default, VisibleRows, AllRowsInBand }
     public enum ColumnStyle { Default, EditButton, CheckBox, Button }
     public enum FilterOperatorDefaultValue { Equals, Contains }

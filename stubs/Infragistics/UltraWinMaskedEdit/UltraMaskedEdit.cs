@@ -11,6 +11,7 @@ using System.Windows.Forms;
 namespace Infragistics.Win.UltraWinMaskedEdit
 {
     public enum EditAsType { UseSpecifiedMask, PositiveInteger }
+    public enum MaskMode { Raw, IncludeLiterals, IncludePromptChars, IncludeBoth }
 
     public abstract class SectionBase
     {
