@@ -1200,7 +1200,7 @@ namespace AduanaAvituallamiento {
     [AccessedThroughProperty("lstCodigos")]
     private ListView _lstCodigos;
     [AccessedThroughProperty("codigo")]
-    private ColumnHeader _codigo;
+    private System.Windows.Forms.ColumnHeader _codigo;
     [AccessedThroughProperty("dtpFechaDeCreacion")]
     private Infragistics.Win.UltraWinEditors.UltraDateTimeEditor _dtpFechaDeCreacion;
     [AccessedThroughProperty("txtEstado")]

@@ -156,9 +156,11 @@ Public Class DefaultForm
     ''' <summary>Enables the toolbar by the document's state and the user's role.</summary>
     Public Sub habilitaBotonesPorEstado(ByVal penEstadoDeDocto As mdlGenerales.enumEstadoDeDocumento, ByVal pRol As Integer, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pObjDocumento As Object)
         mdlGenerales.habilitaBotonesPorEstado(Me, penEstadoDeDocto, pRol, pTipoDocumento, pObjDocumento)
-        ' The customs screens keep a new document in Nuevo until it is first stored (their Guardar
-        ' creates it on Nuevo), so whoever may start one may also save it.
+        ' The customs screens keep a new document in Nuevo (or in elaboration, 0) until it is first
+        ' stored (their Guardar creates it on that state), so whoever may start one may also save it,
+        ' and one in elaboration is saved by who holds its role.
         If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Nuevo Then BarraSuperior1.tlbarBtnGrabar.Enabled = validaPermisoDeCreacion(pTipoDocumento)
+        If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Elaboracion Then BarraSuperior1.tlbarBtnGrabar.Enabled = tieneElRolUsuario(pRol).Equals("1")
     End Sub
 
     ''' <summary>
@@ -281,6 +283,8 @@ Public Class DefaultForm
     Public Function ValidarRutasArchivos(ByVal pArchivos As ucArchivos) As Boolean
         Dim strMensaje As String = ""
         For i As Integer = 0 To pArchivos.Cuantos - 1
+            ' Only the new ones: a file the server already holds carries its nid (CODIGO).
+            If Convert.ToString(pArchivos.gridArchivos.Rows(i).Cells("CODIGO").Value) <> "" Then Continue For
             If Not existeArchivo(pArchivos.Descripcion(i)) AndAlso Not existeArchivo(PAR_DIRECTORIOROOT & "\ANEXOS\" & obtenerNombreDeArchivo(pArchivos.Descripcion(i))) Then
                 strMensaje = strMensaje & "No se puede ubicar el archivo: " & pArchivos.Descripcion(i) & vbCrLf
             End If

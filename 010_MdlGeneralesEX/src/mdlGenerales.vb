@@ -140,9 +140,14 @@ Partial Public Module mdlGenerales
         Next
     End Sub
 
+    ''' <summary>
+    ''' Enables or disables the controls whose name starts with pstrNombre: one control by its whole
+    ''' name, or a family of them by their common start ("btnAgregar" for btnAgregarVeh, BtnAgregarCont...).
+    ''' </summary>
     Public Sub habilitaDeshabilitaControlesPorNombre(ByVal pForma As Control, ByVal pblnHabilitar As Boolean, ByVal pstrNombre As String)
-        For Each control As Control In pForma.Controls.Find(pstrNombre, True)
-            control.Enabled = pblnHabilitar
+        For Each control As Control In pForma.Controls
+            If control.Name.StartsWith(pstrNombre, StringComparison.OrdinalIgnoreCase) Then control.Enabled = pblnHabilitar
+            If control.HasChildren Then habilitaDeshabilitaControlesPorNombre(control, pblnHabilitar, pstrNombre)
         Next
     End Sub
 
@@ -157,11 +162,13 @@ Partial Public Module mdlGenerales
         Next
     End Sub
 
+    ''' <summary>
+    ''' Clears the error marks of the form. The provider is the form's own, so clearing all its marks
+    ''' clears the form's; walking the controls instead would make Mono's provider put an icon window
+    ''' beside each one (into the collection being walked, or into a tab control, which refuses it).
+    ''' </summary>
     Public Sub limpiarMensajeroDeError(ByVal pForma As Control, ByVal pErrorProvider As ErrorProvider)
-        For Each control As Control In pForma.Controls
-            pErrorProvider.SetError(control, "")
-            If control.HasChildren Then limpiarMensajeroDeError(control, pErrorProvider)
-        Next
+        pErrorProvider.Clear()
     End Sub
 
     ''' <summary>
@@ -171,9 +178,9 @@ Partial Public Module mdlGenerales
     Public Function validaContenidos(ByVal pForma As Control, ByRef pstrCampos As String) As Boolean
         Dim blnCompleto As Boolean = True
         For Each control As Control In pForma.Controls
-            If control.HasChildren AndAlso Not CStr(control.Tag).Equals("REQUERIDO") Then
+            If control.HasChildren AndAlso Not CStr(control.Tag) = "REQUERIDO" Then
                 If Not validaContenidos(control, pstrCampos) Then blnCompleto = False
-            ElseIf CStr(control.Tag).Equals("REQUERIDO") AndAlso control.Visible AndAlso _
+            ElseIf CStr(control.Tag) = "REQUERIDO" AndAlso control.Visible AndAlso _
                 If(TypeOf control Is Infragistics.Win.UltraWinGrid.UltraGrid, Not validaSiDataGridTieneInformacion(control), control.Text.Trim = "") Then
                 pstrCampos = pstrCampos & vbCrLf & control.Name
                 blnCompleto = False

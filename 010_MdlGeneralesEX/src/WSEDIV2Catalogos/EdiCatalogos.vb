@@ -116,7 +116,7 @@ Namespace WSEDIV2Catalogos
             ' This goes through the shadowing Url setter, not the base property. The value comes
             ' from the application setting MdlGeneralesEX_WSEDIV2Catalogos_EdiCatalogos, so
             ' redirecting the client is a configuration change, not a code change.
-            Me.Url = Global.MdlGeneralesEX.My.MySettings.Default.MdlGeneralesEX_WSEDIV2Catalogos_EdiCatalogos
+            Me.Url = My.MySettings.Default.MdlGeneralesEX_WSEDIV2Catalogos_EdiCatalogos
             ' This parses the configured URL. A non-empty setting that is not an absolute URI
             ' makes construction fail with UriFormatException.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then

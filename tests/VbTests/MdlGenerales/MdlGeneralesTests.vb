@@ -141,6 +141,23 @@ Namespace VbTests.MdlGenerales
         End Sub
 
         <Fact>
+        Public Sub ValidaContenidos_NombraLosRequeridosVacios()
+            Using forma As New Form
+                Dim grupo As New GroupBox
+                grupo.Controls.Add(New TextBox With {.Name = "txtPatente", .Tag = "REQUERIDO"})
+                grupo.Controls.Add(New TextBox With {.Name = "txtNotas"})
+                forma.Controls.Add(grupo)
+                forma.Controls.Add(New TextBox With {.Name = "txtBuque", .Tag = "REQUERIDO", .Text = "MSC ARIES"})
+                forma.Controls.Add(New Infragistics.Win.UltraWinGrid.UltraGrid With {.Name = "gridOperaciones", .Tag = "REQUERIDO"})
+                forma.Show()
+                Dim campos As String = ""
+
+                Assert.False(MdlGeneralesEX.mdlGenerales.validaContenidos(forma, campos))
+                Assert.Equal(vbCrLf & "txtPatente" & vbCrLf & "gridOperaciones", campos)
+            End Using
+        End Sub
+
+        <Fact>
         Public Sub ValidaPermisoDeCreacion_SoloConElPermisoDelTipo()
             UsuarioConRol("1")
 
