@@ -27,6 +27,10 @@ Partial Public Class documentoComputo
                 ' company even while it captures.
                 mdlGenerales.habilitaDeshabilitaControlesPorNombre(Me, False, "txtReferenciaAduana")
                 mdlGenerales.habilitaDeshabilitaControlesPorNombre(Me, False, "txtobservacionessupervisor")
+                ' Opened read-only by Init (the new document is nobody's yet), vehicles and files
+                ' take edits again once the document is the company's.
+                UcVehiculos1.paraEditar()
+                UcArchivos1.paraEditar()
             Else
                 ' Enabled with ReadOnly keeps the text readable but not editable.
                 txtDescripcion.Enabled = True
@@ -84,7 +88,9 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
         txtEstado.Enabled = False
         dtpFechaDeCreacion.Enabled = False
         txtCodigoDocumentoEntrada.Enabled = False
-        btnBuscarDocumento.Enabled = False
+        ' The entry-document search is open while the movement type it is filtered by can be
+        ' captured; it is the only way to fill the entry document that a "Salida" requires.
+        btnBuscarDocumento.Enabled = cmbTipoMovimiento.Enabled
         txtCodigoDocumentoEntrada.Enabled = True
     End Sub
 

@@ -332,7 +332,7 @@ Partial Public Class documentoComputo
     ''' Abre formulario de busqueda de catalogo de aduanal
     ''' </summary>
     Private Sub buscarAgenteAduanal(ByVal pTipoManiobra As String)
-        Dim col As New Collection
+        Dim col As New Microsoft.VisualBasic.Collection
         col = mdlGenerales.busquedaEnCatalogo("AGENTE_ADUANAL", "DS", "", "", "CATALOGOS", "", "", Nothing, True, Nothing)
 
     End Sub
@@ -346,7 +346,7 @@ Partial Public Class documentoComputo
     End Sub
 
     Private Sub btnBuscarDocumento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarDocumento.Click
-        Dim col As New Collection
+        Dim col As New Microsoft.VisualBasic.Collection
         ' The search is filtered by document type and by the movement type selected at that
         ' moment.
         col = mdlGenerales.busquedaEnCatalogo("EJBDocumentos", "WS", gTipoDocumento, cmbTipoMovimiento.Value, "DS_EDICONTROL", "B", "", Nothing, True, Nothing)

@@ -66,7 +66,7 @@ Partial Public Class documentoAduanaMultTraspaleo
         ' Capture is open only before signing, and only for users holding the document's role. The
         ' requesting company edits the request itself; other companies can only annotate.
         If (gEstadoDocumentoActual = enumEstadoDeDocumento.SINFIRMA_1) Or (gEstadoDocumentoActual = enumEstadoDeDocumento.CREADO_2) Then
-            If tieneElRolUsuario(Me.pTipoRolDocumento).Equals(RespuestaCorrecta) Then
+            If tieneElRolUsuario(Me.pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
                 If gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa Then
                     habilitaDeshabilitaControles(Me, True)
                     ' The customs reference and the supervisor observations are filled by other
@@ -116,7 +116,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             Me.txtDescMerc.ReadOnly = True
 
         ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.PREASIGNADO_9 Then
-            If tieneElRolUsuario(Me.pTipoRolDocumento).Equals(RespuestaCorrecta) Then
+            If tieneElRolUsuario(Me.pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
                 Me.UcArchivos1.paraVisualizar()
                 If (gTipoDocumento = enumDocumento.AduanaInspeccionFisica_11 Or gTipoDocumento = enumDocumento.AduanaInspeccionTraspaleo_12 Or gTipoDocumento = enumDocumento.SolicitudGafete_16) Then
 
@@ -468,9 +468,9 @@ Partial Public Class documentoAduanaMultTraspaleo
             errorProviderForm.SetError(txtSelloDestino, "Debe Capturar el sello destino")
             ZENBENOR_ValidaCampos = 1
         End If
-        ' A True result from ValidarRutasArchivos marks an attachment problem and counts as a
+        ' A False result from ValidarRutasArchivos marks an attachment problem and counts as a
         ' failure.
-        If ValidarRutasArchivos(UcArchivos1) = True Then
+        If ValidarRutasArchivos(UcArchivos1) = False Then
             ZENBENOR_ValidaCampos = 1
         End If
 
@@ -486,8 +486,8 @@ Partial Public Class documentoAduanaMultTraspaleo
         errorProviderForm.Clear()
         numerrores = ZENBENOR_ValidaCampos()
 
-        ' Success is equal to RespuestaCorrecta, not a True value.
-        If numerrores = RespuestaCorrecta Then
+        ' Success is no failure counted by ZENBENOR_ValidaCampos.
+        If numerrores = 0 Then
             validaDatos = True
 
         Else
