@@ -380,6 +380,8 @@ Partial Public Class Catalogos
         
         Private columnTRN As Global.System.Data.DataColumn
         
+        Private columnMMSI As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -510,6 +512,13 @@ Partial Public Class Catalogos
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MMSIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMMSI
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -539,9 +548,9 @@ Partial Public Class Catalogos
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddBUQUESRow(ByVal BUQUE As String, ByVal DESC_BUQUE As String, ByVal PAIS As String, ByVal NOM_PAIS As String, ByVal TIPO_BUQ As String, ByVal CALADO As String, ByVal ESLORA As String, ByVal GANCHOS As String, ByVal TRB As String, ByVal MANGA As String, ByVal PUNTAL As String, ByVal NUM_SERIE As String, ByVal NUMERAL As String, ByVal TRN As String) As BUQUESRow
+        Public Overloads Function AddBUQUESRow(ByVal BUQUE As String, ByVal DESC_BUQUE As String, ByVal PAIS As String, ByVal NOM_PAIS As String, ByVal TIPO_BUQ As String, ByVal CALADO As String, ByVal ESLORA As String, ByVal GANCHOS As String, ByVal TRB As String, ByVal MANGA As String, ByVal PUNTAL As String, ByVal NUM_SERIE As String, ByVal NUMERAL As String, ByVal TRN As String, Optional ByVal MMSI As String = Nothing) As BUQUESRow
             Dim rowBUQUESRow As BUQUESRow = CType(Me.NewRow,BUQUESRow)
-            Dim columnValuesArray() As Object = New Object() {BUQUE, DESC_BUQUE, PAIS, NOM_PAIS, TIPO_BUQ, CALADO, ESLORA, GANCHOS, TRB, MANGA, PUNTAL, NUM_SERIE, NUMERAL, TRN}
+            Dim columnValuesArray() As Object = New Object() {BUQUE, DESC_BUQUE, PAIS, NOM_PAIS, TIPO_BUQ, CALADO, ESLORA, GANCHOS, TRB, MANGA, PUNTAL, NUM_SERIE, NUMERAL, TRN, MMSI}
             rowBUQUESRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowBUQUESRow)
             Return rowBUQUESRow
@@ -580,6 +589,7 @@ Partial Public Class Catalogos
             Me.columnNUM_SERIE = MyBase.Columns("NUM_SERIE")
             Me.columnNUMERAL = MyBase.Columns("NUMERAL")
             Me.columnTRN = MyBase.Columns("TRN")
+            Me.columnMMSI = MyBase.Columns("MMSI")
         End Sub
         
     End Class

@@ -39,6 +39,8 @@ Partial Public Class Catalogos
             MyBase.Columns.Add(Me.columnNUMERAL)
             Me.columnTRN = New Global.System.Data.DataColumn("TRN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTRN)
+            Me.columnMMSI = New Global.System.Data.DataColumn("MMSI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMMSI)
             Me.columnDESC_BUQUE.Caption = "Nombre del Buque"
             Me.columnPAIS.Caption = "ID País"
             Me.columnNOM_PAIS.Caption = "Nombre País"

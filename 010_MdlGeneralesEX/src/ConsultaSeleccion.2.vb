@@ -297,7 +297,7 @@ Partial Public Class ConsultaSeleccion
                     pDsc.BUQUES.AddBUQUESRow _
                     (valores(intIntentos).buque, valores(intIntentos).desc_buque, valores(intIntentos).pais, valores(intIntentos).nom_pais, valores(intIntentos).tipo_buq, _
                     valores(intIntentos).calado, valores(intIntentos).eslora, valores(intIntentos).ganchos, valores(intIntentos).trb, valores(intIntentos).manga, _
-                    valores(intIntentos).puntal, valores(intIntentos).num_serie, valores(intIntentos).numeral, valores(intIntentos).trn)
+                    valores(intIntentos).puntal, valores(intIntentos).num_serie, valores(intIntentos).numeral, valores(intIntentos).trn, valores(intIntentos).mmsi)
                     ' Each new row is accepted right away, so the added rows are marked Unchanged
                     ' rather than Added.
                     pDsc.BUQUES.AcceptChanges()

@@ -199,6 +199,25 @@ Public Class DefaultForm
         If Autoasignar Then gobjEJBDocumento.nidAutoasignadoActual = pNidUsuario
     End Function
 
+    ''' <summary>
+    ''' The toolbar's Asignar: takes the document for the session user when nobody holds it (the
+    ''' screens' own handlers of this event are empty), shows the server's answer and refreshes the
+    ''' buttons, so the one who took it can approve or reject it.
+    ''' </summary>
+    Private Sub BarraSuperior1_ApiAutoasignar_Click() Handles BarraSuperior1.ApiAutoasignar_Click
+        If validaAutoAsignacion(True) Then
+            Dim objDocumento As clDocumento1 = crearClDocumento()
+            If objDocumento.autoasignar(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario) Then
+                gobjEJBDocumento.nidAutoasignadoActual = PAR_ValidaUsuario.nidusuario
+                gblnHuboCambios = True
+            End If
+            MsgBox(objDocumento.mensajes)
+        Else
+            MsgBox("El documento esta siendo operado por otro usuario")
+        End If
+        habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
+    End Sub
+
     ''' <summary>Sends the document back to its creator with the reason the user gives.</summary>
     Public Function RechazarDocumento() As Boolean
         Dim strMotivo As String = obtenerMotivoRechazo(Me, gobjEJBDocumento)

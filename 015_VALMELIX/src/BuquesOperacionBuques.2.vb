@@ -107,7 +107,7 @@ Partial Public Class BuquesOperacionBuques
                 Dim lEstMuelles As WSEDIV2ControlEJB.BuqMuelles
                 ' Goes through a remote service. A failure here, or a berth missing from the
                 ' catalog, leaves the berth fields as they were.
-                lEstMuelles = WS_WSEDIV2ControlEJB.EstadisticaBuqMuelles(pIdNaviera, txtViaje.Value)
+                lEstMuelles = WS_WSEDIV2ControlEJB.EstadisticaBuqMuelles(pIdNaviera, CLng(txtViaje.Value))
                 lcolMuelle = buscarMuelle(FPrincipal.DS_CATALOGOS, lEstMuelles.muelle, "MUELLE")
                 'asignar el muelle
                 If Not lcolMuelle Is Nothing Then
@@ -299,7 +299,7 @@ Partial Public Class BuquesOperacionBuques
 
             gobjEncBuques = New EncBuques
 
-            gobjEncBuques.vid = txtViaje.Value
+            gobjEncBuques.vid = CLng(txtViaje.Value)
             ' The stevedore sent is always the one from the signed-in user's data, not the one
             ' chosen in txtIdManiobrista.
             gobjEncBuques.maniobrista = PAR_DatosUsuario.sip_maniobrista

@@ -190,7 +190,7 @@ Partial Public Class BuquesOperacionBuques
                             If (.detopergral(i)) IsNot Nothing Then
                                 ' pNidBuque is written as the first column of every detail row in
                                 ' all four tables.
-                                DS_OperacionBuques.DETGRAL.AddDETGRALRow(pNidBuque, .detopergral(i).cveproducto, .detopergral(i).cantidad, .detopergral(i).embalaje, .detopergral(i).toneladas, .detopergral(i).cveequipo, .detopergral(i).cantidadeq, .detopergral(i).via, .detopergral(i).nomproducto, .detopergral(i).nomembalaje, .detopergral(i).nomequipo, .detopergral(i).nomvia, .detopergral(_contador).idencabezado)
+                                DS_OperacionBuques.DETGRAL.AddDETGRALRow(pNidBuque, .detopergral(i).cveproducto, .detopergral(i).cantidad, .detopergral(i).embalaje, .detopergral(i).toneladas, .detopergral(i).cveequipo, .detopergral(i).cantidadeq, .detopergral(i).via, .detopergral(i).nomproducto, .detopergral(i).nomembalaje, .detopergral(i).nomequipo, .detopergral(i).nomvia, .detopergral(i).idencabezado)
                                 ' Committing after each add keeps loaded rows Unchanged, so only
                                 ' later edits appear as changes.
                                 DS_OperacionBuques.DETGRAL.AcceptChanges()

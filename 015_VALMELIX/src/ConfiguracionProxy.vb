@@ -105,6 +105,14 @@ Public Class ConfiguracionProxy
 
     End Function
 
+    ''' <summary>The proxy row of configuracionLocal.xml (an empty one when the file holds none).</summary>
+    Private Function obtienInfoProxy() As DataRow()
+        Dim dsLocal As New DS_configuracionLocal
+        dsLocal.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
+        If dsLocal.proxy.Rows.Count = 0 Then dsLocal.proxy.AddproxyRow("", "", "", "", "")
+        Return dsLocal.proxy.Select()
+    End Function
+
     Private Sub tlbarBtnCerrar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnCerrar.Click
         Me.Close()
     End Sub

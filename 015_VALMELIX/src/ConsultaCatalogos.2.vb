@@ -395,7 +395,7 @@ Partial Public Class ConsultaCatalogos
 
 
 
-    Private Sub tlbarBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbarBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnCerrar.Click
         Me.Close()
     End Sub
 

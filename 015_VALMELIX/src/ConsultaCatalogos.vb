@@ -410,12 +410,12 @@ jmp:
 
 #Region "Eventos"
     Private Sub FrmCatalogos_FormClosed(ByVal sender As System.Object, _
-                                        ByVal e As System.Windows.Forms.FormClosedEventArgs)
+                                        ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This clears the shared FCatalogos reference once this form closes.
         FCatalogos = Nothing
     End Sub
     Private Sub FrmCatalogos_Load(ByVal sender As System.Object, _
-                                  ByVal e As System.EventArgs)
+                                  ByVal e As System.EventArgs) Handles MyBase.Load
         Me.pbarProgresoGeneral.Value = 0
         Me.pbarProgresoGeneral.Step = 1
         ' The form opens with every catalog selected; seleccion is also called directly so the
@@ -424,7 +424,7 @@ jmp:
         seleccion()
     End Sub
     Private Sub chkSeleccion_CheckedChanged(ByVal sender As System.Object, _
-                                            ByVal e As System.EventArgs)
+                                            ByVal e As System.EventArgs) Handles chkSeleccion.CheckedChanged
         seleccion()
     End Sub
     ''' <summary>
@@ -514,7 +514,7 @@ jmp:
         dsParams = Nothing
     End Sub
 
-    Private Sub btnActualizar2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnActualizar2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActualizar2.Click
         'Boton para tomar la actualización manual 
         Call actalizaciontotal()
     End Sub

@@ -149,6 +149,8 @@ Partial Public Class DS_AuxDoctoSolicitudMultiple
         Private columnNIVEL As Global.System.Data.DataColumn
         
         Private columnRECIBI_LORVOTIX As Global.System.Data.DataColumn
+
+        Private columnRECIBI_APIVER As Global.System.Data.DataColumn
         
         Private columnENTREGUE_AADUANAL As Global.System.Data.DataColumn
         
@@ -472,6 +474,13 @@ Partial Public Class DS_AuxDoctoSolicitudMultiple
         Public ReadOnly Property RECIBI_LORVOTIXColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRECIBI_LORVOTIX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RECIBI_APIVERColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRECIBI_APIVER
             End Get
         End Property
         

@@ -64,8 +64,8 @@ Partial Public Class documentoPlaneacion
                     datosplaneacion(24) = txtNumericCantidadFFCCImpo.Value
                     datosplaneacion(25) = txtObservacionesImpo.Text
 
-                    datosplaneacion(26) = ""
-                    datosplaneacion(27) = ""
+                    datosplaneacion(26) = dtpFechaDeIniOperacionImpo.Value & ""
+                    datosplaneacion(27) = dtpFechaFinOperacionImpo.Value & ""
 
                     ' Arguments are positional, so each index must match the column order of the
                     ' PLANEACION table. A shift silently puts values under the wrong report

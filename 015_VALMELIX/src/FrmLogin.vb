@@ -267,10 +267,8 @@ Public Class FrmLogin
                     TFirmado.TipoFirma.AddTipoFirmaRow(pTipoFirma.configuracionTipoFirmaList(r).nid.ToString, pTipoFirma.configuracionTipoFirmaList(r).tipofirma)
                     TFirmado.TipoFirma.AcceptChanges()
                 Next
-                ' The file is written under the current working directory, while it was read from
-                ' Application.StartupPath. Both refer to the same file only when those folders
-                ' match.
-                TFirmado.WriteXml(Directory.GetCurrentDirectory() & "\configuracion.xml", System.Data.XmlWriteMode.IgnoreSchema)
+                ' The file is written back where it was read from, Application.StartupPath.
+                TFirmado.WriteXml(Application.StartupPath & "\configuracion.xml", System.Data.XmlWriteMode.IgnoreSchema)
             End If
         End If
 

@@ -11,6 +11,7 @@ Partial Public Class pagoIntension
 
     Friend WithEvents txtNombreCliente As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents btnBuscarCliente As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnAsignarCliente As Infragistics.Win.Misc.UltraButton
     Friend WithEvents txtRfcCliente As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents lblCliente As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents lblNombreNaviera As Infragistics.Win.Misc.UltraLabel

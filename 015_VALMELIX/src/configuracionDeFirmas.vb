@@ -12,7 +12,7 @@ Public Class configuracionDeFirmas
     Public Sub Init()
         ' Every Encrypt and Decrypt call reads its key through this pointer, so Init must run
         ' before any signer is added or opened.
-        ptr = Marshal.SecureStringToBSTR(secureString())
+        ptr = Marshal.SecureStringToBSTR(mdlGenerales.secureString())
 
         dsConfig = New DS_configuracionLocal
 

@@ -50,12 +50,15 @@ Public Class configuraciondesktop
         dsConfig.AcceptChanges()
 
         dr1 = dsConfig.opcionesdesktop.Select()
+        ' The signature and proxy choices are kept as the file holds them.
+        Dim firma As String = If(dr1.Length > 0, dr1(0)("habilitarfirma").ToString, "1")
+        Dim proxy As String = If(dr1.Length > 0, dr1(0)("habilitaproxy").ToString, "0")
         dsConfig.opcionesdesktop.Clear()
         If chkhabilitarinicio.Checked = True Then
             ' Only the first field carries the start-up choice, which Load reads back.
-            dsConfig.opcionesdesktop.AddopcionesdesktopRow("1", "1", "0")
+            dsConfig.opcionesdesktop.AddopcionesdesktopRow("1", firma, proxy)
         Else
-            dsConfig.opcionesdesktop.AddopcionesdesktopRow("0", "1", "0")
+            dsConfig.opcionesdesktop.AddopcionesdesktopRow("0", firma, proxy)
         End If
         dsConfig.AcceptChanges()
         dsConfig.WriteXml(Application.StartupPath & "\configuracionLocal.xml")

@@ -215,7 +215,7 @@ Partial Public Class documentoAduanaMult
                                                          gobjDocumentoAduana.documentoAduanaMultiple(0).tipomovimiento,
                                                          "DESCRIPCION MOVIMIENTO",
                                                          gobjDocumentoAduana.documentoAduanaMultiple(0).finicioOperacion,
-                                                         gobjDocumentoAduana.documentoAduanaMultiple(0).finicioOperacion,
+                                                         gobjDocumentoAduana.documentoAduanaMultiple(0).ffinOperacion,
                                                          gobjDocumentoAduana.documentoAduanaMultiple(0).referencia,
                                                          gobjDocumentoAduana.documentoAduanaMultiple(0).referenciaAduana,
                                                          gobjDocumentoAduana.documentoAduanaMultiple(0).niddocumentoEntrada)

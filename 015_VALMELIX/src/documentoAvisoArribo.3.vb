@@ -37,7 +37,7 @@ Partial Public Class documentoAvisoArribo
         End If
     End Sub
 
-    Public Sub Init(ByVal penumEstadoDoc As VALMELIX.mdlGenerales.enumEstadoDeDocumento, Optional ByVal pObjDocumento As clDocumento = Nothing, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As VALMELIX.mdlGenerales.enumAccionesDeDocumento = VALMELIX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
+    Public Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, Optional ByVal pObjDocumento As clDocumento = Nothing, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = mdlGenerales.enumAccionesDeDocumento.SinAccion)
 
         '-- Limpiamos los datos de los controles ------------------
         mdlGenerales.limpiarControles(Me)
@@ -93,25 +93,25 @@ Partial Public Class documentoAvisoArribo
         ' The initial action runs last, after the buttons for the state are set, so it sees the
         ' fully initialised form.
         Select Case penumAccionInicialDeDocumento
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Aprobar
+            Case mdlGenerales.enumAccionesDeDocumento.Aprobar
                 Aprobar()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Autoasignar
+            Case mdlGenerales.enumAccionesDeDocumento.Autoasignar
                 AutoAsignar()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Copiar
+            Case mdlGenerales.enumAccionesDeDocumento.Copiar
                 Copiar()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Guardar
+            Case mdlGenerales.enumAccionesDeDocumento.Guardar
                 Guardar()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Imprimir
+            Case mdlGenerales.enumAccionesDeDocumento.Imprimir
                 imprimirDocumento()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.MostrarIncidencias
+            Case mdlGenerales.enumAccionesDeDocumento.MostrarIncidencias
                 ' This uses gobjDocumento, which is only set here when a document was passed in a
                 ' non-new state.
                 mdlGenerales.mostrarIncidencias(gobjDocumento)
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Nuevo
+            Case mdlGenerales.enumAccionesDeDocumento.Nuevo
                 Nuevo()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.Rechazar
+            Case mdlGenerales.enumAccionesDeDocumento.Rechazar
                 Rechazar()
-            Case VALMELIX.mdlGenerales.enumAccionesDeDocumento.SinAccion
+            Case mdlGenerales.enumAccionesDeDocumento.SinAccion
                 Exit Select
         End Select
 

@@ -358,7 +358,7 @@ Partial Public Class documentoAvisoArribo
             avisoArriboImpresionRow = dsImpresion.AVISOARRIBO_IMPRESION.Select
 
             ' AGREGAR MANIOBRISTAS AL DATASET
-            If gobjAvisoDeArribo.Maniobristas.Length > 0 Then
+            If gobjAvisoDeArribo.Maniobristas IsNot Nothing AndAlso gobjAvisoDeArribo.Maniobristas.Length > 0 Then
                 ' Printing overwrites the form-level arrays with the notice's current stevedores.
                 ' The same happens for operations and attachments below.
                 gobjManiobristas = gobjAvisoDeArribo.Maniobristas
@@ -374,7 +374,7 @@ Partial Public Class documentoAvisoArribo
             End If
 
             ' AGREGAR OPERACIONES AL DATASET
-            If gobjAvisoDeArribo.Operaciones.Length > 0 Then
+            If gobjAvisoDeArribo.Operaciones IsNot Nothing AndAlso gobjAvisoDeArribo.Operaciones.Length > 0 Then
                 gobjOperaciones = gobjAvisoDeArribo.Operaciones
                 intUltimo = gobjAvisoDeArribo.Operaciones.Length - 1
                 For i = 0 To intUltimo

@@ -4,7 +4,7 @@ Partial Public Class documentoConsultasAvanzadas
 #Region "Metodos y eventos propios de control de datos"
     Private Sub llamarFormaAduanaMultiple(ByVal pObjeto As Object _
                                         , ByVal pTipodocumento As String _
-                                        , ByVal penumAccionInicialDeDocumento As VALMELIX.mdlGenerales.enumAccionesDeDocumento)
+                                        , ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento)
         ' Every call ends with a new instance, whether or not one existed.
         If gfrmAduanaMultiple Is Nothing Then
             gfrmAduanaMultiple = New documentoAduanaMult

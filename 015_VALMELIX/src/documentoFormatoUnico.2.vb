@@ -8,10 +8,10 @@ Partial Public Class documentoFormatoUnico
     ''' are usable. penumAccionInicialDeDocumento, if given, runs one toolbar action once setup is
     ''' done.
     ''' </summary>
-    Public Sub Init(ByVal penumEstadoDoc As VALMELIX.mdlGenerales.enumEstadoDeDocumento _
+    Public Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento _
                     , Optional ByVal pObjDocumento As VALMELIX.clDocumento = Nothing _
                     , Optional ByVal pParent As Object = Nothing _
-                    , Optional ByVal penumAccionInicialDeDocumento As VALMELIX.mdlGenerales.enumAccionesDeDocumento = VALMELIX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
+                    , Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = mdlGenerales.enumAccionesDeDocumento.SinAccion)
 
         ' Clearing the controls and resetting the data tables comes first, so nothing from a
         ' previously shown document is left when this one loads.
@@ -112,7 +112,7 @@ Partial Public Class documentoFormatoUnico
     ''' Everything is locked first, and then only what the state allows is unlocked. Any state not
     ''' listed below stays fully read-only.
     ''' </summary>
-    Private Sub habilitarDeshabilitarCaptura(ByVal penEstadoDeDocto As VALMELIX.mdlGenerales.enumEstadoDeDocumento)
+    Private Sub habilitarDeshabilitarCaptura(ByVal penEstadoDeDocto As mdlGenerales.enumEstadoDeDocumento)
         Call mdlGenerales.habilitaDeshabilitaControles(Me, False)
 
         cmbAreaQueVisita.Enabled = False
@@ -287,7 +287,7 @@ Partial Public Class documentoFormatoUnico
     ''' Every action starts disabled except Close, and each state then turns on its own set. A state
     ''' not listed here leaves only Close.
     ''' </summary>
-    Private Sub habilitaBotones(ByVal penEstadoDeDocto As VALMELIX.mdlGenerales.enumEstadoDeDocumento)
+    Private Sub habilitaBotones(ByVal penEstadoDeDocto As mdlGenerales.enumEstadoDeDocumento)
         tlbarBtnNuevo.Enabled = False
         tlbarBtnGrabar.Enabled = False
         tlbarBtnImpresion.Enabled = False

@@ -456,7 +456,7 @@ Partial Public Class documentoFormatoUnico
              gobjFormatoUnico.NidEmpresa, gobjFormatoUnico.NidEmpresa, gobjFormatoUnico.FechaEntrega, gobjFormatoUnico.FechaActualizacion, _
              gobjFormatoUnico.FechaInicioVigencia, gobjFormatoUnico.FechaFinVigencia, gobjFormatoUnico.entregaCredencial, _
              patenteFormatoUnico, agenteAduanalFormatoUnico, gobjFormatoUnico.NombreAreaEspecifica, _
-             gobjFormatoUnico.IDCredencialAcuseRecibo, gobjFormatoUnico.RazonSocialSolicitante, gobjFormatoUnico.RazonSocialSolicitante, gobjFormatoUnico.NombreAcuseRecibo, _
+             gobjFormatoUnico.IDCredencialAcuseRecibo, gobjFormatoUnico.RazonSocialSolicitante, gobjFormatoUnico.EmpresaProveedora, gobjFormatoUnico.NombreAcuseRecibo, _
              gobjFormatoUnico.NombreResponsable, representanteLegalFormatoUnico, gobjFormatoUnico.MotivoActividad, gobjFormatoUnico.Observaciones, "", Nothing)
 
             pDsDocumento.FORMATOUNICO.AcceptChanges()

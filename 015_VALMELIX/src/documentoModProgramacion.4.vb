@@ -294,7 +294,7 @@ Partial Public Class documentoModProgramacion
 
     ''' <summary>
     ''' Printing first rewrites ORIGINAL\&lt;codigo&gt;.xml from the current form data, then reads
-    ''' the hash of FIRMADO\f&lt;codigo&gt;.xml. Both paths are under Application.StartupPath, so
+    ''' the hash of FIRMADO\f&lt;codigo&gt;.zip, the signed file the signing window keeps. Both paths are under Application.StartupPath, so
     ''' the hash exists only on the machine that signed. The first dataset is discarded and only
     ''' serves to build and write that file.
     ''' </summary>
@@ -310,10 +310,10 @@ Partial Public Class documentoModProgramacion
         Dim strArchivoFirmado As String
         Dim strHash As String
 
-        ' These names must match those in firmarDocumentoDigitalmente, or the hash lookup misses
-        ' the signed file. For example, codigo 1234 gives "1234.xml" and "f1234.xml".
+        ' The signing window zips f<codigo>.xml into f<codigo>.zip and deletes the .xml, so the
+        ' signed file is the zip. For example, codigo 1234 gives "1234.xml" and "f1234.zip".
         strArchivoOriginal = gobjDocumento.codigo & ".xml"
-        strArchivoFirmado = "f" & gobjDocumento.codigo & ".xml"
+        strArchivoFirmado = "f" & gobjDocumento.codigo & ".zip"
         strHash = ""
 
         blnObtenerResumenDeArchivoFirmado = False

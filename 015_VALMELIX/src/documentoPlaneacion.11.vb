@@ -123,7 +123,7 @@ Partial Public Class documentoPlaneacion
                     ' to tell added rows from loaded ones.
                     DS_Aux.MANIOBRISTASEXPO.AcceptChanges()
                     MANIOBRISTASEXPOBindingSource.DataSource = DS_Aux
-                    MANIOBRISTASEXPOBindingSource.DataMember = "MANIOBRISTAS"
+                    MANIOBRISTASEXPOBindingSource.DataMember = "MANIOBRISTASEXPO"
                 ElseIf pTipoManiobra.Equals(PAR_ControlMensajes.PlaneacionImportacion) Then
                     DS_Aux.MANIOBRISTASIMPO.AddMANIOBRISTASIMPORow(res.Item(1), res.Item(2))
                     DS_Aux.MANIOBRISTASIMPO.AcceptChanges()

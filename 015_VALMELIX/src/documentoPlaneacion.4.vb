@@ -145,11 +145,10 @@ Partial Public Class documentoPlaneacion
                 intNumeroElementos = gobjPlaneacion.contenedores.Length - 1
                 For intCD_NU_CONTENEDOR = 0 To intNumeroElementos
                     If Not gobjPlaneacionContenedores(intCD_NU_CONTENEDOR) Is Nothing Then
-                        ' "NO DECLARADO" fills two columns as fixed text. capacidad is passed
-                        ' twice, in the first and fifth positions. Arguments must stay in the
+                        ' "NO DECLARADO" fills two columns as fixed text. Arguments must stay in the
                         ' typed table's column order, because AddCONTENEDORESRow assigns them by
                         ' position.
-                        myDatos.CONTENEDORES.AddCONTENEDORESRow(gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).capacidad, _
+                        myDatos.CONTENEDORES.AddCONTENEDORESRow(gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).nidarea, _
                                                                 "NO DECLARADO", _
                                                                 gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).nidpuerto, _
                                                                 gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).peso, _

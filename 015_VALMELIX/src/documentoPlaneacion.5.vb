@@ -92,7 +92,7 @@ Partial Public Class documentoPlaneacion
                 gobjPlaneacion.impocantidadcamiones = txtnumericCantidadCamionesImpo.Value
                 gobjPlaneacion.impocantidadffcc = txtNumericCantidadFFCCImpo.Value
 
-                gobjPlaneacion.centcantidadcamiones = txtNumericPTCCamionesCent.Value
+                gobjPlaneacion.centpctCamiones = txtNumericPTCCamionesCent.Value
                 gobjPlaneacion.centpctFfcc = txtNumericPTCFFCCCEnt.Value
                 gobjPlaneacion.centpctAlmacen = txtNumericPctAlmacenCEnt.Value
                 If cmbTerminoCargaCEnt.Value <> Nothing Then
@@ -109,7 +109,7 @@ Partial Public Class documentoPlaneacion
                 gobjPlaneacion.centcantidadcamiones = txtnumericCantidadCamionesCEnt.Value
                 gobjPlaneacion.centcantidadffcc = txtNumericCantidadFFCCCEnt.Value
 
-                gobjPlaneacion.csalcantidadcamiones = txtNumericPTCCamionesCSal.Value
+                gobjPlaneacion.csalpctCamiones = txtNumericPTCCamionesCSal.Value
                 gobjPlaneacion.csalpctFfcc = txtNumericPTCFFCCCSal.Value
                 gobjPlaneacion.csalpctAlmacen = txtNumericPctAlmacenCSal.Value
                 If cmbTerminoCargaCSal.Value <> Nothing Then

@@ -392,7 +392,7 @@ Partial Public Class documentoPlaneacion
 
         Catch
             ' Any exception while loading or during the initial action ends up here.
-            MessageBox.Show("´Código(3):Problema al cargar el documento, Informe al administrador del sistema documento:" & pObjDocumento.codigo)
+            MessageBox.Show("´Código(3):Problema al cargar el documento, Informe al administrador del sistema documento:" & gobjDocumento.codigo)
 
         End Try
 

@@ -105,7 +105,7 @@ Partial Public Class documentoPlaneacion
             ' Empties every detail table left from the previously loaded document.
             DS_Aux.Clear()
         Else
-            MsgBox("El Documento de Aviso de Arribo no debe ser creado por miembros de API")
+            MsgBox("El Documento de Planeación no debe ser creado por miembros de API")
         End If
     End Sub
     Private Sub tlbarBtnGrabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnGrabar.Click

@@ -166,8 +166,8 @@ Public Class pagoConsultas
                                                           objMercancia(i).id_mcia, objMercancia(i).puerto, objMercancia(i).naviera, _
                                                           objMercancia(i).ag_aduanal, objMercancia(i).cliente_facturar, objMercancia(i).rfc_cliente, objMercancia(i).f_zarpe, _
                                                           objMercancia(i).h_zarpe, objMercancia(i).f_entrega, objMercancia(i).h_entrega, _
-                                                          objMercancia(i).marca, objMercancia(i).desc_mcia, objMercancia(i).embalaje, _
-                                                          objMercancia(i).desc_embalaje, objMercancia(i).ptda_mcia, objMercancia(i).cantidad, _
+                                                          objMercancia(i).embalaje, objMercancia(i).desc_embalaje, objMercancia(i).marca, _
+                                                          objMercancia(i).desc_mcia, objMercancia(i).ptda_mcia, objMercancia(i).cantidad, _
                                                           objMercancia(i).peso, objMercancia(i).ptda_cont, objMercancia(i).num_cont, _
                                                           objMercancia(i).sello, objMercancia(i).estado, objMercancia(i).capacidad, objMercancia(i).cantidad_fact, objMercancia(i).peso_fact, strEstadoFact)
                     End If

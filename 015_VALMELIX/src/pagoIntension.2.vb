@@ -193,6 +193,7 @@ Partial Public Class pagoIntension
 
         btnBuscarAduanal.Enabled = False
         btnBuscarCliente.Enabled = False
+        btnAsignarCliente.Enabled = False
         btnBuscarNaviera.Enabled = False
 
         tlbarBtnCerrar.Enabled = True
@@ -205,6 +206,7 @@ Partial Public Class pagoIntension
             tlbarBtnCalcular.Enabled = True
             btnBuscarAduanal.Enabled = True
             btnBuscarCliente.Enabled = True
+            btnAsignarCliente.Enabled = True
             btnBuscarNaviera.Enabled = True
 
         ElseIf (penEstadoDeDocto = enumEstadoDeDocumento.Aprobado Or _

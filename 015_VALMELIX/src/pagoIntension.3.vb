@@ -368,10 +368,10 @@ Partial Public Class pagoIntension
                 'Guardando datos en la mercancia que se envio a WS para obtener el Estado de Cuenta
                 mercaniaDataSource(lngCounter) = New clIntensionPagoMercancia
                 mercaniaDataSource(lngCounter).buque = gridMercancia.Rows(lngCounter).Cells("buque").Value.ToString
-                mercaniaDataSource(lngCounter).cantidad = gridMercancia.Rows(lngCounter).Cells("cantidad").Value.ToString
+                mercaniaDataSource(lngCounter).cantidad = gridMercancia.Rows(lngCounter).Cells("cantidad_real").Value.ToString
                 mercaniaDataSource(lngCounter).estado = gridMercancia.Rows(lngCounter).Cells("estado").Value.ToString
                 mercaniaDataSource(lngCounter).id_mcia = gridMercancia.Rows(lngCounter).Cells("id_mcia").Value.ToString
-                mercaniaDataSource(lngCounter).peso = gridMercancia.Rows(lngCounter).Cells("peso").Value.ToString
+                mercaniaDataSource(lngCounter).peso = gridMercancia.Rows(lngCounter).Cells("peso_real").Value.ToString
                 mercaniaDataSource(lngCounter).ptda_mcia = gridMercancia.Rows(lngCounter).Cells("ptda_mcia").Value.ToString
                 mercaniaDataSource(lngCounter).puerto = gridMercancia.Rows(lngCounter).Cells("puerto").Value.ToString
                 mercaniaDataSource(lngCounter).tipo_maniobra = gridMercancia.Rows(lngCounter).Cells("tipo_maniobra").Value.ToString

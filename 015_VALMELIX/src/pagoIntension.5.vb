@@ -341,7 +341,7 @@ Partial Public Class pagoIntension
         End If
     End Sub
 
-    Private Sub btnAsignarCliente_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnAsignarCliente_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAsignarCliente.Click
         Dim lfrmRelacionCliente As pagoRelacionCliente = New pagoRelacionCliente
         Dim lcolClientes As New Collection
         Dim lblnEncontrado As Boolean = False

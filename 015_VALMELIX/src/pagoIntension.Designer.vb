@@ -147,6 +147,7 @@ Partial Class pagoIntension
         Dim ToolTipInfo14 As Infragistics.Win.UltraWinToolTip.UltraToolTipInfo = New Infragistics.Win.UltraWinToolTip.UltraToolTipInfo("Firmar Documento", Infragistics.Win.ToolTipImage.Default, Nothing, Infragistics.Win.DefaultableBoolean.[Default])
         Me.tabBloque = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
         Me.tlbarBtnCalcular = New Infragistics.Win.Misc.UltraButton
+        Me.btnAsignarCliente = New Infragistics.Win.Misc.UltraButton
         Me.gridMercancia = New Infragistics.Win.UltraWinGrid.UltraGrid
         Me.MERCANCIAEDOCTABindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DS_edoCtaCobro = New VALMELIX.DS_edoCtaCobro
@@ -268,6 +269,7 @@ Partial Class pagoIntension
         'tabBloque
         '
         Me.tabBloque.Controls.Add(Me.tlbarBtnCalcular)
+        Me.tabBloque.Controls.Add(Me.btnAsignarCliente)
         Me.tabBloque.Controls.Add(Me.gridMercancia)
         Me.tabBloque.Location = New System.Drawing.Point(1, 22)
         Me.tabBloque.Name = "tabBloque"
@@ -286,6 +288,14 @@ Partial Class pagoIntension
         ToolTipInfo15.ToolTipText = "Re-Calcular de Servicio"
         Me.tooTipGeneral.SetUltraToolTip(Me.tlbarBtnCalcular, ToolTipInfo15)
         Me.tlbarBtnCalcular.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'btnAsignarCliente
+        '
+        Me.btnAsignarCliente.Location = New System.Drawing.Point(3, 41)
+        Me.btnAsignarCliente.Name = "btnAsignarCliente"
+        Me.btnAsignarCliente.Size = New System.Drawing.Size(32, 32)
+        Me.btnAsignarCliente.TabIndex = 1
+        Me.btnAsignarCliente.Text = "Cte"
         '
         'gridMercancia
         '

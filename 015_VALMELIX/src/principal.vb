@@ -100,6 +100,7 @@ Public Class Principal
 
     Private Sub Principal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Mod_valmelix.FPrincipal = Me
+        MdlGeneralesEX.mdlGenerales.FPrincipal = Me
         MatarProceso()
         ' Implementacion de nuevo procedimiento de control de mensajes en linea
         Dim cl_controlmensajes As New clControlMensajes

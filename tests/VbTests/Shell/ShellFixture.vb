@@ -33,13 +33,20 @@ Namespace VbTests.Shell
             l.Stop()
             servidor = Process.Start(New ProcessStartInfo("mono", """" & exe & """ --port " & Puerto & " --data """ & datos & """") With {
                 .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim errores As New System.Threading.Thread(Sub() servidor.StandardError.ReadToEnd()) With {.IsBackground = True}
+            errores.Start()
             Dim linea As String = servidor.StandardOutput.ReadLine()
-            If linea Is Nothing OrElse Not linea.StartsWith("listening on") Then Throw New InvalidOperationException("backend: " & servidor.StandardError.ReadToEnd())
-            servidor.BeginOutputReadLine()
-            servidor.BeginErrorReadLine()
+            If linea Is Nothing OrElse Not linea.StartsWith("listening on") Then
+                servidor.Kill()
+                Throw New InvalidOperationException("the backend stand-in did not start")
+            End If
+            Dim salida As New System.Threading.Thread(Sub() servidor.StandardOutput.ReadToEnd()) With {.IsBackground = True}
+            salida.Start()
 
+            ' The active user with the fewest permissions, so that some ribbon tools stay disabled.
             Dim u As XElement = XDocument.Load(Path.Combine(datos, "datos.xml")).Root.Element("usuarios").Elements() _
-                .First(Function(x) CStr(x.Attribute("activo")) <> "0" AndAlso CStr(x.Attribute("permisos")) <> "")
+                .Where(Function(x) CStr(x.Attribute("activo")) <> "0" AndAlso CStr(x.Attribute("permisos")) <> "") _
+                .OrderBy(Function(x) CStr(x.Attribute("permisos")).Split(" "c).Length).First()
             Usuario = CStr(u.Attribute("usuario"))
             Clave = CStr(u.Attribute("password"))
             Permisos = CStr(u.Attribute("permisos")).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
@@ -85,7 +92,8 @@ Namespace VbTests.Shell
                     Mensajes.Add(If(campo IsNot Nothing, CStr(campo.GetValue(f)), f.Text))
                 End SyncLock
                 Dim botones = Controles(f).OfType(Of Button)().ToList()
-                Dim boton As Button = If(botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes), botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK))
+                Dim boton As Button = If(botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes"),
+                                         botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "") = "OK"))
                 If boton IsNot Nothing Then boton.PerformClick() Else f.Close()
             Next
         End Sub

@@ -115,8 +115,16 @@ Namespace VbTests.Shell
             Assert.True(File.Exists(Path.Combine(Application.StartupPath, "catalogos", "TIPO_UNIDADES.xml")))
         End Sub
 
+        Private Sub CambiarProxy(ByVal pValor As String)
+            Dim ds As VALMELIX.DS_configuracionLocal = Local()
+            ds.opcionesdesktop(0)("habilitaproxy") = pValor
+            ds.AcceptChanges()
+            ds.WriteXml(Path.Combine(Application.StartupPath, "configuracionLocal.xml"))
+        End Sub
+
         <Fact>
         Public Sub Escritorio_SeGuardaEnConfiguracionLocalYSeVuelveALeer()
+            CambiarProxy("1")
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuraciondesktop
                        d.Show()
@@ -131,6 +139,9 @@ Namespace VbTests.Shell
             Assert.Equal("3", ds.desktop(0)("espacio00").ToString)
             Assert.Equal("1", ds.desktop(0)("espacio11").ToString)
             Assert.Equal("1", ds.opcionesdesktop(0)("habilitarinicio").ToString)
+            ' Saving the desktop keeps the proxy choice the file holds.
+            Assert.Equal("1", ds.opcionesdesktop(0)("habilitaproxy").ToString)
+            CambiarProxy("0")
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuraciondesktop
                        d.Show()
@@ -158,10 +169,10 @@ Namespace VbTests.Shell
                    End Sub)
 
             Dim fila As DataRow = Local().firmas.Select("usuario = 'firmante1'").Single()
-            Dim llave As String = Marshal.PtrToStringBSTR(Marshal.SecureStringToBSTR(VALMELIX.mdlGenerales.secureString()))
+            Dim llave As String = Marshal.PtrToStringBSTR(Marshal.SecureStringToBSTR(MdlGeneralesEX.mdlGenerales.secureString()))
             Assert.NotEqual(certificado, fila("certificado").ToString)
-            Assert.Equal(certificado, VALMELIX.mdlGenerales.Decrypt(fila("certificado").ToString, llave, 256))
-            Assert.Equal("secreto", VALMELIX.mdlGenerales.Decrypt(fila("password").ToString, llave, 256))
+            Assert.Equal(certificado, MdlGeneralesEX.mdlGenerales.Decrypt(fila("certificado").ToString, llave, 256))
+            Assert.Equal("secreto", MdlGeneralesEX.mdlGenerales.Decrypt(fila("password").ToString, llave, 256))
             Assert.Equal("A", fila("tipofirma").ToString)
         End Sub
 

@@ -1,0 +1,129 @@
+Imports System.Windows.Forms
+
+Namespace VbTests.Documentos
+
+    ''' <summary>
+    ''' What the tests of the planning, multiple-request and tray screens share: the shell fixture (backend
+    ''' stand-in on a free port, the program's configuration pointed at it, a windows thread that answers
+    ''' message boxes), the main window logged in through its own FrmLogin, a signing certificate for the seed
+    ''' users in configuracionLocal.xml, and answers for the program's other dialogs: the signing window
+    ''' (signs), the rejection reason (MotivoDeRechazo, or closed empty) and the catalog picker (the row whose
+    ''' first column is Elegir, else the first row).
+    ''' </summary>
+    Public Class DocumentosFixture
+        Implements IDisposable
+
+        Public ReadOnly Shell As New VbTests.Shell.ShellFixture()
+        Public Principal As VALMELIX.Principal
+        Public MotivoDeRechazo As String = ""
+        ''' <summary>Values (first column) to pick, in order, in the next catalog pickers.</summary>
+        Public ReadOnly Elegir As New Queue(Of String)
+
+        Private ReadOnly certificados As String = Path.Combine(Path.GetTempPath(), "docsA-firmas-" & Guid.NewGuid().ToString("N"))
+
+        Public Sub New()
+            Dim pki As New PkiServer.Pki(certificados)
+            pki.Issue("firmante", "secreto")
+            Dim local As String = Path.Combine(Application.StartupPath, "configuracionLocal.xml")
+            Dim configuracion As New MdlGeneralesEX.DS_configuracionLocal
+            configuracion.ReadXml(local)
+            For Each usuario As String In {"admin", "maniobra", "agente", "naviera", "operador"}
+                configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), MdlGeneralesEX.mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "")
+            Next
+            configuracion.WriteXml(local)
+            Shell.EnUI(Sub()
+                           Dim reloj As New Timer With {.Interval = 200}
+                           AddHandler reloj.Tick, Sub() ResponderOtrosDialogos()
+                           reloj.Start()
+                       End Sub)
+        End Sub
+
+        ''' <summary>Starts the main window (its Load opens FrmLogin) and logs in as the seed user.</summary>
+        Public Sub Entrar(ByVal usuario As String)
+            Shell.EnUI(Sub()
+                           If Principal IsNot Nothing Then Principal.Dispose()
+                           VALMELIX.Mod_valmelix.PAR_ValidaUsuario = New VALMELIX.WSEDIV2Control.ValidaUsuario
+                           VALMELIX.Mod_valmelix.PfLogin = Nothing
+                           Principal = New VALMELIX.Principal
+                           Principal.Show()
+                       End Sub)
+            Shell.EnUI(Sub()
+                           Dim login As VALMELIX.FrmLogin = VALMELIX.Mod_valmelix.PfLogin
+                           login.txtusuario.Text = usuario
+                           login.TxtClave.Text = usuario & "123"
+                           login.BtnEntrar.PerformClick()
+                       End Sub)
+            Mensajes()
+        End Sub
+
+        ''' <summary>The message boxes shown since the last call.</summary>
+        Public Function Mensajes() As List(Of String)
+            SyncLock Shell.Mensajes
+                Dim l As New List(Of String)(Shell.Mensajes)
+                Shell.Mensajes.Clear()
+                Return l
+            End SyncLock
+        End Function
+
+        ''' <summary>A private field of a screen (its document objects).</summary>
+        Public Shared Function Campo(ByVal objeto As Object, ByVal nombre As String) As Object
+            Return objeto.GetType().GetField(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(objeto)
+        End Function
+
+        ''' <summary>The document as the server holds it now (state, assignment), read as the screens read it.</summary>
+        Public Function Consultar(ByVal nid As String) As VALMELIX.clDocumento
+            Dim d As New VALMELIX.clDocumento With {.nid = nid}
+            Shell.EnUI(Sub() d.consultar())
+            Return d
+        End Function
+
+        Private Sub ResponderOtrosDialogos()
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If Not f.Visible OrElse f.IsDisposed OrElse f.GetType().Name.Contains("MessageBox") Then Continue For
+                If TypeOf f Is MdlGeneralesEX.firmaGenerarFirma Then
+                    CType(f.Controls.Find("tlbFirmar", True)(0), Button).PerformClick()
+                    f.Close()
+                ElseIf TypeOf f Is MdlGeneralesEX.documentoTexto AndAlso f.Modal Then
+                    If MotivoDeRechazo <> "" Then
+                        f.Controls.Find("txtTexto", True)(0).Text = MotivoDeRechazo
+                        CType(f.Controls.Find("btnAceptar", True)(0), Button).PerformClick()
+                    Else
+                        f.Close()
+                    End If
+                ElseIf TypeOf f Is MdlGeneralesEX.ConsultaSeleccion AndAlso f.Modal Then
+                    Elige(CType(f, MdlGeneralesEX.ConsultaSeleccion))
+                End If
+            Next
+        End Sub
+
+        ' As the user picks: the wanted row (else the first) made active, then the picker's double click.
+        Private Sub Elige(ByVal f As MdlGeneralesEX.ConsultaSeleccion)
+            Dim rejilla As Infragistics.Win.UltraWinGrid.UltraGrid = CType(Campo(f, "gridCatalogo"), Infragistics.Win.UltraWinGrid.UltraGrid)
+            Dim valor As String = If(Elegir.Count > 0, Elegir.Dequeue(), Nothing)
+            If rejilla.Rows.Count = 0 Then
+                f.Close()
+                Return
+            End If
+            rejilla.ActiveRow = rejilla.Rows(0)
+            For i As Integer = 0 To rejilla.Rows.Count - 1
+                If valor IsNot Nothing AndAlso CStr(rejilla.Rows(i).Cells(0).Value) = valor Then rejilla.ActiveRow = rejilla.Rows(i)
+            Next
+            f.GetType().GetMethod("gridCatalogo_DoubleClickRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {rejilla, Nothing})
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Try
+                Shell.EnUI(Sub() If Principal IsNot Nothing Then Principal.Dispose())
+            Catch
+            End Try
+            Shell.Dispose()
+            If Directory.Exists(certificados) Then Directory.Delete(certificados, True)
+        End Sub
+    End Class
+
+    <CollectionDefinition("Documentos")>
+    Public Class DocumentosCollection
+        Implements ICollectionFixture(Of DocumentosFixture)
+    End Class
+
+End Namespace

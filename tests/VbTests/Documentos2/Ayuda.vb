@@ -1,0 +1,41 @@
+Namespace VbTests.Documentos2
+
+    ''' <summary>What the document tests of this folder share besides docs A's fixture.</summary>
+    Friend Module Ayuda
+
+        ''' <summary>
+        ''' The document as the server holds it now, read as the screens read it (clDocumento.consultar filters
+        ''' by code, so the code is given).
+        ''' </summary>
+        Public Function Consultar(ByVal f As Documentos.DocumentosFixture, ByVal doc As VALMELIX.clDocumento) As VALMELIX.clDocumento
+            Dim d As New VALMELIX.clDocumento With {.nid = doc.nid, .codigo = doc.codigo}
+            f.Shell.EnUI(Sub() d.consultar())
+            Return d
+        End Function
+
+        ''' <summary>
+        ''' Opens the document as the user does from the tray (the ribbon's ConsultaDocumentos): sent documents
+        ''' searched by code, the row double-clicked. Returns the screen the tray opened.
+        ''' </summary>
+        Public Function AbrirDesdeLaBandeja(ByVal f As Documentos.DocumentosFixture, ByVal codigo As String) As System.Windows.Forms.Form
+            Dim abierta As System.Windows.Forms.Form = Nothing
+            f.Shell.EnUI(Sub()
+                             Dim b As New VALMELIX.documentoConsultasAvanzadas
+                             b.MdiParent = f.Principal
+                             b.Init("consultas")
+                             b.Show()
+                             b.rbtnOpcionSal.Checked = True
+                             b.txtCodigo.Text = codigo
+                             b.tlbarBtnBuscar.PerformClick()
+                             Dim antes As System.Windows.Forms.Form() = f.Principal.MdiChildren
+                             b.gridConsulta.ActiveRow = b.gridConsulta.Rows(0)
+                             b.GetType().GetMethod("gridConsulta_DoubleClickRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, New Object() {b.gridConsulta, Nothing})
+                             abierta = f.Principal.MdiChildren.Except(antes).FirstOrDefault()
+                             b.Close()
+                         End Sub)
+            Return abierta
+        End Function
+
+    End Module
+
+End Namespace
