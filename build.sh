@@ -8,9 +8,13 @@ CONF=${CONF:-Debug}
 build() { dotnet build VALMELIX.sln -c "$CONF" -nologo -v q -clp:ErrorsOnly; }
 
 # Runs one test assembly with xunit's console runner under Mono; prints its totals line.
+# The programs read and write their files beside the running executable (Application.StartupPath), so each
+# run gets a fresh copy of the runner in a folder of its own.
 runner() {
-  local exe; exe=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-  mono "$exe" "$1" -noshadow -parallel none
+  local dir; dir=$(mktemp -d)
+  cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$dir"
+  mono "$dir/xunit.console.exe" "$1" -noshadow -parallel none; local rc=$?
+  rm -rf "$dir"; return $rc
 }
 
 xrun() { if [ -z "${DISPLAY:-}" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; else "$@"; fi; }
