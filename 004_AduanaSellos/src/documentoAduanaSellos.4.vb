@@ -26,24 +26,20 @@ Partial Public Class documentoAduanaSellos
 
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
             gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
-            ' Start and end of operation both take the start picker, so the two fields always hold
-            ' the same value.
             gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
-            gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
+            gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeFin.Value, "yyyy-MM-dd HH:mm:ss")
             gobjEJBDocumento.documentoAduanaMultiple(0).comentarios = txtComentariosSolicitante.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
 
-            ' These assignments replace those just above. The customs reference and supervisor
-            ' remarks are therefore sent with a trailing period, for example "ABC" goes out as
-            ' "ABC.".
+            ' These assignments repeat those just above.
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
             gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
             gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
-            gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
+            gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeFin.Value, "yyyy-MM-dd HH:mm:ss")
             gobjEJBDocumento.documentoAduanaMultiple(0).comentarios = txtComentariosSolicitante.Text
-            gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text & "."
-            gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text & "."
+            gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text
+            gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
 
             ' Only movement type 2 carries the entry document code. Every other type sends "0",
             ' and obtenerDocumento applies the same rule when it reads the document back.
@@ -192,7 +188,7 @@ Partial Public Class documentoAduanaSellos
                 gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
                 gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
                 gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
-                gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
+                gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeFin.Value, "yyyy-MM-dd HH:mm:ss")
                 gobjEJBDocumento.documentoAduanaMultiple(0).comentarios = txtComentariosSolicitante.Text
                 gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text
                 gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
@@ -328,6 +324,8 @@ Partial Public Class documentoAduanaSellos
             txtComentariosSolicitante.Text = gobjEJBDocumento.documentoAduanaMultiple(0).comentarios
 
             txtCodigo.Text = gobjEJBDocumento.codigo_de_documento
+            dtpFechaDeInicio.Value = gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion
+            dtpFechaDeFin.Value = gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion
 
             cmbTipoMovimiento.Value = gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento
 

@@ -970,7 +970,7 @@ Public Class DocumentoAduanaContVacios
     ''' message.
     ''' </summary>
     Private Sub btnBuscarDocumento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarDocumento.Click
-        Dim ColResultado As New Collection
+        Dim ColResultado As New Microsoft.VisualBasic.Collection
         ColResultado = mdlGenerales.busquedaEnCatalogo("EJBDocumentos", "WS", gTipoDocumento, cmbTipoMovimiento.Value, "DS_EDICONTROL", "B", "", Nothing, True, Nothing)
 
         If ColResultado IsNot Nothing Then

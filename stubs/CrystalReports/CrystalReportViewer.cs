@@ -69,7 +69,7 @@ namespace CrystalDecisions.Windows.Forms
                 return;
             }
             header.Text = ReportRenderer.Header(report);
-            header.Height = Math.Min(header.Lines.Length, 8) * header.Font.Height + 8;
+            header.Height = Math.Min(header.Text.Split('\n').Length, 8) * header.Font.Height + 8;
             foreach (KeyValuePair<string, DataTable> shown in report.ShownTables())
             {
                 var grid = new DataGridView
