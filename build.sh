@@ -12,7 +12,7 @@ build() { dotnet build VALMELIX.sln -c "$CONF" -nologo -v q -clp:ErrorsOnly; }
 # run gets a fresh copy of the runner in a folder of its own.
 runner() {
   local dir; dir=$(mktemp -d)
-  cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$dir"
+  cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/*.{dll,exe,config} "$dir"
   mono "$dir/xunit.console.exe" "$1" -noshadow -parallel none; local rc=$?
   rm -rf "$dir"; return $rc
 }

@@ -161,7 +161,28 @@ Public Class DefaultForm
         ' and one in elaboration is saved by who holds its role.
         If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Nuevo Then BarraSuperior1.tlbarBtnGrabar.Enabled = validaPermisoDeCreacion(pTipoDocumento)
         If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Elaboracion Then BarraSuperior1.tlbarBtnGrabar.Enabled = tieneElRolUsuario(pRol).Equals("1")
+        ' Some keep it in one of those states after storing it ("No olvide Firmar"): once it has its nid,
+        ' who holds its role may sign it.
+        Dim documento As WSEDIV2ControlEJB.ClsDocumento = TryCast(pObjDocumento, WSEDIV2ControlEJB.ClsDocumento)
+        If (penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Nuevo Or penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Elaboracion) _
+            AndAlso documento IsNot Nothing AndAlso Not String.IsNullOrEmpty(documento.nid) Then BarraSuperior1.tlbarBtnAprobar.Enabled = tieneElRolUsuario(pRol).Equals("1")
+        ' Previous and next through the list a stored document was opened from, as far as its ends.
+        Dim lista As Array = documentosDeLaLista()
+        If penEstadoDeDocto <> mdlGenerales.enumEstadoDeDocumento.Nuevo AndAlso penEstadoDeDocto <> mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar AndAlso lista IsNot Nothing Then
+            BarraSuperior1.tlbarBtnIzq.Enabled = gintPosicion > 0
+            BarraSuperior1.tlbarBtnDer.Enabled = gintPosicion < lista.Length - 1
+        End If
     End Sub
+
+    ''' <summary>The documents of the list the screen was opened from (gobjParent.glstDocumentos), or Nothing.</summary>
+    Private Function documentosDeLaLista() As Array
+        If gobjParent Is Nothing Then Return Nothing
+        Try
+            Return gobjParent.glstDocumentos
+        Catch ex As MissingMemberException
+            Return Nothing
+        End Try
+    End Function
 
     ''' <summary>
     ''' Asks the server for the new document's header (pstrEmpresaDestino the company it goes to)
@@ -226,6 +247,9 @@ Public Class DefaultForm
             Return False
         End If
         Dim objDocumento As clDocumento1 = crearClDocumento()
+        ' The reject is the session user's act, as the signature that ControlDeFlujos sends.
+        objDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
+        objDocumento.nidusuario = PAR_ValidaUsuario.nidusuario
         RechazarDocumento = objDocumento.rechazar(strMotivo)
         MsgBox(objDocumento.mensajes)
         If RechazarDocumento Then

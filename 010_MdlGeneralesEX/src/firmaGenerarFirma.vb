@@ -13,6 +13,12 @@ Public Class firmaGenerarFirma
     Public gstrHuellaDigital As String
     Dim gblnGuardarEnBD As Boolean
     Dim pVariantePassword As String = ""
+    Dim pPDFOriginal As String
+    Dim pLadoFirma As String
+    Dim pblnEsperaFirmaDeCliente As Boolean
+    Dim pExtras As iTextSharpSign.Extras
+    ''' <summary>PDF form: the signed PDF's name in the program's folder; "" when signing failed, Nothing when not signed.</summary>
+    Public PathPDFFirmado As String
 #End Region
 
     Public Sub New(ByVal pObj As DefaultForm, ByRef docto As WSEDIV2ControlEJB.ClsDocumento)
@@ -33,6 +39,21 @@ Public Class firmaGenerarFirma
 
         cargaConfiguracionDefault()
 
+    End Sub
+
+    ''' <summary>
+    ''' The PDF form: Firmar signs the PDF pPathPDF with the certificate on the form into
+    ''' ApplicationDatapdffirmado.pdf beside the executable, the signature shown at the left ("izq")
+    ''' or right of its last page and pExtras in its information; pblnEsperaFirmaDeCliente: the
+    ''' client's signature is still to follow this one.
+    ''' </summary>
+    Public Sub New(ByVal pPathPDF As String, ByVal pLado As String, ByVal pblnEsperaFirmaDeCliente As Boolean, ByVal pExtras As iTextSharpSign.Extras, ByRef docto As WSEDIV2ControlEJB.ClsDocumento)
+        Me.New(Nothing, docto)
+        pPDFOriginal = pPathPDF
+        pArchivoOriginal = obtenerNombreDeArchivo(pPathPDF)
+        pLadoFirma = pLado
+        Me.pblnEsperaFirmaDeCliente = pblnEsperaFirmaDeCliente
+        Me.pExtras = pExtras
     End Sub
 
     ''' <summary>
@@ -150,6 +171,10 @@ Public Class firmaGenerarFirma
 
         txtFProcesofirma.Text = ""
         txtResultadoFirma.Text = ""
+        If pExtras IsNot Nothing Then
+            FirmarPDF()
+            Return
+        End If
 
         Dim myArchiveFile As clArchiveFile
         Dim vWSArchivoSerhoFirmado As Byte()
@@ -257,11 +282,31 @@ Public Class firmaGenerarFirma
 
     End Sub
 
+    ''' <summary>The PDF form's Firmar: PathPDFFirmado and the signed file's hash once signed.</summary>
+    Private Sub FirmarPDF()
+        Try
+            txtFProcesofirma.Text = "Inicio de proceso de Firmado...." & vbLf
+            iTextSharpSign.PDFSigner.Sign(pPDFOriginal, Application.StartupPath & "\ApplicationDatapdffirmado.pdf", txtcertificadofirma.Text, txtContrasenaCertificado.Text,
+                                          pExtras, pLadoFirma.Equals("izq"), pblnEsperaFirmaDeCliente)
+            txtFProcesofirma.Text += "Documento Firmado...." & vbLf
+            txtResultadoFirma.Text = mdlGenerales.getFileSHA256(Application.StartupPath & "\ApplicationDatapdffirmado.pdf") & vbLf
+            PathPDFFirmado = "ApplicationDatapdffirmado.pdf"
+            gblnEsTodoCorrecto = True
+        Catch ex As Exception
+            PathPDFFirmado = ""
+            txtFProcesofirma.Text += "Error en el Proceso de Firmado...." & vbLf & ex.Message
+        End Try
+    End Sub
+
     Private Sub firmaGenerarFirma_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         txtNombreDocumento.Text = pArchivoOriginal
         txtDocumentoOriginal.Text = Application.StartupPath & "\ORIGINAL\"
         txtDocumentoFirmado.Text = Application.StartupPath & "\FIRMADO\"
+        If pExtras IsNot Nothing Then
+            txtDocumentoOriginal.Text = pPDFOriginal
+            txtDocumentoFirmado.Text = Application.StartupPath & "\ApplicationDatapdffirmado.pdf"
+        End If
 
     End Sub
 

@@ -48,7 +48,6 @@ Partial Public Module mdlGenerales
         En_Negociacion = 2
         En_Auditoria = 2
         En_Descarga = 2
-        En_Proceso = 2
         Solicitado = 2
         Generado = 2
         Prevalidado = 2
@@ -90,6 +89,7 @@ Partial Public Module mdlGenerales
         Nuevo = 100
         enumNuevo = 100
         Recepcion = 100
+        En_Proceso = 100
         NuevoAGuardar = 101
         EN_CAPTURA = 101
         SINFIRMA_1 = 101

@@ -24,6 +24,7 @@ Partial Public Class DocumentoMermasDesperdicios
 
         ' These are set outside the Try, so a failure here is not reported by the message below.
         pTipoRolDocumento = ppTipoRolDocumento
+        gTipoDocumento = pTipoDocumento
         PAR_ControlMensajes = New clControlMensajes
         PAR_ControlMensajes = PAR_ControlMensajes.ActualizaControlMensajes
 
@@ -238,7 +239,7 @@ Partial Public Class DocumentoMermasDesperdicios
         ' rows.
         DS_Auxiliar1.RECINTOS.Clear()
         ' The catalog is read from the catalogos folder next to the executable.
-        DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+        DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         BindingSource1.ResetBindings(False)
         BindingSource1.DataMember = "RECINTOS"
         cmbRecintos.DataSource = BindingSource1
@@ -250,9 +251,9 @@ Partial Public Class DocumentoMermasDesperdicios
 
         txtpatente.Enabled = False
 
-        ' Editing is possible only in these two states and only when the user holds the document
-        ' role.
-        If (gEstadoDocumentoActual = DocumentosEX.Documento.enumEstadoDeDocumento.Terminado_por_el_usuario_de_solicitud Or gEstadoDocumentoActual = DocumentosEX.Documento.enumEstadoDeDocumento.Capturado_por_la_aduana) And tieneElRolUsuario(pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
+        ' Editing is possible only in these states, a new document's included, and only when the
+        ' user holds the document role.
+        If (gEstadoDocumentoActual = DocumentosEX.Documento.enumEstadoDeDocumento.Terminado_por_el_usuario_de_solicitud Or gEstadoDocumentoActual = DocumentosEX.Documento.enumEstadoDeDocumento.Capturado_por_la_aduana Or gEstadoDocumentoActual = enumEstadoDeDocumento.EnElaboracion) And tieneElRolUsuario(pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
 
 
             ' Only the company that owns the document can edit. The customs reference and
@@ -262,6 +263,8 @@ Partial Public Class DocumentoMermasDesperdicios
                 habilitaDeshabilitaControles(Me, True)
                 habilitaDeshabilitaControlesPorNombre(Me, False, "txtReferenciaAduana")
                 habilitaDeshabilitaControlesPorNombre(Me, False, "txtobservacionessupervisor")
+                UcVehiculos1.paraEditar()
+                UcArchivos1.paraEditar()
 
                 btnBuscarDocumento.Enabled = True
                 ' Only movement type 2 allows looking up an entry document. Any other type clears

@@ -154,8 +154,8 @@ Partial Public Class DocumentoMermasDesperdicios
             errorProviderForm.SetError(txtCiudad, "Debe Capturar el Nombre de la Ciudad Destino")
             Valida_Campos = 1
         End If
-        If txtEstado.Text.Trim.Length = 0 Then
-            errorProviderForm.SetError(txtEstado, "Debe Capturar el Estado destino")
+        If txtEntidadFederativa.Text.Trim.Length = 0 Then
+            errorProviderForm.SetError(txtEntidadFederativa, "Debe Capturar el Estado destino")
             Valida_Campos = 1
         End If
         If txtProceso.Text.Trim.Length = 0 Then
@@ -240,7 +240,7 @@ Partial Public Class DocumentoMermasDesperdicios
             ' A new document has nothing to step to, so both toolbar buttons are hidden.
             BarraSuperior1.tlbarBtnIzq.Visible = False
             BarraSuperior1.tlbarBtnDer.Visible = False
-            DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+            DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
             DS_Auxiliar1.RECINTOS.Clear()
             Call habilitarDeshabilitarCaptura()
             Call habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)

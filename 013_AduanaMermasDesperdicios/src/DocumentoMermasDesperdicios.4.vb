@@ -28,11 +28,11 @@ Partial Public Class DocumentoMermasDesperdicios
             'NIVEL CODIGO DE BARRAS
 
             PAR_DIRECTORIOROOT = Application.StartupPath
-            ' Runs before the CODEBAR table of DS_Auxiliar1 is bound as the main report's data
+            ' Runs before the CODIGOBARRAS table of DS_Auxiliar1 is bound as the main report's data
             ' source below.
             generarCodigoBarras(DS_Auxiliar1)
 
-            RptRepDanos.SetDataSource(DS_Auxiliar1.Tables("CODEBAR"))
+            RptRepDanos.SetDataSource(DS_Auxiliar1.Tables("CODIGOBARRAS"))
             RptRepDanos.SetParameterValue("RecintoFiscalizado", cmbRecintos.Text)
             RptRepDanos.SetParameterValue("FechaDeSolicitud", dtpFechaDeCreacion.Value.ToString)
             ' Every report value is read from index 0 of documentoAduanaMultiple and
@@ -43,7 +43,7 @@ Partial Public Class DocumentoMermasDesperdicios
             RptRepDanos.SetParameterValue("fechainicio", dtpFechaDeInicio.Value)
             RptRepDanos.SetParameterValue("fechatermino", dtpFechaDeFin.Value)
             RptRepDanos.SetParameterValue("pedimento", gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0).pedimento)
-            RptRepDanos.SetParameterValue("recinto", gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion)
+            RptRepDanos.SetParameterValue("recinto", gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0).recinto)
             RptRepDanos.SetParameterValue("porcentaje", gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0).porcentaje_del_total)
             RptRepDanos.SetParameterValue("cantidadBL", gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0).cantidad_Declarada_En_BL)
             RptRepDanos.SetParameterValue("razonsocial", gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0).empresa_Destino)

@@ -4,12 +4,30 @@ Public Module CatalogosEJB
 
     Private ReadOnly Ns As XNamespace = "http://ediejbutilerias/"
 
+    ''' <summary>Catalog operation -> (section of datos.xml, fields of the proxy's class in its order).</summary>
+    Private ReadOnly Catalogos As New Dictionary(Of String, String()) From {
+        {"catAreaAcceso", {"areasacceso", "nombre nid# cbaja#"}},
+        {"catTipoTramiteAcceso", {"tipostramiteacceso", "nombre nid# cbaja#"}},
+        {"catTipoAccesoPersonal", {"tiposaccesopersonal", "nombre nid# cbaja# codigo"}},
+        {"catTipoPersonalAcceso", {"tipospersonalacceso", "nombre nid# cbaja# codigo"}},
+        {"catTipoEmpresaAcceso", {"tiposempresaacceso", "nombre nid# cbaja#"}},
+        {"catTipoSolicitudAcceso", {"tipossolicitudacceso", "nombre nid# cbaja#"}},
+        {"catTipoArchivoAcceso", {"tiposarchivoacceso", "nombre nid# cbaja#"}},
+        {"catTipoSolicitudTramiteAcceso", {"tipossolicitudtramite", "nidtipotramite# nidtiposolicitud#"}},
+        {"catTipoEtiquetas", {"tiposetiqueta", "nid descripcion cbaja"}},
+        {"catTipoUnidades", {"tiposunidad", "nid descripcion cbaja"}},
+        {"catTipoTraspaleos", {"tipostraspaleo", "nid descripcion cbaja"}},
+        {"catTipoCombustible", {"tiposcombustible", "nid descripcion cbaja"}}}
+
     Public Function Atender(ByVal p As Peticion) As Object
         Select Case p.Operacion
             Case "Causas_Fondeo" : Return Tabla("causasfondeo").Select(Function(r) Obj("r", Ns, "fondeo descripcion", De(r))).ToList()
             Case "Tipos_Buques" : Return Tabla("tiposbuque").Select(Function(r) Obj("r", Ns, "tipo_buq descripcion", De(r))).ToList()
             Case "catClienteFacturacion" : Return Clientes(p.P("String_1"), {p.P("String_2"), p.P("String_3"), p.P("String_4")})
         End Select
+        If Catalogos.ContainsKey(p.Operacion) Then
+            Return Tabla(Catalogos(p.Operacion)(0)).Select(Function(r) Obj("r", Ns, Catalogos(p.Operacion)(1), De(r))).ToList()
+        End If
         Throw New NotSupportedException("CatalogosEJB." & p.Operacion & " no está en este servidor")
     End Function
 

@@ -66,9 +66,27 @@ Public Module ControlEJB
             {"empresa_Solicitante", Obj(NsEjb + "empresa_Solicitante", NsEjb, "nid# razon_Social patente", Function(c) If(c = "razon_Social", e?.@nombre, e?.Attribute(c)?.Value))},
             {"nidAutoasignadoActual", d.@autoasignado}, {"asunto", NombreTipo(d.@tipo) & " " & d.@codigo}, {"descripcion", DelCuerpo(d, "comentarios", "observaciones")},
             {"relacion_Archivos", d.Elements("archivo").Select(Function(a) Obj(NsEjb + "relacion_Archivos", NsEjb, "nombre niddocumento nid longitud descripcion", Function(c) If(c = "niddocumento", d.@nid, a.Attribute(c)?.Value)))},
-            {"documentoAduanaMultiple", If(d.@decuerpo = "ClsAduanaMultiple_1", New XElement(NsEjb + "documentoAduanaMultiple", Cuerpo(d).Nodes()), Nothing)},
+            {"documentoAduanaMultiple", If(d.@decuerpo = "ClsAduanaMultiple_1", CuerpoAduana(d), Nothing)},
             {"actaprogramacion", If(d.Element("acta") Is Nothing, Nothing, New XElement(NsEjb + "actaprogramacion", d.Element("acta").Nodes()))}}
         Return Obj("r", NsEjb, "nid# codigo_de_documento fechacreacion# nidempresa# nidusuario# nidestado_documento# estado_documento# descripcion_estado_documento tipodocumento# tipo_de_Documento usuario_Solicitante* empresa_Solicitante* nidAutoasignadoActual# asunto descripcion relacion_Archivos* documentoAduanaMultiple* actaprogramacion*", Function(c) valores(c))
+    End Function
+
+    ''' <summary>
+    ''' The stored customs body as DocumentoConsulta answers it: an entry document not given (0 or empty) goes
+    ''' absent, a given one brings its code (codigoDocEntrada); each transfer names its customs agent's company.
+    ''' </summary>
+    Private Function CuerpoAduana(ByVal d As XElement) As XElement
+        Dim c As New XElement(Cuerpo(d))
+        Dim entrada As XElement = c.Elements().FirstOrDefault(Function(x) x.Name.LocalName = "niddocumentoEntrada")
+        If entrada IsNot Nothing AndAlso Num(Valor(c, "niddocumentoEntrada")) = 0 Then
+            entrada.Remove()
+        ElseIf entrada IsNot Nothing Then
+            Poner(c, "codigoDocEntrada", If(CStr(Documento(entrada.Value)?.@codigo), ""))
+        End If
+        For Each t As XElement In c.Elements().Where(Function(x) x.Name.LocalName = "aduanaMultipleTraspaleo")
+            If Datos.Empresa(Valor(t, "nidagenteaduanal")) IsNot Nothing Then Poner(t, "nombre_de_Agente_Aduanal", NombreEmpresa(Valor(t, "nidagenteaduanal")))
+        Next
+        Return New XElement(NsEjb + "documentoAduanaMultiple", c.Nodes())
     End Function
 
     ''' <summary>

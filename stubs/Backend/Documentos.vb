@@ -92,6 +92,12 @@ Public Module Documentos
             id = Valor(anterior, "nid")
         End If
         Poner(nuevo, "nid", id)
+        For Each par As KeyValuePair(Of String, String) In Intactas
+            If anterior IsNot Nothing AndAlso Valor(nuevo, par.Key) = "N" AndAlso Not nuevo.Elements().Any(Function(x) x.Name.LocalName = par.Value AndAlso x.HasElements) Then
+                nuevo.Elements().Where(Function(x) x.Name.LocalName = par.Value).Remove()
+                nuevo.Add(anterior.Elements().Where(Function(x) x.Name.LocalName = par.Value))
+            End If
+        Next
         anterior?.Remove()
         d.Add(nuevo)
         d.SetAttributeValue("de" & elemento, cuerpoRecibido.Name.LocalName)
@@ -118,6 +124,12 @@ Public Module Documentos
         Incidencia(d, empresa, usuario, texto)
         Return id
     End Function
+
+    ''' <summary>A list the client leaves out when its modifico flag is "N" (not touched) keeps what was stored.</summary>
+    Private ReadOnly Intactas As New Dictionary(Of String, String) From {
+        {"modificoPersonal", "personal"}, {"modificoVehiculos", "vehiculos"},
+        {"modifico_operaciones", "avisoArriboOperaciones"}, {"modifico_navieras", "avisoArriboNavieras"},
+        {"modifico_maniobristas", "avisoArriboManiobristas"}, {"modifico_archivos", "avisoArriboArchivos"}}
 
     Private Function Cancelacion(ByVal d As XElement, ByVal c As XElement, ByVal empresa As String, ByVal usuario As String) As String
         If Not String.IsNullOrEmpty(Valor(c, "motivoNocancelacion")) Then

@@ -17,7 +17,20 @@ Public Module EdiCatalogos
         {"Demoras", {"demoras", "Demora DescDemora"}},
         {"Sucesos", {"sucesos", "Demora Suceso DescSuceso Deducible"}},
         {"Imos", {"imos", "nidimo# descripcion"}},
-        {"ImosDivision", {"imosdivision", "nid# nidimo# nidimodivision# descripcion"}}}
+        {"ImosDivision", {"imosdivision", "nid# nidimo# nidimodivision# descripcion"}},
+        {"Areas", {"areas", "area desc_area"}},
+        {"Areas_Almacen", {"areasalmacen", "almacen area_alm desc_area_alm paga_almacenaje deposito_autos"}},
+        {"BuquesOperacion", {"operacionesbuque", "nid descripcion requiereManiobrista cbaja"}},
+        {"Embalaje", {"embalajes", "embalaje desc_embalaje"}},
+        {"Equipo", {"equipos", "equipo desc_equipo"}},
+        {"EstadosDoc", {"estados", "nid nombre"}},
+        {"Productos", {"productos", "producto nom_producto"}},
+        {"Regimenes", {"regimenes", "clave descripcion"}},
+        {"Tipo_Documentos", {"tiposdocumento", "nid nombre codigo cbaja"}},
+        {"Tipos_Carga", {"tiposcarga", "tipocarga desctipocarga cveclasificacion clasificacion"}},
+        {"Tipo_Ariculos", {"tiposarticulo", "articulo nombre descripcion tipo_maniobra"}},
+        {"Tipos_Mov", {"tiposmov", "tipo_mov desc_mov"}},
+        {"Conceptos_Mov", {"conceptosmov", "tipo_mov cve_concepto desc_concepto modulo acuse tipo_maniobra"}}}
 
     Public Function Atender(ByVal p As Peticion) As Object
         Select Case p.Operacion
@@ -40,6 +53,32 @@ Public Module EdiCatalogos
                 Dim id As String = If(p.P("pIdBuque"), "").Trim()
                 If p.P("pTipoConsulta") = "B" Then Return Escalas(Function(e) e.@buque = id AndAlso e.@estado <> "X" AndAlso e.@estado <> "H", PROGRAMADOS)
                 Return Escalas(Function(e) e.@vid = id, PROGRAMADOS)
+            Case "Recintos"
+                ' The bonded warehouses: the companies that hold a recinto number.
+                Return Tabla("empresas").Where(Function(e) CStr(e.@recinto) <> "").Select(Function(e) Obj("r", NsClases, "clave acronimo razonsocial",
+                    Function(c) If(c = "clave", e.@recinto, If(c = "acronimo", e.@corto, e.@nombre)))).ToList()
+            Case "AgenteAduanal"
+                ' The customs agents (role 4); their first user answers for them.
+                Return EmpresasConRol("4").Select(Function(e) Obj("r", NsClases, "ag_aduanal nom_agente patente rfc Responsable Representante",
+                    Function(c)
+                        Select Case c
+                            Case "ag_aduanal" : Return e.@patente
+                            Case "nom_agente" : Return e.@nombre
+                            Case "Responsable", "Representante" : Return NombreUsuario(Tabla("usuarios").FirstOrDefault(Function(u) u.@empresa = e.@nid)?.@nid)
+                            Case Else : Return e.Attribute(c)?.Value
+                        End Select
+                    End Function)).ToList()
+            Case "DispMuelles"
+                ' Each berth with the call berthed at it, if any.
+                Return Tabla("muelles").Select(Function(m)
+                                                  Dim e As XElement = Tabla("escalas").FirstOrDefault(Function(x) x.@estado = "A" AndAlso x.@muelle = m.@muelle)
+                                                  Return Obj("r", NsClases, "vid muelle buque fatraque idmuelle", Function(c) If(c = "muelle", m.@nombre, If(c = "idmuelle", m.@muelle, If(e Is Nothing, "", Escala(e, If(c = "buque", "nombuque", c))))))
+                                              End Function).ToList()
+            Case "Conductores"
+                Return DeLaEmpresa("conductores", p).Where(Function(c) Contiene(c.@licencia, p.P("pLicencia"))).Select(Function(c) Obj("r", NsClases, "nidconductor nombre apellidopat apellidomat licencia calle fnacimiento numext numint colonia cp ciudad estado nidempresa identificador nombre_empresa", DeLaFlota(c))).ToList()
+            Case "Transportes"
+                Return DeLaEmpresa("vehiculos", p).Where(Function(v) v.@cbaja <> "1" AndAlso Contiene(v.@placa, p.P("pPlacas"))).Select(Function(v) Obj("r", NsClases, "sid identificador nidempresa nombre_empresa numeroeconomico color nidtransporte conductor placa modelo marca",
+                    Function(c) If(c = "sid" OrElse c = "nidtransporte", v.@nid, If(c = "numeroeconomico", v.@economico, DeLaFlota(v)(c))))).ToList()
         End Select
         If Catalogos.ContainsKey(p.Operacion) Then
             Return Tabla(Catalogos(p.Operacion)(0)).Select(Function(r) Obj("r", NsClases, Catalogos(p.Operacion)(1), De(r))).ToList()
@@ -61,6 +100,24 @@ Public Module EdiCatalogos
                     Case Else : Return Cif(e.Attribute(c)?.Value)
                 End Select
             End Function)).ToList()
+    End Function
+
+    ''' <summary>The records of the user's company (pUsuario); the port authority (company 1) sees every company's.</summary>
+    Private Function DeLaEmpresa(ByVal tabla_ As String, ByVal p As Peticion) As IEnumerable(Of XElement)
+        Dim empresa As String = p.Campo("pUsuario", "nidempresa")
+        Return Tabla(tabla_).Where(Function(r) empresa = "1" OrElse r.@empresa = empresa)
+    End Function
+
+    ''' <summary>A driver's or vehicle's field, with its company's number, name and RFC (identificador).</summary>
+    Private Function DeLaFlota(ByVal r As XElement) As Func(Of String, Object)
+        Return Function(c)
+                   Select Case c
+                       Case "nidempresa" : Return r.@empresa
+                       Case "nombre_empresa" : Return NombreEmpresa(r.@empresa)
+                       Case "identificador" : Return Datos.Empresa(r.@empresa)?.@rfc
+                       Case Else : Return De(r)(c)
+                   End Select
+               End Function
     End Function
 
     Private Function Escalas(ByVal filtro As Func(Of XElement, Boolean), ByVal campos As String) As List(Of XElement)

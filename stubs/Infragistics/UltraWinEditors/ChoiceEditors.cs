@@ -128,7 +128,8 @@ namespace Infragistics.Win.UltraWinEditors
         private static string ToNetFormat(string mask)
         {
             if (string.IsNullOrEmpty(mask)) return null;
-            string m = mask.Replace("{date}", CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern)
+            // {LOC}: the culture's separators, which "/" and ":" of a .NET format already are.
+            string m = mask.Replace("{LOC}", "").Replace("{date}", CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern)
                            .Replace("{time}", CultureInfo.CurrentCulture.DateTimeFormat.ShortTimePattern);
             int time = m.IndexOf("hh", StringComparison.OrdinalIgnoreCase);
             string date = time < 0 ? m : m.Substring(0, time);
@@ -359,6 +360,17 @@ namespace Infragistics.Win.UltraWinEditors
         public new ValueListItemsCollection Items { get { return items; } }
 
         public int TextLength { get { return Text.Length; } }
+
+        /// <summary>Emptying the text empties the Value too.</summary>
+        public override string Text
+        {
+            get { return base.Text; }
+            set
+            {
+                base.Text = value;
+                if (string.IsNullOrEmpty(value) && SelectedIndex >= 0) SelectedIndex = -1;
+            }
+        }
 
         private void Fill()
         {

@@ -100,12 +100,12 @@ namespace Infragistics.Win.UltraWinEditors
         }
     }
 
-    /// <summary>A text box: Value is its text.</summary>
+    /// <summary>A text box: Value is its text, Nothing while it is empty.</summary>
     public class UltraTextEditor : TextEditorBase
     {
         public override object Value
         {
-            get { return Text; }
+            get { return Text == "" ? null : Text; }
             set { Text = value == null || value is DBNull ? "" : Convert.ToString(value); }
         }
     }

@@ -21,7 +21,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             get
             {
-                if (index == 0 && items.Count == 0) Add(new UltraGridBand("", -1));
+                if (index == 0 && items.Count == 0) Add(new UltraGridBand("", -1) { Implicit = true });
                 return items[index];
             }
         }
@@ -42,6 +42,8 @@ namespace Infragistics.Win.UltraWinGrid
                 if (string.Equals(b.Key, key, StringComparison.OrdinalIgnoreCase)) return b;
             return null;
         }
+
+        internal void Clear() { items.Clear(); }
 
         internal void Add(UltraGridBand band)
         {
@@ -82,6 +84,9 @@ namespace Infragistics.Win.UltraWinGrid
         public int Index { get; internal set; }
         internal int ParentIndex { get; private set; }
         internal UltraGridLayout Layout { get; set; }
+
+        /// <summary>True for the root band made before the designer gave its own.</summary>
+        internal bool Implicit { get; set; }
 
         public ColumnsCollection Columns { get { return columns; } }
         public UltraGridOverride Override { get { return over; } }

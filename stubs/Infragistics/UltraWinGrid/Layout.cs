@@ -107,7 +107,17 @@ namespace Infragistics.Win.UltraWinGrid
     {
         private readonly UltraGridLayout layout;
         internal BandsSerializer(UltraGridLayout layout) { this.layout = layout; }
-        public void Add(UltraGridBand band) { layout.Bands.Add(band); }
+        /// <summary>
+        /// The designer binds the grid before it gives its bands: the root band made meanwhile gives way to the
+        /// designer's, and the grid binds again with its columns.
+        /// </summary>
+        public void Add(UltraGridBand band)
+        {
+            bool root = band.ParentIndex < 0 && layout.Bands.Count == 1 && layout.Bands[0].Implicit;
+            if (root) layout.Bands.Clear();
+            layout.Bands.Add(band);
+            if (root && layout.Host != null) layout.Host.LayoutChanged("Bands");
+        }
     }
 
     /// <summary>The grid's display layout: its bands and the settings for the whole grid.</summary>

@@ -1,5 +1,7 @@
 // Stand-in for the Infragistics Windows Forms controls: UltraCombo, a ComboBox listing the rows of its
-// DataSource/DataMember by DisplayMember and giving the ValueMember of the chosen row as Value.
+// DataSource/DataMember by DisplayMember and giving the ValueMember of the chosen row as Value. It lists the rows
+// itself and follows the list's changes (Mono's bound ComboBox drops its selection when the rows change), and it
+// keeps the Value given until the list has its row, as Infragistics keeps an editor's Value.
 using System;
 using System.Collections;
 using System.ComponentModel;
@@ -21,6 +23,10 @@ namespace Infragistics.Win.UltraWinGrid
         private UltraComboStyle style;
         private bool binding;
         private object lastValue;
+        private object held;                 // the Value: shown by its row once the list has it
+        private IList shown;                 // the list whose rows are listed
+        private IBindingList watched;        // the same list, followed as its rows change
+        private string shownValue = "";      // ValueMember when the list has that field
 
         public UltraCombo()
         {
@@ -54,8 +60,17 @@ namespace Infragistics.Win.UltraWinGrid
         public new object DataSource
         {
             get { return dataSource; }
-            set { dataSource = value; Bind(); }
+            set
+            {
+                BindingSource old = dataSource as BindingSource, bs = value as BindingSource;
+                if (old != null) { old.DataSourceChanged -= SourceChanged; old.DataMemberChanged -= SourceChanged; }
+                if (bs != null) { bs.DataSourceChanged += SourceChanged; bs.DataMemberChanged += SourceChanged; }
+                dataSource = value; Bind();
+            }
         }
+
+        /// <summary>A binding source that is given another source or member later binds the combo anew.</summary>
+        private void SourceChanged(object sender, EventArgs e) { Bind(); }
 
         public string DataMember
         {
@@ -82,54 +97,116 @@ namespace Infragistics.Win.UltraWinGrid
 
         private void Bind()
         {
+            bool was = binding;
             binding = true;
             try
             {
+                if (watched != null) watched.ListChanged -= ListChanged;
                 object list = ListSource();
                 PropertyDescriptorCollection props = ListHelper.Fields(list);
-                base.DataSource = null;
-                if (list == null) return;
                 string display = displayMember, value = valueMember;
                 if (props.Find(display, true) == null) display = props.Find(value, true) != null ? value : "";
                 if (props.Find(value, true) == null) value = "";
-                base.DataSource = list;
+                shown = list as IList;
+                watched = list as IBindingList;
+                if (watched != null) watched.ListChanged += ListChanged;
+                shownValue = value;
                 base.DisplayMember = display;
-                base.ValueMember = value;
-                SelectedIndex = -1;
+                Fill();
+                if (list == null) return;
                 UltraGridBand band = layout.Bands[0];
                 foreach (PropertyDescriptor pd in props)
                     if (band.Columns.Find(pd.Name) == null && !ListHelper.IsChildList(pd))
                         band.Columns.Add(pd.Name).DataType = pd.PropertyType;
             }
-            finally { binding = false; }
+            finally { binding = was; }
+            ShowHeld();
+        }
+
+        /// <summary>Lists the rows anew.</summary>
+        private void Fill()
+        {
+            BeginUpdate();
+            try
+            {
+                Items.Clear();
+                if (shown != null) foreach (object row in shown) Items.Add(row);
+            }
+            finally { EndUpdate(); }
+        }
+
+        /// <summary>Rows added are listed as they come; any other change lists them again.</summary>
+        private void ListChanged(object sender, ListChangedEventArgs e)
+        {
+            bool was = binding;
+            binding = true;
+            try
+            {
+                if (e.ListChangedType == ListChangedType.ItemAdded && shown.Count == Items.Count + 1 && e.NewIndex >= 0 && e.NewIndex < shown.Count)
+                    Items.Insert(e.NewIndex, shown[e.NewIndex]);
+                else if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType.ToString().StartsWith("PropertyDescriptor"))
+                {
+                    if (!was) { Bind(); return; }
+                }
+                else Fill();
+            }
+            finally { binding = was; }
+            if (!was) ShowHeld();
+        }
+
+        /// <summary>Shows the Value held: its row when the list has it, else its text (in a DropDown combo).</summary>
+        private void ShowHeld()
+        {
+            bool was = binding;
+            binding = true;
+            try
+            {
+                int found = -1;
+                if (held != null)
+                    for (int i = 0; i < Items.Count && found < 0; i++)
+                        if (ValueListItemsCollection.Same(ItemValue(Items[i]), held)) found = i;
+                if (SelectedIndex != found) SelectedIndex = found;
+                if (found < 0) base.Text = style == UltraComboStyle.DropDown && held != null ? Convert.ToString(held) : "";
+            }
+            finally { binding = was; }
             RaiseValueChanged();
         }
 
-        /// <summary>The chosen row's ValueMember (the text typed, in a DropDown combo with no match); Nothing when none.</summary>
+        /// <summary>
+        /// The chosen row's ValueMember (Nothing while the list lacks that field); with no row chosen, the Value
+        /// given (or the text typed, in a DropDown combo). Nothing when none.
+        /// </summary>
         public object Value
         {
             get
             {
-                if (SelectedIndex >= 0) return valueMember != "" && base.ValueMember != "" ? SelectedValue : SelectedItem;
-                if (style == UltraComboStyle.DropDown && Text != "") return Text;
-                return null;
+                if (SelectedIndex >= 0) return shownValue != "" ? ItemValue(SelectedItem) : valueMember != "" ? null : SelectedItem;
+                return held;
             }
             set
             {
-                int found = -1;
-                if (value != null && !(value is DBNull))
-                    for (int i = 0; i < Items.Count; i++)
-                        if (ValueListItemsCollection.Same(ItemValue(Items[i]), value)) { found = i; break; }
-                SelectedIndex = found;
-                if (found < 0)
-                    Text = style == UltraComboStyle.DropDown && value != null && !(value is DBNull) ? Convert.ToString(value) : "";
-                RaiseValueChanged();
+                held = value is DBNull ? null : value;
+                ShowHeld();
             }
         }
 
         private object ItemValue(object item)
         {
-            return base.ValueMember != "" ? FilterItemOnProperty(item, base.ValueMember) : item;
+            return shownValue != "" ? FilterItemOnProperty(item, shownValue) : item;
+        }
+
+        /// <summary>Emptying the text empties the Value too.</summary>
+        public override string Text
+        {
+            get { return base.Text; }
+            set
+            {
+                base.Text = value;
+                if (binding || !string.IsNullOrEmpty(value)) return;
+                if (SelectedIndex >= 0) SelectedIndex = -1;
+                held = null;
+                RaiseValueChanged();
+            }
         }
 
         /// <summary>The chosen row, with its cells.</summary>
@@ -142,13 +219,20 @@ namespace Infragistics.Win.UltraWinGrid
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
             base.OnSelectedIndexChanged(e);
-            if (!binding) RaiseValueChanged();
+            if (!binding) Chosen();
         }
 
         protected override void OnTextChanged(EventArgs e)
         {
             base.OnTextChanged(e);
-            if (!binding && SelectedIndex < 0) RaiseValueChanged();
+            if (!binding && SelectedIndex < 0) Chosen();
+        }
+
+        /// <summary>The row chosen, or the text typed (in a DropDown combo), becomes the Value.</summary>
+        private void Chosen()
+        {
+            held = SelectedIndex >= 0 ? Value : style == UltraComboStyle.DropDown && Text != "" ? Text : null;
+            RaiseValueChanged();
         }
 
         protected override void OnKeyPress(KeyPressEventArgs e)
@@ -172,7 +256,7 @@ namespace Infragistics.Win.UltraWinGrid
         private void RaiseValueChanged()
         {
             object v = Value;
-            if (Equals(v, lastValue)) return;
+            if (ValueListItemsCollection.Same(v, lastValue)) return;
             lastValue = v;
             if (ValueChanged != null) ValueChanged(this, EventArgs.Empty);
         }

@@ -46,17 +46,51 @@ namespace Infragistics.Win.UltraWinGrid
         public new object DataSource
         {
             get { return dataSource; }
-            set
+            set { dataSource = value; Bind(); }
+        }
+
+        private readonly List<BindingSource> watched = new List<BindingSource>();
+
+        /// <summary>Binding sources (the grid's, and those it sits on) that are given another source or member later bind the grid anew.</summary>
+        private void Watch()
+        {
+            foreach (BindingSource b in watched) { b.DataSourceChanged -= SourceChanged; b.DataMemberChanged -= MemberChanged; b.ListChanged -= SourceListChanged; }
+            watched.Clear();
+            for (BindingSource b = dataSource as BindingSource; b != null && !watched.Contains(b); b = b.DataSource as BindingSource)
             {
-                BindingSource old = dataSource as BindingSource, bs = value as BindingSource;
-                if (old != null) { old.DataSourceChanged -= SourceChanged; old.DataMemberChanged -= SourceChanged; }
-                if (bs != null) { bs.DataSourceChanged += SourceChanged; bs.DataMemberChanged += SourceChanged; }
-                dataSource = value; Bind();
+                b.DataSourceChanged += SourceChanged; b.DataMemberChanged += MemberChanged; b.ListChanged += SourceListChanged;
+                watched.Add(b);
             }
         }
 
-        /// <summary>A binding source that is given another source or member later binds the grid anew.</summary>
         private void SourceChanged(object sender, EventArgs e) { Bind(); }
+
+        // The member each binding source was given: Mono's drops, unannounced, one that its source cannot give yet.
+        private readonly Dictionary<BindingSource, string> givenMembers = new Dictionary<BindingSource, string>();
+
+        private void MemberChanged(object sender, EventArgs e)
+        {
+            BindingSource b = (BindingSource)sender;
+            string old;
+            if (b.DataMember != "" || !givenMembers.TryGetValue(b, out old) || ListHelper.Fields(b.DataSource is IListSource ? ((IListSource)b.DataSource).GetList() : b.DataSource).Find(old, true) != null)
+                givenMembers[b] = b.DataMember;
+            Bind();
+        }
+
+        private string GivenMember(BindingSource b)
+        {
+            string m;
+            return !string.IsNullOrEmpty(b.DataMember) || !givenMembers.TryGetValue(b, out m) ? b.DataMember ?? "" : m;
+        }
+
+        /// <summary>
+        /// A binding source whose list comes later (its own source set afterwards, or its EndInit after the grid's)
+        /// gives the grid its columns then: without columns the DataGridView takes no rows.
+        /// </summary>
+        private void SourceListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (Columns.Count == 0 && e.ListChangedType == ListChangedType.Reset) Bind();
+        }
 
         public new string DataMember
         {
@@ -164,9 +198,21 @@ namespace Infragistics.Win.UltraWinGrid
 
         private void Bind()
         {
+            Watch();
             rowCache.Clear();
             object ds = dataSource;
             string dm = dataMember;
+            // Mono binds no rows through binding sources that reach a whole DataSet and name the table above it (the
+            // grid's member, or a binding source over that one): the DataSet and the table are bound. A member the
+            // binding source's items lack is left off.
+            string member = dm;
+            for (BindingSource b = ds as BindingSource; b != null; b = b.DataSource as BindingSource)
+            {
+                DataSet whole = b.DataSource as DataSet;
+                if (whole != null && GivenMember(b) == "" && member != "" && whole.Tables.Contains(member)) { ds = whole; dm = member; break; }
+                if (GivenMember(b) != "") member = GivenMember(b);
+            }
+            if (ds is BindingSource && dm != "" && ListHelper.Fields(ds).Find(dm, true) == null) dm = "";
             DataSet set = ds as DataSet;
             if (set != null && dm == "" && set.Tables.Count > 0) dm = set.Tables[0].TableName;
             Detach();
@@ -295,7 +341,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         void IGridHost.LayoutChanged(string setting)
         {
-            if (setting == "ColumnFilters") ApplyFilters();
+            if (setting == "Bands") Bind();
+            else if (setting == "ColumnFilters") ApplyFilters();
             else ApplyLayout();
         }
 
@@ -311,6 +358,7 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 ApplyColumn(column);
                 FitColumns();
+                UpdateTemplate();
             }
         }
 
@@ -326,8 +374,8 @@ namespace Infragistics.Win.UltraWinGrid
             UltraGridOverride o = layout.Override;
             UltraGridOverride bo = layout.Bands.Count > 0 ? layout.Bands[0].Override : null;
 
-            AllowAddNew add = Resolve("AllowAddNew", AllowAddNew.No);
-            AllowUserToAddRows = add != AllowAddNew.No;
+            // Yes adds rows from code only; the template kinds give the template row (see UpdateTemplate).
+            templateWanted = Resolve("AllowAddNew", AllowAddNew.No) >= AllowAddNew.TemplateOnBottom;
             AllowUserToDeleteRows = Resolve("AllowDelete", DefaultableBoolean.True) != DefaultableBoolean.False;
             ReadOnly = Resolve("AllowUpdate", DefaultableBoolean.True) == DefaultableBoolean.False;
             RowHeadersVisible = Resolve("RowSelectors", DefaultableBoolean.True) != DefaultableBoolean.False;
@@ -397,6 +445,7 @@ namespace Infragistics.Win.UltraWinGrid
                 case Scrollbars.Vertical: ScrollBars = ScrollBars.Vertical; break;
                 default: ScrollBars = ScrollBars.Both; break;
             }
+            UpdateTemplate();
         }
 
         private bool fitting;
@@ -445,6 +494,133 @@ namespace Infragistics.Win.UltraWinGrid
         {
             base.OnSizeChanged(e);
             FitColumns();
+            UpdateTemplate();
+        }
+
+        // ---- the template row ----
+        // Mono's own new row (AllowUserToAddRows on a bound grid) adds empty items whenever it is entered and
+        // hides rows the program adds, so the grid never uses it: the template row is a one-row grid laid over
+        // the lower part of the column headers, and what is typed in it goes to the bound table as a new row,
+        // shown at once. Leaving the template row starts the next one.
+
+        private bool templateWanted;
+        private DataGridView template;
+        private DataRow templateRow;
+        private int plainHeaderHeight;
+        private bool clearing;
+
+        private void UpdateTemplate()
+        {
+            bool on = templateWanted && !ReadOnly && Columns.Count > 0 && ColumnHeadersVisible;
+            if (template == null)
+            {
+                if (!on) return;
+                template = new DataGridView
+                {
+                    AllowUserToAddRows = false, AllowUserToDeleteRows = false, AllowUserToResizeRows = false,
+                    ColumnHeadersVisible = false, ScrollBars = ScrollBars.None, BorderStyle = BorderStyle.None,
+                    EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+                };
+                template.CellValueChanged += (s, e) => { if (!clearing && e.RowIndex == 0) AddFromTemplate(); };
+                template.Leave += (s, e) => { EndTemplate(); template.ClearSelection(); };
+                plainHeaderHeight = ColumnHeadersHeight;
+                Controls.Add(template);
+            }
+            if (template.Visible != on)
+            {
+                template.Visible = on;
+                ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing;
+                // Mono centres the captions in the headers: the template row takes the lowest of three parts.
+                ColumnHeadersHeight = plainHeaderHeight + (on ? 2 * RowTemplate.Height : 0);
+            }
+            if (!on) return;
+            bool same = template.Columns.Count == Columns.Count;
+            for (int i = 0; same && i < Columns.Count; i++) same = template.Columns[i].Name == Columns[i].Name;
+            if (!same)
+            {
+                EndTemplate();
+                template.Rows.Clear();
+                template.Columns.Clear();
+                foreach (DataGridViewColumn c in Columns)
+                {
+                    DataGridViewColumn k = (DataGridViewColumn)c.Clone();
+                    k.DataPropertyName = "";
+                    template.Columns.Add(k);
+                }
+                template.Rows.Add();
+            }
+            for (int i = 0; i < Columns.Count; i++)
+            {
+                DataGridViewColumn c = Columns[i], k = template.Columns[i];
+                k.Visible = c.Visible;
+                k.Width = c.Width;
+                k.ReadOnly = c.ReadOnly;
+                k.DisplayIndex = c.DisplayIndex;
+                k.DefaultCellStyle = c.DefaultCellStyle;
+            }
+            template.DefaultCellStyle = DefaultCellStyle;
+            template.BackgroundColor = BackgroundColor;
+            template.RowHeadersVisible = RowHeadersVisible;
+            template.RowHeadersWidth = RowHeadersWidth;
+            template.Rows[0].Height = RowTemplate.Height;
+            template.Rows[0].HeaderCell.Value = "*";
+            template.SetBounds(1, plainHeaderHeight + RowTemplate.Height, ClientSize.Width - 2, RowTemplate.Height);
+            template.HorizontalScrollingOffset = HorizontalScrollingOffset;
+        }
+
+        /// <summary>The table a new row goes to: the bound list's (through a binding source too).</summary>
+        private DataTable BoundTable()
+        {
+            IList list = BoundList();
+            BindingSource bs = list as BindingSource;
+            DataView view = (bs != null ? bs.List : list) as DataView;
+            return view == null ? null : view.Table;
+        }
+
+        /// <summary>The first value typed adds the row (once the table takes it); later ones go to that row.</summary>
+        private void AddFromTemplate()
+        {
+            DataTable table = BoundTable();
+            if (table == null) return;
+            if (templateRow != null && (templateRow.RowState == DataRowState.Detached || templateRow.RowState == DataRowState.Deleted)) templateRow = null;
+            DataRow r = templateRow ?? table.NewRow();
+            foreach (DataGridViewCell c in template.Rows[0].Cells)
+            {
+                DataColumn dc = table.Columns[template.Columns[c.ColumnIndex].Name];
+                if (dc == null || dc.ReadOnly) continue;
+                object v = c.Value;
+                if (v == null || (v is string && (string)v == "" && dc.DataType != typeof(string))) v = DBNull.Value;
+                if (templateRow == null && v is DBNull) continue;
+                if (!Equals(r[dc], v)) r[dc] = v;
+            }
+            if (templateRow != null) return;
+            try { table.Rows.Add(r); templateRow = r; }
+            catch (ConstraintException) { }   // a required field not typed yet: the row is added once it is
+            catch (NoNullAllowedException) { }
+        }
+
+        /// <summary>Ends the row typed in the template and empties it for the next one.</summary>
+        private void EndTemplate()
+        {
+            if (template == null || template.Rows.Count == 0) return;
+            template.EndEdit();
+            if (templateRow == null) return;
+            templateRow = null;
+            clearing = true;
+            try { foreach (DataGridViewCell c in template.Rows[0].Cells) c.Value = null; }
+            finally { clearing = false; }
+        }
+
+        protected override void OnColumnWidthChanged(DataGridViewColumnEventArgs e)
+        {
+            base.OnColumnWidthChanged(e);
+            if (template != null && template.Visible && e.Column.Index < template.Columns.Count) template.Columns[e.Column.Index].Width = e.Column.Width;
+        }
+
+        protected override void OnScroll(ScrollEventArgs e)
+        {
+            base.OnScroll(e);
+            if (template != null && template.Visible) template.HorizontalScrollingOffset = HorizontalScrollingOffset;
         }
 
         private static DataGridViewCellStyle Merge(DataGridViewCellStyle basis, DataGridViewCellStyle over)

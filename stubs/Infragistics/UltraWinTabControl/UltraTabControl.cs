@@ -102,7 +102,8 @@ namespace Infragistics.Win.UltraWinTabControl
             set { if (value && TabControl != null) TabControl.SelectedTab = this; }
         }
 
-        public bool Active { get { return Selected; } }
+        /// <summary>The active tab is the selected one here; making a tab active selects it.</summary>
+        public bool Active { get { return Selected; } set { Selected = value; } }
 
         public override string ToString() { return text; }
     }

@@ -108,16 +108,17 @@ Namespace VbTests.MdlGenerales
         ''' Runs pPrueba with the working folder of the library (Application.StartupPath) holding the files
         ''' given, and removes them after. Under Mono that folder is the test runner's own, which every run
         ''' on the machine shares: a run holds it through a local port (let go by the system even when the
-        ''' run is killed), so two runs never write catalogos.xml or ORIGINAL\ETQ-000001.xml at once.
+        ''' run is killed), so two runs never write catalogos.xml or ORIGINAL\ETQ-000001.xml at once. Other
+        ''' suites' fixtures take the same turn for all their tests, so it may take minutes to come.
         ''' </summary>
         Public Sub EnLaCarpetaDelPrograma(ByVal pArchivos As String(), ByVal pPrueba As Action)
-            Dim turno As New TcpListener(IPAddress.Loopback, 47291)
+            Dim turno As New TcpListener(IPAddress.Loopback, PuertoDeLaCarpeta())
             Dim espera As Stopwatch = Stopwatch.StartNew()
             Do
                 Try
                     turno.Start()
                     Exit Do
-                Catch ex As SocketException When espera.Elapsed.TotalMinutes < 3
+                Catch ex As SocketException When espera.Elapsed.TotalMinutes < 10
                     Thread.Sleep(200)
                 End Try
             Loop
@@ -144,6 +145,14 @@ Namespace VbTests.MdlGenerales
                 turno.Stop()
             End Try
         End Sub
+
+        ''' <summary>
+        ''' The local port that stands for the program's folder (47291 to 48290, by its path): runs from
+        ''' one folder take turns on it, runs from folders of their own (build.sh copies the runner) do not.
+        ''' </summary>
+        Public Function PuertoDeLaCarpeta() As Integer
+            Return 47291 + Application.StartupPath.Aggregate(0, Function(h As Integer, c As Char) (h * 31 + AscW(c)) And &HFFFF) Mod 1000
+        End Function
 
     End Module
 
