@@ -77,6 +77,7 @@ Partial Class ordencompra
         Me.txtfecha = New Infragistics.Win.UltraWinEditors.UltraDateTimeEditor()
         Me.btnBuscarViaje = New Infragistics.Win.Misc.UltraButton()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.txtpath = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
         Me.UltraLabel3 = New Infragistics.Win.Misc.UltraLabel()
@@ -237,6 +238,7 @@ Partial Class ordencompra
         Me.UltraGroupBox1.Controls.Add(Me.txtfecha)
         Me.UltraGroupBox1.Controls.Add(Me.btnBuscarViaje)
         Me.UltraGroupBox1.Controls.Add(Me.Button2)
+        Me.UltraGroupBox1.Controls.Add(Me.Button1)
         Me.UltraGroupBox1.Controls.Add(Me.txtpath)
         Me.UltraGroupBox1.Controls.Add(Me.UltraLabel1)
         Me.UltraGroupBox1.Controls.Add(Me.UltraLabel3)
@@ -375,6 +377,15 @@ Partial Class ordencompra
         Me.Button2.Text = "Examinar"
         Me.Button2.UseVisualStyleBackColor = True
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(335, 16)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(120, 23)
+        Me.Button1.TabIndex = 11
+        Me.Button1.Text = "Enviar e-mail"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'txtpath
         '
         Appearance9.BackColor = System.Drawing.Color.White
@@ -486,6 +497,7 @@ Partial Class ordencompra
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents btnBuscarViaje As Infragistics.Win.Misc.UltraButton
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog

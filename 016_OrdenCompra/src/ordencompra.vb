@@ -165,8 +165,8 @@ Public Class ordencompra
         ' role allow.
         mdlGenerales.habilitaDeshabilitaControles(Me, False)
 
-        If (gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Nuevo Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Elaboracion) And tieneElRolUsuario(pTipoRolDocumento).Equals(Mod_valmelix.PAR_ControlMensajes.RespuestaCorrecta) Then 'se esta creando el documento o tiene asignado un perfil de documento
-            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Nuevo Then
+        If (gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Elaboracion) And tieneElRolUsuario(pTipoRolDocumento).Equals(Mod_valmelix.PAR_ControlMensajes.RespuestaCorrecta) Then 'se esta creando el documento o tiene asignado un perfil de documento
+            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar Then
                 mdlGenerales.habilitaDeshabilitaControles(Me, True)
                 Me.habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
             Else
@@ -968,7 +968,7 @@ Public Class ordencompra
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         envioMailConfirmacion()
     End Sub
 End Class
