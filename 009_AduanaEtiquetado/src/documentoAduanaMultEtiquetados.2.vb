@@ -28,6 +28,7 @@ Partial Public Class documentoAduanaMultEtiquetados
             Me.gEstadoDocumentoActual = penumEstadoDoc
             Me.gTipoDocumento = pTipoDocumento
             objParent = pParent
+            gobjParent = pParent
             If pObjDocumento = 0 Then
                 'Crear un nuevo documento
                 Me.gobjEJBDocumento = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsDocumento

@@ -129,7 +129,7 @@ Partial Public Class documentoAduanaMultEtiquetados
     ''' aduanaMultipleEtiquetado(0), which must already exist from generacionDeDocumento or
     ''' obtenerDocumento; if they do not, the outer Catch returns False without a message.
     ''' </summary>
-    Function ZENBENOR_actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
         '-----------------------------------------------------------
         'Fecha de Creación:17/09/2010
         'Fecha de Modificacion: 28/08/2013
@@ -291,7 +291,7 @@ Partial Public Class documentoAduanaMultEtiquetados
     ''' <summary>
     ''' Gets a document code for type "9" and self-assigns it to the current user and company. Only
     ''' when an nid comes back is the document built and inserted; an empty nid sets
-    ''' nidestado_documento to 0 and still returns True. Exceptions are shown and return False.
+    ''' nidestado_documento to 0 and returns False. Exceptions are shown and return False.
     ''' </summary>
     Private Function generacionDeDocumento() As Boolean
 
@@ -374,7 +374,7 @@ Partial Public Class documentoAduanaMultEtiquetados
                 gobjEJBDocumento.nidestado_documento = 0
             End If
 
-            Return True
+            Return gobjEJBDocumento.nid <> ""
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message.ToString(), "ERROR", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
             Return False
@@ -396,14 +396,14 @@ Partial Public Class documentoAduanaMultEtiquetados
         gTipoDocumento = enumTipoDoc.solicitudEtiquetado
     End Sub
 
-    Private Sub ZENBENOR_EnlazarControles() Implements ZENBENOR.EnlazarControles
-        DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+    Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+        DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
         Me.cmbRecintos.DataBind()
 
         ' Emptied first so the table holds only the rows read from the file.
         DS_Auxiliar.TIPO_UNIDADES.Clear()
-        DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\tipo_unidades.xml")
+        DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\TIPO_UNIDADES.xml")
         Me.tipoUnidadesBinding.ResetBindings(False)
         Me.tipoUnidadesBinding.DataMember = "TIPO_UNIDADES"
         Me.cmbUnidades.DataBind()
@@ -415,7 +415,7 @@ Partial Public Class documentoAduanaMultEtiquetados
     ''' documentoAduanaMultiple(0) and aduanaMultipleEtiquetado(0) in the reply; on any failure a
     ''' message is shown and controls filled before the error keep their new values.
     ''' </summary>
-    Sub obtenerDocumento(ByVal nid As Integer)
+    Sub obtenerDocumento(ByVal nid As Integer) Implements ZENBENOR.obtenerDocumento
 
         Dim objValidaUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado

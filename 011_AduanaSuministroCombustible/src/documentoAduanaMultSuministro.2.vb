@@ -88,6 +88,10 @@ Partial Public Class documentoAduanaMultSuministro
                 ' supervisor observations, which are kept for the other roles below.
                 habilitaDeshabilitaControlesPorNombre(Me, False, "txtReferenciaAduana")
                 habilitaDeshabilitaControlesPorNombre(Me, False, "txtobservacionessupervisor")
+                ' Opened read-only by Init (the new document is nobody's yet), vehicles and files
+                ' take edits again once the document is the company's.
+                UcVehiculos1.paraEditar()
+                UcArchivos1.paraEditar()
             Else
                 ' Enabled with ReadOnly leaves the text selectable and scrollable but not
                 ' editable. Disabling the box instead would grey it out.
@@ -179,7 +183,7 @@ Partial Public Class documentoAduanaMultSuministro
             Me.BarraSuperior1.tlbarBtnDer.Visible = False
             ' The catalog file fills the dataset, and then the RECINTOS rows are removed. Tables
             ' other than RECINTOS keep the rows read from the file.
-            Me.DS_Auxiliar.ReadXml(System.Windows.Forms.Application.StartupPath & "\catalogos\recintos.xml")
+            Me.DS_Auxiliar.ReadXml(System.Windows.Forms.Application.StartupPath & "\catalogos\RECINTOS.xml")
             Me.DS_Auxiliar.RECINTOS.Clear()
 
             habilitarDeshabilitarCaptura()

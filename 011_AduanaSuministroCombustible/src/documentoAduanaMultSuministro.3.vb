@@ -312,12 +312,12 @@ Partial Public Class documentoAduanaMultSuministro
         Me.DS_Auxiliar.TIPO_COMBUSTIBLE.Clear()
         ' Clearing first stops a repeated load from adding the catalogue rows again. If the file
         ' is missing, ReadXml throws and the exception is not caught here.
-        Me.DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\tipo_combustible.xml")
+        Me.DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\TIPO_COMBUSTIBLE.xml")
         Me.COMBUSTIBLEBinding.ResetBindings(False)
         Me.COMBUSTIBLEBinding.DataMember = "TIPO_COMBUSTIBLE"
         Me.cmbCombustible.DataBind()
     End Sub
-    Public Sub obtenerDocumento(ByVal nid As Int32)
+    Public Sub obtenerDocumento(ByVal nid As Int32) Implements MdlGeneralesEX.ZENBENOR.obtenerDocumento
         Dim objValidaCredenciales As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado
         Dim objDocumento As WSEDIV2ControlEJB.AduanaMultipleDocumento
@@ -350,7 +350,7 @@ Partial Public Class documentoAduanaMultSuministro
             Me.txtViaje.Text = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0).nidviaje
             Me.txtMuelle.Text = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0).nombre_del_Muelle
             Me.txtNidMuelle.Text = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0).nidmuelle
-            Me.txtBuque.Text = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0)._Buque_suministrado.ToString()
+            Me.txtBuque.Text = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0).buque_suministrado.ToString()
             Me.txtNidBuque.Text = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0).nidbuquesuministro
             Me.txtCantidad.Value = gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSuministro(0).cantidad.ToString()
 

@@ -139,6 +139,7 @@ Partial Public Class ConsultaSeleccion
                     Me.gcolRetorno.Add("HETF")
                     Me.gcolRetorno.Add("NAVIERA")
                     Me.gcolRetorno.Add("MUELLE")
+                    Me.gcolRetorno.Add("NIDMUELLE")
 
                     Me.gridCatalogo.DisplayLayout.Bands(0).Columns("BUQUE").Hidden = True
                     Me.gridCatalogo.DisplayLayout.Bands(0).Columns("PAISBUQUE").Hidden = True

@@ -13,7 +13,7 @@ Public Module ControlEJB
                 If p.Operacion = "AduanaMultipleDocumento" AndAlso Not Token(p.Campo("ClsCifrado_4", "PCifrado")) Then Return "ERROR: cifrado del documento invalido"
                 Return Documentos.Guardar(cuerpo, p.P("String_2"), p.Campo("ClsValidaUsuario_3", "nidempresa"), p.Campo("ClsValidaUsuario_3", "nidusuario"), If(p.Operacion = "actaProgramacionDocumento", "acta", "cuerpo"))
             Case "AvisoArriboConsulta", "SolicitudMultipleConsulta", "FormatoUnicoConsulta" : Return CuerpoParaRespuesta(p.P("String_3"))
-            Case "PlaneacionConsulta" : Return CuerpoParaRespuesta(p.P("Long_1"))
+            Case "PlaneacionConsulta" : Return ConExpediente(CuerpoParaRespuesta(p.P("Long_1")), Documento(p.P("Long_1")))
             Case "DocumentoConsulta" : Return If(Token(p.Campo("ClsCifrado_3", "PCifrado")), DocumentoConsulta(p.P("Long_1")), Nothing)
             Case "ObtieneDocumentos" : Return ObtieneDocumentos(p.E("ClsDocumentoConsultaFiltro_1"), p.E("ClsValidaUsuario_2"))
             Case "ObtieneAnexos" : Return LeerAnexo(p.P("Long_1"))
@@ -37,6 +37,25 @@ Public Module ControlEJB
                 Return EnviaMail(p.P("String_1"), p.P("String_2"), p.P("String_3"), p.P("String_4"))
         End Select
         Throw New NotSupportedException("ControlEJB." & p.Operacion & " no está en este servidor")
+    End Function
+
+    ''' <summary>A plan with its expediente: one ClsFirmaExpediente per signed file ("F" upload) of the document.</summary>
+    Private Function ConExpediente(ByVal plan As XElement, ByVal d As XElement) As XElement
+        If plan Is Nothing Then Return Nothing
+        plan.Elements().Where(Function(x) x.Name.LocalName = "expediente").Remove()
+        plan.Add(d.Elements("archivo").Where(Function(a) a.@tipo = "F").Select(Function(a) Obj(NsEjb + "expediente", NsEjb, "nombre_empresa nombre niddocumento fcreacion nid nombre_usuario nidusuario hash",
+            Function(c)
+                Select Case c
+                    Case "nombre_empresa" : Return NombreEmpresa(a.@empresa)
+                    Case "niddocumento" : Return d.@nid
+                    Case "fcreacion" : Return a.@fecha
+                    Case "nombre_usuario" : Return NombreUsuario(a.@usuario)
+                    Case "nidusuario" : Return a.@usuario
+                    Case "hash" : Return a.@sello
+                    Case Else : Return a.Attribute(c)?.Value
+                End Select
+            End Function)))
+        Return plan
     End Function
 
     ''' <summary>A document token is what mdlGenerales.Encriptado gives: Base64 of whole AES blocks.</summary>
@@ -245,9 +264,13 @@ Public Module ControlEJB
         If e Is Nothing Then Return Nothing
         Dim mercancias As List(Of XElement) = Tabla("mercancias").Where(Function(m) m.@vid = vid).ToList()
         Dim navieras As List(Of String) = mercancias.Select(Function(m) m.@naviera & "|" & m.@tipo_maniobra).Distinct().ToList()
-        Dim suelta = mercancias.Where(Function(m) m.@num_cont = "").Select(Function(m) Obj(NsEjb + "cargaSuelta", NsEjb, "imos* nempresa nidarea# toneladas# tipoManiobra cantidad# nidpuerto# nidembalaje# ganchos# npuerto nidempresa# nembalaje nproducto",
+        Dim suelta = mercancias.Where(Function(m) m.@num_cont = "").Select(Function(m) Obj(NsEjb + "cargaSuelta", NsEjb, "imos* nempresa nidproducto# nidarea# toneladas# tipoManiobra cantidad# narea nidpuerto# nidembalaje# ganchos# npuerto nidempresa# nembalaje nproducto",
             Function(c)
                 Select Case c
+                    Case "nidproducto" : Return m.@producto
+                    Case "nidarea" : Return m.@area
+                    Case "narea" : Return Buscar("areas", "area", m.@area)?.@desc_area
+                    Case "ganchos" : Return m.@ganchos
                     Case "toneladas" : Return m.@peso
                     Case "cantidad" : Return m.@cantidad
                     Case "tipoManiobra" : Return m.@tipo_maniobra

@@ -111,12 +111,15 @@ Public Module EdiControl
             Return Nothing
         End Try
         Dim nid As Long = GuardarAnexo(contenido)
+        ' A SAM M3 message's file ("A") is the message itself: its body names it (nidarchivo).
+        If d.@tipo = "4" AndAlso p.P("pTipoArchivo") = "A" AndAlso Cuerpo(d) IsNot Nothing Then Poner(Cuerpo(d), "nidarchivo", nid)
         Dim fecha As String = Ahora()
         Dim sello() As Byte
         Using sha As System.Security.Cryptography.SHA256 = System.Security.Cryptography.SHA256.Create()
             sello = sha.ComputeHash(contenido.Concat(System.Text.Encoding.UTF8.GetBytes("|" & nid & "|" & d.@codigo & "|" & fecha)).ToArray())
         End Using
         d.Add(New XElement("archivo", New XAttribute("nid", nid), New XAttribute("nombre", If(p.P("pNombre"), "")), New XAttribute("descripcion", If(p.P("pDescripcion"), "")),
+            New XAttribute("empresa", If(p.P("pNidempresa"), "")), New XAttribute("usuario", If(p.P("pNidUsuario"), "")),
             New XAttribute("tipo", If(p.P("pTipoArchivo"), "")), New XAttribute("longitud", contenido.Length), New XAttribute("fecha", fecha), New XAttribute("sello", Convert.ToBase64String(sello))))
         Incidencia(d, p.P("pNidempresa"), p.P("pNidUsuario"), If(p.P("pTipoArchivo") = "F", "Documento firmado digitalmente: ", "Archivo anexado: ") & p.P("pNombre"))
         Return sello

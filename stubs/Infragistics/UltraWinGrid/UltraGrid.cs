@@ -556,9 +556,9 @@ namespace Infragistics.Win.UltraWinGrid
                 k.Width = c.Width;
                 k.ReadOnly = c.ReadOnly;
                 k.DisplayIndex = c.DisplayIndex;
-                k.DefaultCellStyle = c.DefaultCellStyle;
+                k.DefaultCellStyle = new DataGridViewCellStyle(c.DefaultCellStyle);
             }
-            template.DefaultCellStyle = DefaultCellStyle;
+            template.DefaultCellStyle = new DataGridViewCellStyle(DefaultCellStyle);
             template.BackgroundColor = BackgroundColor;
             template.RowHeadersVisible = RowHeadersVisible;
             template.RowHeadersWidth = RowHeadersWidth;
@@ -853,6 +853,12 @@ namespace Infragistics.Win.UltraWinGrid
                     e.FormattingApplied = true;
                     return;
                 }
+        }
+
+        /// <summary>Mono's grid leaves a current cell whose row went with a cleared table: there is nothing to leave then.</summary>
+        protected override void OnCellLeave(DataGridViewCellEventArgs e)
+        {
+            if (e.RowIndex >= 0 && e.RowIndex < base.Rows.Count && e.ColumnIndex >= 0 && e.ColumnIndex < Columns.Count) base.OnCellLeave(e);
         }
 
         /// <summary>A value the column cannot hold is refused without the DataGridView's message box.</summary>

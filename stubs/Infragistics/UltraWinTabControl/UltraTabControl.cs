@@ -1,5 +1,5 @@
 // Stand-in for the Infragistics Windows Forms controls: UltraTabControl, a TabControl whose tabs (UltraTab) show
-// their UltraTabPageControl; hiding a tab takes its page out of the strip.
+// their UltraTabPageControl; hiding a tab takes it out of the strip, its page kept hidden among the form's controls.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -22,6 +22,12 @@ namespace Infragistics.Win.UltraWinTabControl
     public class UltraTabPageControl : Panel
     {
         public UltraTab Tab { get; internal set; }
+
+        /// <summary>A hidden tab's page, kept on another tab, stays hidden.</summary>
+        protected override void SetVisibleCore(bool value)
+        {
+            base.SetVisibleCore(value && (Tab == null || Tab.Host == null || Parent == null || Parent == Tab.Host));
+        }
     }
 
     /// <summary>Controls shown on every page (kept apart; the forms leave it empty).</summary>
@@ -236,6 +242,7 @@ namespace Infragistics.Win.UltraWinTabControl
                 pending.Remove(page);
                 page.Dock = DockStyle.Fill;
                 tab.Host.Controls.Add(page);
+                page.Visible = true;
             }
             ShowTab(tab);
         }
@@ -253,16 +260,61 @@ namespace Infragistics.Win.UltraWinTabControl
                     if (t == tab) break;
                     if (t.Host != null && TabPages.Contains(t.Host)) at++;
                 }
+                TabPage selected = base.SelectedTab;
                 TabPages.Insert(at, tab.Host);
+                KeepSelected(selected);
             }
             else if (!tab.Visible && shown)
             {
+                TabPage selected = base.SelectedTab;
                 TabPages.Remove(tab.Host);
+                KeepSelected(selected);
+            }
+            KeepHiddenPages();
+        }
+
+        /// <summary>
+        /// Mono keeps the selected index, not the selected page, when pages come and go: the page selected stays
+        /// so, and when it went, the page now at that index is shown and reported.
+        /// </summary>
+        private void KeepSelected(TabPage selected)
+        {
+            if (selected != null && TabPages.Contains(selected))
+            {
+                if (base.SelectedTab != selected) base.SelectedTab = selected;
+                return;
+            }
+            int at = SelectedIndex;
+            if (at < 0) return;
+            reselecting = true;
+            try { SelectedIndex = -1; SelectedIndex = at; }
+            finally { reselecting = false; }
+            OnSelectedIndexChanged(EventArgs.Empty);
+        }
+
+        private bool reselecting;
+
+        /// <summary>
+        /// A hidden tab's page stays among the form's controls, as in Infragistics (the screens walk Controls to
+        /// clear, enable and check their fields): it is kept, hidden, on the first tab shown.
+        /// </summary>
+        private void KeepHiddenPages()
+        {
+            TabPage keep = TabPages.Count > 0 ? TabPages[0] : null;
+            foreach (UltraTab t in tabs)
+            {
+                UltraTabPageControl page = t.TabPage;
+                if (page == null || t.Host == null) continue;
+                Control home = t.Visible || keep == null ? t.Host : keep;
+                if (page.Parent == home) continue;
+                home.Controls.Add(page);
+                page.Visible = home == t.Host;
             }
         }
 
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
+            if (reselecting) return;
             base.OnSelectedIndexChanged(e);
             UltraTab now = SelectedTab;
             if (now == lastSelected) return;

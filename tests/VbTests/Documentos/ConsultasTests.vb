@@ -9,10 +9,12 @@ Namespace VbTests.Documentos
     <Collection("Documentos")>
     Public Class ConsultasTests
 
-        Private ReadOnly f As DocumentosFixture
+        Implements IDisposable
 
-        Public Sub New(ByVal fixture As DocumentosFixture)
-            f = fixture
+        Private ReadOnly f As New DocumentosFixture()
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
         End Sub
 
         Private Function Bandeja(ByVal seccion As String) As VALMELIX.documentoConsultasAvanzadas
@@ -26,12 +28,14 @@ Namespace VbTests.Documentos
             Return b
         End Function
 
-        ' Searches the sent documents by code, double-clicks the row found and returns the screen it opened.
+        ' Searches the documents sent today by code, double-clicks the row found and returns the screen it opened.
         Private Function AbrirDesdeLaBandeja(ByVal codigo As String) As Form
             Dim b As VALMELIX.documentoConsultasAvanzadas = Bandeja("consultas")
             Dim abierta As Form = Nothing
             f.Shell.EnUI(Sub()
                              b.rbtnOpcionSal.Checked = True
+                             b.dtpFechaDeInicio.Value = Date.Today
+                             b.dtpFechaDeTermino.Value = Date.Today
                              b.txtCodigo.Text = codigo
                              b.tlbarBtnBuscar.PerformClick()
                          End Sub)
@@ -80,7 +84,7 @@ Namespace VbTests.Documentos
             f.Entrar("agente")
             For Each par In {({"consultas", ""}), ({"pagos", "8"}), ({"soliciutdesmultiples", "10"})}
                 Dim b As VALMELIX.documentoConsultasAvanzadas = Bandeja(par(0))
-                Assert.Equal(par(1), CStr(b.cmbTipoDeDocumento.Value))
+                Assert.Equal(par(1), CStr(b.cmbTipoDeDocumento.Value) & "")
                 f.Shell.EnUI(Sub() b.Close())
             Next
         End Sub

@@ -11,35 +11,48 @@ Namespace VbTests.Documentos
     <Collection("Documentos")>
     Public Class PlaneacionTests
 
-        Private ReadOnly f As DocumentosFixture
+        Implements IDisposable
 
-        Public Sub New(ByVal fixture As DocumentosFixture)
-            f = fixture
+        Private ReadOnly f As New DocumentosFixture()
+
+        Public Sub New()
             f.Entrar("maniobra")
         End Sub
 
-        ' Opens the screen as the ribbon tool does and presses Nuevo.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
+        End Sub
+
+        ' Opens the screen from its ribbon tool and presses Nuevo.
         Friend Shared Function NuevaPlaneacion(ByVal f As DocumentosFixture) As VALMELIX.documentoPlaneacion
-            Dim d As VALMELIX.documentoPlaneacion = Nothing
-            f.Shell.EnUI(Sub()
-                             d = New VALMELIX.documentoPlaneacion
-                             d.MdiParent = f.Principal
-                             d.Init(MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento.Nuevo, VALMELIX.Mod_valmelix.PAR_ControlMensajes.RolesUsuarioOperador, Nothing, Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
-                             d.Show()
-                             d.tlbarBtnNuevo.PerformClick()
-                         End Sub)
+            Dim d As VALMELIX.documentoPlaneacion = TryCast(f.Herramienta("PlaneaciondeBuques"), VALMELIX.documentoPlaneacion)
+            If d Is Nothing Then d = f.Principal.gfrmPlaneacionBuques
+            f.Shell.EnUI(Sub() d.tlbarBtnNuevo.PerformClick())
             Return d
         End Function
 
-        ' Ship 101 and its scheduled voyage 5001 (export goods in its manifest) through the voyage search,
-        ' an export stevedore, the operation window inside the call and a cargo term.
+        ' Ship 101 and its scheduled voyage 5001 (export goods in its manifest) through the voyage search.
         Friend Shared Function PlaneacionCompleta(ByVal f As DocumentosFixture) As VALMELIX.documentoPlaneacion
             Dim d As VALMELIX.documentoPlaneacion = NuevaPlaneacion(f)
             f.Elegir.Enqueue("101")
             f.Elegir.Enqueue("5001")
             f.Shell.EnUI(Sub() d.btnBuscarViaje.PerformClick())
+            Completar(f, d)
+            Return d
+        End Function
+
+        ' What the user adds to the plan the manifest pre-filled: area, product and hooks of its cargo lines (the
+        ' manifest has none), an export stevedore, the operation window inside the call and a cargo term.
+        Friend Shared Sub Completar(ByVal f As DocumentosFixture, ByVal d As VALMELIX.documentoPlaneacion)
             f.Elegir.Enqueue("")
             f.Shell.EnUI(Sub()
+                             For Each r As DataRow In d.DS_Aux.CARGASUEXPO.Rows
+                                 r("NIDAREA") = "1"
+                                 r("NIDPRODUCTO") = "4"
+                                 r("GANCHOS") = "1"
+                             Next
+                             d.DS_Aux.CARGASUEXPO.AcceptChanges()
+                             d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(4)
                              d.btnAgregarManiobristaExpo.PerformClick()
                              d.dtpFechaDeIniOperacionExpo.Value = d.dtpFechaArribo.Value
                              d.dtpFechaFinOperacionExpo.Value = d.dtpFechaZarpe.Value
@@ -47,8 +60,7 @@ Namespace VbTests.Documentos
                              d.cmbTerminoCargaExpo.Value = VALMELIX.Mod_valmelix.FPrincipal.DS_CATALOGOS.TERMINO_CARGA.Rows(0)(0)
                          End Sub)
             f.Mensajes()
-            Return d
-        End Function
+        End Sub
 
         <Fact>
         Public Sub Planeacion_DelManifiestoSeGuardaSeApruebaYSeVuelveACargar()
@@ -57,14 +69,13 @@ Namespace VbTests.Documentos
             Assert.True(d.DS_Aux.CARGASUEXPO.Count > 0, "el manifiesto del viaje llena la carga de exportación")
 
             f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
-            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
             Dim doc As VALMELIX.clDocumento = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento)
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
             Assert.True(IsNumeric(doc.nid))
             Assert.Equal(doc.codigo, d.txtCodigo.Text)
             Assert.Equal("2", f.Consultar(doc.nid).estadodoc)
 
             f.Shell.EnUI(Sub() d.tlbarBtnAprobar.PerformClick())
-            f.Mensajes()
             Assert.Equal("Firmado", d.txtEstado.Text)
             Assert.True(File.Exists(Path.Combine(Application.StartupPath, "ORIGINAL", doc.codigo & ".xml")))
             ' Signed by its creator, it goes on to the port authority.
@@ -133,33 +144,91 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
-        <Fact>
-        Public Sub Planeacion_CopiaSeGuardaComoOtroDocumento()
+        ' The document opened again as the tray opens it: its clDocumento read from the server, then Init.
+        Private Function Abrir(ByVal nid As String) As VALMELIX.documentoPlaneacion
+            Dim cargado As VALMELIX.clDocumento = f.Consultar(nid)
+            Dim d As VALMELIX.documentoPlaneacion = Nothing
+            f.Shell.EnUI(Sub()
+                             d = New VALMELIX.documentoPlaneacion
+                             d.MdiParent = f.Principal
+                             d.Init(CType(CInt(cargado.nidestado_proceso), MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento), 1, cargado, Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
+                             d.Show()
+                         End Sub)
+            f.Mensajes()
+            Return d
+        End Function
+
+        ' The stevedore company saves and signs the plan; the port authority (admin, role 7) takes it and
+        ' approves it, the last signature. Returns the document's nid, with admin's session open.
+        Private Function PlaneacionTerminada() As String
             Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
             f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
-            f.Mensajes()
-            Dim primero As String = d.txtCodigo.Text
-
-            f.Shell.EnUI(Sub() d.tlbarBtnCopiarDocumento.PerformClick())
-            Assert.Equal(MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar, DocumentosFixture.Campo(d, "gEstadoDocumentoActual"))
-            Assert.True(d.DS_Aux.CARGASUEXPO.Count > 0)
-            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
-            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
-            Assert.NotEqual(primero, d.txtCodigo.Text)
+            f.Shell.EnUI(Sub() d.tlbarBtnAprobar.PerformClick())
+            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
             f.Shell.EnUI(Sub() d.Close())
+            f.Entrar("admin")
+            Dim api As VALMELIX.documentoPlaneacion = Abrir(nid)
+            f.Shell.EnUI(Sub() api.tlbarBtnAutoasignar.PerformClick())
+            f.Shell.EnUI(Sub() api.tlbarBtnAprobar.PerformClick())
+            f.Shell.EnUI(Sub() api.Close())
+            f.Mensajes()
+            Return nid
+        End Function
+
+        <Fact>
+        Public Sub Planeacion_LaAPISeAutoasignaYLaApruebaAlFinal()
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            f.Shell.EnUI(Sub() d.tlbarBtnAprobar.PerformClick())
+            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
+            f.Shell.EnUI(Sub() d.Close())
+
+            f.Entrar("admin")
+            Dim api As VALMELIX.documentoPlaneacion = Abrir(nid)
+            Assert.True(api.tlbarBtnAutoasignar.Enabled)
+            Assert.Equal("", f.Consultar(nid).nidautoasignado)
+            f.Shell.EnUI(Sub() api.tlbarBtnAutoasignar.PerformClick())
+            Assert.Equal(VALMELIX.Mod_valmelix.PAR_DatosUsuario.nidusuario, f.Consultar(nid).nidautoasignado)
+
+            f.Shell.EnUI(Sub() api.tlbarBtnAprobar.PerformClick())
+            Assert.Equal("Firmado", api.txtEstado.Text)
+            Assert.Equal("4", f.Consultar(nid).estadodoc)
+            f.Shell.EnUI(Sub() api.Close())
         End Sub
 
         <Fact>
-        Public Sub Planeacion_ImprimeElActaConSuViaje()
-            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
-            f.Shell.EnUI(Sub() d.tlbarBtnImpresion.PerformClick())
+        Public Sub Planeacion_SeImprimeDesdeLaBandejaConSuViaje()
+            ' The tray's Imprimir action: Init with enumAccionesDeDocumento.Imprimir (rptplaneacionbuques).
+            Dim cargado As VALMELIX.clDocumento = f.Consultar(PlaneacionTerminada())
+            Dim d As VALMELIX.documentoPlaneacion = Nothing
+            f.Shell.EnUI(Sub()
+                             d = New VALMELIX.documentoPlaneacion
+                             d.MdiParent = f.Principal
+                             d.Init(CType(CInt(cargado.nidestado_proceso), MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento), 1, cargado, Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.Imprimir)
+                             d.Show()
+                         End Sub)
             Dim dialogo As VALMELIX.DialogImpresion = Application.OpenForms.OfType(Of VALMELIX.DialogImpresion)().Last()
-            Assert.IsType(Of VALMELIX.CrPlaneacion)(dialogo.CrystalReportViewer1.ReportSource)
-            Assert.Equal("5001", CStr(d.DS_Aux.ACTAPLANEACION.Rows(0)("VID")))
+            Assert.IsType(Of VALMELIX.rptplaneacionbuques)(dialogo.CrystalReportViewer1.ReportSource)
+            Assert.Equal("5001", CStr(d.DS_Aux.PLANEACION.Rows(0)("NIDVIAJE")))
             f.Shell.EnUI(Sub()
                              dialogo.Close()
                              d.Close()
                          End Sub)
+        End Sub
+
+        <Fact>
+        Public Sub Planeacion_LaCopiaEsUnDocumentoNuevo()
+            Dim d As VALMELIX.documentoPlaneacion = Abrir(PlaneacionTerminada())
+            Dim primero As String = d.txtCodigo.Text
+            f.Shell.EnUI(Sub() d.tlbarBtnCopiarDocumento.PerformClick())
+            Assert.Equal(MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar, CType(DocumentosFixture.Campo(d, "gEstadoDocumentoActual"), MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento))
+            Assert.Equal("5001", d.textViaje.Text)
+            Assert.True(d.tlbarBtnGrabar.Enabled)
+            Completar(f, d)
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
+            Assert.NotEqual(primero, d.txtCodigo.Text)
+            f.Shell.EnUI(Sub() d.Close())
         End Sub
 
     End Class

@@ -11,23 +11,28 @@ Namespace VbTests.Documentos
     <Collection("Documentos")>
     Public Class SolMultipleTests
 
-        Private ReadOnly f As DocumentosFixture
+        Implements IDisposable
 
-        Public Sub New(ByVal fixture As DocumentosFixture)
-            f = fixture
+        Private ReadOnly f As New DocumentosFixture()
+
+        Public Sub New()
             f.Entrar("agente")
         End Sub
 
-        ' Opens the screen as the ribbon tool does, presses Nuevo (export, article 1) and fills the request.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
+        End Sub
+
+        ' Opens the screen from its ribbon tool, presses Nuevo (export, article 1) and fills the request.
         Friend Shared Function NuevaSolicitud(ByVal f As DocumentosFixture, ByVal cliente As String, ByVal conCarga As Boolean) As VALMELIX.documentoSolMultiple
-            Dim d As VALMELIX.documentoSolMultiple = Nothing
+            Dim d As VALMELIX.documentoSolMultiple = TryCast(f.Herramienta("DepositoExportacion"), VALMELIX.documentoSolMultiple)
+            If d Is Nothing Then d = f.Principal.gfrmSolicitudMultiple
             f.Shell.EnUI(Sub()
-                             d = New VALMELIX.documentoSolMultiple
-                             d.MdiParent = f.Principal
-                             d.Init(MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento.Nuevo, Nothing, Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
-                             d.Show()
                              d.tlbarBtnNuevo.PerformClick()
+                             d.txtTipoDeArticulo.Value = "1"
+                             d.cmbTipoDeManiobra.Value = "E"
                              d.txtIdBuque.Text = "101"
+                             d.txtViaje.Text = "5001"
                              d.lblNombreDelBuque.Text = "Estrella del Golfo"
                              d.dtpFechaEstimadaArribo.Value = Date.Today.AddDays(20)
                              d.txtPuertoDescarga.Text = "5"
@@ -120,10 +125,16 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
-        Public Sub SolMultiple_DeshacerVuelveALoGuardado()
+        Public Sub SolMultiple_DeshacerEnLaRectificacionVuelveALoGuardado()
             Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
             f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Dim doc As VALMELIX.clDocumento = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento)
+            Assert.Equal("2", f.Consultar(doc.nid).estadodoc)
+            f.Shell.EnUI(Sub() d.tlbarBtnAprobar.PerformClick())
             f.Mensajes()
+            ' A finished request is corrected through Rectificar, where Deshacer reloads what is stored.
+            f.Shell.EnUI(Sub() d.tlbarBtnRectificar.PerformClick())
+            Assert.True(d.tlbarBtnDesHacer.Enabled)
             f.Shell.EnUI(Sub()
                              d.txtNombreCliente.Text = "Otro cliente"
                              d.tlbarBtnDesHacer.PerformClick()

@@ -14,6 +14,7 @@ Namespace VbTests.Documentos2
 
         Public Sub New(ByVal fixture As Documentos.DocumentosFixture)
             f = fixture
+            CarpetasDelPrograma()
             f.Entrar("agente")
         End Sub
 

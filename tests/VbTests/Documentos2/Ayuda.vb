@@ -4,6 +4,14 @@ Namespace VbTests.Documentos2
     Friend Module Ayuda
 
         ''' <summary>
+        ''' The folder the installed program ships beside itself (ORIGINAL, where the screens write the XML they
+        ''' sign); under the test runner the program's folder is the runner's.
+        ''' </summary>
+        Public Sub CarpetasDelPrograma()
+            Directory.CreateDirectory(Path.Combine(System.Windows.Forms.Application.StartupPath, "ORIGINAL"))
+        End Sub
+
+        ''' <summary>
         ''' The document as the server holds it now, read as the screens read it (clDocumento.consultar filters
         ''' by code, so the code is given).
         ''' </summary>

@@ -15,6 +15,7 @@ Namespace VbTests.Documentos2
 
         Public Sub New(ByVal fixture As Documentos.DocumentosFixture)
             f = fixture
+            CarpetasDelPrograma()
             f.Entrar("naviera")
             ' An M3 file named as the screen expects: any prefix, one dot, the Julian day as extension.
             archivo = Path.Combine(Path.GetTempPath(), "m5001" & Guid.NewGuid().ToString("N").Substring(0, 6) & "." & Date.Today.DayOfYear)

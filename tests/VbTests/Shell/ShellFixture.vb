@@ -125,6 +125,7 @@ Namespace VbTests.Shell
             trabajos.CompleteAdding()
             Try
                 servidor.Kill()
+                servidor.WaitForExit(10000)
             Catch
             End Try
             For Each par In respaldo
