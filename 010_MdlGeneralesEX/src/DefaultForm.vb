@@ -25,6 +25,7 @@ Public Class DefaultForm
     Protected components As System.ComponentModel.IContainer
     Public WithEvents BarraSuperior1 As Barra.BarraSuperior
     Public errorProviderForm As System.Windows.Forms.ErrorProvider
+    Private lblDocumento As System.Windows.Forms.Label
 
     Public Sub New()
         Me.components = New System.ComponentModel.Container
@@ -41,6 +42,41 @@ Public Class DefaultForm
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then components.Dispose()
         MyBase.Dispose(disposing)
+    End Sub
+
+    ''' <summary>
+    ''' A screen that brings no controls of its own (only the toolbar, as the stand-ins for the parts
+    ''' the program lacks) is shown by the base form: the document's code, state and description
+    ''' under the toolbar, a size and a title, and the toolbar's actions. The screens with fields of
+    ''' their own lay these out and handle the toolbar themselves, so nothing of this touches them.
+    ''' </summary>
+    Private Sub DefaultForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Me.Controls.Count <> 1 Then Return
+        lblDocumento = New System.Windows.Forms.Label With {.Name = "lblDocumento", .Dock = System.Windows.Forms.DockStyle.Fill, .Padding = New System.Windows.Forms.Padding(8)}
+        Me.Controls.Add(lblDocumento)
+        lblDocumento.BringToFront()
+        Me.ClientSize = New System.Drawing.Size(981, 140)
+        Me.Text = If(gobjEJBDocumento.tipo_de_Documento, [Enum].GetName(GetType(mdlGenerales.enumTipoDocumento), gTipoDocumento))
+        AddHandler BarraSuperior1.ApiCerrar_Click, AddressOf Salir
+        AddHandler BarraSuperior1.ApiAprobar_Click, AddressOf Aprobar
+        AddHandler BarraSuperior1.ApiRechazar_Click, AddressOf Rechazar
+        AddHandler BarraSuperior1.ApiImpresion_Click, AddressOf imprimirDocumento
+        AddHandler BarraSuperior1.ApiIncidencias_Click, Sub() mostrarIncidencias(gobjEJBDocumento)
+        AddHandler BarraSuperior1.ApiIzq_Click, Sub()
+                                                   undocumentoatraz()
+                                                   habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
+                                               End Sub
+        AddHandler BarraSuperior1.ApiDer_Click, Sub()
+                                                   undocumentoadelante()
+                                                   habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
+                                               End Sub
+        mostrarResumen()
+    End Sub
+
+    ''' <summary>The document's code, state and description in the summary of a screen without fields.</summary>
+    Private Sub mostrarResumen()
+        If lblDocumento Is Nothing Then Return
+        lblDocumento.Text = gobjEJBDocumento.codigo_de_documento & vbCrLf & gobjEJBDocumento.descripcion_estado_documento & vbCrLf & gobjEJBDocumento.descripcion
     End Sub
 
 #Region "ZENBENOR"
@@ -83,6 +119,7 @@ Public Class DefaultForm
             gobjEJBDocumento = documento
             gEstadoDocumentoActual = CInt(documento.nidestado_documento)
         End If
+        mostrarResumen()
     End Sub
 
     ''' <summary>0 when every required field is filled, 1 otherwise (the fields are marked).</summary>

@@ -479,8 +479,9 @@ Partial Public Class ConsultaCatalogos
         dsc.EMP_AVITUALLAMIENTO.AcceptChanges()
     End Sub
 
+    ''' <summary>The suppliers that 016's supplier documents name by their company nid: the companies of role 12.</summary>
     Private Sub emp_proveedores()
-        dsc.EMP_PROVEEDORES.AcceptChanges()
+        empresasPorRol(dsc.EMP_PROVEEDORES, "12", Function(e) New Object() {des(e.nid), des(e.nombre), des(e.recinto)}, "proveedores")
     End Sub
 
 #End Region

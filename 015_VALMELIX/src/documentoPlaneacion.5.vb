@@ -32,9 +32,9 @@ Partial Public Class documentoPlaneacion
             ' evaluated even when the companies match.
             If gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa Or PAR_DatosUsuario.sip_maniobrista.Length > 0 Then
                 gobjPlaneacion.nidnaviera = gobjDocumento.nidempresa
-                gobjPlaneacion.pctCamiones = txtNumericPTCCamionesExpo.Value
-                gobjPlaneacion.pctFfcc = txtNumericPTCFFCCExpo.Value
-                gobjPlaneacion.pctAlmacen = txtNumericPctAlmacenExpo.Value
+                gobjPlaneacion.pctCamiones = CLng(txtNumericPTCCamionesExpo.Value)
+                gobjPlaneacion.pctFfcc = CLng(txtNumericPTCFFCCExpo.Value)
+                gobjPlaneacion.pctAlmacen = CLng(txtNumericPctAlmacenExpo.Value)
                 gobjPlaneacion.observaciones = Observaciones.Text
                 gobjPlaneacion.tonelastotales = txtNumericToneladasTotalExpo.Value
                 gobjPlaneacion.ganchostotales = CDbl(txtNumericGanchosTotalesExpo.Value)
@@ -49,7 +49,7 @@ Partial Public Class documentoPlaneacion
                 ' The receiving side depends on that layout, so changing the format string changes
                 ' what is stored.
                 gobjPlaneacion.fatraqueposible = Format(dtpFechaDeAtraquePosible.Value, "yyyy-MM-dd HH:mm:ss")
-                gobjPlaneacion.nopasajeros = txtNumericCantidadPasajeros.Value
+                gobjPlaneacion.nopasajeros = CLng(txtNumericCantidadPasajeros.Value)
 
                 ' With passengers on board, the tourist remarks replace the general remarks
                 ' assigned above. This must stay after that assignment or the general text would
@@ -71,13 +71,13 @@ Partial Public Class documentoPlaneacion
                     gobjPlaneacion.niddocumento = 0
                 End If
 
-                gobjPlaneacion.cantidadcamiones = txtnumericCantidadCamionesExpo.Value
-                gobjPlaneacion.cantidadffcc = txtNumericCantidadFFCCExpo.Value
+                gobjPlaneacion.cantidadcamiones = CLng(txtnumericCantidadCamionesExpo.Value)
+                gobjPlaneacion.cantidadffcc = CLng(txtNumericCantidadFFCCExpo.Value)
                 gobjPlaneacion.mciapeligrosa = validaExistenPeligrosos(Me)
 
-                gobjPlaneacion.impopctCamiones = txtNumericPTCCamionesImpo.Value
-                gobjPlaneacion.impopctFfcc = txtNumericPTCFFCCImpo.Value
-                gobjPlaneacion.impopctAlmacen = txtNumericpctalmacenImpo.Value
+                gobjPlaneacion.impopctCamiones = CLng(txtNumericPTCCamionesImpo.Value)
+                gobjPlaneacion.impopctFfcc = CLng(txtNumericPTCFFCCImpo.Value)
+                gobjPlaneacion.impopctAlmacen = CLng(txtNumericpctalmacenImpo.Value)
                 If cmbTerminoCargaIMPO.Value <> Nothing Then
                     gobjPlaneacion.impoterminocarga = cmbTerminoCargaIMPO.Value.ToString
                 End If
@@ -89,12 +89,12 @@ Partial Public Class documentoPlaneacion
                     gobjPlaneacion.impofiniciooperacion = Format(dtpFechaDeIniOperacionImpo.Value, "yyyy-MM-dd HH:mm:ss")
                     gobjPlaneacion.impoffinoperacion = Format(dtpFechaFinOperacionImpo.Value, "yyyy-MM-dd HH:mm:ss")
                 End If
-                gobjPlaneacion.impocantidadcamiones = txtnumericCantidadCamionesImpo.Value
-                gobjPlaneacion.impocantidadffcc = txtNumericCantidadFFCCImpo.Value
+                gobjPlaneacion.impocantidadcamiones = CLng(txtnumericCantidadCamionesImpo.Value)
+                gobjPlaneacion.impocantidadffcc = CLng(txtNumericCantidadFFCCImpo.Value)
 
-                gobjPlaneacion.centpctCamiones = txtNumericPTCCamionesCent.Value
-                gobjPlaneacion.centpctFfcc = txtNumericPTCFFCCCEnt.Value
-                gobjPlaneacion.centpctAlmacen = txtNumericPctAlmacenCEnt.Value
+                gobjPlaneacion.centpctCamiones = CLng(txtNumericPTCCamionesCent.Value)
+                gobjPlaneacion.centpctFfcc = CLng(txtNumericPTCFFCCCEnt.Value)
+                gobjPlaneacion.centpctAlmacen = CLng(txtNumericPctAlmacenCEnt.Value)
                 If cmbTerminoCargaCEnt.Value <> Nothing Then
                     gobjPlaneacion.centterminocarga = cmbTerminoCargaCEnt.Value.ToString
                 End If
@@ -106,12 +106,12 @@ Partial Public Class documentoPlaneacion
                     gobjPlaneacion.centfiniciooperacion = Format(dtpFechaDeIniOperacionCEnt.Value, "yyyy-MM-dd HH:mm:ss")
                     gobjPlaneacion.centffinoperacion = Format(dtpFechaFinOperacionCEnt.Value, "yyyy-MM-dd HH:mm:ss")
                 End If
-                gobjPlaneacion.centcantidadcamiones = txtnumericCantidadCamionesCEnt.Value
-                gobjPlaneacion.centcantidadffcc = txtNumericCantidadFFCCCEnt.Value
+                gobjPlaneacion.centcantidadcamiones = CLng(txtnumericCantidadCamionesCEnt.Value)
+                gobjPlaneacion.centcantidadffcc = CLng(txtNumericCantidadFFCCCEnt.Value)
 
-                gobjPlaneacion.csalpctCamiones = txtNumericPTCCamionesCSal.Value
-                gobjPlaneacion.csalpctFfcc = txtNumericPTCFFCCCSal.Value
-                gobjPlaneacion.csalpctAlmacen = txtNumericPctAlmacenCSal.Value
+                gobjPlaneacion.csalpctCamiones = CLng(txtNumericPTCCamionesCSal.Value)
+                gobjPlaneacion.csalpctFfcc = CLng(txtNumericPTCFFCCCSal.Value)
+                gobjPlaneacion.csalpctAlmacen = CLng(txtNumericPctAlmacenCSal.Value)
                 If cmbTerminoCargaCSal.Value <> Nothing Then
                     gobjPlaneacion.csalterminocarga = cmbTerminoCargaCSal.Value.ToString
                 End If
@@ -123,8 +123,8 @@ Partial Public Class documentoPlaneacion
                     gobjPlaneacion.csalfiniciooperacion = Format(dtpFechaDeIniOperacionCSal.Value, "yyyy-MM-dd HH:mm:ss")
                     gobjPlaneacion.csalffinoperacion = Format(dtpFechaFinOperacionCSal.Value, "yyyy-MM-dd HH:mm:ss")
                 End If
-                gobjPlaneacion.csalcantidadcamiones = txtnumericCantidadCamionesCSal.Value
-                gobjPlaneacion.csalcantidadffcc = txtNumericCantidadFFCCCSal.Value
+                gobjPlaneacion.csalcantidadcamiones = CLng(txtnumericCantidadCamionesCSal.Value)
+                gobjPlaneacion.csalcantidadffcc = CLng(txtNumericCantidadFFCCCSal.Value)
 
                 ' Each grid pair is sent as one array: export rows first, then import rows, each
                 ' tagged "E" or "I" in its type field. The property is cleared first, so with both
@@ -324,7 +324,7 @@ Partial Public Class documentoPlaneacion
                             gobjPlaneacionCargaSuelta(indice).nidpuerto = (GridCargaSuExpo.Rows(indice).Cells("NIDPUERTO").Value).ToString
                             ' The weight is passed as the raw cell value, not as text like the
                             ' other columns. Any conversion is left to the type of toneladas.
-                            gobjPlaneacionCargaSuelta(indice).toneladas = (GridCargaSuExpo.Rows(indice).Cells("PESO").Value)
+                            gobjPlaneacionCargaSuelta(indice).toneladas = (GridCargaSuExpo.Rows(indice).Cells("PESO").Value).ToString
                             gobjPlaneacionCargaSuelta(indice).nidempresa = (GridCargaSuExpo.Rows(indice).Cells("NIDEMPRESA").Value).ToString
                             gobjPlaneacionCargaSuelta(indice).tipoManiobra = "E"
                             ' Hazardous classes for this row are looked up in the auxiliary
@@ -370,7 +370,7 @@ Partial Public Class documentoPlaneacion
                             gobjPlaneacionCargaSuelta(indice).nidembalaje = (GridCargaSuImpo.Rows(i).Cells("NIDEMBALAJE").Value).ToString
                             gobjPlaneacionCargaSuelta(indice).nidproducto = (GridCargaSuImpo.Rows(i).Cells("NIDPRODUCTO").Value).ToString
                             gobjPlaneacionCargaSuelta(indice).nidpuerto = (GridCargaSuImpo.Rows(i).Cells("NIDPUERTO").Value).ToString
-                            gobjPlaneacionCargaSuelta(indice).toneladas = (GridCargaSuImpo.Rows(i).Cells("PESO").Value)
+                            gobjPlaneacionCargaSuelta(indice).toneladas = (GridCargaSuImpo.Rows(i).Cells("PESO").Value).ToString
                             gobjPlaneacionCargaSuelta(indice).nidempresa = (GridCargaSuImpo.Rows(i).Cells("NIDEMPRESA").Value).ToString
                             gobjPlaneacionCargaSuelta(indice).tipoManiobra = "I"
                             ' Import cargo is looked up in the import hazardous table, with the
@@ -382,8 +382,8 @@ Partial Public Class documentoPlaneacion
                                 indiceImo = 0
                                 For Each drImo In drImos
                                     gobjPlaneacionCargaSueltaImos(indiceImo) = New WSEDIV2ControlEJB.ClsPlaneacionCargaSueltaImos
-                                    gobjPlaneacionCargaSueltaImos(indiceImo).nidimo = drImo("NIDIMO")
-                                    gobjPlaneacionCargaSueltaImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION")
+                                    gobjPlaneacionCargaSueltaImos(indiceImo).nidimo = drImo("NIDIMO").ToString
+                                    gobjPlaneacionCargaSueltaImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION").ToString
                                     gobjPlaneacionCargaSueltaImos(indiceImo).nidpcargasuelta = 0
                                     gobjPlaneacionCargaSueltaImos(indiceImo).nidplaneacion = 0
                                     ' indice here is the combined position. For example, with 2
@@ -439,8 +439,8 @@ Partial Public Class documentoPlaneacion
                                 indiceImo = 0
                                 For Each drImo In drImos
                                     gobjPlaneacionContenedorImos(indiceImo) = New WSEDIV2ControlEJB.ClsPlaneacionContenedorImos
-                                    gobjPlaneacionContenedorImos(indiceImo).nidimo = drImo("NIDIMO")
-                                    gobjPlaneacionContenedorImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION")
+                                    gobjPlaneacionContenedorImos(indiceImo).nidimo = drImo("NIDIMO").ToString
+                                    gobjPlaneacionContenedorImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION").ToString
                                     gobjPlaneacionContenedorImos(indiceImo).nidpcontenedor = 0
                                     gobjPlaneacionContenedorImos(indiceImo).nidplaneacion = 0
                                     ' As with loose cargo, nid takes the 1-based position of the
@@ -477,8 +477,8 @@ Partial Public Class documentoPlaneacion
                                 indiceImo = 0
                                 For Each drImo In drImos
                                     gobjPlaneacionContenedorImos(indiceImo) = New WSEDIV2ControlEJB.ClsPlaneacionContenedorImos
-                                    gobjPlaneacionContenedorImos(indiceImo).nidimo = drImo("NIDIMO")
-                                    gobjPlaneacionContenedorImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION")
+                                    gobjPlaneacionContenedorImos(indiceImo).nidimo = drImo("NIDIMO").ToString
+                                    gobjPlaneacionContenedorImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION").ToString
                                     gobjPlaneacionContenedorImos(indiceImo).nidpcontenedor = 0
                                     gobjPlaneacionContenedorImos(indiceImo).nidplaneacion = 0
                                     gobjPlaneacionContenedorImos(indiceImo).nid = indice

@@ -26,10 +26,10 @@ Partial Public Class documentoPlaneacion
         DS_Aux.Clear()
         If gobjPlaneacion Is Nothing Then Exit Sub
 
-        ' A manifest pre-fill may come without a voyage: the one already chosen stays.
+        ' A manifest pre-fill may come without a voyage or berthing date: the ones the voyage search set stay.
         If gobjPlaneacion.nidviaje.HasValue Then textViaje.Text = gobjPlaneacion.nidviaje & ""
         If gobjPlaneacion.nbuque <> "" Then txtBuque.Text = gobjPlaneacion.nbuque
-        dtpFechaDeAtraquePosible.Value = fechaDePlaneacion(gobjPlaneacion.fatraqueposible)
+        If gobjPlaneacion.fatraqueposible <> "" Then dtpFechaDeAtraquePosible.Value = fechaDePlaneacion(gobjPlaneacion.fatraqueposible)
         txtNumericCantidadPasajeros.Value = gobjPlaneacion.nopasajeros.GetValueOrDefault
         ' With passengers the remarks were taken from the tourist box (crearDocumentoPlaneacion).
         If gobjPlaneacion.nopasajeros.GetValueOrDefault > 0 Then

@@ -13,7 +13,7 @@ Public Module ControlEJB
                 If p.Operacion = "AduanaMultipleDocumento" AndAlso Not Token(p.Campo("ClsCifrado_4", "PCifrado")) Then Return "ERROR: cifrado del documento invalido"
                 Return Documentos.Guardar(cuerpo, p.P("String_2"), p.Campo("ClsValidaUsuario_3", "nidempresa"), p.Campo("ClsValidaUsuario_3", "nidusuario"), If(p.Operacion = "actaProgramacionDocumento", "acta", "cuerpo"))
             Case "AvisoArriboConsulta", "SolicitudMultipleConsulta", "FormatoUnicoConsulta" : Return CuerpoParaRespuesta(p.P("String_3"))
-            Case "PlaneacionConsulta" : Return ConExpediente(CuerpoParaRespuesta(p.P("Long_1")), Documento(p.P("Long_1")))
+            Case "PlaneacionConsulta" : Return ConExpediente(ConNombres(CuerpoParaRespuesta(p.P("Long_1"))), Documento(p.P("Long_1")))
             Case "DocumentoConsulta" : Return If(Token(p.Campo("ClsCifrado_3", "PCifrado")), DocumentoConsulta(p.P("Long_1")), Nothing)
             Case "ObtieneDocumentos" : Return ObtieneDocumentos(p.E("ClsDocumentoConsultaFiltro_1"), p.E("ClsValidaUsuario_2"))
             Case "ObtieneAnexos" : Return LeerAnexo(p.P("Long_1"))
@@ -37,6 +37,36 @@ Public Module ControlEJB
                 Return EnviaMail(p.P("String_1"), p.P("String_2"), p.P("String_3"), p.P("String_4"))
         End Select
         Throw New NotSupportedException("ControlEJB." & p.Operacion & " no está en este servidor")
+    End Function
+
+    ' The names a plan's lines show (name field, id field, its catalog record's name): the client sends only the ids.
+    Private ReadOnly NombresDePlan As New List(Of Tuple(Of String, String, Func(Of String, XElement, String))) From {
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nproducto", "nidproducto", Function(v, l) Buscar("productos", "producto", v)?.@nom_producto),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nembalaje", "nidembalaje", Function(v, l) Buscar("embalajes", "embalaje", v)?.@desc_embalaje),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("narea", "nidarea", Function(v, l) Buscar("areas", "area", v)?.@desc_area),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("npuerto", "nidpuerto", Function(v, l) Buscar("puertos", "puerto", v)?.@nom_puerto),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nempresa", "nidempresa", Function(v, l) NombreEmpresa(v)),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nmarca", "nidmarca", Function(v, l) Buscar("marcas", "marca", v)?.@desc_marca),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nmodelo", "nidmodelo", Function(v, l) Tabla("modelos").FirstOrDefault(Function(m) m.@modelo = v AndAlso m.@marca = Valor(l, "nidmarca"))?.@desc_modelo),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nequipos", "nidequipos", Function(v, l) Buscar("equipos", "equipo", v)?.@desc_equipo),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nmaniobrista", "nidmaniobrista", Function(v, l) NombreEmpresa(v)),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nnaviera", "nidnaviera", Function(v, l) NombreEmpresa(v)),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nagente", "nidagAduanal", Function(v, l) NombreEmpresa(v)),
+        Tuple.Create(Of String, String, Func(Of String, XElement, String))("nrecinto", "nidrecinto", Function(v, l) If(Buscar("empresas", "recinto", v), Datos.Empresa(v))?.@nombre)}
+
+    ''' <summary>A plan with the names of its lines' ids (products, packings, areas, ports, companies ...) and of its vessel.</summary>
+    Private Function ConNombres(ByVal plan As XElement) As XElement
+        If plan Is Nothing Then Return Nothing
+        For Each linea As XElement In plan.Elements().Where(Function(x) x.HasElements)
+            For Each n In NombresDePlan
+                Dim id As String = Valor(linea, n.Item2)
+                Dim nombre As String = If(String.IsNullOrEmpty(id), Nothing, n.Item3(id, linea))
+                If Not String.IsNullOrEmpty(nombre) Then Poner(linea, n.Item1, nombre)
+            Next
+        Next
+        Dim escala As XElement = Buscar("escalas", "vid", Valor(plan, "nidviaje"))
+        If escala IsNot Nothing Then Poner(plan, "nbuque", EdiCatalogos.Escala(escala, "nombuque"))
+        Return plan
     End Function
 
     ''' <summary>A plan with its expediente: one ClsFirmaExpediente per signed file ("F" upload) of the document.</summary>
@@ -185,8 +215,26 @@ Public Module ControlEJB
         Return TodosLosDocumentos().Where(Function(d) d.@tipo = "10" AndAlso Cuerpo(d) IsNot Nothing AndAlso Vacio(patente, DelCuerpo(d, "patente")) AndAlso
                                               Vacio(articulo, DelCuerpo(d, "articulo")) AndAlso Vacio(maniobra, DelCuerpo(d, "tipo_maniobra")) AndAlso
                                               Cuerpo(d).Elements().Any(Function(x) x.Name.LocalName = "carga")) _
-            .Select(Function(d) New XElement("r", Cuerpo(d).Nodes())).ToList()
+            .Select(Function(d) Frecuente(New XElement("r", Cuerpo(d).Nodes()))).ToList()
     End Function
+
+    ''' <summary>A frequent request as the picker reads it: the fields it reads without a nil test, never nil (numbers 0, text "").</summary>
+    Private Function Frecuente(ByVal r As XElement) As XElement
+        Completa(r, "articulo puerto_destino puerto_descarga buque vid idrecinto_desde idrecinto_hasta", "nombre_puerto_destino nombre_puerto_descarga nombre_buque pedimento regimen booking id_mcia registro cliente rfc direccion ciudad cp nombre_idrecinto_desde nombre_idrecinto_hasta linea_trans chofer placas no_economico no_licencia dc_emp_aduanal emp_aduanal rfc_responsable nombre_responsable representante")
+        For Each c As XElement In r.Elements().Where(Function(x) x.Name.LocalName = "carga")
+            Completa(c, "embalaje cantidad peso", "marcas desc_mercancia imo voluminoso un")
+        Next
+        Return r
+    End Function
+
+    Private Sub Completa(ByVal x As XElement, ByVal numeros As String, ByVal textos As String)
+        For Each n As String In numeros.Split(" "c)
+            If Valor(x, n) Is Nothing Then Poner(x, n, "0")
+        Next
+        For Each n As String In textos.Split(" "c)
+            If Valor(x, n) Is Nothing Then Poner(x, n, "")
+        Next
+    End Sub
 
     ''' <summary>The person with that CURP and the company holding the pass (ClsEmpresaPersonalAcceso), or nil.</summary>
     Private Function PersonalPorCurp(ByVal curp As String) As XElement

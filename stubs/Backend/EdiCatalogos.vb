@@ -151,6 +151,10 @@ Public Module EdiCatalogos
             Case "tmanifiesto" : Return If(Tabla("mercancias").Any(Function(m) m.@vid = e.@vid), "S", "N")
             Case "tplaneacion" : Return If(TodosLosDocumentos().Any(Function(d) d.@tipo = "7" AndAlso DelCuerpo(d, "nidviaje") = e.@vid), "S", "N")
             Case "enmienda" : Return "0"
+            Case "horasoperadas", "turnos"
+                ' The call's operating time: whole hours from eta to etf, in shifts of 8 hours.
+                Dim horas As Double = If(Fecha(e.@eta).HasValue AndAlso Fecha(e.@etf).HasValue, Math.Max(0, Math.Round((Fecha(e.@etf).Value - Fecha(e.@eta).Value).TotalHours)), 0)
+                Return CStr(If(campo = "turnos", Math.Ceiling(horas / 8), horas))
             Case Else : Return ""
         End Select
     End Function

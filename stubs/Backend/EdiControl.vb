@@ -111,8 +111,8 @@ Public Module EdiControl
             Return Nothing
         End Try
         Dim nid As Long = GuardarAnexo(contenido)
-        ' A SAM M3 message's file ("A") is the message itself: its body names it (nidarchivo).
-        If d.@tipo = "4" AndAlso p.P("pTipoArchivo") = "A" AndAlso Cuerpo(d) IsNot Nothing Then Poner(Cuerpo(d), "nidarchivo", nid)
+        ' A SAM M3 message's file ("A") is the message itself: its body names it (Nidarchivo, as the SamM3 type writes it).
+        If d.@tipo = "4" AndAlso p.P("pTipoArchivo") = "A" AndAlso Cuerpo(d) IsNot Nothing Then Poner(Cuerpo(d), "Nidarchivo", nid)
         Dim fecha As String = Ahora()
         Dim sello() As Byte
         Using sha As System.Security.Cryptography.SHA256 = System.Security.Cryptography.SHA256.Create()

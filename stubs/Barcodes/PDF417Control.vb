@@ -131,17 +131,20 @@ Namespace PDF417
                     g.Clear(Color.White)
                     DrawSymbol(g, New Rectangle(0, 0, bmp.Width, bmp.Height))
                 End Using
-                Select Case IO.Path.GetExtension(FileName).ToLowerInvariant()
-                    Case ".jpg", ".jpeg"
-                        Dim codec As ImageCodecInfo = Array.Find(ImageCodecInfo.GetImageEncoders(), Function(c) c.FormatID = ImageFormat.Jpeg.Guid)
-                        Using p As New EncoderParameters(1)
-                            p.Param(0) = New EncoderParameter(Imaging.Encoder.Quality, CLng(JPEGQuality))
-                            bmp.Save(FileName, codec, p)
-                        End Using
-                    Case ".png" : bmp.Save(FileName, ImageFormat.Png)
-                    Case ".gif" : bmp.Save(FileName, ImageFormat.Gif)
-                    Case Else : bmp.Save(FileName, ImageFormat.Bmp)
-                End Select
+                ' Written through a file stream, so the path is read as every other file path of the program.
+                Using archivo As New IO.FileStream(FileName, IO.FileMode.Create)
+                    Select Case IO.Path.GetExtension(FileName).ToLowerInvariant()
+                        Case ".jpg", ".jpeg"
+                            Dim codec As ImageCodecInfo = Array.Find(ImageCodecInfo.GetImageEncoders(), Function(c) c.FormatID = ImageFormat.Jpeg.Guid)
+                            Using p As New EncoderParameters(1)
+                                p.Param(0) = New EncoderParameter(Imaging.Encoder.Quality, CLng(JPEGQuality))
+                                bmp.Save(archivo, codec, p)
+                            End Using
+                        Case ".png" : bmp.Save(archivo, ImageFormat.Png)
+                        Case ".gif" : bmp.Save(archivo, ImageFormat.Gif)
+                        Case Else : bmp.Save(archivo, ImageFormat.Bmp)
+                    End Select
+                End Using
             End Using
         End Sub
 

@@ -372,15 +372,45 @@ namespace Infragistics.Win.UltraWinEditors
             }
         }
 
+        private object dataSource;
+        private IBindingList watched;
+
+        /// <summary>
+        /// Rows listed instead of the Items, by DisplayMember and ValueMember. The combo lists them itself: a bound
+        /// Mono ComboBox takes the binding's position as a choice, where Infragistics leaves the Value as it was.
+        /// </summary>
+        [AttributeProvider(typeof(IListSource))]
+        public new object DataSource
+        {
+            get { return dataSource; }
+            set
+            {
+                if (watched != null) watched.ListChanged -= ListChanged;
+                dataSource = value;
+                watched = ListHelper.List(value, "") as IBindingList;
+                if (watched != null) watched.ListChanged += ListChanged;
+                Fill();
+            }
+        }
+
+        private void ListChanged(object sender, ListChangedEventArgs e) { Fill(); }
+
+        /// <summary>A closed form's combo no longer follows a list that outlives it (the program's catalogs).</summary>
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && watched != null) { watched.ListChanged -= ListChanged; watched = null; }
+            base.Dispose(disposing);
+        }
+
         private void Fill()
         {
-            if (base.DataSource != null) return;
             filling = true;
             try
             {
                 object keep = Value;
                 base.Items.Clear();
-                foreach (ValueListItem i in items) base.Items.Add(i);
+                IEnumerable rows = dataSource != null ? ListHelper.List(dataSource, "") as IEnumerable : items;
+                if (rows != null) foreach (object i in rows) base.Items.Add(i);
                 Value = keep;
             }
             finally { filling = false; }
@@ -392,9 +422,7 @@ namespace Infragistics.Win.UltraWinEditors
             {
                 if (SelectedIndex >= 0)
                 {
-                    if (base.DataSource != null) return string.IsNullOrEmpty(ValueMember) ? base.SelectedItem : SelectedValue;
-                    ValueListItem i = base.SelectedItem as ValueListItem;
-                    return i != null ? i.DataValue : base.SelectedItem;
+                    return ItemValue(base.SelectedItem);
                 }
                 return Text == "" ? null : Text;
             }

@@ -72,6 +72,15 @@ namespace Infragistics.Win.UltraWinGrid
         /// <summary>A binding source that is given another source or member later binds the combo anew.</summary>
         private void SourceChanged(object sender, EventArgs e) { Bind(); }
 
+        /// <summary>A closed form's combo no longer follows a list that outlives it (the program's catalogs).</summary>
+        protected override void Dispose(bool disposing)
+        {
+            BindingSource bs = dataSource as BindingSource;
+            if (disposing && bs != null) { bs.DataSourceChanged -= SourceChanged; bs.DataMemberChanged -= SourceChanged; }
+            if (disposing && watched != null) { watched.ListChanged -= ListChanged; watched = null; }
+            base.Dispose(disposing);
+        }
+
         public string DataMember
         {
             get { return dataMember; }

@@ -28,14 +28,15 @@ Namespace VbTests.Documentos
             Return b
         End Function
 
-        ' Searches the documents sent today by code, double-clicks the row found and returns the screen it opened.
-        Private Function AbrirDesdeLaBandeja(ByVal codigo As String) As Form
+        ' Searches the documents of one type sent today by code, double-clicks the row found and returns the screen it opened.
+        Private Function AbrirDesdeLaBandeja(ByVal codigo As String, ByVal tipo As Integer) As Form
             Dim b As VALMELIX.documentoConsultasAvanzadas = Bandeja("consultas")
             Dim abierta As Form = Nothing
             f.Shell.EnUI(Sub()
                              b.rbtnOpcionSal.Checked = True
                              b.dtpFechaDeInicio.Value = Date.Today
                              b.dtpFechaDeTermino.Value = Date.Today
+                             b.cmbTipoDeDocumento.Value = tipo
                              b.txtCodigo.Text = codigo
                              b.tlbarBtnBuscar.PerformClick()
                          End Sub)
@@ -59,7 +60,7 @@ Namespace VbTests.Documentos
             Dim codigo As String = d.txtCodigo.Text
             f.Shell.EnUI(Sub() d.Close())
 
-            Dim abierta As Form = AbrirDesdeLaBandeja(codigo)
+            Dim abierta As Form = AbrirDesdeLaBandeja(codigo, 7)
             Assert.IsType(Of VALMELIX.documentoPlaneacion)(abierta)
             Assert.Equal(codigo, CType(abierta, VALMELIX.documentoPlaneacion).txtCodigo.Text)
             f.Shell.EnUI(Sub() abierta.Close())
@@ -73,7 +74,7 @@ Namespace VbTests.Documentos
             Dim codigo As String = d.txtCodigo.Text
             f.Shell.EnUI(Sub() d.Close())
 
-            Dim abierta As Form = AbrirDesdeLaBandeja(codigo)
+            Dim abierta As Form = AbrirDesdeLaBandeja(codigo, 10)
             Assert.IsType(Of VALMELIX.documentoSolMultiple)(abierta)
             Assert.Equal("Exportadora del Golfo", CType(abierta, VALMELIX.documentoSolMultiple).txtNombreCliente.Text)
             f.Shell.EnUI(Sub() abierta.Close())
@@ -87,6 +88,29 @@ Namespace VbTests.Documentos
                 Assert.Equal(par(1), CStr(b.cmbTipoDeDocumento.Value) & "")
                 f.Shell.EnUI(Sub() b.Close())
             Next
+        End Sub
+
+        <Fact>
+        Public Sub Bandeja_LaCintaAbreLasSolicitudesMultiplesYLasEncuentra()
+            f.Entrar("agente")
+            Dim d As VALMELIX.documentoSolMultiple = SolMultipleTests.NuevaSolicitud(f, "Exportadora del Golfo", True)
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Dim codigo As String = d.txtCodigo.Text
+            ' The ribbon's tool of the multiple requests opens the tray on its section (Init "soliciutdesmultiples").
+            Dim b As VALMELIX.documentoConsultasAvanzadas = TryCast(f.Herramienta("ConsultaSoliciutdesMultiples"), VALMELIX.documentoConsultasAvanzadas)
+            Assert.NotNull(b)
+            Assert.Equal("10", CStr(b.cmbTipoDeDocumento.Value))
+            f.Shell.EnUI(Sub()
+                             b.rbtnOpcionSal.Checked = True
+                             b.dtpFechaDeInicio.Value = Date.Today
+                             b.dtpFechaDeTermino.Value = Date.Today
+                             b.tlbarBtnBuscar.PerformClick()
+                         End Sub)
+            Assert.Contains(b.gridConsulta.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)(), Function(r) CStr(r.Cells("Codigo").Value) = codigo)
+            f.Shell.EnUI(Sub()
+                             b.Close()
+                             d.Close()
+                         End Sub)
         End Sub
 
     End Class

@@ -8,8 +8,9 @@ Namespace VbTests.Documentos
     ''' stand-in on a free port, the program's configuration pointed at it, a windows thread that answers
     ''' message boxes), the main window logged in through its own FrmLogin with the catalogs downloaded, a
     ''' signing certificate for the seed users in configuracionLocal.xml, and answers for the program's other
-    ''' dialogs: the signing window (signs), the rejection reason (MotivoDeRechazo, or closed empty) and the
-    ''' catalog picker (double-clicks the row whose first column is the next Elegir value, else the first row).
+    ''' dialogs: the signing window (signs), the rejection reason (MotivoDeRechazo, or closed empty), the
+    ''' catalog picker (double-clicks the row whose first column is the next Elegir value, else the first row)
+    ''' and, once, any other modal window (Dialogo).
     ''' </summary>
     Public Class DocumentosFixture
         Implements IDisposable
@@ -18,6 +19,8 @@ Namespace VbTests.Documentos
         Public Principal As VALMELIX.Principal
         Public MotivoDeRechazo As String = ""
         Public ReadOnly Elegir As New Queue(Of String)
+        ''' <summary>What to do, once, with the next other modal window (an editor the screen opens).</summary>
+        Public Dialogo As Action(Of Form)
 
         Private usuarioActual As String
         Private ReadOnly carpetasNuevas As New List(Of String)
@@ -139,6 +142,10 @@ Namespace VbTests.Documentos
                     End If
                 ElseIf TypeOf f Is MdlGeneralesEX.ConsultaSeleccion AndAlso f.Modal Then
                     Elige(CType(f, MdlGeneralesEX.ConsultaSeleccion))
+                ElseIf f.Modal AndAlso Dialogo IsNot Nothing Then
+                    Dim accion As Action(Of Form) = Dialogo
+                    Dialogo = Nothing
+                    accion(f)
                 End If
             Next
         End Sub

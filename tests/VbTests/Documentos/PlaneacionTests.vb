@@ -41,15 +41,15 @@ Namespace VbTests.Documentos
             Return d
         End Function
 
-        ' What the user adds to the plan the manifest pre-filled: area, product and hooks of its cargo lines (the
-        ' manifest has none), an export stevedore, the operation window inside the call and a cargo term.
+        ' What the user adds to the plan the manifest pre-filled: area, product and hooks of a cargo line where the
+        ' manifest has none, an export stevedore, the operation window inside the call and a cargo term.
         Friend Shared Sub Completar(ByVal f As DocumentosFixture, ByVal d As VALMELIX.documentoPlaneacion)
             f.Elegir.Enqueue("")
             f.Shell.EnUI(Sub()
                              For Each r As DataRow In d.DS_Aux.CARGASUEXPO.Rows
-                                 r("NIDAREA") = "1"
-                                 r("NIDPRODUCTO") = "4"
-                                 r("GANCHOS") = "1"
+                                 If r("NIDAREA").ToString() = "" Then r("NIDAREA") = "1"
+                                 If r("NIDPRODUCTO").ToString() = "" Then r("NIDPRODUCTO") = "4"
+                                 If r("GANCHOS").ToString() = "" Then r("GANCHOS") = "1"
                              Next
                              d.DS_Aux.CARGASUEXPO.AcceptChanges()
                              d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(4)
@@ -217,6 +217,22 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub Planeacion_ElActaSeImprimeDesdeSuBarra()
+            ' The screen's own print tool (imprimirActa): the plan's header and cargo gathered into
+            ' DS_Aux.ACTAPLANEACION and shown through CrPlaneacion in DialogImpresion.
+            Dim d As VALMELIX.documentoPlaneacion = Abrir(PlaneacionTerminada())
+            f.Shell.EnUI(Sub() d.tlbarBtnImpresion.PerformClick())
+            Assert.Empty(f.Mensajes())
+            Dim dialogo As VALMELIX.DialogImpresion = Application.OpenForms.OfType(Of VALMELIX.DialogImpresion)().Last()
+            Assert.IsType(Of VALMELIX.CrPlaneacion)(dialogo.CrystalReportViewer1.ReportSource)
+            Assert.Equal(1, d.DS_Aux.ACTAPLANEACION.Count)
+            f.Shell.EnUI(Sub()
+                             dialogo.Close()
+                             d.Close()
+                         End Sub)
+        End Sub
+
+        <Fact>
         Public Sub Planeacion_LaCopiaEsUnDocumentoNuevo()
             Dim d As VALMELIX.documentoPlaneacion = Abrir(PlaneacionTerminada())
             Dim primero As String = d.txtCodigo.Text
@@ -229,6 +245,35 @@ Namespace VbTests.Documentos
             Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
             Assert.NotEqual(primero, d.txtCodigo.Text)
             f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
+        Public Sub Planeacion_ElEditorDeMercanciasAgregaUnEquipoQueSeGuarda()
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            ' PlaneacionMercancias (Init2 with the equipment type), filled as the user does, adds the line.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
+                            editor.IdEquipo.Text = "1"
+                            editor.txtEquipo.Text = "Grúa de muelle"
+                            editor.txtNumericCantidad.Value = 2
+                            editor.txtObservaciones.Text = "Turno nocturno"
+                            editor.tlbarBtnGrabar.PerformClick()
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(3)
+                             d.btnAgregarEquiposExpo.PerformClick()
+                         End Sub)
+            Assert.Equal(1, d.GridEquiposExpo.Rows.Count)
+
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
+            f.Shell.EnUI(Sub() d.Close())
+            Dim otra As VALMELIX.documentoPlaneacion = Abrir(nid)
+            Assert.Equal(1, otra.DS_Aux.EQUIPOSEXPO.Count)
+            Assert.Equal("2", CStr(otra.DS_Aux.EQUIPOSEXPO.Rows(0)("CANTIDAD")))
+            Assert.Equal("Turno nocturno", CStr(otra.DS_Aux.EQUIPOSEXPO.Rows(0)("OBSERVACIONES")))
+            f.Shell.EnUI(Sub() otra.Close())
         End Sub
 
     End Class

@@ -143,6 +143,91 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub SolMultiple_ElEditorDeCargaPideLaDescripcionYAgregaLaLineaQueSeGuarda()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            Dim enEditor As New List(Of String)
+            ' documentoSolMultipleMercancias (Init "Carga"), filled as the user does: without a description the
+            ' line is refused; with it the line is added and the editor hands its data set back on closing.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
+                            editor.cmbEmbalaje.Value = "5"
+                            editor.txtCS_Marca.Text = "CAFE"
+                            editor.cmbCS_Imo.Text = "0"
+                            editor.cmbCS_Voluminoso.Value = "N"
+                            editor.txtCS_Un.Value = "0"
+                            editor.txtCS_Cantidad.Value = 800
+                            editor.txtCS_Peso.Value = 48
+                            editor.btnAgregar.PerformClick()
+                            enEditor.AddRange(f.Mensajes())
+                            enEditor.Add("filas=" & editor.gridMercancias.Rows.Count)
+                            editor.txtDescripcionDeLaMercancia.Text = "Café verde en sacos"
+                            editor.btnAgregar.PerformClick()
+                            enEditor.Add("filas=" & editor.gridMercancias.Rows.Count)
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.grpCuerpoMercancia.SelectedTab = d.utabMercancia.Tab
+                             d.btnEditarCarga.PerformClick()
+                         End Sub)
+            Assert.Contains(enEditor, Function(m) m.StartsWith("Verifique") AndAlso m.Contains("Descripcion de la Carga"))
+            Assert.Equal({"filas=0", "filas=1"}, enEditor.Where(Function(m) m.StartsWith("filas=")).ToArray())
+            Assert.Equal(1, d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Count)
+
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
+            Dim cargado As VALMELIX.clDocumento = f.Consultar(CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid)
+            Dim otra As VALMELIX.documentoSolMultiple = Nothing
+            f.Shell.EnUI(Sub()
+                             otra = New VALMELIX.documentoSolMultiple
+                             otra.MdiParent = f.Principal
+                             otra.Init(CType(CInt(cargado.nidestado_proceso), MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento), cargado, Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
+                             otra.Show()
+                         End Sub)
+            Assert.Equal(1, otra.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Count)
+            Dim fila As DataRow = otra.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Rows(0)
+            Assert.Equal("Café verde en sacos", CStr(fila("DescMercancia")))
+            Assert.Equal("5", CStr(fila("Embalaje")))
+            f.Shell.EnUI(Sub()
+                             otra.Close()
+                             d.Close()
+                         End Sub)
+        End Sub
+
+        <Fact>
+        Public Sub SolMultiple_UnaSolicitudFrecuenteLlenaLaNueva()
+            Dim primera As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
+            f.Shell.EnUI(Sub() primera.tlbarBtnGrabar.PerformClick())
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
+
+            ' The ribbon tool again starts a new request in the open screen (principal.vb Init Nuevo); export,
+            ' article 1, it takes client and cargo from the saved one picked in documentoSolMultipleFrecuente
+            ' (SolicitudMultipleConsultaFrecuente with the user's patente).
+            f.Herramienta("DepositoExportacion")
+            Dim d As VALMELIX.documentoSolMultiple = f.Principal.gfrmSolicitudMultiple
+            Assert.Same(primera, d)
+            Dim filas As Integer = -1
+            f.Dialogo = Sub(x)
+                            Dim lista As VALMELIX.documentoSolMultipleFrecuente = CType(x, VALMELIX.documentoSolMultipleFrecuente)
+                            filas = lista.gridSolicitudesFrencuentes.Rows.Count
+                            If filas > 0 Then lista.gridSolicitudesFrencuentes.ActiveRow = lista.gridSolicitudesFrencuentes.Rows(0)
+                            lista.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.tlbarBtnNuevo.PerformClick()
+                             d.txtTipoDeArticulo.Value = "1"
+                             d.cmbTipoDeManiobra.Value = "E"
+                             d.btnSolicitudesFrecuentes.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            Assert.Equal(1, filas)
+            Assert.Equal("Exportadora del Golfo", d.txtNombreCliente.Text)
+            Assert.Equal("EXP300303CC3", d.txtRfcCliente.Text)
+            Assert.Equal(1, d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Count)
+            Assert.Equal("Café verde en sacos", CStr(d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Rows(0)("DescMercancia")))
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace

@@ -10,12 +10,17 @@ Namespace VbTests.Documentos2
     <Collection("Documentos")>
     Public Class AduanaMultTests
 
-        Private ReadOnly f As Documentos.DocumentosFixture
+        Implements IDisposable
 
-        Public Sub New(ByVal fixture As Documentos.DocumentosFixture)
-            f = fixture
+        Private ReadOnly f As New Documentos.DocumentosFixture()
+
+        Public Sub New()
             CarpetasDelPrograma()
             f.Entrar("agente")
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
         End Sub
 
         Private Function NuevaRevision(ByVal conEmpresa As Boolean) As VALMELIX.documentoAduanaMult

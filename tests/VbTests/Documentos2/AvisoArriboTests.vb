@@ -10,12 +10,17 @@ Namespace VbTests.Documentos2
     <Collection("Documentos")>
     Public Class AvisoArriboTests
 
-        Private ReadOnly f As Documentos.DocumentosFixture
+        Implements IDisposable
 
-        Public Sub New(ByVal fixture As Documentos.DocumentosFixture)
-            f = fixture
+        Private ReadOnly f As New Documentos.DocumentosFixture()
+
+        Public Sub New()
             CarpetasDelPrograma()
             f.Entrar("naviera")
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
         End Sub
 
         ' Opens the screen as the ribbon tool does, presses Nuevo and fills what a notice requires.
@@ -98,7 +103,7 @@ Namespace VbTests.Documentos2
             Dim codigo As String = d.txtCodigo.Text
             f.Shell.EnUI(Sub() d.Close())
 
-            Dim abierta As Form = AbrirDesdeLaBandeja(f, codigo)
+            Dim abierta As Form = AbrirDesdeLaBandeja(f, codigo, 3)
             Assert.IsType(Of VALMELIX.documentoAvisoArribo)(abierta)
             Assert.Equal("BUQUE PRUEBA BANDEJA", CType(abierta, VALMELIX.documentoAvisoArribo).txtNombre_Buque.Text)
             f.Shell.EnUI(Sub() abierta.Close())

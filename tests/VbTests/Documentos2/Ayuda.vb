@@ -22,10 +22,10 @@ Namespace VbTests.Documentos2
         End Function
 
         ''' <summary>
-        ''' Opens the document as the user does from the tray (the ribbon's ConsultaDocumentos): sent documents
-        ''' searched by code, the row double-clicked. Returns the screen the tray opened.
+        ''' Opens the document as the user does from the tray (the ribbon's ConsultaDocumentos): sent documents of
+        ''' its type created today searched by code, the row double-clicked. Returns the screen the tray opened.
         ''' </summary>
-        Public Function AbrirDesdeLaBandeja(ByVal f As Documentos.DocumentosFixture, ByVal codigo As String) As System.Windows.Forms.Form
+        Public Function AbrirDesdeLaBandeja(ByVal f As Documentos.DocumentosFixture, ByVal codigo As String, ByVal tipo As Integer) As System.Windows.Forms.Form
             Dim abierta As System.Windows.Forms.Form = Nothing
             f.Shell.EnUI(Sub()
                              Dim b As New VALMELIX.documentoConsultasAvanzadas
@@ -33,6 +33,9 @@ Namespace VbTests.Documentos2
                              b.Init("consultas")
                              b.Show()
                              b.rbtnOpcionSal.Checked = True
+                             b.dtpFechaDeInicio.Value = Date.Today
+                             b.dtpFechaDeTermino.Value = Date.Today
+                             b.cmbTipoDeDocumento.Value = tipo
                              b.txtCodigo.Text = codigo
                              b.tlbarBtnBuscar.PerformClick()
                              Dim antes As System.Windows.Forms.Form() = f.Principal.MdiChildren

@@ -10,16 +10,21 @@ Namespace VbTests.Documentos2
     <Collection("Documentos")>
     Public Class MensajeSamTests
 
-        Private ReadOnly f As Documentos.DocumentosFixture
+        Implements IDisposable
+
+        Private ReadOnly f As New Documentos.DocumentosFixture()
         Private ReadOnly archivo As String
 
-        Public Sub New(ByVal fixture As Documentos.DocumentosFixture)
-            f = fixture
+        Public Sub New()
             CarpetasDelPrograma()
             f.Entrar("naviera")
             ' An M3 file named as the screen expects: any prefix, one dot, the Julian day as extension.
             archivo = Path.Combine(Path.GetTempPath(), "m5001" & Guid.NewGuid().ToString("N").Substring(0, 6) & "." & Date.Today.DayOfYear)
             File.WriteAllText(archivo, "UNB+UNOA:2+NAVGOLFO+API VALMELIX'" & vbCrLf & "UNH+1+CUSCAR:D:95B:UN'")
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
         End Sub
 
         Private Function NuevoSam(ByVal empresas As String()()) As VALMELIX.documentoMensajeSAM

@@ -10,12 +10,17 @@ Namespace VbTests.Documentos2
     <Collection("Documentos")>
     Public Class ModProgramacionTests
 
-        Private ReadOnly f As Documentos.DocumentosFixture
+        Implements IDisposable
 
-        Public Sub New(ByVal fixture As Documentos.DocumentosFixture)
-            f = fixture
+        Private ReadOnly f As New Documentos.DocumentosFixture()
+
+        Public Sub New()
             CarpetasDelPrograma()
             f.Entrar("naviera")
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            f.Dispose()
         End Sub
 
         ' Opens the screen as the ribbon tool does, presses Nuevo and fills a change of voyage 5001 (ship 101).
