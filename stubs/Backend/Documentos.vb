@@ -92,6 +92,10 @@ Public Module Documentos
             id = Valor(anterior, "nid")
         End If
         Poner(nuevo, "nid", id)
+        ' The rows of the notice's lists get their parent's id (the client cannot know it on the first save).
+        For Each hijo As XElement In nuevo.Elements().SelectMany(Function(x) x.Elements()).Where(Function(x) x.Name.LocalName = "nidavisoarribo" AndAlso x.Value = "").ToList()
+            Poner(hijo.Parent, "nidavisoarribo", id)
+        Next
         For Each par As KeyValuePair(Of String, String) In Intactas
             If anterior IsNot Nothing AndAlso Valor(nuevo, par.Key) = "N" AndAlso Not nuevo.Elements().Any(Function(x) x.Name.LocalName = par.Value AndAlso x.HasElements) Then
                 nuevo.Elements().Where(Function(x) x.Name.LocalName = par.Value).Remove()
