@@ -429,9 +429,11 @@ namespace Infragistics.Win.UltraWinEditors
             set
             {
                 int found = -1;
+                // An Enum member also matches the item whose value is its number.
+                object number = value is Enum ? (object)Convert.ToInt64(value) : value;
                 if (value != null && !(value is DBNull))
                     for (int i = 0; i < base.Items.Count; i++)
-                        if (ValueListItemsCollection.Same(ItemValue(base.Items[i]), value)) { found = i; break; }
+                        if (ValueListItemsCollection.Same(ItemValue(base.Items[i]), value) || ValueListItemsCollection.Same(ItemValue(base.Items[i]), number)) { found = i; break; }
                 SelectedIndex = found;
                 if (found < 0 && base.DropDownStyle == ComboBoxStyle.DropDown)
                     Text = value == null || value is DBNull ? "" : Convert.ToString(value);

@@ -93,6 +93,44 @@ Namespace VbTests.Pagos
         End Sub
 
         <Fact>
+        Public Sub Intencion_LaBandejaDePagosLaListaYLaAbreEnSuPantalla()
+            Dim p As VALMELIX.pagoIntension = IntencionDe("5002", "BL-5002-002")
+            f.Shell.EnUI(Sub()
+                             p.txtIdNaviera.Text = "22"
+                             p.txtRfcCliente.Text = "IMP200202BB2"
+                             p.txtNombreCliente.Text = "Importadora de Prueba"
+                             p.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Dim doc As VALMELIX.clDocumento = CType(PagosFixture.Campo(p, "gobjDocumento"), VALMELIX.clDocumento)
+            f.Shell.EnUI(Sub() p.Close())
+
+            ' The tray in its payments section (type 8 chosen): sent today, any state, by its code; the row double-clicked.
+            Dim abierta As Form = Nothing
+            f.Shell.EnUI(Sub()
+                             Dim b As New VALMELIX.documentoConsultasAvanzadas
+                             b.MdiParent = f.Principal
+                             b.Init("pagos")
+                             b.Show()
+                             b.rbtnOpcionSal.Checked = True
+                             b.cmbEstadoDocumento.Value = Nothing
+                             b.dtpFechaDeInicio.Value = Date.Today
+                             b.dtpFechaDeTermino.Value = Date.Today
+                             b.txtCodigo.Text = doc.codigo
+                             b.tlbarBtnBuscar.PerformClick()
+                             Assert.Equal(1, b.gridConsulta.Rows.Count)
+                             Dim antes As Form() = f.Principal.MdiChildren
+                             b.gridConsulta.ActiveRow = b.gridConsulta.Rows(0)
+                             b.GetType().GetMethod("gridConsulta_DoubleClickRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, New Object() {b.gridConsulta, Nothing})
+                             abierta = f.Principal.MdiChildren.Except(antes).FirstOrDefault()
+                             b.Close()
+                         End Sub)
+            Assert.IsType(Of VALMELIX.pagoIntension)(abierta)
+            Assert.Equal(doc.nid, CType(PagosFixture.Campo(abierta, "gobjDocumento"), VALMELIX.clDocumento).nid)
+            Assert.Equal(2, CType(abierta, VALMELIX.pagoIntension).gridMercancia.Rows.Count)
+            f.Shell.EnUI(Sub() abierta.Close())
+        End Sub
+
+        <Fact>
         Public Sub Intencion_RechazaMasCantidadQueLaDisponibleYConservaElTopeTrasReducirla()
             Dim p As VALMELIX.pagoIntension = IntencionDe("5002", "BL-5002-001")
             Dim fila = p.gridMercancia.Rows(0)

@@ -75,6 +75,9 @@ Namespace VbTests.Shell
         End Function
 
         Private Sub BucleUI()
+            ' The program's users work in Mexican Spanish (the README starts it with LANG=es_MX.UTF-8): the tray
+            ' reads its fixed dates day first (documentoConsultasAvanzadas.4.vb, "15/07/2010").
+            System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("es-MX")
             ' Answers the program's message boxes: records the text and presses Yes (or OK).
             Dim reloj As New Timer With {.Interval = 200}
             AddHandler reloj.Tick, Sub() ResponderDialogos()
