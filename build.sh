@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# One entry point: ./build.sh [build|test|valmelix|backend|actualizaAdmin|actualiza]
+# One entry point: ./build.sh [build|test|valmelix]
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
@@ -36,5 +36,14 @@ case "${1:-test}" in
     echo "$passed passed, $failed failed"
     [ "$failed" -eq 0 ] && [ "$status" -eq 0 ]
     ;;
-  *) echo "usage: $0 [build|test]"; exit 2 ;;
+  valmelix)
+    # The backend stand-in first (data in run/datos), then VALMELIX in its users' culture (Mexican Spanish).
+    build
+    mkdir -p run/datos
+    mono stubs/Backend/bin/$CONF/Backend.exe --port 18080 --data run/datos & backend=$!
+    trap 'kill $backend 2>/dev/null' EXIT
+    until (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null; do sleep 0.5; done
+    cd 015_VALMELIX/src/bin/$CONF && LANG=es_MX.UTF-8 xrun mono VALMELIX.exe
+    ;;
+  *) echo "usage: $0 [build|test|valmelix]"; exit 2 ;;
 esac

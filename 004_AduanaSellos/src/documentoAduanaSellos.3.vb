@@ -181,7 +181,7 @@ Partial Public Class documentoAduanaSellos
             ' DataSet.ReadXml adds rows to existing tables. Clearing first keeps a repeated Nuevo
             ' from duplicating the premises list.
             DS_Auxiliar.RECINTOS.Clear()
-            DS_Auxiliar.ReadXml(Application.StartupPath + "\catalogos\recintos.xml")
+            DS_Auxiliar.ReadXml(Application.StartupPath + "\catalogos\RECINTOS.xml")
             habilitarDeshabilitarCaptura()
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
             blnTerminoCorrectamente = True

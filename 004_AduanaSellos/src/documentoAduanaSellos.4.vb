@@ -273,7 +273,7 @@ Partial Public Class documentoAduanaSellos
         DS_Auxiliar.RECINTOS.Clear()
         ' The catalogue is read from the catalogos folder next to the executable. A missing file
         ' raises, and obtenerDocumento shows it as a message.
-        DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+        DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
         Me.RECINTOSBindingSource.DataMember = "RECINTOS"
         Me.cmbRecintos.DataBind()

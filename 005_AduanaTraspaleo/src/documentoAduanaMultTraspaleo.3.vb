@@ -167,7 +167,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             Me.txtCodigo.Text = "En Elaboración"
             Me.BarraSuperior1.tlbarBtnIzq.Visible = False
             Me.BarraSuperior1.tlbarBtnDer.Visible = False
-            Me.DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+            Me.DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
             Me.DS_Auxiliar.RECINTOS.Clear()
 
             habilitarDeshabilitarCaptura()

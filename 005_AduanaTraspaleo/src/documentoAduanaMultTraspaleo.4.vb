@@ -285,7 +285,7 @@ Partial Public Class documentoAduanaMultTraspaleo
         DS_Auxiliar.RECINTOS.Clear()
         ' The catalog files are read from the catalogos folder next to the executable. A missing
         ' file throws here.
-        DS_Auxiliar.ReadXml(System.Windows.Forms.Application.StartupPath & "\catalogos\recintos.xml")
+        DS_Auxiliar.ReadXml(System.Windows.Forms.Application.StartupPath & "\catalogos\RECINTOS.xml")
 
         RECINTOSBindingSource.ResetBindings(False)
         RECINTOSBindingSource.DataMember = "RECINTOS"
@@ -295,7 +295,7 @@ Partial Public Class documentoAduanaMultTraspaleo
         'Cargar alguna tabla de catalogo... 
 
         DS_Auxiliar.TIPO_TRASPALEOS.Clear()
-        DS_Auxiliar.ReadXml(System.Windows.Forms.Application.StartupPath & "\catalogos\tipo_traspaleos.xml")
+        DS_Auxiliar.ReadXml(System.Windows.Forms.Application.StartupPath & "\catalogos\TIPO_TRASPALEOS.xml")
 
         TRASPALEOSBinding.ResetBindings(False)
         TRASPALEOSBinding.DataMember = "TIPO_TRASPALEOS"

@@ -473,7 +473,7 @@ Public Class DocumentoAduanaContVacios
 
         ' The files come from catalogos under the application folder. A missing file throws out of
         ' this method.
-        DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+        DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
 
         RECINTOSBindingSource.DataMember = "RECINTOS"
@@ -732,7 +732,7 @@ Public Class DocumentoAduanaContVacios
             DS_Auxiliar1.RECINTOS.Clear()
             DS_Auxiliar1.TIPOS_CONTENEDOR.Clear()
 
-            DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\recintos.xml")
+            DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
             DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\TIPOS_CONTENEDOR.xml")
 
             habilitarDeshabilitarCaptura()

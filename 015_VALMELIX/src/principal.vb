@@ -57,7 +57,7 @@ Public Class Principal
         If e.Control = True AndAlso e.KeyCode = Keys.F12 Then
             frmDesktop.Close()
             Try
-                If gfrmCodeBar Is Nothing Then
+                If gfrmCodeBar Is Nothing OrElse gfrmCodeBar.IsDisposed Then
                     gfrmCodeBar = New AduanaConsultaDocumento
                     gfrmCodeBar.MdiParent = Mod_valmelix.FPrincipal
                     gfrmCodeBar.Show()
@@ -79,7 +79,7 @@ Public Class Principal
         If e.Control = True AndAlso e.KeyCode = Keys.F12 Then
             frmDesktop.Close()
             Try
-                If gfrmCodeBar Is Nothing Then
+                If gfrmCodeBar Is Nothing OrElse gfrmCodeBar.IsDisposed Then
                     gfrmCodeBar = New AduanaConsultaDocumento
                     gfrmCodeBar.MdiParent = Mod_valmelix.FPrincipal
                     gfrmCodeBar.Show()
@@ -446,7 +446,7 @@ Public Class Principal
             Case "ConsultaSoliciutdesMultiples"
                 frmDesktop.Close()
                 Try
-                    If gfrmConsultaDocumentosAv Is Nothing Then
+                    If gfrmConsultaDocumentosAv Is Nothing OrElse gfrmConsultaDocumentosAv.IsDisposed Then
                         gfrmConsultaDocumentosAv = New documentoConsultasAvanzadas
                         gfrmConsultaDocumentosAv.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConsultaDocumentosAv.Init("soliciutdesmultiples")
@@ -469,7 +469,7 @@ Public Class Principal
             Case "DepositoExportacion"
                 frmDesktop.Close()
                 Try
-                    If gfrmSolicitudMultiple Is Nothing Then
+                    If gfrmSolicitudMultiple Is Nothing OrElse gfrmSolicitudMultiple.IsDisposed Then
                         gfrmSolicitudMultiple = New documentoSolMultiple
                         gfrmSolicitudMultiple.MdiParent = Mod_valmelix.FPrincipal
                         gfrmSolicitudMultiple.Init(enumEstadoDeDocumento.Nuevo, Nothing, Nothing, enumAccionesDeDocumento.SinAccion)
@@ -493,7 +493,7 @@ Public Class Principal
             Case "ConsultaDocumentos", "ConsultaDocumentosPago"
                 frmDesktop.Close()
                 Try
-                    If gfrmConsultaDocumentosAv Is Nothing Then
+                    If gfrmConsultaDocumentosAv Is Nothing OrElse gfrmConsultaDocumentosAv.IsDisposed Then
                         gfrmConsultaDocumentosAv = New documentoConsultasAvanzadas
                         gfrmConsultaDocumentosAv.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConsultaDocumentosAv.Init(IIf(InStr(e.Tool.Key, "Pago") = 0, "consultas", "pagos"))
@@ -515,7 +515,7 @@ Public Class Principal
             Case "Catalogos"
                 frmDesktop.Close()
                 Try
-                    If gfrmConsultasCatalogos Is Nothing Then
+                    If gfrmConsultasCatalogos Is Nothing OrElse gfrmConsultasCatalogos.IsDisposed Then
                         gfrmConsultasCatalogos = New ConsultaCatalogos
                         gfrmConsultasCatalogos.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConsultasCatalogos.Init("menu")
@@ -535,7 +535,7 @@ Public Class Principal
             Case "desktop"
                 frmDesktop.Close()
                 Try
-                    If frmDesktop Is Nothing Then
+                    If frmDesktop Is Nothing OrElse frmDesktop.IsDisposed Then
                         frmDesktop = New VALMELIX.Widgetsdesktop
                         frmDesktop.MdiParent = Mod_valmelix.FPrincipal
                         frmDesktop.Show()
@@ -554,7 +554,7 @@ Public Class Principal
             Case "ConfiguracionEscritorio"
                 frmDesktop.Close()
                 Try
-                    If gfrmConfiguracionEscritorio Is Nothing Then
+                    If gfrmConfiguracionEscritorio Is Nothing OrElse gfrmConfiguracionEscritorio.IsDisposed Then
                         gfrmConfiguracionEscritorio = New configuraciondesktop
                         gfrmConfiguracionEscritorio.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConfiguracionEscritorio.Show()
@@ -573,7 +573,7 @@ Public Class Principal
             Case "Acerca de"
                 frmDesktop.Close()
                 Try
-                    If gfrmacercade Is Nothing Then
+                    If gfrmacercade Is Nothing OrElse gfrmacercade.IsDisposed Then
                         gfrmacercade = New Acercade
                         gfrmacercade.MdiParent = Mod_valmelix.FPrincipal
                         gfrmacercade.Init()
@@ -593,7 +593,7 @@ Public Class Principal
             Case "PagoMuellaje"
                 frmDesktop.Close()
                 Try
-                    If gfrmConsultaParaPagos Is Nothing Then
+                    If gfrmConsultaParaPagos Is Nothing OrElse gfrmConsultaParaPagos.IsDisposed Then
                         gfrmConsultaParaPagos = New pagoConsultas
                         gfrmConsultaParaPagos.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConsultaParaPagos.Init()
@@ -614,7 +614,7 @@ Public Class Principal
             Case "ConfiguracionDeFirmas"
                 frmDesktop.Close()
                 Try
-                    If gfrmConfiguracionDeFirmas Is Nothing Then
+                    If gfrmConfiguracionDeFirmas Is Nothing OrElse gfrmConfiguracionDeFirmas.IsDisposed Then
                         gfrmConfiguracionDeFirmas = New configuracionDeFirmas
                         gfrmConfiguracionDeFirmas.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConfiguracionDeFirmas.Init()
@@ -635,7 +635,7 @@ Public Class Principal
             Case "ConfiguracionDeDirectorios"
                 frmDesktop.Close()
                 Try
-                    If gfrmConfiguracionDeDirectorios Is Nothing Then
+                    If gfrmConfiguracionDeDirectorios Is Nothing OrElse gfrmConfiguracionDeDirectorios.IsDisposed Then
                         gfrmConfiguracionDeDirectorios = New configuracionDeDirectorios
                         gfrmConfiguracionDeDirectorios.MdiParent = Mod_valmelix.FPrincipal
                         gfrmConfiguracionDeDirectorios.Init()
@@ -658,7 +658,7 @@ Public Class Principal
                 frmDesktop.Close()
                 If Not strUrl = "" Then
                     Try
-                        If gfrmwebbrowser Is Nothing Then
+                        If gfrmwebbrowser Is Nothing OrElse gfrmwebbrowser.IsDisposed Then
                             gfrmwebbrowser = New webbrowser(strUrl, gfrmwebbrowser)
                             gfrmwebbrowser.MdiParent = Mod_valmelix.FPrincipal
                             gfrmwebbrowser.Show()
@@ -679,7 +679,7 @@ Public Class Principal
                 strUrl = buscarWsURL("PROGRAMADOSHISTORIA")
                 If Not strUrl = "" Then
                     Try
-                        If gfrmConsultaHistoricowebbrowser Is Nothing Then
+                        If gfrmConsultaHistoricowebbrowser Is Nothing OrElse gfrmConsultaHistoricowebbrowser.IsDisposed Then
                             gfrmConsultaHistoricowebbrowser = New webbrowser(strUrl, gfrmConsultaHistoricowebbrowser)
                             gfrmConsultaHistoricowebbrowser.MdiParent = Mod_valmelix.FPrincipal
                             gfrmConsultaHistoricowebbrowser.Show()
@@ -700,7 +700,7 @@ Public Class Principal
                 strUrl = buscarWsURL("ESTADOCUENTA") & "?naviera=" & PAR_DatosUsuario.sip_naviera
                 If Not strUrl = "" Then
                     Try
-                        If gfrmConsultaHistoricowebbrowser Is Nothing Then
+                        If gfrmConsultaHistoricowebbrowser Is Nothing OrElse gfrmConsultaHistoricowebbrowser.IsDisposed Then
                             gfrmConsultaHistoricowebbrowser = New webbrowser(strUrl, gfrmConsultaHistoricowebbrowser)
                             gfrmConsultaHistoricowebbrowser.MdiParent = Mod_valmelix.FPrincipal
                             gfrmConsultaHistoricowebbrowser.Show()
@@ -718,7 +718,7 @@ Public Class Principal
                 End If
             Case "consultasocupacionpuerto"
                 frmDesktop.Close()
-                If gfrmBuquesProgGrafica Is Nothing Then
+                If gfrmBuquesProgGrafica Is Nothing OrElse gfrmBuquesProgGrafica.IsDisposed Then
                     gfrmBuquesProgGrafica = New BuquesProgGrafica
                     gfrmBuquesProgGrafica.MdiParent = Mod_valmelix.FPrincipal
                     gfrmBuquesProgGrafica.Show()
@@ -729,7 +729,7 @@ Public Class Principal
             Case "ConsultasProgrmacionBuques"
                 frmDesktop.Close()
                 Try
-                    If gfrmBuquesProgramacion Is Nothing Then
+                    If gfrmBuquesProgramacion Is Nothing OrElse gfrmBuquesProgramacion.IsDisposed Then
                         gfrmBuquesProgramacion = New BuquesProgramacion
                         gfrmBuquesProgramacion.MdiParent = Mod_valmelix.FPrincipal
                         gfrmBuquesProgramacion.Show()
@@ -756,7 +756,7 @@ Public Class Principal
             Case "AvisoArribo"
                 frmDesktop.Close()
                 Try
-                    If gfrmAvisoArribo Is Nothing Then
+                    If gfrmAvisoArribo Is Nothing OrElse gfrmAvisoArribo.IsDisposed Then
                         gfrmAvisoArribo = New documentoAvisoArribo
                         gfrmAvisoArribo.TopMost = False
                         gfrmAvisoArribo.MdiParent = Mod_valmelix.FPrincipal
@@ -778,7 +778,7 @@ Public Class Principal
             Case "ModificacionProgramacion"
                 frmDesktop.Close()
                 Try
-                    If gfrmModificacionProgramacion Is Nothing Then
+                    If gfrmModificacionProgramacion Is Nothing OrElse gfrmModificacionProgramacion.IsDisposed Then
                         gfrmModificacionProgramacion = New documentoModProgramacion
                         gfrmModificacionProgramacion.MdiParent = Mod_valmelix.FPrincipal
                         gfrmModificacionProgramacion.Init(enumEstadoDeDocumento.Nuevo, Nothing, Nothing, enumAccionesDeDocumento.SinAccion)
@@ -800,7 +800,7 @@ Public Class Principal
             Case "SAM M3"
                 frmDesktop.Close()
                 Try
-                    If gfrmMensajeSamm3 Is Nothing Then
+                    If gfrmMensajeSamm3 Is Nothing OrElse gfrmMensajeSamm3.IsDisposed Then
                         gfrmMensajeSamm3 = New documentoMensajeSAM
                         gfrmMensajeSamm3.MdiParent = Mod_valmelix.FPrincipal
                         gfrmMensajeSamm3.Init(enumEstadoDeDocumento.Nuevo, Nothing, Nothing, enumAccionesDeDocumento.SinAccion)
@@ -822,7 +822,7 @@ Public Class Principal
             Case "PlaneaciondeBuques"
                 frmDesktop.Close()
                 Try
-                    If gfrmPlaneacionBuques Is Nothing Then
+                    If gfrmPlaneacionBuques Is Nothing OrElse gfrmPlaneacionBuques.IsDisposed Then
                         gfrmPlaneacionBuques = New documentoPlaneacion
                         gfrmPlaneacionBuques.MdiParent = Mod_valmelix.FPrincipal
                         gfrmPlaneacionBuques.Init(enumEstadoDeDocumento.Nuevo, Mod_valmelix.PAR_ControlMensajes.RolesUsuarioOperador, Nothing, Nothing, enumAccionesDeDocumento.SinAccion)
@@ -842,7 +842,7 @@ Public Class Principal
             Case "EstadisticaBuquesCaptura"
                 frmDesktop.Close()
                 Try
-                    If gfrmEstadisticaBuquesCaptura Is Nothing Then
+                    If gfrmEstadisticaBuquesCaptura Is Nothing OrElse gfrmEstadisticaBuquesCaptura.IsDisposed Then
                         gfrmEstadisticaBuquesCaptura = New BuquesOperacionBuques
                         gfrmEstadisticaBuquesCaptura.MdiParent = Mod_valmelix.FPrincipal
                         gfrmEstadisticaBuquesCaptura.Init(enumEstadoDeDocumento.Nuevo, 0)
@@ -861,7 +861,7 @@ Public Class Principal
             Case "EstadisticaBuquesConsulta"
                 frmDesktop.Close()
                 Try
-                    If gfrmEstadisticaBuquesConsulta Is Nothing Then
+                    If gfrmEstadisticaBuquesConsulta Is Nothing OrElse gfrmEstadisticaBuquesConsulta.IsDisposed Then
                         gfrmEstadisticaBuquesConsulta = New BuquesOperacionConsulta
                         gfrmEstadisticaBuquesConsulta.MdiParent = Mod_valmelix.FPrincipal
                         gfrmEstadisticaBuquesConsulta.Show()
@@ -980,7 +980,7 @@ Public Class Principal
             Case "Supervisor de Ingresos"
                 frmDesktop.Close()
                 Try
-                    If gfrmCodeBar Is Nothing Then
+                    If gfrmCodeBar Is Nothing OrElse gfrmCodeBar.IsDisposed Then
                         gfrmCodeBar = New AduanaConsultaDocumento
                         gfrmCodeBar.MdiParent = Mod_valmelix.FPrincipal
 
@@ -1003,7 +1003,7 @@ Public Class Principal
             Case "FormatoUnicoDeAccesoAlPuerto"
                 frmDesktop.Close()
                 Try
-                    If gfrmFormatoUnico Is Nothing Then
+                    If gfrmFormatoUnico Is Nothing OrElse gfrmFormatoUnico.IsDisposed Then
                         gfrmFormatoUnico = New documentoFormatoUnico
                         gfrmFormatoUnico.MdiParent = Mod_valmelix.FPrincipal
                         gfrmFormatoUnico.Init(enumEstadoDeDocumento.Nuevo, Nothing, Nothing, enumAccionesDeDocumento.SinAccion)
@@ -1073,7 +1073,7 @@ Public Class Principal
         frmDesktop.Close()
         Try
 
-            If gfrmAduanaMultiple Is Nothing Then
+            If gfrmAduanaMultiple Is Nothing OrElse gfrmAduanaMultiple.IsDisposed Then
                 gfrmAduanaMultiple = New documentoAduanaMult
                 gfrmAduanaMultiple.MdiParent = FPrincipal
                 gfrmAduanaMultiple.Init(penumEstadoDeDocumento, pEnumTipoDocumento, penumRolesUsuario, Nothing, Nothing, enumAccionesDeDocumento.SinAccion)

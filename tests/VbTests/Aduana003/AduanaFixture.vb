@@ -51,8 +51,8 @@ Namespace VbTests.Aduana003
             traspaleos.Rows.Add("1", "CONTENEDOR A CONTENEDOR", "0")
             traspaleos.Rows.Add("2", "CONTENEDOR A CAMION", "0")
             catalogos.WriteXml(Respaldar("catalogos.xml"))
-            Escribir(catalogos.Tables("RECINTOS"), "recintos.xml")
-            Escribir(traspaleos, "tipo_traspaleos.xml")
+            Escribir(catalogos.Tables("RECINTOS"), "RECINTOS.xml")
+            Escribir(traspaleos, "TIPO_TRASPALEOS.xml")
 
             Dim pki As New PkiServer.Pki(certificados)
             pki.Issue("firmante", "secreto")

@@ -8,8 +8,8 @@ Namespace VbTests.Aduana013
     ''' DocumentoMermasDesperdicios (waste sent for destruction) as VALMELIX opens it, driven through
     ''' its toolbar against the backend stand-in: the customs agent requests, customs signs last. The
     ''' fixture (backend, catalogs, signing, dialogs) is the one of the 003 tests; the screen reads the
-    ''' premises from catalogos\RECINTOS.xml, the name ConsultaCatalogos writes: each test puts the
-    ''' fixture's recintos.xml there and gives the file back as it found it.
+    ''' premises from catalogos\RECINTOS.xml, which the fixture writes; each test gives the file back
+    ''' as it found it.
     ''' </summary>
     <Collection("Aduana")>
     Public Class MermasTests
@@ -22,7 +22,6 @@ Namespace VbTests.Aduana013
         Public Sub New(ByVal fixture As VbTests.Aduana003.AduanaFixture)
             f = fixture
             If File.Exists(recintos) Then anterior = File.ReadAllBytes(recintos)
-            File.Copy(Path.Combine(Application.StartupPath, "catalogos", "recintos.xml"), recintos, True)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
