@@ -18,6 +18,9 @@ Partial Public Class documentoComputo
     ''' other case is read-only except role-gated fields.
     ''' </summary>
     Protected Sub habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
+        txtDescripcion.ReadOnly = False
+        txtReferenciaAduana.ReadOnly = False
+        txtobservacionessupervisor.ReadOnly = False
         If (gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo Or gEstadoDocumentoActual = enumEstadoDeDocumento.EnCapturaPorEmpresa) And mdlGenerales.tieneElRolUsuario(pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
             ' Only the owning company gets full capture. Other holders of the document role see
             ' the document read-only.

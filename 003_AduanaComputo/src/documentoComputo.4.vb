@@ -239,6 +239,7 @@ Partial Public Class documentoComputo
     Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
         ' The destination catalogue is read from catalogos\recintos.xml under the startup folder.
         ' A missing file throws out of the Load handler.
+        DS_Auxiliar1.RECINTOS.Clear()
         DS_Auxiliar1.ReadXml(Application.StartupPath + "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
         ' DataMember is set after ReadXml so the binding finds the RECINTOS table that the read

@@ -397,6 +397,7 @@ Partial Public Class documentoAduanaMultEtiquetados
     End Sub
 
     Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+        DS_Auxiliar.RECINTOS.Clear()
         DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
         Me.cmbRecintos.DataBind()

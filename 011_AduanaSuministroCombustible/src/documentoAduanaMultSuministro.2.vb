@@ -79,6 +79,10 @@ Partial Public Class documentoAduanaMultSuministro
         'Descripción: Se encarga de Habilitar y Deshabilitar los Controles de Captura
         'Parámetros:
         '**********************************************************************************
+        Me.txtComentariosSolicitante.ReadOnly = False
+        Me.txtReferenciaAduana.ReadOnly = False
+        Me.txtobservacionessupervisor.ReadOnly = False
+        Me.txtDescMerc.ReadOnly = False
         If (gEstadoDocumentoActual = enumEstadoDeDocumento.En_Creacion Or gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo) And tieneElRolUsuario(pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
             ' Nuevo stamps the user's company on the document, so the user who creates a document
             ' always takes this branch. Users of any other company get a view-only form.

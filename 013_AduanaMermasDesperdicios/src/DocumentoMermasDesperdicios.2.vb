@@ -250,6 +250,11 @@ Partial Public Class DocumentoMermasDesperdicios
     Protected Sub habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
 
         txtpatente.Enabled = False
+        txtComentariosSolicitante.ReadOnly = False
+        txtReferenciaAduana.ReadOnly = False
+        txtobservacionessupervisor.ReadOnly = False
+        txtProceso.ReadOnly = False
+        txtdescripcion.ReadOnly = False
 
         ' Editing is possible only in these states, a new document's included, and only when the
         ' user holds the document role.

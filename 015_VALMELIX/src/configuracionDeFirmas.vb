@@ -128,8 +128,7 @@ Public Class configuracionDeFirmas
         If gridFirmantes.Rows.Count >= 0 Then
 
             Me.txtUsuario.Text = Me.gridFirmantes.ActiveRow.Cells("usuario").Value.ToString
-            Me.txtCertificado.Text = Decrypt(Me.gridFirmantes.ActiveRow.Cells("certificado").Value.ToString, _
-                                             Marshal.PtrToStringBSTR(ptr), 256)
+            Me.txtCertificado.Text = Me.gridFirmantes.ActiveRow.Cells("certificado").Value.ToString
             Me.txtllaveprivada.Text = Decrypt((Me.gridFirmantes.ActiveRow.Cells("private").Value.ToString), _
                                               Marshal.PtrToStringBSTR(ptr), 256)
             Me.txtllalvepublica.Text = Decrypt((Me.gridFirmantes.ActiveRow.Cells("public").Value.ToString), _
@@ -235,13 +234,13 @@ Public Class configuracionDeFirmas
             Next
 
             If isExist = False Then
-                ' Paths and password are stored encrypted, while usuario, tipofirma and the
-                ' default flag stay readable in the file.
+                ' The password (at 128 bits, as the signing window reads it) and the key files are
+                ' stored encrypted, while usuario, the certificate path, tipofirma and the default
+                ' flag stay readable in the file.
                 Me.dsConfig.firmas.AddfirmasRow(Me.txtUsuario.Text, _
-                                                Encrypt((Me.txtCertificado.Text), _
-                                                        Marshal.PtrToStringBSTR(ptr), 256), _
+                                                Me.txtCertificado.Text, _
                                                 Encrypt(Me.txtPassword.Text, _
-                                                        Marshal.PtrToStringBSTR(ptr), 256), Me.chkDefault.Checked, _
+                                                        Marshal.PtrToStringBSTR(ptr), 128), Me.chkDefault.Checked, _
                                                 Me.cmbtipofirma.Value, _
                                                 Encrypt(Me.txtllaveprivada.Text, _
                                                         Marshal.PtrToStringBSTR(ptr), 256), _
@@ -272,11 +271,10 @@ Public Class configuracionDeFirmas
                     If dataRows.Length > 0 Then
                         filaFirma = dataRows(0)
 
-                        filaFirma("certificado") = Encrypt((Me.txtCertificado.Text), _
-                                                           Marshal.PtrToStringBSTR(ptr), 256)
+                        filaFirma("certificado") = Me.txtCertificado.Text
 
                         filaFirma("password") = Encrypt(Me.txtPassword.Text, _
-                                                        Marshal.PtrToStringBSTR(ptr), 256)
+                                                        Marshal.PtrToStringBSTR(ptr), 128)
                         filaFirma("default") = Me.chkDefault.Checked
 
 

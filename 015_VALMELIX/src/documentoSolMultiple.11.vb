@@ -132,7 +132,7 @@ Partial Public Class documentoSolMultiple
     End Sub
 
     Public Sub consultaMercancia(ByVal pstrVid As String, ByVal pstrTipoManiobra As String, ByVal pstrIDMcia As String, ByVal pstrAA As String)
-        Dim objMcia As New WSEDIV2Control.MercanciaFiltro
+        Dim objMcia As New MdlGeneralesEX.WSEDIV2Control.MercanciaFiltro
         Dim collAux As New Collection
         Dim datFechaNow As Date
         Dim datFechaNowMenos30 As Date

@@ -295,7 +295,7 @@ Partial Public Class documentoSolMultipleMercancias
 
             If Not blnExiste Then
                 'agregamos descripcion del almacen
-                Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEALMACEN.AddSOLMULTIPLEALMACENRow("", "", "E", "E" & IIf(gstrTipoManiobra = "I", "2", "1"), "0", "0", "0", IIf(txtAlmacen.Text = "", "0", txtAlmacen.Text), txtArea.Text, IIf(txtMuelle.Text = "", "0", txtMuelle.Text), IIf(txtManiobrista.Text = "", "0", txtManiobrista.Text), txtAlmacen.Text, lblNombreArea.Text, lblNombreMuelle.Text, lblNombreManiobrista.Text, "N")
+                Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEALMACEN.AddSOLMULTIPLEALMACENRow("", "", "E", "E" & IIf(gstrTipoManiobra = "I", "2", "1"), "0", "0", "0", IIf(txtAlmacen.Text = "", "0", txtAlmacen.Text), txtArea.Text, IIf(txtMuelle.Text = "", "0", txtMuelle.Text), IIf(txtManiobrista.Text = "", "0", txtManiobrista.Text), lblNombreAlmacen.Text, lblNombreArea.Text, lblNombreMuelle.Text, lblNombreManiobrista.Text, "N")
                 ' AcceptChanges marks the new row Unchanged, so RowState and GetChanges on this
                 ' table no longer show it as added.
                 Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEALMACEN.AcceptChanges()

@@ -410,12 +410,12 @@ Partial Class documentoSolMultipleMercancias
         collRegistro = busquedaEnCatalogo("AREAS_ALM", "DS", "", "", "CATALOGOS", "", "", Nothing, True, Nothing)
         If Not collRegistro Is Nothing Then
             If collRegistro.Count > 0 Then
-                ' For storage areas, item 3 fills the warehouse field, item 2 is used for both the
-                ' area field and its label, and item 1 is the warehouse label.
-                txtAlmacen.Text = collRegistro(3)
+                ' For storage areas, item 1 (the warehouse) fills the warehouse field, item 2 is used
+                ' for both the area field and its label, and item 3 is the warehouse label.
+                txtAlmacen.Text = collRegistro(1)
                 txtArea.Text = collRegistro(2)
                 lblNombreArea.Text = collRegistro(2)
-                lblNombreAlmacen.Text = collRegistro(1)
+                lblNombreAlmacen.Text = collRegistro(3)
             End If
         End If
 

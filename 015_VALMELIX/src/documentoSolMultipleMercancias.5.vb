@@ -142,7 +142,7 @@ Partial Public Class documentoSolMultipleMercancias
         Me.errorProviderCarga.SetError(Me.txtFolioDeposito, "")
     End Sub
     Public Sub consultaMercancia(ByVal pstrVid As String, ByVal pstrTipoManiobra As String, ByVal pstrIDMcia As String, ByVal pstrAA As String)
-        Dim MercanciaF As New WSEDIV2Control.MercanciaFiltro
+        Dim MercanciaF As New MdlGeneralesEX.WSEDIV2Control.MercanciaFiltro
         Dim Mercancia As New Collection
         Dim vdtmFechaActual As Date
         Dim vdtmFechaAnterior As Date

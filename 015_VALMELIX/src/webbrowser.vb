@@ -26,7 +26,11 @@ Public Class webbrowser
     End Sub
 
     Private Sub tlbarBtnImpresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnImpresion.Click
-        WebBrowser1.Print()
+        Try
+            WebBrowser1.Print()
+        Catch ex As NotImplementedException
+            MsgBox("La impresión de la página no está disponible en este equipo")
+        End Try
     End Sub
 
     Private Sub tlbarBtnActualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnActualizar.Click

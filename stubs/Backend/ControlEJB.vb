@@ -73,7 +73,13 @@ Public Module ControlEJB
     Private Function ConExpediente(ByVal plan As XElement, ByVal d As XElement) As XElement
         If plan Is Nothing Then Return Nothing
         plan.Elements().Where(Function(x) x.Name.LocalName = "expediente").Remove()
-        plan.Add(d.Elements("archivo").Where(Function(a) a.@tipo = "F").Select(Function(a) Obj(NsEjb + "expediente", NsEjb, "nombre_empresa nombre niddocumento fcreacion nid nombre_usuario nidusuario hash",
+        plan.Add(Firmas(NsEjb + "expediente", d))
+        Return plan
+    End Function
+
+    ''' <summary>One ClsFirmaExpediente per signed file ("F" upload) of the document: who signed, when, and the seal.</summary>
+    Private Function Firmas(ByVal nombre As XName, ByVal d As XElement) As IEnumerable(Of XElement)
+        Return d.Elements("archivo").Where(Function(a) a.@tipo = "F").Select(Function(a) Obj(nombre, NsEjb, "nombre_empresa nombre niddocumento fcreacion nid nombre_usuario nidusuario hash",
             Function(c)
                 Select Case c
                     Case "nombre_empresa" : Return NombreEmpresa(a.@empresa)
@@ -84,8 +90,7 @@ Public Module ControlEJB
                     Case "hash" : Return a.@sello
                     Case Else : Return a.Attribute(c)?.Value
                 End Select
-            End Function)))
-        Return plan
+            End Function)).ToList()
     End Function
 
     ''' <summary>A document token is what mdlGenerales.Encriptado gives: Base64 of whole AES blocks.</summary>
@@ -99,7 +104,7 @@ Public Module ControlEJB
 
     ''' <summary>
     ''' ClsDocumento: the header of the document with its stored customs body (documentoAduanaMultiple), its
-    ''' acta (actaprogramacion), its files (relacion_Archivos), the creating user and company. Empty numbers
+    ''' acta (actaprogramacion), its attached files (relacion_Archivos), its signatures (relacionFirmaExpediente), the creating user and company. Empty numbers
     ''' are left out; the date goes as yyyy-MM-ddTHH:mm:ss.
     ''' </summary>
     Private Function DocumentoConsulta(ByVal nid As String) As XElement
@@ -114,10 +119,11 @@ Public Module ControlEJB
             {"usuario_Solicitante", Obj(NsEjb + "usuario_Solicitante", NsEjb, "nid# nombre apellido_Paterno apellido_Materno", Function(c) If(c = "nid", d.@usuario, u?.Attribute(If(c = "nombre", "nombre", If(c = "apellido_Paterno", "paterno", "materno")))?.Value))},
             {"empresa_Solicitante", Obj(NsEjb + "empresa_Solicitante", NsEjb, "nid# razon_Social patente", Function(c) If(c = "razon_Social", e?.@nombre, e?.Attribute(c)?.Value))},
             {"nidAutoasignadoActual", d.@autoasignado}, {"asunto", NombreTipo(d.@tipo) & " " & d.@codigo}, {"descripcion", DelCuerpo(d, "comentarios", "observaciones")},
-            {"relacion_Archivos", d.Elements("archivo").Select(Function(a) Obj(NsEjb + "relacion_Archivos", NsEjb, "nombre niddocumento nid longitud descripcion", Function(c) If(c = "niddocumento", d.@nid, a.Attribute(c)?.Value)))},
+            {"relacion_Archivos", d.Elements("archivo").Where(Function(a) a.@tipo <> "F").Select(Function(a) Obj(NsEjb + "relacion_Archivos", NsEjb, "nombre niddocumento nid longitud descripcion", Function(c) If(c = "niddocumento", d.@nid, a.Attribute(c)?.Value)))},
+            {"relacionFirmaExpediente", Firmas(NsEjb + "relacionFirmaExpediente", d)},
             {"documentoAduanaMultiple", If(d.@decuerpo = "ClsAduanaMultiple_1", CuerpoAduana(d), Nothing)},
             {"actaprogramacion", If(d.Element("acta") Is Nothing, Nothing, New XElement(NsEjb + "actaprogramacion", d.Element("acta").Nodes()))}}
-        Return Obj("r", NsEjb, "nid# codigo_de_documento fechacreacion# nidempresa# nidusuario# nidestado_documento# estado_documento# descripcion_estado_documento tipodocumento# tipo_de_Documento usuario_Solicitante* empresa_Solicitante* nidAutoasignadoActual# asunto descripcion relacion_Archivos* documentoAduanaMultiple* actaprogramacion*", Function(c) valores(c))
+        Return Obj("r", NsEjb, "nid# codigo_de_documento fechacreacion# nidempresa# nidusuario# nidestado_documento# estado_documento# descripcion_estado_documento tipodocumento# tipo_de_Documento usuario_Solicitante* empresa_Solicitante* nidAutoasignadoActual# asunto descripcion relacion_Archivos* relacionFirmaExpediente* documentoAduanaMultiple* actaprogramacion*", Function(c) valores(c))
     End Function
 
     ''' <summary>

@@ -111,6 +111,8 @@ Public Module EdiControl
             Return Nothing
         End Try
         Dim nid As Long = GuardarAnexo(contenido)
+        ' The screens send their whole attachment list again on each update: a file of the same name replaces the one stored.
+        If p.P("pTipoArchivo") = "A" Then d.Elements("archivo").Where(Function(a) a.@tipo = "A" AndAlso a.@nombre = If(p.P("pNombre"), "")).Remove()
         ' A SAM M3 message's file ("A") is the message itself: its body names it (Nidarchivo, as the SamM3 type writes it).
         If d.@tipo = "4" AndAlso p.P("pTipoArchivo") = "A" AndAlso Cuerpo(d) IsNot Nothing Then Poner(Cuerpo(d), "Nidarchivo", nid)
         Dim fecha As String = Ahora()

@@ -202,14 +202,15 @@ namespace Infragistics.Win.UltraWinGrid
             rowCache.Clear();
             object ds = dataSource;
             string dm = dataMember;
-            // Mono binds no rows through binding sources that reach a whole DataSet and name the table above it (the
-            // grid's member, or a binding source over that one): the DataSet and the table are bound. A member the
-            // binding source's items lack is left off.
+            // Mono binds no rows through binding sources that reach a whole DataSet: the DataSet is bound with the table
+            // named above it (the grid's member, or a binding source over that one), else the table of band 0's key,
+            // else its first table. A member the binding source's items lack is left off.
             string member = dm;
             for (BindingSource b = ds as BindingSource; b != null; b = b.DataSource as BindingSource)
             {
                 DataSet whole = b.DataSource as DataSet;
-                if (whole != null && GivenMember(b) == "" && member != "" && whole.Tables.Contains(member)) { ds = whole; dm = member; break; }
+                string table = member != "" ? member : whole != null && whole.Tables.Contains(layout.Bands[0].Key) ? layout.Bands[0].Key : whole != null && whole.Tables.Count > 0 ? whole.Tables[0].TableName : "";
+                if (whole != null && GivenMember(b) == "" && table != "" && whole.Tables.Contains(table)) { ds = whole; dm = table; break; }
                 if (GivenMember(b) != "") member = GivenMember(b);
             }
             if (ds is BindingSource && dm != "" && ListHelper.Fields(ds).Find(dm, true) == null) dm = "";

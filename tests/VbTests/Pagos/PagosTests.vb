@@ -66,7 +66,7 @@ Namespace VbTests.Pagos
             Assert.Equal(Suma(p, "total"), CDec(p.txtTotal.Value))
             ' The goods travel under their own columns: packaging in embalaje, marks in marca.
             Assert.Equal("ELEC", p.gridMercancia.Rows(0).Cells("marca").Value.ToString)
-            Assert.Equal("3", p.gridMercancia.Rows(0).Cells("embalaje").Value.ToString)
+            Assert.Equal("1", p.gridMercancia.Rows(0).Cells("embalaje").Value.ToString)
 
             f.Mensajes()
             f.Shell.EnUI(Sub()

@@ -152,7 +152,7 @@ Namespace VbTests.Shell
         End Sub
 
         <Fact>
-        Public Sub Firmantes_ElCertificadoYLaClaveSeGuardanCifradosYSeLeenDeVuelta()
+        Public Sub Firmantes_SeGuardanComoLosLeeLaVentanaDeFirma()
             Dim certificado As String = Path.Combine(Path.GetTempPath(), "firmante.p12")
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuracionDeFirmas
@@ -170,9 +170,10 @@ Namespace VbTests.Shell
 
             Dim fila As DataRow = Local().firmas.Select("usuario = 'firmante1'").Single()
             Dim llave As String = Marshal.PtrToStringBSTR(Marshal.SecureStringToBSTR(MdlGeneralesEX.mdlGenerales.secureString()))
-            Assert.NotEqual(certificado, fila("certificado").ToString)
-            Assert.Equal(certificado, MdlGeneralesEX.mdlGenerales.Decrypt(fila("certificado").ToString, llave, 256))
-            Assert.Equal("secreto", MdlGeneralesEX.mdlGenerales.Decrypt(fila("password").ToString, llave, 256))
+            ' firmaGenerarFirma takes the certificate path as it is and decrypts the password at 128 bits.
+            Assert.Equal(certificado, fila("certificado").ToString)
+            Assert.NotEqual("secreto", fila("password").ToString)
+            Assert.Equal("secreto", MdlGeneralesEX.mdlGenerales.Decrypt(fila("password").ToString, llave, 128))
             Assert.Equal("A", fila("tipofirma").ToString)
         End Sub
 
