@@ -125,6 +125,7 @@ Public Class FrmLogin
             Mod_valmelix.PAR_ID = Mod_valmelix.PAR_ValidaUsuario.NUsuario
             Mod_valmelix.PAR_DatosUsuario = Mod_valmelix.PAR_ValidaUsuario
             Mod_valmelix.PAR_DatosUsuario.usuario = Me.txtusuario.Text
+            MdlGeneralesEX.Mod_valmelix.PAR_DatosUsuario = MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario
             Me.lblcatalogos.Visible = True
             If Mod_valmelix.PAR_ValidaUsuario.patente Is Nothing Then
                 Mod_valmelix.PAR_PATENTE = ""

@@ -63,6 +63,8 @@ Namespace VbTests.Shell
             Assert.False(String.IsNullOrEmpty(VALMELIX.Mod_valmelix.PAR_ValidaUsuario.nidempresa))
             Assert.Equal(VALMELIX.Mod_valmelix.PAR_ValidaUsuario.nidempresa, MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario.nidempresa)
             Assert.Equal(VALMELIX.Mod_valmelix.PAR_ValidaUsuario.nidusuario, MdlGeneralesEX.Mod_valmelix.PAR_ClsValidaUsuario.nidusuario)
+            ' The flows of 010 (approve, reject) send the session user's ids from its PAR_DatosUsuario.
+            Assert.Same(MdlGeneralesEX.Mod_valmelix.PAR_ValidaUsuario, MdlGeneralesEX.Mod_valmelix.PAR_DatosUsuario)
             Assert.StartsWith("Bienvenido: ", p.lblMiEspacio.Text)
             ' The company joins configuracionLocal.xml's empresas.
             Assert.NotNull(Local().empresas.Rows.Find(VALMELIX.Mod_valmelix.PAR_ValidaUsuario.nidempresa))
