@@ -59,4 +59,12 @@ Module Mod_valmelix
     Public EDCUsuario As String 'Usuario que proporciono el cliente para autenticarse en EDCloud
     Public EDCPassword As String 'Password que proporciono el cliente para autenticarse en EDCloud
 
+    ''' <summary>The incidents of one of this program's documents, in its incidents window (documentoIncidencias).</summary>
+    Public Sub mostrarIncidencias(ByVal pObjDocumento As clDocumento)
+        Using frm As New documentoIncidencias
+            frm.Init(pObjDocumento)
+            frm.ShowDialog()
+        End Using
+    End Sub
+
 End Module
