@@ -55,7 +55,7 @@ Partial Public Class documentoAduanaSellos
             gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nidempresa = cmbRecintos.Value
             gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nidviaje = txtViaje.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nombre_buque = txtNombreBuque.Text
-            gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).recinto = cmbRecintos.Value
+            gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).recinto = cmbRecintos.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).peso = txtPeso.Value
 
             gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).niddocumento = gobjEJBDocumento.nid
@@ -208,7 +208,6 @@ Partial Public Class documentoAduanaSellos
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nidviaje = txtViaje.Text
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nombre_buque = txtNombreBuque.Text
                 ' Here recinto takes the displayed text while nidempresa takes the selected value.
-                ' The update path writes the value to both.
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).recinto = cmbRecintos.Text
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).peso = txtPeso.Value
 

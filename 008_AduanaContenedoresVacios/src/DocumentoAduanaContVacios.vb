@@ -473,12 +473,14 @@ Public Class DocumentoAduanaContVacios
 
         ' The files come from catalogos under the application folder. A missing file throws out of
         ' this method.
+        DS_Auxiliar1.RECINTOS.Clear()
         DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
 
         RECINTOSBindingSource.DataMember = "RECINTOS"
         cmbRecintos.DataBind()
 
+        DS_Auxiliar1.TIPOS_CONTENEDOR.Clear()
         DS_Auxiliar1.ReadXml(Application.StartupPath & "\catalogos\TIPOS_CONTENEDOR.xml")
         TIPOS_CONTENEDORBindingSource.ResetBindings(False)
 
@@ -631,8 +633,8 @@ Public Class DocumentoAduanaContVacios
             RechazarDocumento()
 
             ''Solo se rehabilitan los controles si el documento
-            ''es asignado
-            If gEstadoDocumentoActual = enumEstadoDeDocumento.estadoAsignado Then
+            ''es rechazado
+            If gEstadoDocumentoActual = enumEstadoDeDocumento.estadoRechazado Then
                 habilitarDeshabilitarCaptura()
                 habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
                 txtEstado.Text = "Rechazado"

@@ -382,9 +382,9 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
         If actualizacionDeDocumento() Then
             RechazarDocumento()
 
-            ' The form is refreshed only when the rejection leaves the document in Asignado. Other
+            ' The form is refreshed only when the rejection leaves the document in Rechazado. Other
             ' outcomes keep the previous fields and buttons.
-            If gEstadoDocumentoActual = enumEstadoDeDocumento.Asignado Then
+            If gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Then
                 habilitarDeshabilitarCaptura()
                 MyBase.habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
                 txtEstado.Text = "Rechazado"

@@ -328,6 +328,7 @@ Partial Public Class documentoMensajeSAM
                 gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa
                 gobjDocumento.nidusuario = PAR_DatosUsuario.nidusuario
                 gobjDocumento.fechacreacion = dtpFechaDeCreacion.Value.ToString
+                gobjDocumento.nombre_usuario = Me.txtEmisor.Text
                 gobjDocumento.descripcion = "Documento SamM3"
                 gobjDocumento.asunto = "Documento SamM3"
                 gobjDocumento.codigo = Mid(strCodigo, InStr(strCodigo, "cod[") + 4, InStr(strCodigo, "]cod") - (InStr(strCodigo, "cod[") + 4))
@@ -366,6 +367,7 @@ Partial Public Class documentoMensajeSAM
                 gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa
                 gobjDocumento.nidusuario = PAR_DatosUsuario.nidusuario
                 gobjDocumento.fechacreacion = dtpFechaDeCreacion.Value.ToString
+                gobjDocumento.nombre_usuario = Me.txtEmisor.Text
                 gobjDocumento.descripcion = "Documento SamM3"
                 gobjDocumento.asunto = "Documento SamM3"
                 gobjDocumento.codigo = Mid(strCodigo, InStr(strCodigo, "cod[") + 4, InStr(strCodigo, "]cod") - (InStr(strCodigo, "cod[") + 4))

@@ -43,7 +43,7 @@ Partial Public Class pagoIntension
                 lblNombreNaviera.Text = buscarNaviero(gobjIntensionDePago.naviera)
 
                 txtIdAgenteAduanal.Text = gobjIntensionDePago.ag_aduanal
-                lblNombreAgenteAduanal.Text = obtenerNombrePorNid("AGENTESADUANAL", gobjIntensionDePago.ag_aduanal)
+                lblNombreAgenteAduanal.Text = obtenerNombrePorNid("AGENTE_ADUANAL", gobjIntensionDePago.ag_aduanal)
 
                 txtCliente.Text = gobjIntensionDePago.cliente
                 txtRfcCliente.Text = gobjIntensionDePago.rfc_cliente
@@ -184,7 +184,7 @@ Partial Public Class pagoIntension
             ' The customs agent defaults to gcolInfo(1), so that collection must hold at least two
             ' entries.
             txtIdAgenteAduanal.Text = gcolInfo(1).ToString()
-            lblNombreAgenteAduanal.Text = obtenerNombrePorNid("AGENTESADUANAL", txtIdAgenteAduanal.Text)
+            lblNombreAgenteAduanal.Text = obtenerNombrePorNid("AGENTE_ADUANAL", txtIdAgenteAduanal.Text)
             mostrarMercancia()
 
             MERCANCIAEDOCTABindingSource.DataSource = Me.DS_edoCtaCobro

@@ -148,7 +148,7 @@ Partial Public Class pagoIntension
                     ' Thousands separators are removed and "0" is prepended, so "1,234.50" becomes
                     ' "01234.50" and an empty cell becomes "0".
                     gobjIntensionDePagoMercancia(i).interes = "0" & Trim(gridMercancia.Rows(i).Cells("Interes_3").Value.ToString.Replace(",", ""))
-                    gobjIntensionDePagoMercancia(i).descuento = "0" & Trim(gridMercancia.Rows(i).Cells("descuento_1").Value.ToString.Replace(",", ""))
+                    gobjIntensionDePagoMercancia(i).descuento = "0" & Trim(gridMercancia.Rows(i).Cells("descuento_2").Value.ToString.Replace(",", ""))
                     gobjIntensionDePagoMercancia(i).neto = "0" & Trim(gridMercancia.Rows(i).Cells("neto").Value.ToString.Replace(",", ""))
                     gobjIntensionDePagoMercancia(i).subtotal = "0" & Trim(gridMercancia.Rows(i).Cells("subtotal").Value.ToString.Replace(",", ""))
                     gobjIntensionDePagoMercancia(i).iva = "0" & Trim(gridMercancia.Rows(i).Cells("iva").Value.ToString.Replace(",", ""))

@@ -525,13 +525,13 @@ Public Class ordencompra
     End Sub
     ''' <summary>
     ''' The form data is saved before rejecting, and if that save fails nothing is rejected. The
-    ''' status text changes only when the state is Cerrado after RechazarDocumento.
+    ''' status text changes only when the state is Rechazado after RechazarDocumento.
     ''' </summary>
     Public Sub Rechazar()
 
         If actualizacionDeDocumento() Then
             RechazarDocumento()
-            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Cerrado Then
+            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Rechazado Then
                 habilitarDeshabilitarCaptura()
                 Me.habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
 

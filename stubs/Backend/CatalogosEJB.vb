@@ -23,7 +23,7 @@ Public Module CatalogosEJB
         Select Case p.Operacion
             Case "Causas_Fondeo" : Return Tabla("causasfondeo").Select(Function(r) Obj("r", Ns, "fondeo descripcion", De(r))).ToList()
             Case "Tipos_Buques" : Return Tabla("tiposbuque").Select(Function(r) Obj("r", Ns, "tipo_buq descripcion", De(r))).ToList()
-            Case "catClienteFacturacion" : Return Clientes(p.P("String_1"), {p.P("String_2"), p.P("String_3"), p.P("String_4")})
+            Case "catClienteFacturacion" : Return Clientes(p.P("String_1"), {p.P("String_2"), p.P("String_3")}, p.P("String_4"))
         End Select
         If Catalogos.ContainsKey(p.Operacion) Then
             Return Tabla(Catalogos(p.Operacion)(0)).Select(Function(r) Obj("r", Ns, Catalogos(p.Operacion)(1), De(r))).ToList()
@@ -32,11 +32,13 @@ Public Module CatalogosEJB
     End Function
 
     ''' <summary>
-    ''' Billing clients: String_1 "1" keeps the active ones; every other non-empty filter must appear in the
-    ''' client's number, RFC or name. Numbers the data leaves blank go as 0.
+    ''' Billing clients: String_1 "1" keeps the active ones; String_2 and String_3, when not empty, must appear in
+    ''' the client's number, RFC or name; String_4, the customs agent (patente), keeps the clients its goods are
+    ''' billed to. Numbers the data leaves blank go as 0.
     ''' </summary>
-    Private Function Clientes(ByVal activos As String, ByVal filtros() As String) As List(Of XElement)
-        Return Tabla("clientes").Where(Function(c) (activos <> "1" OrElse c.@activo = "1") AndAlso
+    Private Function Clientes(ByVal activos As String, ByVal filtros() As String, ByVal agente As String) As List(Of XElement)
+        Dim delAgente As List(Of String) = Tabla("mercancias").Where(Function(m) m.@ag_aduanal = If(agente, "").Trim()).Select(Function(m) m.@cliente_facturar).ToList()
+        Return Tabla("clientes").Where(Function(c) (activos <> "1" OrElse c.@activo = "1") AndAlso (If(agente, "").Trim() = "" OrElse delAgente.Contains(c.@cliente)) AndAlso
                                            filtros.All(Function(f) String.IsNullOrEmpty(f) OrElse Documentos.Contiene(c.@cliente & " " & c.@rfc & " " & c.@nombre, f.Trim()))) _
             .Select(Function(c) Obj("r", Ns, "numeroint tipocliente# activo# clasificacion# curp empresa# url estado# pais# calle delegacion contaclave# usamonedaext# sucursal cp# colonia contaclaveComplemento# apellidomat nombrecte vendedor# comentarios rfc fechabaja giro nombre contaclaveAnticipo# cliente# fechaalta email apellidopat persona# ciudad numeroext extranjero#",
                 Function(n)

@@ -29,6 +29,8 @@ namespace Infragistics.Win.UltraWinEditors
         {
             appearance = new AppearanceSlot(a => a.ApplyTo(this));
             Format = DateTimePickerFormat.Short;
+            // Infragistics' editor starts at today's date (no time), so the editors of one form are equal.
+            base.Value = DateTime.Today;
         }
 
         public new event EventHandler ValueChanged;

@@ -5,6 +5,7 @@ using System;
 using System.ComponentModel;
 using System.Drawing;
 using System.Globalization;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinEditors
@@ -151,7 +152,7 @@ namespace Infragistics.Win.UltraWinEditors
             {
                 case NumericType.Double: return (double)d;
                 case NumericType.Decimal: return d;
-                default: return (int)Math.Round(d);
+                default: return (int)Math.Max(int.MinValue, Math.Min(int.MaxValue, Math.Round(d)));
             }
         }
 
@@ -172,16 +173,38 @@ namespace Infragistics.Win.UltraWinEditors
                        || (c == '-' && SelectionStart == 0 && !Text.Contains("-") && !(MinValue != null && Convert.ToDecimal(MinValue) >= 0));
                 if (!ok) e.Handled = true;
             }
+            else if (char.IsDigit(c) && SelectionLength == 0)
+            {
+                // As many digits before and after the separator as MaskInput has ("nnn.nn", "{double:5.2}").
+                int at = Text.IndexOf(sep);
+                bool fraction = at >= 0 && SelectionStart > at;
+                string part = at < 0 ? Text : fraction ? Text.Substring(at + sep.Length) : Text.Substring(0, at);
+                int max = MaskDigits(fraction);
+                if (max >= 0 && part.Count(char.IsDigit) >= max) e.Handled = true;
+            }
             base.OnKeyPress(e);
         }
 
-        /// <summary>On leaving, a number outside MinValue..MaxValue is brought within it.</summary>
+        /// <summary>The digits the mask takes before (or after) its decimal point; -1 without a digit mask.</summary>
+        private int MaskDigits(bool fraction)
+        {
+            string m = (MaskInput ?? "").Replace("{LOC}", "");
+            if (m.StartsWith("{double:")) { string[] p = m.Substring(8).TrimEnd('}').Split('.'); m = new string('n', int.Parse(p[0])) + (p.Length > 1 ? "." + new string('n', int.Parse(p[1])) : ""); }
+            if (m.IndexOf('n') < 0) return -1;
+            int dot = m.IndexOf('.');
+            string part = dot < 0 ? (fraction ? "" : m) : fraction ? m.Substring(dot + 1) : m.Substring(0, dot);
+            return part.Count(ch => ch == 'n');
+        }
+
+        /// <summary>On leaving, a number outside MinValue..MaxValue (an Integer's range when not given) is brought within it.</summary>
         protected override void OnExitEditMode()
         {
             decimal d;
             if (!decimal.TryParse(Text.Trim(), NumberStyles.Any, Culture, out d)) return;
-            if (MinValue != null && d < Convert.ToDecimal(MinValue)) Value = MinValue;
-            else if (MaxValue != null && d > Convert.ToDecimal(MaxValue)) Value = MaxValue;
+            object min = MinValue ?? (numericType == NumericType.Integer ? (object)int.MinValue : null);
+            object max = MaxValue ?? (numericType == NumericType.Integer ? (object)int.MaxValue : null);
+            if (min != null && d < Convert.ToDecimal(min)) Value = min;
+            else if (max != null && d > Convert.ToDecimal(max)) Value = max;
         }
     }
 

@@ -297,7 +297,7 @@ namespace Infragistics.Win.UltraWinGrid
                 foreach (UltraGridColumn c in cols)
                 {
                     DataGridViewColumn v;
-                    if (c.EditorControl is UltraCombo) v = new DataGridViewComboBoxColumn { DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
+                    if (c.EditorControl is UltraCombo) v = new DataGridViewComboBoxColumn { CellTemplate = new ListCell(), DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
                     else if (c.DataType == typeof(bool) || c.Style == ColumnStyle.CheckBox || c.EditorControl is UltraWinEditors.UltraCheckEditor) v = new DataGridViewCheckBoxColumn();
                     else v = new DataGridViewTextBoxColumn();
                     v.Name = c.Key;
@@ -589,7 +589,7 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 DataColumn dc = table.Columns[template.Columns[c.ColumnIndex].Name];
                 if (dc == null || dc.ReadOnly) continue;
-                object v = c.Value;
+                object v = ValueOfText(c.ColumnIndex, c.Value);
                 if (v == null || (v is string && (string)v == "" && dc.DataType != typeof(string))) v = DBNull.Value;
                 if (templateRow == null && v is DBNull) continue;
                 if (!Equals(r[dc], v)) r[dc] = v;
@@ -746,14 +746,20 @@ namespace Infragistics.Win.UltraWinGrid
                 }
                 if (show[i] && firstShown < 0) firstShown = i;
             }
-            // The row at the list's position cannot be hidden: move to a row that stays.
-            if (firstShown >= 0 && CurrentRow != null && CurrentRow.Index >= 0 && CurrentRow.Index < n && !show[CurrentRow.Index])
-                ActiveRow = GridRow(base.Rows[firstShown]);
+            // The row at the list's position cannot be hidden: move to a row that stays (the list's position too, before
+            // the grid has a current row).
+            int current = CurrentRow != null ? CurrentRow.Index : ListPosition();
+            if (firstShown >= 0 && current >= 0 && current < n && !show[current])
+            {
+                if (CurrentRow != null) ActiveRow = GridRow(base.Rows[firstShown]);
+                else ((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).Position = firstShown;
+                current = firstShown;
+            }
             anyHidden = false;
             for (int i = 0; i < n; i++)
             {
                 DataGridViewRow r = base.Rows[i];
-                bool keep = show[i] || (CurrentRow != null && CurrentRow.Index == i && firstShown < 0);
+                bool keep = show[i] || (current == i && firstShown < 0);
                 if (r.Visible != keep) r.Visible = keep;
                 anyHidden |= !keep;
             }
@@ -761,6 +767,13 @@ namespace Infragistics.Win.UltraWinGrid
 
         private bool anyHidden;
         private string appliedFilter;
+
+        private int ListPosition()
+        {
+            if (base.DataSource == null || BindingContext == null) return -1;
+            try { return ((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).Position; }
+            catch (ArgumentException) { return -1; }
+        }
 
         private IList BoundList()
         {
@@ -836,17 +849,27 @@ namespace Infragistics.Win.UltraWinGrid
             catch (ArgumentException) { }
         }
 
+        /// <summary>The rows of a drop-down list column, with their value and display fields; null for other columns.</summary>
+        private IList ListOf(int column, out PropertyDescriptor value, out PropertyDescriptor display)
+        {
+            value = display = null;
+            DataGridViewComboBoxColumn cb = column < 0 ? null : Columns[column] as DataGridViewComboBoxColumn;
+            IList list = cb == null ? null : ListHelper.List(cb.DataSource, "") as IList;
+            if (list == null || string.IsNullOrEmpty(cb.ValueMember) || string.IsNullOrEmpty(cb.DisplayMember)) return null;
+            PropertyDescriptorCollection fields = ListHelper.Fields(list);
+            value = fields.Find(cb.ValueMember, true);
+            display = fields.Find(cb.DisplayMember, true);
+            return value == null || display == null ? null : list;
+        }
+
         /// <summary>A drop-down list column shows the text of its value's row (Mono's grid shows the value itself).</summary>
         protected override void OnCellFormatting(DataGridViewCellFormattingEventArgs e)
         {
             base.OnCellFormatting(e);
-            if (e.FormattingApplied || e.ColumnIndex < 0 || e.Value == null || e.Value is DBNull) return;
-            DataGridViewComboBoxColumn cb = Columns[e.ColumnIndex] as DataGridViewComboBoxColumn;
-            IList list = cb == null ? null : ListHelper.List(cb.DataSource, "") as IList;
-            if (list == null || string.IsNullOrEmpty(cb.ValueMember) || string.IsNullOrEmpty(cb.DisplayMember)) return;
-            PropertyDescriptorCollection fields = ListHelper.Fields(list);
-            PropertyDescriptor value = fields.Find(cb.ValueMember, true), display = fields.Find(cb.DisplayMember, true);
-            if (value == null || display == null) return;
+            if (e.FormattingApplied || e.Value == null || e.Value is DBNull) return;
+            PropertyDescriptor value, display;
+            IList list = ListOf(e.ColumnIndex, out value, out display);
+            if (list == null) return;
             foreach (object item in list)
                 if (ValueListItemsCollection.Same(value.GetValue(item), e.Value))
                 {
@@ -854,6 +877,36 @@ namespace Infragistics.Win.UltraWinGrid
                     e.FormattingApplied = true;
                     return;
                 }
+        }
+
+        /// <summary>The value of the row of a drop-down list column whose text is given; the text itself when none has it.</summary>
+        internal object ValueOfText(int column, object text)
+        {
+            PropertyDescriptor value, display;
+            IList list = ListOf(column, out value, out display);
+            if (list != null && text != null)
+                foreach (object item in list)
+                    if (Convert.ToString(display.GetValue(item)) == Convert.ToString(text)) return value.GetValue(item);
+            return text;
+        }
+
+        /// <summary>A drop-down list cell that stores the value of the row whose text was chosen (Mono's cell stores the text).</summary>
+        private sealed class ListCell : DataGridViewComboBoxCell
+        {
+            public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter)
+            {
+                UltraGrid grid = DataGridView as UltraGrid;
+                if (grid != null) formattedValue = grid.ValueOfText(ColumnIndex, formattedValue);
+                return base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+            }
+
+            /// <summary>The drop-down opens on the cell's own row (Mono's opens on the first).</summary>
+            public override void InitializeEditingControl(int rowIndex, object initialFormattedValue, DataGridViewCellStyle dataGridViewCellStyle)
+            {
+                base.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle);
+                ComboBox box = DataGridView.EditingControl as ComboBox;
+                if (box != null) box.SelectedIndex = box.FindStringExact(Convert.ToString(initialFormattedValue));
+            }
         }
 
         /// <summary>Mono's grid leaves a current cell whose row went with a cleared table: there is nothing to leave then.</summary>

@@ -187,6 +187,7 @@ Namespace VbTests.Aduana004
             Dim reporte As CrSellos = Assert.IsType(Of CrSellos)(mostrado)
             Dim texto As String = New StreamReader(reporte.ExportToStream(CrystalDecisions.Shared.ExportFormatType.Text)).ReadToEnd()
             Assert.Contains("Mercancia: SELLOS DE PLASTICO SERIE A", texto)
+            Assert.Contains("RecintoFiscalizado: Recinto Fiscal Norte", texto)
             Assert.Contains("NombreBuque: Marea Azul", texto)
             Assert.Contains("XA1234B", texto)
         End Sub

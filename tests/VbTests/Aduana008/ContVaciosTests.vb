@@ -143,6 +143,7 @@ Namespace VbTests.Aduana008
             forma.BarraSuperior1.tlbarBtnRechazar.PerformClick()
 
             Assert.Contains("Proceso Exitoso!, documento Rechazado", f.Vistos())
+            Assert.Equal("Rechazado", Control(Of Control)(forma, "txtEstado").Text)
             forma.Close()
             Assert.Equal("1", f.Consultar(nid).nidestado_documento)
         End Sub

@@ -174,6 +174,7 @@ Namespace VbTests.Aduana009
             revision.BarraSuperior1.tlbarBtnRechazar.PerformClick()
 
             Assert.Contains("Proceso Exitoso!, documento Rechazado", f.Vistos())
+            Assert.Equal("Rechazado", Campo(Of Control)(revision, "txtEstado").Text)
             revision.Close()
             Assert.Equal("1", f.Consultar(nid).nidestado_documento)
         End Sub

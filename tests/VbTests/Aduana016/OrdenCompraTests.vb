@@ -136,6 +136,28 @@ Namespace VbTests.Aduana016
         End Sub
 
         <Fact>
+        Public Sub LaAduanaLoRechazaYVuelveAlSolicitante()
+            Dim forma As OrdenCompra.ordencompra = Solicitud()
+            forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
+            Dim nid As String = forma.gobjEJBDocumento.nid
+            Assert.Contains("Proceso Exitoso!, documento Firmado", f.Vistos())
+            forma.Close()
+            f.Entrar("aduana")
+            Dim revision As New OrdenCompra.ordencompra
+            revision.Init(CInt(f.Consultar(nid).nidestado_documento), 35, 1, CInt(nid), Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.VerDocumento)
+            revision.Show()
+            revision.BarraSuperior1.tlbarBtnAutoasignar.PerformClick()
+            f.Vistos()
+
+            revision.BarraSuperior1.tlbarBtnRechazar.PerformClick()
+
+            Assert.Contains("Proceso Exitoso!, documento Rechazado", f.Vistos())
+            Assert.Equal("Rechazado", Campo(Of Control)(revision, "txtEstado").Text)
+            revision.Close()
+            Assert.Equal("1", f.Consultar(nid).nidestado_documento)
+        End Sub
+
+        <Fact>
         Public Sub ElCorreoDeConfirmacionSeEnviaAlGuardado()
             Dim forma As OrdenCompra.ordencompra = Solicitud()
             f.Vistos()

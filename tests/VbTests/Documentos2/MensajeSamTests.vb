@@ -78,6 +78,10 @@ Namespace VbTests.Documentos2
             Assert.True("Firmado" = d.txtEstado.Text, mensajes)
             ' Signed by the line, each document goes on to its destination company.
             Assert.Equal({"11", "3"}, docs.Select(Function(n) Consultar(f, n).nidempresa_proceso).OrderBy(Function(x) x).ToArray())
+            ' Printed right after signing (the documents were rebuilt from the list), the emitter is still there.
+            Dim impreso As DataSet = Nothing
+            f.Shell.EnUI(Sub() impreso = CType(d.GetType().GetMethod("crearDocumentoParaImpresion", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, Nothing), DataSet))
+            Assert.Equal(d.txtEmisor.Text, impreso.Tables("SAMM3_IMPRESION").Rows(0)("EMISOR"))
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 

@@ -89,6 +89,8 @@ Namespace VbTests.Pagos
             Dim lineas = intencion.IncidenciaPagoMercancias.Where(Function(m) m IsNot Nothing).ToList()
             Assert.Equal(2, lineas.Count)
             Assert.Equal(lineas.Sum(Function(m) CDec(m.total)), CDec(intencion.total))
+            ' Each line carries the discount the header totals (descuento_2).
+            Assert.Equal(lineas.Sum(Function(m) CDec(m.descuento)), CDec(intencion.descuento))
             Assert.Equal(CDec(p.txtTotal.Value), CDec(intencion.total))
         End Sub
 
@@ -128,6 +130,32 @@ Namespace VbTests.Pagos
             Assert.Equal(doc.nid, CType(PagosFixture.Campo(abierta, "gobjDocumento"), VALMELIX.clDocumento).nid)
             Assert.Equal(2, CType(abierta, VALMELIX.pagoIntension).gridMercancia.Rows.Count)
             f.Shell.EnUI(Sub() abierta.Close())
+        End Sub
+
+        <Fact>
+        Public Sub Intencion_DeUnAgenteAduanal_MuestraElNombreDeSuAgente()
+            ' The seed's customs agency (a company with a patente) and its user holding the goods search (5).
+            Dim agencia As XElement = Semilla().Element("empresas").Elements().First(Function(x) CStr(x.@patente) <> "")
+            Dim u As XElement = Semilla().Element("usuarios").Elements().First(Function(x) x.@empresa = agencia.@nid AndAlso CStr(x.@permisos).Split(" "c).Contains("5"))
+            f.Entrar(u.@usuario, u.@password)
+            f.Herramienta("PagoMuellaje")
+            Dim c As VALMELIX.pagoConsultas = f.Principal.gfrmConsultaParaPagos
+            Dim p As VALMELIX.pagoIntension = Nothing
+            f.Shell.EnUI(Sub()
+                             c.rbtnOpcionExportacion.Checked = True
+                             c.chkCualquierFecha_Expo.Checked = True
+                             c.tlbarBtnBuscar.PerformClick()
+                         End Sub)
+            f.Shell.EnUI(Sub()
+                             Assert.True(c.gridConsulta.Rows.Count > 0, "sin mercancía")
+                             c.chkTodos.Checked = True
+                             c.tlbarBtnEstadoDeCuenta.PerformClick()
+                             p = CType(PagosFixture.Campo(c, "gfrmpagoEstadoDeCuentas"), VALMELIX.pagoIntension)
+                             p.tlbarBtnNuevo.PerformClick()
+                         End Sub)
+            ' The agent's name, found in the catalog table ConsultaCatalogos downloads (AGENTE_ADUANAL).
+            Assert.Equal(agencia.@nombre, p.lblNombreAgenteAduanal.Text)
+            f.Shell.EnUI(Sub() p.Close())
         End Sub
 
         <Fact>
