@@ -80,6 +80,19 @@ Namespace Global.Barra
             Return boton
         End Function
 
+        ''' <summary>
+        ''' A bar narrower than the twelve buttons need (72 px each, the arrows 32) narrows the ten text buttons, down to
+        ''' 30 px, so that all of them, Cerrar too, stay on its one row.
+        ''' </summary>
+        Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
+            MyBase.OnResize(e)
+            If grpBarraDeBotones Is Nothing Then Return
+            Dim ancho As Integer = Math.Max(30, Math.Min(72, (ClientSize.Width - 4 - 2 * 38) \ 10 - 6))
+            For Each boton As Control In grpBarraDeBotones.Controls
+                If boton IsNot tlbarBtnIzq AndAlso boton IsNot tlbarBtnDer Then boton.Width = ancho
+            Next
+        End Sub
+
         Private Sub tlbarBtnNuevo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlbarBtnNuevo.Click
             RaiseEvent ApiNuevo_Click()
         End Sub

@@ -269,6 +269,8 @@ Partial Public Class Catalogos
         
         Private columnCBAJA As Global.System.Data.DataColumn
         
+        Private columnCODIGO As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -351,9 +353,9 @@ Partial Public Class Catalogos
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddTIPOPERSONAL_ACCESORow(ByVal NID As String, ByVal NOMBRE As String, ByVal CBAJA As String) As TIPOPERSONAL_ACCESORow
+        Public Overloads Function AddTIPOPERSONAL_ACCESORow(ByVal NID As String, ByVal NOMBRE As String, ByVal CBAJA As String, Optional ByVal CODIGO As String = Nothing) As TIPOPERSONAL_ACCESORow
             Dim rowTIPOPERSONAL_ACCESORow As TIPOPERSONAL_ACCESORow = CType(Me.NewRow,TIPOPERSONAL_ACCESORow)
-            Dim columnValuesArray() As Object = New Object() {NID, NOMBRE, CBAJA}
+            Dim columnValuesArray() As Object = New Object() {NID, NOMBRE, CBAJA, CODIGO}
             rowTIPOPERSONAL_ACCESORow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTIPOPERSONAL_ACCESORow)
             Return rowTIPOPERSONAL_ACCESORow
@@ -381,6 +383,7 @@ Partial Public Class Catalogos
             Me.columnNID = MyBase.Columns("NID")
             Me.columnNOMBRE = MyBase.Columns("NOMBRE")
             Me.columnCBAJA = MyBase.Columns("CBAJA")
+            Me.columnCODIGO = MyBase.Columns("CODIGO")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -391,6 +394,11 @@ Partial Public Class Catalogos
             MyBase.Columns.Add(Me.columnNOMBRE)
             Me.columnCBAJA = New Global.System.Data.DataColumn("CBAJA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCBAJA)
+            Me.columnCODIGO = New Global.System.Data.DataColumn("CODIGO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCODIGO)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNID}, true))
+            Me.columnNID.AllowDBNull = false
+            Me.columnNID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -21,6 +21,8 @@ Partial Public Class Catalogos
         
         Private columnCBAJA As Global.System.Data.DataColumn
         
+        Private columnCODIGO As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -103,9 +105,9 @@ Partial Public Class Catalogos
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddTIPOACCESO_PERSONALRow(ByVal NID As String, ByVal NOMBRE As String, ByVal CBAJA As String) As TIPOACCESO_PERSONALRow
+        Public Overloads Function AddTIPOACCESO_PERSONALRow(ByVal NID As String, ByVal NOMBRE As String, ByVal CBAJA As String, Optional ByVal CODIGO As String = Nothing) As TIPOACCESO_PERSONALRow
             Dim rowTIPOACCESO_PERSONALRow As TIPOACCESO_PERSONALRow = CType(Me.NewRow,TIPOACCESO_PERSONALRow)
-            Dim columnValuesArray() As Object = New Object() {NID, NOMBRE, CBAJA}
+            Dim columnValuesArray() As Object = New Object() {NID, NOMBRE, CBAJA, CODIGO}
             rowTIPOACCESO_PERSONALRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTIPOACCESO_PERSONALRow)
             Return rowTIPOACCESO_PERSONALRow
@@ -133,6 +135,7 @@ Partial Public Class Catalogos
             Me.columnNID = MyBase.Columns("NID")
             Me.columnNOMBRE = MyBase.Columns("NOMBRE")
             Me.columnCBAJA = MyBase.Columns("CBAJA")
+            Me.columnCODIGO = MyBase.Columns("CODIGO")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -143,6 +146,11 @@ Partial Public Class Catalogos
             MyBase.Columns.Add(Me.columnNOMBRE)
             Me.columnCBAJA = New Global.System.Data.DataColumn("CBAJA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCBAJA)
+            Me.columnCODIGO = New Global.System.Data.DataColumn("CODIGO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCODIGO)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNID}, true))
+            Me.columnNID.AllowDBNull = false
+            Me.columnNID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -666,10 +666,10 @@ Partial Public Module mdlGenerales
         ds.WriteXml(Application.StartupPath & "\configuracion.xml")
     End Sub
 
-    ''' <summary>Writes an empty configuracionLocal.xml beside the program, showing the desktop at start.</summary>
+    ''' <summary>Writes an empty configuracionLocal.xml beside the program: no desktop at start (none is chosen yet), signing on.</summary>
     Public Sub crearConfiguracionLocal()
         Dim ds As New DS_configuracionLocal
-        ds.opcionesdesktop.AddopcionesdesktopRow("1", "1", "0")
+        ds.opcionesdesktop.AddopcionesdesktopRow("0", "1", "0")
         ds.AcceptChanges()
         ds.WriteXml(Application.StartupPath & "\configuracionLocal.xml")
     End Sub

@@ -399,10 +399,10 @@ Partial Public Class ConsultaCatalogos
         End Try
     End Sub
 
-    ''' <summary>The access catalogs of CatalogosEJB: nid, nombre, cbaja.</summary>
-    Private Sub catalogoAcceso(ByVal pTabla As DataTable, ByVal pServicio As Func(Of Object), ByVal pNombre As String)
+    ''' <summary>The access catalogs of CatalogosEJB: nid, nombre, cbaja (and codigo, for the tables that keep it).</summary>
+    Private Sub catalogoAcceso(ByVal pTabla As DataTable, ByVal pServicio As Func(Of Object), ByVal pNombre As String, Optional ByVal pConCodigo As Boolean = False)
         Try
-            llenaTabla(pTabla, pServicio, Function(t) New Object() {t.nid, t.nombre, t.cbaja})
+            llenaTabla(pTabla, pServicio, Function(t) If(pConCodigo, New Object() {t.nid, t.nombre, t.cbaja, t.codigo}, New Object() {t.nid, t.nombre, t.cbaja}))
         Catch ex As Exception
             MessageBox.Show("Problema con el catalogo de " & pNombre)
         End Try
@@ -417,11 +417,11 @@ Partial Public Class ConsultaCatalogos
     End Sub
 
     Private Sub tipoAccesoPersonal()
-        catalogoAcceso(dsc.TIPOACCESO_PERSONAL, Function() WS_WSEDIV2CatalogosEJB.catTipoAccesoPersonal, "tipo acceso")
+        catalogoAcceso(dsc.TIPOACCESO_PERSONAL, Function() WS_WSEDIV2CatalogosEJB.catTipoAccesoPersonal, "tipo acceso", True)
     End Sub
 
     Private Sub tipoPersonalAcceso()
-        catalogoAcceso(dsc.TIPOPERSONAL_ACCESO, Function() WS_WSEDIV2CatalogosEJB.catTipoPersonalAcceso, "tipo personal acceso")
+        catalogoAcceso(dsc.TIPOPERSONAL_ACCESO, Function() WS_WSEDIV2CatalogosEJB.catTipoPersonalAcceso, "tipo personal acceso", True)
     End Sub
 
     Private Sub tipoEmpresaAcceso()

@@ -263,9 +263,9 @@ Public Class configuracionDeFirmas
             Else
 
                 ' Doubling quotes keeps the filter expression valid, for example d'a becomes
-                ' 'd''a'. The match is on usuario alone and takes the first row, so the type and
-                ' key files of that row are left as they were.
-                dataRows = dsConfig.firmas.Select("usuario = '" & Me.txtUsuario.Text.Replace("'", "''") & "'")
+                ' 'd''a'. The match is the signer found above (usuario and tipofirma); its type and
+                ' key files are left as they were.
+                dataRows = dsConfig.firmas.Select("usuario = '" & Me.txtUsuario.Text.Replace("'", "''") & "' AND tipofirma = '" & Me.cmbtipofirma.Value & "'")
                 If dataRows IsNot Nothing Then
 
                     If dataRows.Length > 0 Then

@@ -298,7 +298,9 @@ namespace Infragistics.Win.UltraWinGrid
                 {
                     DataGridViewColumn v;
                     if (c.EditorControl is UltraCombo) v = new DataGridViewComboBoxColumn { CellTemplate = new ListCell(), DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
-                    else if (c.DataType == typeof(bool) || c.Style == ColumnStyle.CheckBox || c.EditorControl is UltraWinEditors.UltraCheckEditor) v = new DataGridViewCheckBoxColumn();
+                    else if (c.DataType == typeof(bool) || c.Style == ColumnStyle.CheckBox || c.EditorControl is UltraWinEditors.UltraCheckEditor)
+                        // A check box over text holds "True"/"False", as a Boolean put in a text column reads.
+                        v = c.DataType == typeof(string) ? new DataGridViewCheckBoxColumn { CellTemplate = new TextCheckCell(), TrueValue = "True", FalseValue = "False" } : new DataGridViewCheckBoxColumn();
                     else v = new DataGridViewTextBoxColumn();
                     v.Name = c.Key;
                     v.DataPropertyName = c.Key;
@@ -888,6 +890,16 @@ namespace Infragistics.Win.UltraWinGrid
                 foreach (object item in list)
                     if (Convert.ToString(display.GetValue(item)) == Convert.ToString(text)) return value.GetValue(item);
             return text;
+        }
+
+        /// <summary>A check box over text: "True" shows checked (Mono's cell reads only a Boolean value).</summary>
+        private sealed class TextCheckCell : DataGridViewCheckBoxCell
+        {
+            protected override object GetValue(int rowIndex)
+            {
+                object v = base.GetValue(rowIndex);
+                return v is string ? (object)string.Equals((string)v, "True", StringComparison.OrdinalIgnoreCase) : v;
+            }
         }
 
         /// <summary>A drop-down list cell that stores the value of the row whose text was chosen (Mono's cell stores the text).</summary>

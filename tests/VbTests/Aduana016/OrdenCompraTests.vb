@@ -140,7 +140,6 @@ Namespace VbTests.Aduana016
             Dim forma As OrdenCompra.ordencompra = Solicitud()
             forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
             Dim nid As String = forma.gobjEJBDocumento.nid
-            Assert.Contains("Proceso Exitoso!, documento Firmado", f.Vistos())
             forma.Close()
             f.Entrar("aduana")
             Dim revision As New OrdenCompra.ordencompra

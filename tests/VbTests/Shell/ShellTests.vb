@@ -180,6 +180,38 @@ Namespace VbTests.Shell
         End Sub
 
         <Fact>
+        Public Sub Firmantes_AlActualizarUnTipoNoSeTocaElDeOtroTipoDelMismoUsuario()
+            Dim certificado As String = Path.Combine(Path.GetTempPath(), "firmante3.p12")
+            Dim agregar = Sub(d As VALMELIX.configuracionDeFirmas, tipo As String, clave As String)
+                              d.cmbtipofirma.Value = tipo
+                              d.txtUsuario.Text = "firmante3"
+                              If tipo = "A" Then d.txtCertificado.Text = certificado
+                              If tipo = "E" Then d.txtllaveprivada.Text = "/tmp/llave.key" : d.txtllalvepublica.Text = "/tmp/llave.cer"
+                              d.txtPassword.Text = clave
+                              d.txtPassword2.Text = clave
+                              d.btnAgregar.PerformClick()
+                          End Sub
+            f.EnUI(Sub()
+                       Dim d As New VALMELIX.configuracionDeFirmas
+                       d.Init()
+                       d.Show()
+                       agregar(d, "A", "clave-a")
+                       agregar(d, "E", "clave-e")
+                       ' The same user and type again: that signer's password is updated, the API one stays.
+                       agregar(d, "E", "clave-e2")
+                       d.tlbarBtnGrabar.PerformClick()
+                       d.Close()
+                   End Sub)
+
+            Dim llave As String = Marshal.PtrToStringBSTR(Marshal.SecureStringToBSTR(MdlGeneralesEX.mdlGenerales.secureString()))
+            Dim api As DataRow = Local().firmas.Select("usuario = 'firmante3' AND tipofirma = 'A'").Single()
+            Dim economia As DataRow = Local().firmas.Select("usuario = 'firmante3' AND tipofirma = 'E'").Single()
+            Assert.Equal(certificado, api("certificado").ToString)
+            Assert.Equal("clave-a", MdlGeneralesEX.mdlGenerales.Decrypt(api("password").ToString, llave, 128))
+            Assert.Equal("clave-e2", MdlGeneralesEX.mdlGenerales.Decrypt(economia("password").ToString, llave, 128))
+        End Sub
+
+        <Fact>
         Public Sub Directorios_SeGuardanEnConfiguracionLocalYSeVuelvenALeer()
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuracionDeDirectorios
