@@ -338,10 +338,14 @@ Public Module ControlEJB
                     Case Else : Return Nothing
                 End Select
             End Function))
-        Dim conte = mercancias.Where(Function(m) m.@num_cont <> "").Select(Function(m) Obj(NsEjb + "contenedores", NsEjb, "imos* nempresa capacidad# nidarea tipoManiobra cantidad# peso# narea nidpuerto# ganchos# npuerto estado nidempresa# nproducto",
+        Dim conte = mercancias.Where(Function(m) m.@num_cont <> "").Select(Function(m) Obj(NsEjb + "contenedores", NsEjb, "imos* nempresa capacidad# nidproducto# nidarea tipoManiobra cantidad# peso# narea nidpuerto# ganchos# npuerto estado nidempresa# nproducto",
             Function(c)
                 Select Case c
                     Case "capacidad" : Return m.@capacidad
+                    Case "nidproducto" : Return m.@producto
+                    Case "nidarea" : Return m.@area
+                    Case "narea" : Return Buscar("areas", "area", m.@area)?.@desc_area
+                    Case "ganchos" : Return m.@ganchos
                     Case "cantidad" : Return "1"
                     Case "peso" : Return m.@peso
                     Case "tipoManiobra" : Return m.@tipo_maniobra

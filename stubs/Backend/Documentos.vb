@@ -273,13 +273,14 @@ Public Module Documentos
 
     ''' <summary>
     ''' Documents a company sees: evento "C" those it created, "R" those its flow has reached (it received
-    ''' them), anything else both; the port authority's administrator (administrador "1") sees all.
+    ''' them; a document whose flow is its creator alone, its creator), anything else both; the port authority's
+    ''' administrator (administrador "1") sees all.
     ''' </summary>
     Public Function Visibles(ByVal empresa As String, ByVal evento As String, ByVal administrador As String) As IEnumerable(Of XElement)
         Return TodosLosDocumentos().Where(Function(d)
                                               If administrador = "1" AndAlso empresa = "1" Then Return True
                                               Dim creado As Boolean = d.@empresa = empresa
-                                              Dim recibido As Boolean = Lista(d.@flujo).Skip(1).Take(CInt(d.@paso)).Contains(empresa)
+                                              Dim recibido As Boolean = Lista(d.@flujo).Skip(1).Take(CInt(d.@paso)).Contains(empresa) OrElse (creado AndAlso Lista(d.@flujo).Length = 1)
                                               Select Case evento
                                                   Case "C" : Return creado
                                                   Case "R" : Return recibido

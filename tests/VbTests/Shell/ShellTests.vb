@@ -115,6 +115,8 @@ Namespace VbTests.Shell
             Assert.True(ds.ROLESUSUARIO.Count > 0 OrElse ds.EMPRESAS.Count > 0 OrElse ds.MANIOBRISTAS.Count > 0)
             Assert.True(File.Exists(Path.Combine(Application.StartupPath, "catalogos", "MANIOBRISTAS.xml")))
             Assert.True(File.Exists(Path.Combine(Application.StartupPath, "catalogos", "TIPO_UNIDADES.xml")))
+            ' The access types keep the code the Formato Único prints.
+            Assert.Contains(ds.TIPOPERSONAL_ACCESO.AsEnumerable(), Function(r) r("CODIGO").ToString <> "")
         End Sub
 
         Private Sub CambiarProxy(ByVal pValor As String)
