@@ -197,6 +197,20 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub Planeacion_LaQueLaAPICapturaSeIntegraAlViajeAlAprobarla()
+            ' A plan keyed in by the port authority itself (company 1, role 7) is integrated into its voyage once signed.
+            f.Entrar("admin")
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            f.Shell.EnUI(Sub() d.tlbarBtnAprobar.PerformClick())
+            Assert.Equal("Firmado", d.txtEstado.Text)
+            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
+            Dim incidencias = VALMELIX.Mod_valmelix.WS_WSEDIV2Control.IncidenciasConsulta(VALMELIX.Mod_valmelix.PAR_DatosUsuario.nidempresa, VALMELIX.Mod_valmelix.PAR_DatosUsuario.nidusuario, nid)
+            Assert.Contains(incidencias, Function(i) i.DESCINC.StartsWith("Planeación integrada al viaje"))
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
         Public Sub Planeacion_SeImprimeDesdeLaBandejaConSuViaje()
             ' The tray's Imprimir action: Init with enumAccionesDeDocumento.Imprimir (rptplaneacionbuques).
             Dim cargado As VALMELIX.clDocumento = f.Consultar(PlaneacionTerminada())
