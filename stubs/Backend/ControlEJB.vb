@@ -321,41 +321,21 @@ Public Module ControlEJB
         Dim suelta = mercancias.Where(Function(m) m.@num_cont = "").Select(Function(m) Obj(NsEjb + "cargaSuelta", NsEjb, "imos* nempresa nidproducto# nidarea# toneladas# tipoManiobra cantidad# narea nidpuerto# nidembalaje# ganchos# npuerto nidempresa# nembalaje nproducto",
             Function(c)
                 Select Case c
-                    Case "nidproducto" : Return m.@producto
-                    Case "nidarea" : Return m.@area
-                    Case "narea" : Return Buscar("areas", "area", m.@area)?.@desc_area
-                    Case "ganchos" : Return m.@ganchos
                     Case "toneladas" : Return m.@peso
                     Case "cantidad" : Return m.@cantidad
-                    Case "tipoManiobra" : Return m.@tipo_maniobra
-                    Case "nidpuerto" : Return m.@puerto
-                    Case "npuerto" : Return Buscar("puertos", "puerto", m.@puerto)?.@nom_puerto
                     Case "nidembalaje" : Return m.@embalaje
                     Case "nembalaje" : Return Buscar("embalajes", "embalaje", m.@embalaje)?.@desc_embalaje
-                    Case "nproducto" : Return m.@desc_mcia
-                    Case "nidempresa" : Return EmpresaDeNaviera(m.@naviera)?.@nid
-                    Case "nempresa" : Return EmpresaDeNaviera(m.@naviera)?.@nombre
-                    Case Else : Return Nothing
+                    Case Else : Return DeLaMercancia(m, c)
                 End Select
             End Function))
         Dim conte = mercancias.Where(Function(m) m.@num_cont <> "").Select(Function(m) Obj(NsEjb + "contenedores", NsEjb, "imos* nempresa capacidad# nidproducto# nidarea tipoManiobra cantidad# peso# narea nidpuerto# ganchos# npuerto estado nidempresa# nproducto",
             Function(c)
                 Select Case c
                     Case "capacidad" : Return m.@capacidad
-                    Case "nidproducto" : Return m.@producto
-                    Case "nidarea" : Return m.@area
-                    Case "narea" : Return Buscar("areas", "area", m.@area)?.@desc_area
-                    Case "ganchos" : Return m.@ganchos
                     Case "cantidad" : Return "1"
                     Case "peso" : Return m.@peso
-                    Case "tipoManiobra" : Return m.@tipo_maniobra
-                    Case "nidpuerto" : Return m.@puerto
-                    Case "npuerto" : Return Buscar("puertos", "puerto", m.@puerto)?.@nom_puerto
                     Case "estado" : Return If(m.@estado_cont, "L")
-                    Case "nproducto" : Return m.@desc_mcia
-                    Case "nidempresa" : Return EmpresaDeNaviera(m.@naviera)?.@nid
-                    Case "nempresa" : Return EmpresaDeNaviera(m.@naviera)?.@nombre
-                    Case Else : Return Nothing
+                    Case Else : Return DeLaMercancia(m, c)
                 End Select
             End Function))
         Dim nav = navieras.Select(Function(n) Obj(NsEjb + "navieras", NsEjb, "nidnaviera# nnaviera tipoManiobra",
@@ -373,6 +353,23 @@ Public Module ControlEJB
                     Case Else : Return conte
                 End Select
             End Function)
+    End Function
+
+    ''' <summary>The fields a manifest's loose-cargo line and container share, from its goods' record.</summary>
+    Private Function DeLaMercancia(ByVal m As XElement, ByVal c As String) As Object
+        Select Case c
+            Case "nidproducto" : Return m.@producto
+            Case "nidarea" : Return m.@area
+            Case "narea" : Return Buscar("areas", "area", m.@area)?.@desc_area
+            Case "ganchos" : Return m.@ganchos
+            Case "tipoManiobra" : Return m.@tipo_maniobra
+            Case "nidpuerto" : Return m.@puerto
+            Case "npuerto" : Return Buscar("puertos", "puerto", m.@puerto)?.@nom_puerto
+            Case "nproducto" : Return m.@desc_mcia
+            Case "nidempresa" : Return EmpresaDeNaviera(m.@naviera)?.@nid
+            Case "nempresa" : Return EmpresaDeNaviera(m.@naviera)?.@nombre
+            Case Else : Return Nothing
+        End Select
     End Function
 
     Public Function EmpresaDeNaviera(ByVal sipNaviera As String) As XElement
