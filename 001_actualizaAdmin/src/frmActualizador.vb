@@ -222,7 +222,7 @@ Public Class frmActualizador
             Log("Termina Proceso de Actualización....")
             My.Application.DoEvents()
             Try
-                Shell(Application.StartupPath & "\VALMELIX.exe", AppWinStyle.NormalFocus)
+                Shell(IO.Path.Combine(Application.StartupPath, "VALMELIX.exe"), AppWinStyle.NormalFocus)
             Catch ex As Exception
 
             End Try

@@ -70,7 +70,7 @@ Public Class frmActualizador
             UltraStatusBar1.Text = "Termina Proceso de Actualización...."
             My.Application.DoEvents()
             Me.Close()
-            Shell(Directory.GetCurrentDirectory() & "\VALMELIX.exe")
+            Shell(IO.Path.Combine(Directory.GetCurrentDirectory(), "VALMELIX.exe"))
         Catch ex As Exception
             MessageBox.Show("Problemas con la descarga de la Actualización: " & ex.Message)
         End Try

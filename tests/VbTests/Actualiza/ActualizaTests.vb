@@ -7,7 +7,8 @@ Namespace VbTests.Actualiza
 
     ''' <summary>
     ''' The two updaters run as programs (mono, under Xvfb) in a folder of their own against the backend
-    ''' stand-in, which serves the zip under /files/. The VALMELIX.exe they start is a throwaway program that does nothing.
+    ''' stand-in, which serves the zip under /files/. The VALMELIX.exe they start is a throwaway program that, through a
+    ''' DLL beside it (Arranque.dll), writes iniciado.txt in its working directory: it runs only when started from its folder.
     ''' </summary>
     Public Class ActualizaTests
         Implements IDisposable
@@ -45,12 +46,23 @@ Namespace VbTests.Actualiza
             End Try
         End Sub
 
-        ''' <summary>Writes VALMELIX.exe, a program whose Main returns at once, into the folder.</summary>
+        ''' <summary>Writes into the folder Arranque.dll, whose Marcar writes iniciado.txt, and VALMELIX.exe, whose Main calls it.</summary>
         Private Shared Sub EscribirValmelix(ByVal destino As String)
+            Dim arranque As AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("Arranque"), AssemblyBuilderAccess.Save, destino)
+            Dim lt As TypeBuilder = arranque.DefineDynamicModule("Arranque", "Arranque.dll").DefineType("Arranque", TypeAttributes.Public)
+            Dim il As ILGenerator = lt.DefineMethod("Marcar", MethodAttributes.Public Or MethodAttributes.Static, Nothing, Type.EmptyTypes).GetILGenerator()
+            il.Emit(OpCodes.Ldstr, "iniciado.txt")
+            il.Emit(OpCodes.Ldstr, "si")
+            il.Emit(OpCodes.Call, GetType(File).GetMethod("WriteAllText", {GetType(String), GetType(String)}))
+            il.Emit(OpCodes.Ret)
+            Dim marcar As MethodInfo = lt.CreateType().GetMethod("Marcar")
+            arranque.Save("Arranque.dll")
             Dim ab As AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("VALMELIX"), AssemblyBuilderAccess.Save, destino)
             Dim tb As TypeBuilder = ab.DefineDynamicModule("VALMELIX", "VALMELIX.exe").DefineType("Programa", TypeAttributes.Public)
             Dim main As MethodBuilder = tb.DefineMethod("Main", MethodAttributes.Public Or MethodAttributes.Static, Nothing, Type.EmptyTypes)
-            main.GetILGenerator().Emit(OpCodes.Ret)
+            il = main.GetILGenerator()
+            il.Emit(OpCodes.Call, marcar)
+            il.Emit(OpCodes.Ret)
             tb.CreateType()
             ab.SetEntryPoint(main, PEFileKinds.ConsoleApplication)
             ab.Save("VALMELIX.exe")
@@ -72,13 +84,21 @@ Namespace VbTests.Actualiza
             psi.UseShellExecute = False
             psi.WorkingDirectory = programa
             psi.EnvironmentVariables("MONO_IOMAP") = "all"
-            psi.EnvironmentVariables("MONO_PATH") = salida
             Using p As Process = Process.Start(psi)
                 If Not p.WaitForExit(90000) Then
                     p.Kill()
                     Assert.Fail(Path.GetFileName(exe) & " did not end within 90 s")
                 End If
             End Using
+        End Sub
+
+        ''' <summary>Waits up to 30 s for the VALMELIX.exe that the updater started to write iniciado.txt through its DLL.</summary>
+        Private Sub EsperarInicio()
+            Dim limite As Date = Date.Now.AddSeconds(30)
+            Do Until File.Exists(Path.Combine(programa, "iniciado.txt")) OrElse Date.Now > limite
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.True(File.Exists(Path.Combine(programa, "iniciado.txt")), "VALMELIX.exe was not started from its folder")
         End Sub
 
         Private Sub EscribirConfiguracion(ByVal tiposervicio As String, ByVal Optional masTablas As String = "")
@@ -101,6 +121,7 @@ Namespace VbTests.Actualiza
             Assert.Equal(nuevo, File.ReadAllBytes(Path.Combine(programa, "VALMELIX.exe")))
             Assert.Equal("nuevo", File.ReadAllText(Path.Combine(programa, "nuevo.txt")))
             Assert.False(File.Exists(Path.Combine(programa, "VALMELIX-INTERNO.zip")))
+            EsperarInicio()
         End Sub
 
         <Fact>
@@ -120,7 +141,10 @@ Namespace VbTests.Actualiza
             ServirZip("paquete.zip")
             EscribirValmelix(programa)
             File.WriteAllText(Path.Combine(programa, "nuevo.txt"), "viejo")
-            File.Copy(Path.Combine(salida, "actualizaAdmin.exe"), Path.Combine(programa, "actualizaAdmin.exe"))
+            ' Run as users do: from a folder that holds the DLLs it needs.
+            For Each f As String In Directory.GetFiles(salida, "*.dll").Select(AddressOf Path.GetFileName).Concat({"actualizaAdmin.exe"})
+                File.Copy(Path.Combine(salida, f), Path.Combine(programa, f))
+            Next
             EscribirConfiguracion("I",
                 "<wsurl><url>" & base & "Configuracion</url><nombre>CONFIGURACION</nombre><tipo>I</tipo></wsurl>" &
                 "<descargas><url>" & base & "files/paquete.zip</url></descargas>")
@@ -141,6 +165,7 @@ Namespace VbTests.Actualiza
 
             Assert.Equal("nuevo", File.ReadAllText(Path.Combine(programa, "nuevo.txt")))
             Assert.False(File.Exists(Path.Combine(programa, "paquete.zip")))
+            EsperarInicio()
         End Sub
 
     End Class
