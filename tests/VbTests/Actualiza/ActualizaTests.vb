@@ -22,7 +22,7 @@ Namespace VbTests.Actualiza
 
         Public Sub New()
             Directory.CreateDirectory(programa)
-            Directory.CreateDirectory(datos)
+            Directory.CreateDirectory(Path.Combine(datos, "files"))
             Dim l As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
             l.Start()
             Dim puerto As Integer = CType(l.LocalEndpoint, System.Net.IPEndPoint).Port
@@ -31,10 +31,13 @@ Namespace VbTests.Actualiza
             psi.UseShellExecute = False
             psi.RedirectStandardOutput = True
             backend = Process.Start(psi)
-            Dim linea As String = backend.StandardOutput.ReadLine()
-            Assert.StartsWith("listening on", linea)
+            Try
+                Assert.StartsWith("listening on", backend.StandardOutput.ReadLine())
+            Catch
+                If Not backend.HasExited Then backend.Kill()
+                Throw
+            End Try
             base = "http://127.0.0.1:" & puerto & "/"
-            Directory.CreateDirectory(Path.Combine(datos, "files"))
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
