@@ -26,7 +26,9 @@ case "${1:-test}" in
     passed=0; failed=0; status=0
     for dll in tests/CsTests/bin/$CONF/CsTests.dll tests/VbTests/bin/$CONF/VbTests.dll; do
       [ -f "$dll" ] || continue
-      out=$(xrun bash -c "$(declare -f runner); runner $dll" 2>&1) || status=1
+      # Into a file, not a pipe: a process that a test left behind would hold a pipe open and $(...) would wait on it.
+      log=$(mktemp); xrun bash -c "$(declare -f runner); runner $dll" >"$log" 2>&1 || status=1
+      out=$(cat "$log"); rm -f "$log"
       echo "$out"
       line=$(echo "$out" | grep -E "=== TEST EXECUTION SUMMARY ===" -A20 | grep -E "Total: " | tail -1 || true)
       p=$(echo "$line" | sed -nE 's/.*Total: ([0-9]+), Errors: [0-9]+, Failed: ([0-9]+), Skipped: ([0-9]+).*/\1 \2 \3/p')

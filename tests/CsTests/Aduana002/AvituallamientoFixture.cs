@@ -43,33 +43,41 @@ namespace CsTests.Aduana002
             servidor.OutputDataReceived += (s, e) => { if (e.Data != null && e.Data.StartsWith("listening")) listo.Set(); };
             servidor.Start();
             servidor.BeginOutputReadLine();
-            if (!listo.WaitOne(60000)) throw new InvalidOperationException("el servidor no inició");
-            string url = "http://127.0.0.1:" + puerto + "/";
-            Mod_valmelix.WS_WSEDIV2Control.Url = url + "EdiControl";
-            Mod_valmelix.WS_WSEDIV2ControlEJB.Url = url + "ControlEJB";
-            Mod_valmelix.WS_WSEDIV2Catalogos.Url = url + "EdiCatalogos";
-            Mod_valmelix.WS_WSEDIV2CatalogosEJB.Url = url + "CatalogosEJB";
-
-            foreach (string carpeta in new[] { "catalogos", "ORIGINAL", "FIRMADO" })
+            try
             {
-                string ruta = Path.Combine(Application.StartupPath, carpeta);
-                if (!Directory.Exists(ruta)) carpetasNuevas.Add(ruta);
-                Directory.CreateDirectory(ruta);
+                if (!listo.WaitOne(60000)) throw new InvalidOperationException("el servidor no inició");
+                string url = "http://127.0.0.1:" + puerto + "/";
+                Mod_valmelix.WS_WSEDIV2Control.Url = url + "EdiControl";
+                Mod_valmelix.WS_WSEDIV2ControlEJB.Url = url + "ControlEJB";
+                Mod_valmelix.WS_WSEDIV2Catalogos.Url = url + "EdiCatalogos";
+                Mod_valmelix.WS_WSEDIV2CatalogosEJB.Url = url + "CatalogosEJB";
+
+                foreach (string carpeta in new[] { "catalogos", "ORIGINAL", "FIRMADO" })
+                {
+                    string ruta = Path.Combine(Application.StartupPath, carpeta);
+                    if (!Directory.Exists(ruta)) carpetasNuevas.Add(ruta);
+                    Directory.CreateDirectory(ruta);
+                }
+                DataSet catalogos = new DataSet("Catalogos");
+                DataTable unidades = catalogos.Tables.Add("TIPO_UNIDADES");
+                foreach (string columna in new[] { "NID", "DESCRIPCION", "CBAJA" }) unidades.Columns.Add(columna, typeof(string));
+                unidades.Rows.Add("1", "BULTO", "0");
+                unidades.Rows.Add("2", "CAJA", "0");
+                unidades.WriteXml(Respaldar(Path.Combine("catalogos", "TIPO_UNIDADES.xml")), XmlWriteMode.WriteSchema);
+
+                new PkiServer.Pki(certificados).Issue("firmante", "secreto");
+                DS_configuracionLocal configuracion = new DS_configuracionLocal();
+                foreach (string usuario in new[] { "agente", "aduana" })
+                    configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "");
+                configuracion.WriteXml(Respaldar("configuracionLocal.xml"));
+
+                Application.Idle += Responder;
             }
-            DataSet catalogos = new DataSet("Catalogos");
-            DataTable unidades = catalogos.Tables.Add("TIPO_UNIDADES");
-            foreach (string columna in new[] { "NID", "DESCRIPCION", "CBAJA" }) unidades.Columns.Add(columna, typeof(string));
-            unidades.Rows.Add("1", "BULTO", "0");
-            unidades.Rows.Add("2", "CAJA", "0");
-            unidades.WriteXml(Respaldar(Path.Combine("catalogos", "TIPO_UNIDADES.xml")), XmlWriteMode.WriteSchema);
-
-            new PkiServer.Pki(certificados).Issue("firmante", "secreto");
-            DS_configuracionLocal configuracion = new DS_configuracionLocal();
-            foreach (string usuario in new[] { "agente", "aduana" })
-                configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "");
-            configuracion.WriteXml(Respaldar("configuracionLocal.xml"));
-
-            Application.Idle += Responder;
+            catch
+            {
+                if (!servidor.HasExited) servidor.Kill();
+                throw;
+            }
         }
 
         /// <summary>The login's steps: ValidaUsuarios with the encoded name and password, then the decoded user.</summary>

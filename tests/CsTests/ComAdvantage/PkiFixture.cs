@@ -41,7 +41,11 @@ namespace CsTests.ComAdvantage
             server.OutputDataReceived += (s, e) => { if (e.Data != null && e.Data.StartsWith("listening")) ready.Set(); };
             server.Start();
             server.BeginOutputReadLine();
-            if (!ready.WaitOne(30000)) throw new InvalidOperationException("PKI stand-in did not start");
+            if (!ready.WaitOne(30000))
+            {
+                if (!server.HasExited) server.Kill();
+                throw new InvalidOperationException("PKI stand-in did not start");
+            }
         }
 
         public string File(string name)

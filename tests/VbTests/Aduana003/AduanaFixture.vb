@@ -27,43 +27,48 @@ Namespace VbTests.Aduana003
         Private ReadOnly turno As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 47291)
 
         Public Sub New()
-            Dim espera As Stopwatch = Stopwatch.StartNew()
-            Do
-                Try
-                    turno.Start()
-                    Exit Do
-                Catch ex As System.Net.Sockets.SocketException When espera.Elapsed.TotalMinutes < 3
-                    System.Threading.Thread.Sleep(200)
-                End Try
-            Loop
-            For Each carpeta As String In {"catalogos", "ORIGINAL", "FIRMADO"}
-                Dim ruta As String = Path.Combine(Application.StartupPath, carpeta)
-                If Not Directory.Exists(ruta) Then carpetasNuevas.Add(ruta)
-                Directory.CreateDirectory(ruta)
-            Next
-            Dim catalogos As New Catalogos
-            catalogos.Tables("RECINTOS").Rows.Add("8", "RFNORTE", "Recinto Fiscal Norte", "8")
-            catalogos.Tables("RECINTOS").Rows.Add("1", "API", "Administración Portuaria Valmelix", "1")
-            Dim traspaleos As DataTable = catalogos.Tables.Add("TIPO_TRASPALEOS")
-            For Each columna As String In {"NID", "DESCRIPCION", "CBAJA"}
-                traspaleos.Columns.Add(columna, GetType(String))
-            Next
-            traspaleos.Rows.Add("1", "CONTENEDOR A CONTENEDOR", "0")
-            traspaleos.Rows.Add("2", "CONTENEDOR A CAMION", "0")
-            catalogos.WriteXml(Respaldar("catalogos.xml"))
-            Escribir(catalogos.Tables("RECINTOS"), "RECINTOS.xml")
-            Escribir(traspaleos, "TIPO_TRASPALEOS.xml")
+            Try
+                Dim espera As Stopwatch = Stopwatch.StartNew()
+                Do
+                    Try
+                        turno.Start()
+                        Exit Do
+                    Catch ex As System.Net.Sockets.SocketException When espera.Elapsed.TotalMinutes < 3
+                        System.Threading.Thread.Sleep(200)
+                    End Try
+                Loop
+                For Each carpeta As String In {"catalogos", "ORIGINAL", "FIRMADO"}
+                    Dim ruta As String = Path.Combine(Application.StartupPath, carpeta)
+                    If Not Directory.Exists(ruta) Then carpetasNuevas.Add(ruta)
+                    Directory.CreateDirectory(ruta)
+                Next
+                Dim catalogos As New Catalogos
+                catalogos.Tables("RECINTOS").Rows.Add("8", "RFNORTE", "Recinto Fiscal Norte", "8")
+                catalogos.Tables("RECINTOS").Rows.Add("1", "API", "Administración Portuaria Valmelix", "1")
+                Dim traspaleos As DataTable = catalogos.Tables.Add("TIPO_TRASPALEOS")
+                For Each columna As String In {"NID", "DESCRIPCION", "CBAJA"}
+                    traspaleos.Columns.Add(columna, GetType(String))
+                Next
+                traspaleos.Rows.Add("1", "CONTENEDOR A CONTENEDOR", "0")
+                traspaleos.Rows.Add("2", "CONTENEDOR A CAMION", "0")
+                catalogos.WriteXml(Respaldar("catalogos.xml"))
+                Escribir(catalogos.Tables("RECINTOS"), "RECINTOS.xml")
+                Escribir(traspaleos, "TIPO_TRASPALEOS.xml")
 
-            Dim pki As New PkiServer.Pki(certificados)
-            pki.Issue("firmante", "secreto")
-            Dim local As String = Respaldar("configuracionLocal.xml")
-            Dim configuracion As New DS_configuracionLocal
-            For Each usuario As String In {"agente", "aduana"}
-                configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), MdlGeneralesEX.mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "")
-            Next
-            configuracion.WriteXml(local)
+                Dim pki As New PkiServer.Pki(certificados)
+                pki.Issue("firmante", "secreto")
+                Dim local As String = Respaldar("configuracionLocal.xml")
+                Dim configuracion As New DS_configuracionLocal
+                For Each usuario As String In {"agente", "aduana"}
+                    configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), MdlGeneralesEX.mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "")
+                Next
+                configuracion.WriteXml(local)
 
-            AddHandler Application.Idle, AddressOf Responder
+                AddHandler Application.Idle, AddressOf Responder
+            Catch
+                Servidor.Dispose()
+                Throw
+            End Try
         End Sub
 
         ''' <summary>Opens the session as the seed user (agente: customs agent, company 4; aduana: customs, company 9).</summary>

@@ -11,7 +11,7 @@ Namespace VbTests.Documentos
         Private ReadOnly f As New DocumentosFixture()
 
         Public Sub New()
-            f.Entrar("admin")
+            f.Preparar(Sub() f.Entrar("admin"))
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -27,29 +27,44 @@ Namespace VbTests.Documentos
         Private ReadOnly certificados As String = Path.Combine(Path.GetTempPath(), "docsA-firmas-" & Guid.NewGuid().ToString("N"))
 
         Public Sub New()
-            ' The folders the program ships beside itself (the templates are in ORIGINAL).
-            For Each carpeta As String In {"ORIGINAL", "FIRMADO"}
-                Dim ruta As String = Path.Combine(Application.StartupPath, carpeta)
-                If Not Directory.Exists(ruta) Then carpetasNuevas.Add(ruta)
-                Directory.CreateDirectory(ruta)
-            Next
-            Dim pki As New PkiServer.Pki(certificados)
-            pki.Issue("firmante", "secreto")
-            Dim local As String = Path.Combine(Application.StartupPath, "configuracionLocal.xml")
-            Dim configuracion As New MdlGeneralesEX.DS_configuracionLocal
-            configuracion.ReadXml(local)
-            For Each usuario As String In {"admin", "maniobra", "agente", "naviera", "operador"}
-                configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), MdlGeneralesEX.mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "")
-            Next
-            configuracion.WriteXml(local)
-            Shell.EnUI(Sub()
-                           ' The program's users work in Mexican Spanish: the tray reads its fixed dates day first
-                           ' (documentoConsultasAvanzadas.4.vb, "15/07/2010").
-                           System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("es-MX")
-                           Dim reloj As New Timer With {.Interval = 200}
-                           AddHandler reloj.Tick, Sub() ResponderOtrosDialogos()
-                           reloj.Start()
-                       End Sub)
+            Try
+                ' The folders the program ships beside itself (the templates are in ORIGINAL).
+                For Each carpeta As String In {"ORIGINAL", "FIRMADO"}
+                    Dim ruta As String = Path.Combine(Application.StartupPath, carpeta)
+                    If Not Directory.Exists(ruta) Then carpetasNuevas.Add(ruta)
+                    Directory.CreateDirectory(ruta)
+                Next
+                Dim pki As New PkiServer.Pki(certificados)
+                pki.Issue("firmante", "secreto")
+                Dim local As String = Path.Combine(Application.StartupPath, "configuracionLocal.xml")
+                Dim configuracion As New MdlGeneralesEX.DS_configuracionLocal
+                configuracion.ReadXml(local)
+                For Each usuario As String In {"admin", "maniobra", "agente", "naviera", "operador"}
+                    configuracion.firmas.AddfirmasRow(usuario, Path.Combine(certificados, "firmante.p12"), MdlGeneralesEX.mdlGenerales.Encrypt("secreto", "<CLAVE_DESCIFRADO>", 128), "1", "", "", "")
+                Next
+                configuracion.WriteXml(local)
+                Shell.EnUI(Sub()
+                               ' The program's users work in Mexican Spanish: the tray reads its fixed dates day first
+                               ' (documentoConsultasAvanzadas.4.vb, "15/07/2010").
+                               System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("es-MX")
+                               Dim reloj As New Timer With {.Interval = 200}
+                               AddHandler reloj.Tick, Sub() ResponderOtrosDialogos()
+                               reloj.Start()
+                           End Sub)
+            Catch
+                Shell.Dispose()
+                Throw
+            End Try
+        End Sub
+
+        ''' <summary>A test class's own set-up: if it fails, the fixture stops (xunit disposes no test class whose constructor threw).</summary>
+        Public Sub Preparar(ByVal paso As Action)
+            Try
+                paso()
+            Catch
+                Dispose()
+                Throw
+            End Try
         End Sub
 
         ''' <summary>

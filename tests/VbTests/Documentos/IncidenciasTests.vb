@@ -11,7 +11,7 @@ Namespace VbTests.Documentos
         Private ReadOnly f As New DocumentosFixture()
 
         Public Sub New()
-            f.Entrar("maniobra")
+            f.Preparar(Sub() f.Entrar("maniobra"))
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

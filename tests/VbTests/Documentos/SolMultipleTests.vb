@@ -16,7 +16,7 @@ Namespace VbTests.Documentos
         Private ReadOnly f As New DocumentosFixture()
 
         Public Sub New()
-            f.Entrar("agente")
+            f.Preparar(Sub() f.Entrar("agente"))
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -15,8 +15,10 @@ Namespace VbTests.Documentos2
         Private ReadOnly f As New Documentos.DocumentosFixture()
 
         Public Sub New()
-            CarpetasDelPrograma()
-            f.Entrar("agente")
+            f.Preparar(Sub()
+                           CarpetasDelPrograma()
+                           f.Entrar("agente")
+                       End Sub)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -16,8 +16,10 @@ Namespace VbTests.Documentos2
         Private ReadOnly archivo As String
 
         Public Sub New()
-            CarpetasDelPrograma()
-            f.Entrar("naviera")
+            f.Preparar(Sub()
+                           CarpetasDelPrograma()
+                           f.Entrar("naviera")
+                       End Sub)
             ' An M3 file named as the screen expects: any prefix, one dot, the Julian day as extension.
             archivo = Path.Combine(Path.GetTempPath(), "m5001" & Guid.NewGuid().ToString("N").Substring(0, 6) & "." & Date.Today.DayOfYear)
             File.WriteAllText(archivo, "UNB+UNOA:2+NAVGOLFO+API VALMELIX'" & vbCrLf & "UNH+1+CUSCAR:D:95B:UN'")

@@ -32,12 +32,17 @@ Namespace VbTests.MdlGenerales
             AddHandler proceso.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing AndAlso e.Data.StartsWith("listening") Then listo.Set()
             proceso.Start()
             proceso.BeginOutputReadLine()
-            If Not listo.WaitOne(60000) Then Throw New InvalidOperationException("el servidor no inició")
-            Mod_valmelix.WS_WSEDIV2Control.Url = Url & "EdiControl"
-            Mod_valmelix.WS_WSEDIV2ControlEJB.Url = Url & "ControlEJB"
-            Mod_valmelix.WS_WSEDIV2Catalogos.Url = Url & "EdiCatalogos"
-            Mod_valmelix.WS_WSEDIV2CatalogosEJB.Url = Url & "CatalogosEJB"
-            Iniciar("admin", "admin123")
+            Try
+                If Not listo.WaitOne(60000) Then Throw New InvalidOperationException("el servidor no inició")
+                Mod_valmelix.WS_WSEDIV2Control.Url = Url & "EdiControl"
+                Mod_valmelix.WS_WSEDIV2ControlEJB.Url = Url & "ControlEJB"
+                Mod_valmelix.WS_WSEDIV2Catalogos.Url = Url & "EdiCatalogos"
+                Mod_valmelix.WS_WSEDIV2CatalogosEJB.Url = Url & "CatalogosEJB"
+                Iniciar("admin", "admin123")
+            Catch
+                Dispose()
+                Throw
+            End Try
         End Sub
 
         ''' <summary>The login's steps: ValidaUsuarios with the encoded name and password, then the decoded user.</summary>

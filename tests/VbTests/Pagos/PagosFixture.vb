@@ -21,18 +21,23 @@ Namespace VbTests.Pagos
         Private ReadOnly clientesAntes As Byte() = If(File.Exists(Path.Combine(Application.StartupPath, "clientes.xml")), File.ReadAllBytes(Path.Combine(Application.StartupPath, "clientes.xml")), Nothing)
 
         Public Sub New()
-            Shell.EnUI(Sub()
-                           Dim reloj As New Timer With {.Interval = 200}
-                           AddHandler reloj.Tick, Sub()
-                                                      If Dialogo Is Nothing Then Return
-                                                      Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso Not x.GetType().Name.Contains("MessageBox"))
-                                                      If d Is Nothing Then Return
-                                                      Dim accion As Action(Of Form) = Dialogo
-                                                      Dialogo = Nothing
-                                                      accion(d)
-                                                  End Sub
-                           reloj.Start()
-                       End Sub)
+            Try
+                Shell.EnUI(Sub()
+                               Dim reloj As New Timer With {.Interval = 200}
+                               AddHandler reloj.Tick, Sub()
+                                                          If Dialogo Is Nothing Then Return
+                                                          Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso Not x.GetType().Name.Contains("MessageBox"))
+                                                          If d Is Nothing Then Return
+                                                          Dim accion As Action(Of Form) = Dialogo
+                                                          Dialogo = Nothing
+                                                          accion(d)
+                                                      End Sub
+                               reloj.Start()
+                           End Sub)
+            Catch
+                Shell.Dispose()
+                Throw
+            End Try
         End Sub
 
         ''' <summary>Starts the main window (its Load opens FrmLogin), logs in and downloads the catalogs, unless that user is in already.</summary>

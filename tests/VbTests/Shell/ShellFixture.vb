@@ -33,36 +33,40 @@ Namespace VbTests.Shell
             l.Stop()
             servidor = Process.Start(New ProcessStartInfo("mono", """" & exe & """ --port " & Puerto & " --data """ & datos & """") With {
                 .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            Dim errores As New System.Threading.Thread(Sub() servidor.StandardError.ReadToEnd()) With {.IsBackground = True}
-            errores.Start()
-            Dim linea As String = servidor.StandardOutput.ReadLine()
-            If linea Is Nothing OrElse Not linea.StartsWith("listening on") Then
-                servidor.Kill()
-                Throw New InvalidOperationException("the backend stand-in did not start")
-            End If
-            Dim salida As New System.Threading.Thread(Sub() servidor.StandardOutput.ReadToEnd()) With {.IsBackground = True}
-            salida.Start()
+            Try
+                Dim errores As New System.Threading.Thread(Sub() servidor.StandardError.ReadToEnd()) With {.IsBackground = True}
+                errores.Start()
+                Dim linea As String = servidor.StandardOutput.ReadLine()
+                If linea Is Nothing OrElse Not linea.StartsWith("listening on") Then
+                    Throw New InvalidOperationException("the backend stand-in did not start")
+                End If
+                Dim salida As New System.Threading.Thread(Sub() servidor.StandardOutput.ReadToEnd()) With {.IsBackground = True}
+                salida.Start()
 
-            ' The active user with the fewest permissions, so that some ribbon tools stay disabled.
-            Dim u As XElement = XDocument.Load(Path.Combine(datos, "datos.xml")).Root.Element("usuarios").Elements() _
-                .Where(Function(x) CStr(x.Attribute("activo")) <> "0" AndAlso CStr(x.Attribute("permisos")) <> "") _
-                .OrderBy(Function(x) CStr(x.Attribute("permisos")).Split(" "c).Length).First()
-            Usuario = CStr(u.Attribute("usuario"))
-            Clave = CStr(u.Attribute("password"))
-            Permisos = CStr(u.Attribute("permisos")).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                ' The active user with the fewest permissions, so that some ribbon tools stay disabled.
+                Dim u As XElement = XDocument.Load(Path.Combine(datos, "datos.xml")).Root.Element("usuarios").Elements() _
+                    .Where(Function(x) CStr(x.Attribute("activo")) <> "0" AndAlso CStr(x.Attribute("permisos")) <> "") _
+                    .OrderBy(Function(x) CStr(x.Attribute("permisos")).Split(" "c).Length).First()
+                Usuario = CStr(u.Attribute("usuario"))
+                Clave = CStr(u.Attribute("password"))
+                Permisos = CStr(u.Attribute("permisos")).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
 
-            ' The program's own files (copied beside the tests with VALMELIX) pointed at this server.
-            For Each nombre As String In {"configuracion.xml", "configuracionLocal.xml", "catalogos.xml"}
-                Dim destino As String = Path.Combine(Application.StartupPath, nombre)
-                If File.Exists(destino) Then respaldo(destino) = File.ReadAllBytes(destino) Else respaldo(destino) = Nothing
-                File.WriteAllText(destino, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nombre)).Replace("127.0.0.1:18080", "127.0.0.1:" & Puerto))
-            Next
-            Dim carpeta As String = Path.Combine(Application.StartupPath, "catalogos")
-            respaldo(carpeta) = If(Directory.Exists(carpeta), New Byte() {}, Nothing)
+                ' The program's own files (copied beside the tests with VALMELIX) pointed at this server.
+                For Each nombre As String In {"configuracion.xml", "configuracionLocal.xml", "catalogos.xml"}
+                    Dim destino As String = Path.Combine(Application.StartupPath, nombre)
+                    If File.Exists(destino) Then respaldo(destino) = File.ReadAllBytes(destino) Else respaldo(destino) = Nothing
+                    File.WriteAllText(destino, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nombre)).Replace("127.0.0.1:18080", "127.0.0.1:" & Puerto))
+                Next
+                Dim carpeta As String = Path.Combine(Application.StartupPath, "catalogos")
+                respaldo(carpeta) = If(Directory.Exists(carpeta), New Byte() {}, Nothing)
 
-            hiloUI = New System.Threading.Thread(AddressOf BucleUI) With {.IsBackground = True}
-            hiloUI.SetApartmentState(System.Threading.ApartmentState.STA)
-            hiloUI.Start()
+                hiloUI = New System.Threading.Thread(AddressOf BucleUI) With {.IsBackground = True}
+                hiloUI.SetApartmentState(System.Threading.ApartmentState.STA)
+                hiloUI.Start()
+            Catch
+                Dispose()
+                Throw
+            End Try
         End Sub
 
         Private Shared Function BuscarArriba(ByVal relativo As String) As String
