@@ -500,11 +500,18 @@ namespace Infragistics.Win.UltraWinGrid
             UpdateTemplate();
         }
 
+        /// <summary>Mono places the scroll bars at a layout, only those shown then: a grid laid out while hidden is laid out again.</summary>
+        protected override void OnVisibleChanged(EventArgs e)
+        {
+            base.OnVisibleChanged(e);
+            if (Visible) PerformLayout();
+        }
+
         // ---- the template row ----
         // Mono's own new row (AllowUserToAddRows on a bound grid) adds empty items whenever it is entered and
         // hides rows the program adds, so the grid never uses it: the template row is a one-row grid laid over
         // the lower part of the column headers, and what is typed in it goes to the bound table as a new row,
-        // shown at once. Leaving the template row starts the next one.
+        // shown at once. Leaving the template row, or its last cell, starts the next one.
 
         private bool templateWanted;
         private DataGridView template;
@@ -514,7 +521,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         private void UpdateTemplate()
         {
-            bool on = templateWanted && !ReadOnly && Columns.Count > 0 && ColumnHeadersVisible;
+            // AllowUpdate is for the rows there are, not for the add row (003 and 008 add a new document's lines with it False).
+            bool on = templateWanted && Columns.Count > 0 && ColumnHeadersVisible;
             if (template == null)
             {
                 if (!on) return;
@@ -526,16 +534,14 @@ namespace Infragistics.Win.UltraWinGrid
                 };
                 template.CellValueChanged += (s, e) => { if (!clearing && e.RowIndex == 0) AddFromTemplate(); };
                 template.Leave += (s, e) => { EndTemplate(); template.ClearSelection(); };
+                template.CellEndEdit += (s, e) => { if (LastShown(e.ColumnIndex)) EndTemplate(); };
                 plainHeaderHeight = ColumnHeadersHeight;
                 Controls.Add(template);
             }
-            if (template.Visible != on)
-            {
-                template.Visible = on;
-                ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing;
-                // Mono centres the captions in the headers: the template row takes the lowest of three parts.
-                ColumnHeadersHeight = plainHeaderHeight + (on ? 2 * RowTemplate.Height : 0);
-            }
+            template.Visible = on;
+            ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing;
+            // Mono centres the captions in the headers: the template row takes the lowest of three parts.
+            ColumnHeadersHeight = plainHeaderHeight + (on ? 2 * RowTemplate.Height : 0);
             if (!on) return;
             bool same = template.Columns.Count == Columns.Count;
             for (int i = 0; same && i < Columns.Count; i++) same = template.Columns[i].Name == Columns[i].Name;
@@ -555,9 +561,11 @@ namespace Infragistics.Win.UltraWinGrid
             for (int i = 0; i < Columns.Count; i++)
             {
                 DataGridViewColumn c = Columns[i], k = template.Columns[i];
+                UltraGridColumn u = ColumnOf(c);
                 k.Visible = c.Visible;
                 k.Width = c.Width;
-                k.ReadOnly = c.ReadOnly;
+                // Mono's columns read only with their grid: the add row's take the column's own activation.
+                k.ReadOnly = u != null && u.IsSet("CellActivation") && u.CellActivation != Activation.AllowEdit;
                 k.DisplayIndex = c.DisplayIndex;
                 k.DefaultCellStyle = new DataGridViewCellStyle(c.DefaultCellStyle);
             }
@@ -600,6 +608,14 @@ namespace Infragistics.Win.UltraWinGrid
             try { table.Rows.Add(r); templateRow = r; }
             catch (ConstraintException) { }   // a required field not typed yet: the row is added once it is
             catch (NoNullAllowedException) { }
+        }
+
+        /// <summary>True for the template's last shown column (Mono's Columns.GetLastColumn finds none).</summary>
+        private bool LastShown(int column)
+        {
+            foreach (DataGridViewColumn c in template.Columns)
+                if (c.Visible && c.DisplayIndex > template.Columns[column].DisplayIndex) return false;
+            return true;
         }
 
         /// <summary>Ends the row typed in the template and empties it for the next one.</summary>
@@ -836,11 +852,25 @@ namespace Infragistics.Win.UltraWinGrid
             return base.ProcessDialogKey(keyData);
         }
 
+        private bool clicked;
+
+        /// <summary>
+        /// A cell is edited only when the user clicks it or moves to it in the grid that has the focus: Mono's EditOnEnter
+        /// edits the current cell as soon as a row becomes current (at binding, before the sort, or on a row the program
+        /// adds), and a later click wrote that stale text to whatever row was current then.
+        /// </summary>
+        public override bool BeginEdit(bool selectAll)
+        {
+            return (clicked || ContainsFocus) && base.BeginEdit(selectAll);
+        }
+
         protected override void OnMouseDown(MouseEventArgs e)
         {
             HitTestInfo hit = HitTest(e.X, e.Y);
             if (CurrentCell != null && hit.RowIndex != CurrentCell.RowIndex) EndRowEdit();
-            base.OnMouseDown(e);
+            clicked = true;
+            try { base.OnMouseDown(e); }
+            finally { clicked = false; }
         }
 
         private void EndRowEdit()

@@ -40,15 +40,22 @@ Namespace VbTests.Aduana003
             Return CType(Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(forma, "gridRelacionEquipo").DataSource, DataSet).Tables("RelacionEquipo")
         End Function
 
-        ''' <summary>A new entry of one laptop to the bonded warehouse of company 8, saved (not yet signed).</summary>
-        Private Function Solicitud(Optional ByVal responsable As String = "DIEGO RAMIREZ") As documentoComputo
+        ''' <summary>
+        ''' A new entry of one laptop (or of the lines the user types) to the bonded warehouse of company 8, saved (not
+        ''' yet signed).
+        ''' </summary>
+        Private Function Solicitud(Optional ByVal responsable As String = "DIEGO RAMIREZ", Optional ByVal lineas As String()() = Nothing) As documentoComputo
             f.Entrar("agente")
             Dim forma As documentoComputo = Abrir()
             forma.BarraSuperior1.tlbarBtnNuevo.PerformClick()
             Campo(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(forma, "cmbTipoMovimiento").Value = 1D
             Campo(Of Infragistics.Win.UltraWinGrid.UltraCombo)(forma, "cmbRecinto").Value = "8"
             Campo(Of Control)(forma, "txtResponsable").Text = responsable
-            Equipo(forma).Rows.Add("LAPTOP", "DELL", "LATITUDE 5420", "SN-5420-001", "OFICINA", "F-1001", "NINGUNA")
+            If lineas Is Nothing Then
+                Equipo(forma).Rows.Add("LAPTOP", "DELL", "LATITUDE 5420", "SN-5420-001", "OFICINA", "F-1001", "NINGUNA")
+            Else
+                Teclear(Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(forma, "gridRelacionEquipo"), lineas)
+            End If
             f.Vistos()
             forma.BarraSuperior1.tlbarBtnGrabar.PerformClick()
             Return forma
@@ -80,6 +87,46 @@ Namespace VbTests.Aduana003
             Assert.Contains("Proceso Exitoso!, documento Firmado", f.Vistos())
             leido.Close()
             Assert.Equal("4", f.Consultar(nid).nidestado_documento)
+        End Sub
+
+        ''' <summary>
+        ''' Types the lines in the grid's add row as the user does: a click on its first cell, each value typed in its
+        ''' cell's editor and Tab to the next one, Enter after the last; the next line right after, from a click on the
+        ''' first cell again. The keys go through the control's preprocessing, as the message loop hands them on.
+        ''' </summary>
+        Private Shared Sub Teclear(ByVal rejilla As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal lineas As String()())
+            Dim plantilla As DataGridView = rejilla.Controls.OfType(Of DataGridView)().Single()
+            Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each linea As String() In lineas
+                Dim celda As Drawing.Rectangle = plantilla.GetCellDisplayRectangle(plantilla.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index, 0, False)
+                Dim punto As New IntPtr(((celda.Y + celda.Height \ 2) << 16) Or (celda.X + celda.Width \ 2))
+                wndProc.Invoke(plantilla, New Object() {Message.Create(plantilla.Handle, &H201, New IntPtr(1), punto)})
+                wndProc.Invoke(plantilla, New Object() {Message.Create(plantilla.Handle, &H202, IntPtr.Zero, punto)})
+                For i As Integer = 0 To linea.Length - 1
+                    plantilla.BeginEdit(True)
+                    plantilla.EditingControl.Text = linea(i)
+                    Dim tecla As New Message With {.HWnd = plantilla.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(If(i < linea.Length - 1, Keys.Tab, Keys.Enter))}
+                    plantilla.EditingControl.PreProcessMessage(tecla)
+                    Application.DoEvents()
+                Next
+            Next
+        End Sub
+
+        <Fact>
+        Public Sub DosLineasTecleadasSonDosFilasQueSeVenYSeGuardan()
+            Dim forma As documentoComputo = Solicitud(lineas:={
+                New String() {"LAPTOP", "DELL", "LATITUDE 5420", "SN-5420-001", "OFICINA", "F-1001", "NINGUNA"},
+                New String() {"MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA"}})
+            Assert.Equal(New String() {"SN-5420-001", "SN-E24-002"}, Equipo(forma).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("SERIE"))).ToArray())
+            ' Each row shows below the add row, which is laid over the headers.
+            Dim rejilla As DataGridView = Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(forma, "gridRelacionEquipo")
+            Dim plantilla As DataGridView = rejilla.Controls.OfType(Of DataGridView)().Single()
+            For i As Integer = 0 To 1
+                Assert.True(rejilla.GetRowDisplayRectangle(i, True).Top >= plantilla.Bottom, "fila " & i & " bajo la fila de captura")
+            Next
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
+            Assert.Equal(New String() {"SN-5420-001", "SN-E24-002"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
+            forma.Close()
         End Sub
 
         <Fact>

@@ -23,8 +23,9 @@ Namespace VbTests.Documentos2
             f.Dispose()
         End Sub
 
-        ' Opens the screen as the ribbon tool does, presses Nuevo and fills a change of voyage 5001 (ship 101).
-        Private Function NuevaModificacion() As VALMELIX.documentoModProgramacion
+        ' Opens the screen as the ribbon tool does, presses Nuevo and fills a change of voyage 5001 (ship 101), with its
+        ' operation unless the user is to move it.
+        Private Function NuevaModificacion(Optional ByVal conOperacion As Boolean = True) As VALMELIX.documentoModProgramacion
             Dim d As VALMELIX.documentoModProgramacion = Nothing
             f.Shell.EnUI(Sub()
                              d = New VALMELIX.documentoModProgramacion
@@ -43,7 +44,7 @@ Namespace VbTests.Documentos2
                              d.txtIdRemolcador.Text = "6" : d.txtRemolcadores.Text = "Remolcadores Unidos del Golfo"
                              d.txtIdPiloto.Text = "5" : d.txtPilotos.Text = "Pilotos de Puerto Valmelix"
                              ' The operation, as btnOperDerecha moves it from the catalog.
-                             d.DS_AuxDoctoModProg.BUQUEOPERACION_SELECT.AddBUQUEOPERACION_SELECTRow("1", "ATRAQUE", "0", "0")
+                             If conOperacion Then d.DS_AuxDoctoModProg.BUQUEOPERACION_SELECT.AddBUQUEOPERACION_SELECTRow("1", "ATRAQUE", "0", "0")
                          End Sub)
             f.Mensajes()
             Return d
@@ -100,6 +101,37 @@ Namespace VbTests.Documentos2
                          End Sub)
             Assert.Contains(f.Mensajes(), Function(m) m.Contains("Asigne Operaciones al Buque"))
             Assert.Equal("En Elaboración", d.txtCodigo.Text)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        ' A click of the mouse's left button in the middle of the control's area given, as the window gets it.
+        Private Shared Sub Clic(ByVal c As Control, ByVal area As Drawing.Rectangle)
+            Dim punto As New IntPtr(((area.Y + area.Height \ 2) << 16) Or (area.X + area.Width \ 2))
+            Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            wndProc.Invoke(c, New Object() {Message.Create(c.Handle, &H201, New IntPtr(1), punto)})
+            wndProc.Invoke(c, New Object() {Message.Create(c.Handle, &H202, IntPtr.Zero, punto)})
+        End Sub
+
+        ' A click on the operation shown in that row of the grid.
+        Private Shared Sub Clic(ByVal rejilla As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal fila As Integer)
+            Dim v As DataGridView = rejilla
+            Clic(rejilla, v.GetCellDisplayRectangle(v.Columns("DESCRIPCION").Index, fila, False))
+        End Sub
+
+        <Fact>
+        Public Sub Operacion_SeMueveLaQueSeEligeYOtroClicNoCierraElPrograma()
+            Dim d As VALMELIX.documentoModProgramacion = NuevaModificacion(conOperacion:=False)
+            Dim descarga As Integer = d.gridTipoOperacion.Rows.Single(Function(r) CStr(r.Cells("DESCRIPCION").Value) = "Descarga").Index
+            f.Shell.EnUI(Sub() Clic(d.gridTipoOperacion, descarga))
+            f.Shell.EnUI(Sub() Clic(d.btnOperDerecha, d.btnOperDerecha.ClientRectangle))
+            ' The operations grid clicked again (VALMELIX ended there with a NullReferenceException).
+            f.Shell.EnUI(Sub() Clic(d.gridTipoOperacion, 0))
+
+            Dim movida As Infragistics.Win.UltraWinGrid.UltraGridRow = d.gridTipoOperacionSeleccionada.Rows.Single()
+            Assert.Equal("2", CStr(movida.Cells("NID").Value))
+            Assert.Equal("Descarga", CStr(movida.Cells("DESCRIPCION").Value))
+            ' The catalog's list is as it was: no blank row.
+            Assert.Equal(New String() {"Reparación a flote", "Descarga", "Carga", "Avituallamiento"}, d.gridTipoOperacion.Rows.Select(Function(r) CStr(r.Cells("DESCRIPCION").Value)).ToArray())
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
