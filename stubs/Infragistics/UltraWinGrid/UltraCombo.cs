@@ -176,6 +176,7 @@ namespace Infragistics.Win.UltraWinGrid
                         if (ValueListItemsCollection.Same(ItemValue(Items[i]), held)) found = i;
                 if (SelectedIndex != found) SelectedIndex = found;
                 if (found < 0) base.Text = style == UltraComboStyle.DropDown && held != null ? Convert.ToString(held) : "";
+                else base.Text = GetItemText(Items[found]);
             }
             finally { binding = was; }
             RaiseValueChanged();

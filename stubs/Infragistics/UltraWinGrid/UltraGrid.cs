@@ -819,9 +819,10 @@ namespace Infragistics.Win.UltraWinGrid
         protected override void OnEditingControlShowing(DataGridViewEditingControlShowingEventArgs e)
         {
             base.OnEditingControlShowing(e);
-            if (editingControl != null) editingControl.TextChanged -= EditingTextChanged;
+            if (editingControl != null) { editingControl.TextChanged -= EditingTextChanged; editingControl.MouseDown -= EditingMouseDown; }
             editingControl = e.Control;
             editingControl.TextChanged += EditingTextChanged;
+            editingControl.MouseDown += EditingMouseDown;
             TextBox tb = e.Control as TextBox;
             UltraGridColumn col = CurrentCell != null ? ColumnOf(Columns[CurrentCell.ColumnIndex]) : null;
             if (tb != null) tb.CharacterCasing = col != null ? col.CharacterCasing : CharacterCasing.Normal;
@@ -869,9 +870,23 @@ namespace Infragistics.Win.UltraWinGrid
             HitTestInfo hit = HitTest(e.X, e.Y);
             if (CurrentCell != null && hit.RowIndex != CurrentCell.RowIndex) EndRowEdit();
             clicked = true;
+            lastDown = DateTime.UtcNow;
             try { base.OnMouseDown(e); }
             finally { clicked = false; }
         }
+
+        /// <summary>
+        /// The click that opens a cell's editor and a second one on that editor are a double-click of the row (the
+        /// editor, a window of its own, takes the second click, so the grid would see none).
+        /// </summary>
+        private void EditingMouseDown(object sender, MouseEventArgs e)
+        {
+            bool twice = (DateTime.UtcNow - lastDown).TotalMilliseconds <= SystemInformation.DoubleClickTime;
+            lastDown = DateTime.UtcNow;
+            if (twice && CurrentCell != null && EndEdit()) OnCellDoubleClick(new DataGridViewCellEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex));
+        }
+
+        private DateTime lastDown;
 
         private void EndRowEdit()
         {

@@ -195,6 +195,43 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub SolMultiple_UnDobleClicEnLaLineaLaDevuelveAlEditorConElNombreDeSuImo()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            Dim filas As Integer = -1, imo As String = Nothing
+            ' A line with IMO 2 (Gases) is added and Gases picked again; a double-click of the line (the press that
+            ' opens a cell's editor, then a press on that editor) takes it back into the fields, its IMO by name.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
+                            editor.cmbEmbalaje.Value = "5"
+                            editor.txtDescripcionDeLaMercancia.Text = "Café verde en sacos"
+                            editor.txtCS_Marca.Text = "CAFE"
+                            editor.cmbCS_Imo.Value = "2"
+                            editor.cmbCS_Voluminoso.Value = "N"
+                            editor.txtCS_Un.Value = "0"
+                            editor.txtCS_Cantidad.Value = 800
+                            editor.txtCS_Peso.Value = 48
+                            editor.btnAgregar.PerformClick()
+                            editor.cmbCS_Imo.Value = "2"
+                            Dim rejilla As DataGridView = editor.gridMercancias
+                            Dim celda As System.Drawing.Rectangle = rejilla.GetCellDisplayRectangle(rejilla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, 0, False)
+                            Dim presionar As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            presionar.Invoke(rejilla, New Object() {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 4, celda.Y + 4, 0)})
+                            presionar.Invoke(rejilla.EditingControl, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 4, 4, 0)})
+                            filas = editor.gridMercancias.Rows.Count
+                            imo = editor.cmbCS_Imo.Text
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.grpCuerpoMercancia.SelectedTab = d.utabMercancia.Tab
+                             d.btnEditarCarga.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            Assert.Equal(0, filas)
+            Assert.Equal("Gases", imo)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
         Public Sub SolMultiple_UnaSolicitudFrecuenteLlenaLaNueva()
             Dim primera As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
             f.Shell.EnUI(Sub() primera.tlbarBtnGrabar.PerformClick())
