@@ -96,12 +96,8 @@ Namespace VbTests.Aduana003
         ''' </summary>
         Private Shared Sub Teclear(ByVal rejilla As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal lineas As String()())
             Dim plantilla As DataGridView = rejilla.Controls.OfType(Of DataGridView)().Single()
-            Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             For Each linea As String() In lineas
-                Dim celda As Drawing.Rectangle = plantilla.GetCellDisplayRectangle(plantilla.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index, 0, False)
-                Dim punto As New IntPtr(((celda.Y + celda.Height \ 2) << 16) Or (celda.X + celda.Width \ 2))
-                wndProc.Invoke(plantilla, New Object() {Message.Create(plantilla.Handle, &H201, New IntPtr(1), punto)})
-                wndProc.Invoke(plantilla, New Object() {Message.Create(plantilla.Handle, &H202, IntPtr.Zero, punto)})
+                Documentos2.Ayuda.Clic(plantilla, plantilla.GetCellDisplayRectangle(plantilla.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index, 0, False))
                 For i As Integer = 0 To linea.Length - 1
                     plantilla.BeginEdit(True)
                     plantilla.EditingControl.Text = linea(i)

@@ -47,6 +47,14 @@ Namespace VbTests.Documentos2
             Return abierta
         End Function
 
+        ''' <summary>A click of the mouse's left button in the middle of the control's area given, as the window gets it.</summary>
+        Public Sub Clic(ByVal c As System.Windows.Forms.Control, ByVal area As System.Drawing.Rectangle)
+            Dim punto As New IntPtr(((area.Y + area.Height \ 2) << 16) Or (area.X + area.Width \ 2))
+            Dim wndProc As Reflection.MethodInfo = GetType(System.Windows.Forms.Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            wndProc.Invoke(c, New Object() {System.Windows.Forms.Message.Create(c.Handle, &H201, New IntPtr(1), punto)})
+            wndProc.Invoke(c, New Object() {System.Windows.Forms.Message.Create(c.Handle, &H202, IntPtr.Zero, punto)})
+        End Sub
+
     End Module
 
 End Namespace

@@ -106,18 +106,10 @@ Namespace VbTests.Documentos2
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
-        ' A click of the mouse's left button in the middle of the control's area given, as the window gets it.
-        Private Shared Sub Clic(ByVal c As Control, ByVal area As Drawing.Rectangle)
-            Dim punto As New IntPtr(((area.Y + area.Height \ 2) << 16) Or (area.X + area.Width \ 2))
-            Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            wndProc.Invoke(c, New Object() {Message.Create(c.Handle, &H201, New IntPtr(1), punto)})
-            wndProc.Invoke(c, New Object() {Message.Create(c.Handle, &H202, IntPtr.Zero, punto)})
-        End Sub
-
         ' A click on the operation shown in that row of the grid.
         Private Shared Sub Clic(ByVal rejilla As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal fila As Integer)
             Dim v As DataGridView = rejilla
-            Clic(rejilla, v.GetCellDisplayRectangle(v.Columns("DESCRIPCION").Index, fila, False))
+            Ayuda.Clic(rejilla, v.GetCellDisplayRectangle(v.Columns("DESCRIPCION").Index, fila, False))
         End Sub
 
         <Fact>
@@ -125,7 +117,7 @@ Namespace VbTests.Documentos2
             Dim d As VALMELIX.documentoModProgramacion = NuevaModificacion(conOperacion:=False)
             Dim descarga As Integer = d.gridTipoOperacion.Rows.Single(Function(r) CStr(r.Cells("DESCRIPCION").Value) = "Descarga").Index
             f.Shell.EnUI(Sub() Clic(d.gridTipoOperacion, descarga))
-            f.Shell.EnUI(Sub() Clic(d.btnOperDerecha, d.btnOperDerecha.ClientRectangle))
+            f.Shell.EnUI(Sub() Ayuda.Clic(d.btnOperDerecha, d.btnOperDerecha.ClientRectangle))
             ' The operations grid clicked again (VALMELIX ended there with a NullReferenceException).
             f.Shell.EnUI(Sub() Clic(d.gridTipoOperacion, 0))
 
