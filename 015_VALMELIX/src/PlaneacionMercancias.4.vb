@@ -331,8 +331,8 @@ Partial Public Class PlaneacionMercancias
 
                             ' The same rule applies here: subtract only while the total is above
                             ' zero, so it can still end below zero.
-                            If documentoPla.txtnumerictoneladastotalimpo.Value > 0 Then
-                                documentoPla.txtnumerictoneladastotalimpo.Value -= gridMercancia.ActiveRow.Cells.Item("PESO").Value
+                            If documentoPla.txtNumericToneladasTotalExpo.Value > 0 Then
+                                documentoPla.txtNumericToneladasTotalExpo.Value -= gridMercancia.ActiveRow.Cells.Item("PESO").Value
                             End If
 
                             ' A null NIDEMPRESA throws here, after the hazardous rows have already
@@ -405,8 +405,8 @@ Partial Public Class PlaneacionMercancias
                             Next
 
 
-                            If documentoPla.txtnumerictoneladastotalimpo.Value > 0 Then
-                                documentoPla.txtnumerictoneladastotalimpo.Value -= gridMercancia.ActiveRow.Cells.Item("PESO").Value
+                            If documentoPla.txtNumericToneladasTotalExpo.Value > 0 Then
+                                documentoPla.txtNumericToneladasTotalExpo.Value -= gridMercancia.ActiveRow.Cells.Item("PESO").Value
                             End If
 
                             Dim LeeIdARemover As String = CType(gridMercancia.ActiveRow.Cells.Item("NIDEMPRESA").Value, String)

@@ -290,6 +290,48 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() otra.Close())
         End Sub
 
+        <Fact>
+        Public Sub Planeacion_UnaLineaDeExportacionDevueltaAlEditorYAgregadaDeNuevoNoCambiaSuTotal()
+            Dim d As VALMELIX.documentoPlaneacion = NuevaPlaneacion(f)
+            Dim antes As Double = -1, devuelto As Double = -1, despues As Double = -1
+            ' Loose-cargo lines of 500 t and 30 t; a double-click of the first (a click, then the grid's double-click
+            ' of that cell) takes it back into the fields, and Agregar adds it again.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
+                            For Each peso As Integer In {500, 30}
+                                editor.IdArea.Text = "1"
+                                editor.IdEmbalaje.Text = "5"
+                                editor.IdProducto.Text = "4"
+                                editor.IdPuerto.Text = "5"
+                                editor.idmaniobrista.Text = "3"
+                                editor.txtNumericCantidad.Value = 10
+                                editor.txtNumericGanchos.Value = 1
+                                editor.txtNumericPeso.Value = peso
+                                editor.btnAgregar.PerformClick()
+                            Next
+                            antes = CDbl(d.txtNumericToneladasTotalExpo.Value)
+                            Dim rejilla As DataGridView = editor.gridMercancia
+                            Dim columna As Integer = rejilla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index
+                            Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(columna, 0, False))
+                            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                .Invoke(rejilla, New Object() {New DataGridViewCellEventArgs(columna, 0)})
+                            devuelto = CDbl(editor.txtNumericPeso.Value)
+                            editor.btnAgregar.PerformClick()
+                            despues = CDbl(d.txtNumericToneladasTotalExpo.Value)
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(0)
+                             d.btnEditarCargaExpo.PerformClick()
+                         End Sub)
+            Assert.Empty(f.Mensajes())
+            Assert.Equal(530.0, antes)
+            Assert.Equal(500.0, devuelto)
+            Assert.Equal(2, d.DS_Aux.CARGASUEXPO.Count)
+            Assert.Equal(530.0, despues)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
