@@ -30,10 +30,11 @@ Partial Public Class documentoComputo
                 ' company even while it captures.
                 mdlGenerales.habilitaDeshabilitaControlesPorNombre(Me, False, "txtReferenciaAduana")
                 mdlGenerales.habilitaDeshabilitaControlesPorNombre(Me, False, "txtobservacionessupervisor")
-                ' Opened read-only by Init (the new document is nobody's yet), vehicles and files
-                ' take edits again once the document is the company's.
+                ' Opened read-only by Init (the new document is nobody's yet), vehicles, files and
+                ' the equipment grid take edits again once the document is the company's.
                 UcVehiculos1.paraEditar()
                 UcArchivos1.paraEditar()
+                gridRelacionEquipo.DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.True
             Else
                 ' Enabled with ReadOnly keeps the text readable but not editable.
                 txtDescripcion.Enabled = True

@@ -521,7 +521,6 @@ namespace Infragistics.Win.UltraWinGrid
 
         private void UpdateTemplate()
         {
-            // AllowUpdate is for the rows there are, not for the add row (003 and 008 add a new document's lines with it False).
             bool on = templateWanted && Columns.Count > 0 && ColumnHeadersVisible;
             if (template == null)
             {
@@ -564,8 +563,8 @@ namespace Infragistics.Win.UltraWinGrid
                 UltraGridColumn u = ColumnOf(c);
                 k.Visible = c.Visible;
                 k.Width = c.Width;
-                // Mono's columns read only with their grid: the add row's take the column's own activation.
-                k.ReadOnly = u != null && u.IsSet("CellActivation") && u.CellActivation != Activation.AllowEdit;
+                // Mono's columns read only with their grid: the add row's take AllowUpdate and the column's own activation.
+                k.ReadOnly = ReadOnly || u != null && u.IsSet("CellActivation") && u.CellActivation != Activation.AllowEdit;
                 k.DisplayIndex = c.DisplayIndex;
                 k.DefaultCellStyle = new DataGridViewCellStyle(c.DefaultCellStyle);
             }

@@ -44,7 +44,7 @@ Namespace VbTests.Aduana003
         ''' A new entry of one laptop (or of the lines the user types) to the bonded warehouse of company 8, saved (not
         ''' yet signed).
         ''' </summary>
-        Private Function Solicitud(Optional ByVal responsable As String = "DIEGO RAMIREZ", Optional ByVal lineas As String()() = Nothing) As documentoComputo
+        Private Function Solicitud(Optional ByVal responsable As String = "DIEGO RAMIREZ", Optional ByVal lineas As String()() = Nothing, Optional ByVal antesDeGrabar As Action(Of documentoComputo) = Nothing) As documentoComputo
             f.Entrar("agente")
             Dim forma As documentoComputo = Abrir()
             forma.BarraSuperior1.tlbarBtnNuevo.PerformClick()
@@ -56,6 +56,7 @@ Namespace VbTests.Aduana003
             Else
                 Teclear(Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(forma, "gridRelacionEquipo"), lineas)
             End If
+            If antesDeGrabar IsNot Nothing Then antesDeGrabar(forma)
             f.Vistos()
             forma.BarraSuperior1.tlbarBtnGrabar.PerformClick()
             Return forma
@@ -100,6 +101,8 @@ Namespace VbTests.Aduana003
                 Documentos2.Ayuda.Clic(plantilla, plantilla.GetCellDisplayRectangle(plantilla.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index, 0, False))
                 For i As Integer = 0 To linea.Length - 1
                     plantilla.BeginEdit(True)
+                    ' A cell that takes no entry opens no editor: what is typed in it goes nowhere.
+                    If plantilla.EditingControl Is Nothing Then Continue For
                     plantilla.EditingControl.Text = linea(i)
                     Dim tecla As New Message With {.HWnd = plantilla.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(If(i < linea.Length - 1, Keys.Tab, Keys.Enter))}
                     plantilla.EditingControl.PreProcessMessage(tecla)
@@ -123,6 +126,41 @@ Namespace VbTests.Aduana003
             Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
             Assert.Equal(New String() {"SN-5420-001", "SN-E24-002"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
             forma.Close()
+        End Sub
+
+        <Fact>
+        Public Sub EnElNuevoLasLineasTecleadasSeCorrigenYSeBorran()
+            Dim forma As documentoComputo = Solicitud(lineas:={
+                New String() {"LAPTOP", "DELL", "LATITUDE 5420", "SN-5420-001", "OFICINA", "F-1001", "NINGUNA"},
+                New String() {"MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA"}},
+                antesDeGrabar:=Sub(nueva)
+                                   Dim rejilla As DataGridView = Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(nueva, "gridRelacionEquipo")
+                                   Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(rejilla.Columns("Serie").Index, 0, False))
+                                   rejilla.BeginEdit(True)
+                                   Assert.True(rejilla.IsCurrentCellInEditMode, "la línea se corrige")
+                                   rejilla.EditingControl.Text = "SN-5420-009"
+                                   rejilla.EditingControl.PreProcessMessage(New Message With {.HWnd = rejilla.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+                                   Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(-1, 1, False))
+                                   ' Delete on the second line's row selector, as the window gets the key.
+                                   GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, New Object() {Message.Create(rejilla.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)})
+                               End Sub)
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
+            Assert.Equal(New String() {"SN-5420-009"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
+            forma.Close()
+        End Sub
+
+        <Fact>
+        Public Sub AbiertoParaFirmarNoTomaLineasTecleadas()
+            Dim forma As documentoComputo = Solicitud()
+            forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
+            Dim nid As String = forma.gobjEJBDocumento.nid
+            forma.Close()
+
+            f.Entrar("aduana")
+            Dim leido As documentoComputo = AbrirDeLaBandeja(nid)
+            Teclear(Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(leido, "gridRelacionEquipo"), {New String() {"MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA"}})
+            Assert.Equal(1, Equipo(leido).Rows.Count)
+            leido.Close()
         End Sub
 
         <Fact>

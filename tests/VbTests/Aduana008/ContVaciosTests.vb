@@ -119,6 +119,28 @@ Namespace VbTests.Aduana008
         End Sub
 
         <Fact>
+        Public Sub ElNuevoTrasFirmarOtroCorrigeSusLineas()
+            f.Entrar("agente")
+            Dim forma As DocumentoAduanaContVacios = Abrir()
+            Llenar(forma)
+            forma.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
+            Llenar(forma)
+            Dim rejilla As DataGridView = Grid(forma)
+            Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(rejilla.Columns("Num").Index, 0, False))
+            rejilla.BeginEdit(True)
+            Assert.True(rejilla.IsCurrentCellInEditMode, "la línea se corrige")
+            rejilla.EditingControl.Text = "MSKU7777777"
+            rejilla.EditingControl.PreProcessMessage(New Message With {.HWnd = rejilla.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+            f.Vistos()
+
+            forma.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
+            Assert.Contains("MSKU7777777", f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleVacios.Select(Function(v) v.numerocontenedor))
+            forma.Close()
+        End Sub
+
+        <Fact>
         Public Sub SinDetalleDelSolicitanteNoSeGuarda()
             f.Entrar("agente")
             Dim forma As DocumentoAduanaContVacios = Abrir()
