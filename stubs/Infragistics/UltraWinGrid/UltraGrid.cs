@@ -862,7 +862,7 @@ namespace Infragistics.Win.UltraWinGrid
         /// </summary>
         public override bool BeginEdit(bool selectAll)
         {
-            return (clicked || ContainsFocus) && base.BeginEdit(selectAll);
+            return (clicked || ContainsFocus) && !doubleClicking && base.BeginEdit(selectAll);
         }
 
         protected override void OnMouseDown(MouseEventArgs e)
@@ -877,16 +877,22 @@ namespace Infragistics.Win.UltraWinGrid
 
         /// <summary>
         /// The click that opens a cell's editor and a second one on that editor are a double-click of the row (the
-        /// editor, a window of its own, takes the second click, so the grid would see none).
+        /// editor, a window of its own, takes the second click, so the grid would see none). No cell is edited while
+        /// the handlers run: a row they remove moves the grid, which has the focus, onto the next row's cell, and that
+        /// edit was written back blank into the row that took the removed one's place (015 Solicitudes Múltiples).
         /// </summary>
         private void EditingMouseDown(object sender, MouseEventArgs e)
         {
             bool twice = (DateTime.UtcNow - lastDown).TotalMilliseconds <= SystemInformation.DoubleClickTime;
             lastDown = DateTime.UtcNow;
-            if (twice && CurrentCell != null && EndEdit()) OnCellDoubleClick(new DataGridViewCellEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex));
+            if (!twice || CurrentCell == null || !EndEdit()) return;
+            doubleClicking = true;
+            try { OnCellDoubleClick(new DataGridViewCellEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex)); }
+            finally { doubleClicking = false; }
         }
 
         private DateTime lastDown;
+        private bool doubleClicking;
 
         private void EndRowEdit()
         {

@@ -194,6 +194,15 @@ Namespace VbTests.Documentos
                          End Sub)
         End Sub
 
+        ' A double-click of the first line on the column given: the press that opens the cell's editor, then a press
+        ' on that editor.
+        Private Shared Sub DobleClic(ByVal rejilla As DataGridView, ByVal columna As DataGridViewColumn)
+            Dim celda As System.Drawing.Rectangle = rejilla.GetCellDisplayRectangle(columna.Index, 0, False)
+            Dim presionar As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            presionar.Invoke(rejilla, New Object() {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 4, celda.Y + 4, 0)})
+            presionar.Invoke(rejilla.EditingControl, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 4, 4, 0)})
+        End Sub
+
         <Fact>
         Public Sub SolMultiple_UnDobleClicEnLaLineaLaDevuelveAlEditorConElNombreDeSuImo()
             Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
@@ -212,11 +221,7 @@ Namespace VbTests.Documentos
                             editor.txtCS_Peso.Value = 48
                             editor.btnAgregar.PerformClick()
                             editor.cmbCS_Imo.Value = "2"
-                            Dim rejilla As DataGridView = editor.gridMercancias
-                            Dim celda As System.Drawing.Rectangle = rejilla.GetCellDisplayRectangle(rejilla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, 0, False)
-                            Dim presionar As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                            presionar.Invoke(rejilla, New Object() {New MouseEventArgs(MouseButtons.Left, 1, celda.X + 4, celda.Y + 4, 0)})
-                            presionar.Invoke(rejilla.EditingControl, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 4, 4, 0)})
+                            DobleClic(editor.gridMercancias, editor.gridMercancias.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible))
                             filas = editor.gridMercancias.Rows.Count
                             imo = editor.cmbCS_Imo.Text
                             editor.tlbarBtnCerrar.PerformClick()
@@ -228,6 +233,41 @@ Namespace VbTests.Documentos
             f.Mensajes()
             Assert.Equal(0, filas)
             Assert.Equal("Gases", imo)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
+        Public Sub SolMultiple_UnDobleClicEnLaPrimeraLineaDejaIntactaLaSegunda()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            Dim marca As String = Nothing
+            ' Article 4 edits cargo by deposit folio, a line each: lines A and B are added, and a double-click on A's
+            ' Marcas cell takes A back into the fields while B stays as it was.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
+                            For Each l As String() In {New String() {"5", "CAFE VERDE EN SACOS", "CAFE", "1", "400", "24000", "1001"}, New String() {"7", "REFACCIONES ELECTRICAS", "ELEC", "2", "10", "1500", "1002"}}
+                                editor.cmbEmbalaje.Value = l(0)
+                                editor.txtDescripcionDeLaMercancia.Text = l(1)
+                                editor.txtCS_Marca.Text = l(2)
+                                editor.cmbCS_Imo.Value = l(3)
+                                editor.cmbCS_Voluminoso.Value = "N"
+                                editor.txtCS_Un.Value = "0"
+                                editor.txtCS_Cantidad.Value = CInt(l(4))
+                                editor.txtCS_Peso.Value = CInt(l(5))
+                                editor.txtFolioDeposito.Text = l(6)
+                                editor.btnAgregar.PerformClick()
+                            Next
+                            DobleClic(editor.gridMercancias, editor.gridMercancias.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Marcas"))
+                            marca = CStr(editor.gridMercancias.Rows(0).Cells("Marcas").Value)
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.txtTipoDeArticulo.Value = "4"
+                             d.grpCuerpoMercancia.SelectedTab = d.utabMercancia.Tab
+                             d.btnEditarCarga.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            Assert.Equal("ELEC", marca)
+            Assert.Equal("ELEC", CStr(d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Rows(0)("Marcas")))
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
