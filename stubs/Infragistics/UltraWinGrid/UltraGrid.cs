@@ -540,8 +540,8 @@ namespace Infragistics.Win.UltraWinGrid
             }
             template.Visible = on;
             ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing;
-            // Mono centres the captions in the headers: the template row takes the lowest of three parts.
-            ColumnHeadersHeight = plainHeaderHeight + (on ? 2 * RowTemplate.Height : 0);
+            // The template row lies over the headers' lower part (their captions are drawn above it, see OnCellPainting).
+            ColumnHeadersHeight = plainHeaderHeight + (on ? RowTemplate.Height : 0);
             if (!on) return;
             bool same = template.Columns.Count == Columns.Count;
             for (int i = 0; same && i < Columns.Count; i++) same = template.Columns[i].Name == Columns[i].Name;
@@ -553,6 +553,7 @@ namespace Infragistics.Win.UltraWinGrid
                 foreach (DataGridViewColumn c in Columns)
                 {
                     DataGridViewColumn k = (DataGridViewColumn)c.Clone();
+                    k.HeaderCell = new DataGridViewColumnHeaderCell();   // Mono's clone shares the column's own, which the add row would take
                     k.DataPropertyName = "";
                     template.Columns.Add(k);
                 }
@@ -575,7 +576,7 @@ namespace Infragistics.Win.UltraWinGrid
             template.RowHeadersWidth = RowHeadersWidth;
             template.Rows[0].Height = RowTemplate.Height;
             template.Rows[0].HeaderCell.Value = "*";
-            template.SetBounds(1, plainHeaderHeight + RowTemplate.Height, ClientSize.Width - 2, RowTemplate.Height);
+            template.SetBounds(1, plainHeaderHeight, ClientSize.Width - 2, RowTemplate.Height);
             template.HorizontalScrollingOffset = HorizontalScrollingOffset;
         }
 
@@ -608,6 +609,17 @@ namespace Infragistics.Win.UltraWinGrid
             try { table.Rows.Add(r); templateRow = r; }
             catch (ConstraintException) { }   // a required field not typed yet: the row is added once it is
             catch (NoNullAllowedException) { }
+        }
+
+        /// <summary>Mono centres the captions in the headers: with the template row over their lower part, they are drawn above it.</summary>
+        protected override void OnCellPainting(DataGridViewCellPaintingEventArgs e)
+        {
+            base.OnCellPainting(e);
+            if (e.RowIndex != -1 || e.Handled || template == null || !template.Visible) return;
+            e.Graphics.TranslateTransform(0, -RowTemplate.Height / 2);
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All);
+            e.Graphics.TranslateTransform(0, RowTemplate.Height / 2);
+            e.Handled = true;
         }
 
         /// <summary>True for the template's last shown column (Mono's Columns.GetLastColumn finds none).</summary>

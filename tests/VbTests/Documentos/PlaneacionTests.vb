@@ -290,6 +290,41 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() otra.Close())
         End Sub
 
+        <Fact>
+        Public Sub Planeacion_LaClaseIMOMarcadaEnElEditorDeCargaSeGuarda()
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            ' Carga General > Editar: a line filled as the user does; in the IMO list (100 px high, under its header and
+            ' add row) the second class is ticked with a click, and Grabar is clicked.
+            Dim clase As Double
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
+                            editor.IdEmbalaje.Text = "1"
+                            editor.IdProducto.Text = "4"
+                            editor.IdArea.Text = "1"
+                            editor.IdPuerto.Text = "1"
+                            editor.idmaniobrista.Text = "1"
+                            editor.txtNumericCantidad.Value = 10
+                            editor.txtNumericGanchos.Value = 1
+                            editor.txtNumericPeso.Value = 5
+                            Documentos2.Ayuda.Clic(editor.DGIMOS, editor.DGIMOS.GetCellDisplayRectangle(editor.DGIMOS.Columns("CHECKBOX").Index, 1, False))
+                            clase = CDbl(editor.DGIMOS.Rows(1).Cells("NIDIMODIVISION").Value)
+                            Documentos2.Ayuda.Clic(editor.tlbarBtnGrabar, editor.tlbarBtnGrabar.ClientRectangle)
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(0)
+                             d.btnEditarCargaExpo.PerformClick()
+                         End Sub)
+
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
+            f.Shell.EnUI(Sub() d.Close())
+            Dim otra As VALMELIX.documentoPlaneacion = Abrir(nid)
+            Assert.Equal(1, otra.DS_Aux.CARGASUEXPOIMO.Count)
+            Assert.Equal(clase, CDbl(otra.DS_Aux.CARGASUEXPOIMO.Rows(0)("NIDIMODIVISION")))
+            f.Shell.EnUI(Sub() otra.Close())
+        End Sub
+
     End Class
 
 End Namespace
