@@ -145,6 +145,18 @@ Namespace VbTests.Documentos
         End Sub
 
         ' The document opened again as the tray opens it: its clDocumento read from the server, then Init.
+        ' A cargo line filled in the editor's fields as the user does, with the packaging and weight given.
+        Private Shared Sub LineaDeCarga(ByVal editor As VALMELIX.PlaneacionMercancias, ByVal embalaje As String, ByVal peso As Integer)
+            editor.IdArea.Text = "1"
+            editor.IdEmbalaje.Text = embalaje
+            editor.IdProducto.Text = "4"
+            editor.IdPuerto.Text = "5"
+            editor.idmaniobrista.Text = "3"
+            editor.txtNumericCantidad.Value = 10
+            editor.txtNumericGanchos.Value = 1
+            editor.txtNumericPeso.Value = peso
+        End Sub
+
         Private Function Abrir(ByVal nid As String) As VALMELIX.documentoPlaneacion
             Dim cargado As VALMELIX.clDocumento = f.Consultar(nid)
             Dim d As VALMELIX.documentoPlaneacion = Nothing
@@ -299,14 +311,7 @@ Namespace VbTests.Documentos
             f.Dialogo = Sub(x)
                             Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
                             For Each peso As Integer In {500, 30}
-                                editor.IdArea.Text = "1"
-                                editor.IdEmbalaje.Text = "5"
-                                editor.IdProducto.Text = "4"
-                                editor.IdPuerto.Text = "5"
-                                editor.idmaniobrista.Text = "3"
-                                editor.txtNumericCantidad.Value = 10
-                                editor.txtNumericGanchos.Value = 1
-                                editor.txtNumericPeso.Value = peso
+                                LineaDeCarga(editor, "5", peso)
                                 editor.btnAgregar.PerformClick()
                             Next
                             antes = CDbl(d.txtNumericToneladasTotalExpo.Value)
@@ -340,14 +345,7 @@ Namespace VbTests.Documentos
             Dim clase As Double
             f.Dialogo = Sub(x)
                             Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
-                            editor.IdEmbalaje.Text = "1"
-                            editor.IdProducto.Text = "4"
-                            editor.IdArea.Text = "1"
-                            editor.IdPuerto.Text = "1"
-                            editor.idmaniobrista.Text = "1"
-                            editor.txtNumericCantidad.Value = 10
-                            editor.txtNumericGanchos.Value = 1
-                            editor.txtNumericPeso.Value = 5
+                            LineaDeCarga(editor, "1", 5)
                             Documentos2.Ayuda.Clic(editor.DGIMOS, editor.DGIMOS.GetCellDisplayRectangle(editor.DGIMOS.Columns("CHECKBOX").Index, 1, False))
                             clase = CDbl(editor.DGIMOS.Rows(1).Cells("NIDIMODIVISION").Value)
                             Documentos2.Ayuda.Clic(editor.tlbarBtnGrabar, editor.tlbarBtnGrabar.ClientRectangle)
