@@ -554,6 +554,7 @@ namespace Infragistics.Win.UltraWinGrid
                     DataGridViewColumn k = (DataGridViewColumn)c.Clone();
                     k.HeaderCell = new DataGridViewColumnHeaderCell();   // Mono's clone shares the column's own, which the add row would take
                     k.DataPropertyName = "";
+                    k.AutoSizeMode = DataGridViewAutoSizeColumnMode.None;   // as wide as the column it lies under, not its own empty cells
                     template.Columns.Add(k);
                 }
                 template.Rows.Add();

@@ -123,6 +123,8 @@ Namespace VbTests.Aduana003
             For i As Integer = 0 To 1
                 Assert.True(rejilla.GetRowDisplayRectangle(i, True).Top >= plantilla.Bottom, "fila " & i & " bajo la fila de captura")
             Next
+            ' The add row's cells stay as wide as the columns they are typed under.
+            Assert.Equal(rejilla.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Width), plantilla.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Width))
             Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
             Assert.Equal(New String() {"SN-5420-001", "SN-E24-002"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
             forma.Close()
