@@ -151,15 +151,20 @@ Namespace VbTests.Aduana003
             forma.Close()
         End Sub
 
-        <Fact>
-        Public Sub AbiertoParaFirmarNoTomaLineasTecleadas()
+        ''' <summary>A new entry signed by the agent, then opened by customs from the tray; nid is the document's.</summary>
+        Private Function FirmadaYEnLaBandejaDeLaAduana(ByRef nid As String) As documentoComputo
             Dim forma As documentoComputo = Solicitud()
             forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
-            Dim nid As String = forma.gobjEJBDocumento.nid
+            nid = forma.gobjEJBDocumento.nid
             forma.Close()
 
             f.Entrar("aduana")
-            Dim leido As documentoComputo = AbrirDeLaBandeja(nid)
+            Return AbrirDeLaBandeja(nid)
+        End Function
+
+        <Fact>
+        Public Sub AbiertoParaFirmarNoTomaLineasTecleadas()
+            Dim leido As documentoComputo = FirmadaYEnLaBandejaDeLaAduana(Nothing)
             Teclear(Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(leido, "gridRelacionEquipo"), {New String() {"MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA"}})
             Assert.Equal(1, Equipo(leido).Rows.Count)
             leido.Close()
@@ -177,13 +182,8 @@ Namespace VbTests.Aduana003
 
         <Fact>
         Public Sub LaAduanaLoRechazaYVuelveAlSolicitante()
-            Dim forma As documentoComputo = Solicitud()
-            forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
-            Dim nid As String = forma.gobjEJBDocumento.nid
-            forma.Close()
-
-            f.Entrar("aduana")
-            Dim revision As documentoComputo = AbrirDeLaBandeja(nid)
+            Dim nid As String = Nothing
+            Dim revision As documentoComputo = FirmadaYEnLaBandejaDeLaAduana(nid)
             revision.BarraSuperior1.tlbarBtnRechazar.PerformClick()
 
             Assert.Contains("Proceso Exitoso!, documento Rechazado", f.Vistos())

@@ -194,6 +194,20 @@ Namespace VbTests.Documentos
                          End Sub)
         End Sub
 
+        ' A goods line filled in the editor's fields as the user does (not bulky, no UN number), then Agregar.
+        Private Shared Sub AgregarLinea(ByVal editor As VALMELIX.documentoSolMultipleMercancias, ByVal embalaje As String, ByVal descripcion As String, ByVal marca As String, ByVal imo As String, ByVal cantidad As Integer, ByVal peso As Integer, Optional ByVal folio As String = Nothing)
+            editor.cmbEmbalaje.Value = embalaje
+            editor.txtDescripcionDeLaMercancia.Text = descripcion
+            editor.txtCS_Marca.Text = marca
+            editor.cmbCS_Imo.Value = imo
+            editor.cmbCS_Voluminoso.Value = "N"
+            editor.txtCS_Un.Value = "0"
+            editor.txtCS_Cantidad.Value = cantidad
+            editor.txtCS_Peso.Value = peso
+            If folio IsNot Nothing Then editor.txtFolioDeposito.Text = folio
+            editor.btnAgregar.PerformClick()
+        End Sub
+
         ' A double-click of the first line on the column given: the press that opens the cell's editor, then a press
         ' on that editor.
         Private Shared Sub DobleClic(ByVal rejilla As DataGridView, ByVal columna As DataGridViewColumn)
@@ -211,15 +225,7 @@ Namespace VbTests.Documentos
             ' opens a cell's editor, then a press on that editor) takes it back into the fields, its IMO by name.
             f.Dialogo = Sub(x)
                             Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
-                            editor.cmbEmbalaje.Value = "5"
-                            editor.txtDescripcionDeLaMercancia.Text = "Café verde en sacos"
-                            editor.txtCS_Marca.Text = "CAFE"
-                            editor.cmbCS_Imo.Value = "2"
-                            editor.cmbCS_Voluminoso.Value = "N"
-                            editor.txtCS_Un.Value = "0"
-                            editor.txtCS_Cantidad.Value = 800
-                            editor.txtCS_Peso.Value = 48
-                            editor.btnAgregar.PerformClick()
+                            AgregarLinea(editor, "5", "Café verde en sacos", "CAFE", "2", 800, 48)
                             editor.cmbCS_Imo.Value = "2"
                             DobleClic(editor.gridMercancias, editor.gridMercancias.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible))
                             filas = editor.gridMercancias.Rows.Count
@@ -244,18 +250,8 @@ Namespace VbTests.Documentos
             ' Marcas cell takes A back into the fields while B stays as it was.
             f.Dialogo = Sub(x)
                             Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
-                            For Each l As String() In {New String() {"5", "CAFE VERDE EN SACOS", "CAFE", "1", "400", "24000", "1001"}, New String() {"7", "REFACCIONES ELECTRICAS", "ELEC", "2", "10", "1500", "1002"}}
-                                editor.cmbEmbalaje.Value = l(0)
-                                editor.txtDescripcionDeLaMercancia.Text = l(1)
-                                editor.txtCS_Marca.Text = l(2)
-                                editor.cmbCS_Imo.Value = l(3)
-                                editor.cmbCS_Voluminoso.Value = "N"
-                                editor.txtCS_Un.Value = "0"
-                                editor.txtCS_Cantidad.Value = CInt(l(4))
-                                editor.txtCS_Peso.Value = CInt(l(5))
-                                editor.txtFolioDeposito.Text = l(6)
-                                editor.btnAgregar.PerformClick()
-                            Next
+                            AgregarLinea(editor, "5", "CAFE VERDE EN SACOS", "CAFE", "1", 400, 24000, "1001")
+                            AgregarLinea(editor, "7", "REFACCIONES ELECTRICAS", "ELEC", "2", 10, 1500, "1002")
                             DobleClic(editor.gridMercancias, editor.gridMercancias.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Marcas"))
                             marca = CStr(editor.gridMercancias.Rows(0).Cells("Marcas").Value)
                             editor.tlbarBtnCerrar.PerformClick()
