@@ -142,7 +142,25 @@ namespace Infragistics.Win.UltraWinGrid
             if (rows.Count == 0) return;
             if (displayPrompt && MessageBox.Show("Delete the " + rows.Count + " selected row(s)?", "Delete rows", MessageBoxButtons.YesNo) != DialogResult.Yes)
                 return;
-            foreach (UltraGridRow r in rows) DeleteRow(r.View);
+            // Mono's grid moves the current cell off a row that goes onto the next one before it drops the row, and
+            // opens there an editor with what the list holds at that place then, later written into the row that took
+            // the removed one's place: an edit open in a row that goes is dropped, one in a row that stays is written
+            // to it, and no editor opens while the rows go.
+            if (CurrentCell != null && rows.Exists(r => r.View.Index == CurrentCell.RowIndex)) CancelEdit();
+            EndEdit();
+            removing = true;
+            try { foreach (UltraGridRow r in rows) DeleteRow(r.View); }
+            finally { removing = false; }
+        }
+
+        private bool removing;
+
+        /// <summary>Delete removes the selected rows as DeleteSelectedRows does.</summary>
+        protected override bool ProcessDataGridViewKey(KeyEventArgs e)
+        {
+            if (e.KeyCode != Keys.Delete || !AllowUserToDeleteRows || SelectedRows.Count == 0) return base.ProcessDataGridViewKey(e);
+            DeleteSelectedRows();
+            return true;
         }
 
         // ---- rows ----
@@ -874,7 +892,7 @@ namespace Infragistics.Win.UltraWinGrid
         /// </summary>
         public override bool BeginEdit(bool selectAll)
         {
-            return (clicked || ContainsFocus) && !doubleClicking && base.BeginEdit(selectAll);
+            return (clicked || ContainsFocus) && !doubleClicking && !removing && base.BeginEdit(selectAll);
         }
 
         protected override void OnMouseDown(MouseEventArgs e)

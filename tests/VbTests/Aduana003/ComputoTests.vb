@@ -137,14 +137,8 @@ Namespace VbTests.Aduana003
                 New String() {"MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA"}},
                 antesDeGrabar:=Sub(nueva)
                                    Dim rejilla As DataGridView = Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(nueva, "gridRelacionEquipo")
-                                   Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(rejilla.Columns("Serie").Index, 0, False))
-                                   rejilla.BeginEdit(True)
-                                   Assert.True(rejilla.IsCurrentCellInEditMode, "la línea se corrige")
-                                   rejilla.EditingControl.Text = "SN-5420-009"
-                                   rejilla.EditingControl.PreProcessMessage(New Message With {.HWnd = rejilla.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
-                                   Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(-1, 1, False))
-                                   ' Delete on the second line's row selector, as the window gets the key.
-                                   GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, New Object() {Message.Create(rejilla.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)})
+                                   Corregir(rejilla, 0, "SN-5420-009", True)
+                                   Borrar(rejilla, 1)
                                End Sub)
             Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
             Assert.Equal(New String() {"SN-5420-009"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
@@ -235,6 +229,48 @@ Namespace VbTests.Aduana003
             Dim entrada As String = f.Consultar(salida.gobjEJBDocumento.nid).documentoAduanaMultiple(0).niddocumentoEntrada
             Assert.Equal(codigoEntrada, f.Consultar(entrada).codigo_de_documento)
             salida.Close()
+        End Sub
+
+        ''' <summary>A click on the line's Serie and the text typed in its editor, with Enter after it when asked (Enter moves to the next line's Serie).</summary>
+        Private Shared Sub Corregir(ByVal rejilla As DataGridView, ByVal fila As Integer, ByVal serie As String, ByVal conEnter As Boolean)
+            Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(rejilla.Columns("Serie").Index, fila, False))
+            rejilla.BeginEdit(True)
+            Assert.True(rejilla.IsCurrentCellInEditMode, "la línea se corrige")
+            rejilla.EditingControl.Text = serie
+            If conEnter Then rejilla.EditingControl.PreProcessMessage(New Message With {.HWnd = rejilla.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+        End Sub
+
+        ''' <summary>A click on the line's row selector and Delete, as the window gets the key.</summary>
+        Private Shared Sub Borrar(ByVal rejilla As DataGridView, ByVal fila As Integer)
+            Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(-1, fila, False))
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rejilla, New Object() {Message.Create(rejilla.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)})
+        End Sub
+
+        ''' <summary>
+        ''' A line deleted leaves the others' Serie as they were, shown and stored: with the next line's Serie current
+        ''' (Enter after correcting the first line), and with the last line's Serie being edited, which keeps its text.
+        ''' </summary>
+        <Fact>
+        Public Sub BorrarUnaLineaDejaLasOtrasComoEstaban()
+            Dim vistas As New List(Of String())
+            Dim forma As documentoComputo = Solicitud(lineas:={
+                New String() {"LAPTOP", "DELL", "LATITUDE 5420", "SN-5420-001", "OFICINA", "F-1001", "NINGUNA"},
+                New String() {"MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA"},
+                New String() {"IMPRESORA", "EPSON", "L3150", "SN-L3150-003", "OFICINA", "F-1003", "NINGUNA"}},
+                antesDeGrabar:=Sub(nueva)
+                                   Dim rejilla As Infragistics.Win.UltraWinGrid.UltraGrid = Campo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(nueva, "gridRelacionEquipo")
+                                   Corregir(rejilla, 0, "SN-5420-009", True)
+                                   Borrar(rejilla, 1)
+                                   vistas.Add(rejilla.Rows.Select(Function(r) r.Cells("SERIE").Text).ToArray())
+                                   Corregir(rejilla, 1, "SN-L3150-033", False)
+                                   Borrar(rejilla, 0)
+                                   vistas.Add(rejilla.Rows.Select(Function(r) r.Cells("SERIE").Text).ToArray())
+                               End Sub)
+            Assert.Equal(New String() {"SN-5420-009", "SN-L3150-003"}, vistas(0))
+            Assert.Equal(New String() {"SN-L3150-033"}, vistas(1))
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
+            Assert.Equal(New String() {"SN-L3150-033"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
+            forma.Close()
         End Sub
 
     End Class
