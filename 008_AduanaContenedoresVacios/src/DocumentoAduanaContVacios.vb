@@ -237,8 +237,9 @@ Public Class DocumentoAduanaContVacios
                 mdlGenerales.habilitaDeshabilitaControles(Me, True)
                 mdlGenerales.habilitaDeshabilitaControlesPorNombre(Me, 0, "txtReferenciaAduana")
                 mdlGenerales.habilitaDeshabilitaControlesPorNombre(Me, 0, "txtobservacionessupervisor")
-                ' A document signed before in this window (Nuevo after Aprobar) left the grid read-only.
+                ' A document signed before in this window (Nuevo after Aprobar) left the grid and the comment read-only.
                 gridVacios.DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.True
+                txtComentariosSolicitante.ReadOnly = False
 
 
             Else

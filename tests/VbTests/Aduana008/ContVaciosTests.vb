@@ -58,13 +58,19 @@ Namespace VbTests.Aduana008
             Return CType(CType(Grid(forma).DataSource, BindingSource).DataSource, DataSet).Tables("RV")
         End Function
 
-        ''' <summary>A new request for two empty containers entering premises 8 in the next two days.</summary>
+        ''' <summary>
+        ''' A new request for two empty containers entering premises 8 in the next two days; its comment is typed,
+        ''' each key as the window gets it, so a read-only box takes none.
+        ''' </summary>
         Private Shared Sub Llenar(ByVal forma As DocumentoAduanaContVacios)
             forma.BarraSuperior1.tlbarBtnNuevo.PerformClick()
             Control(Of Infragistics.Win.UltraWinGrid.UltraCombo)(forma, "cmbRecintos").Value = "8"
             Control(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(forma, "dtpFechaDeInicio").Value = Date.Today
             Control(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(forma, "dtpFechaDeFin").Value = Date.Today.AddDays(2)
-            Control(Of Control)(forma, "txtComentariosSolicitante").Text = "INGRESO DE VACIOS EN TERCER TURNO"
+            Dim comentario As Control = Control(Of Control)(forma, "txtComentariosSolicitante")
+            For Each letra As Char In "INGRESO DE VACIOS EN TERCER TURNO"
+                GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(comentario, New Object() {Message.Create(comentario.Handle, &H102, New IntPtr(AscW(letra)), IntPtr.Zero)})
+            Next
             Contenedores(forma).Rows.Add("1", "MSKU1234565")
             Contenedores(forma).Rows.Add("2", "TGHU7654321")
             ' The grid shows the rows typed into its table.
@@ -136,7 +142,9 @@ Namespace VbTests.Aduana008
 
             forma.BarraSuperior1.tlbarBtnGrabar.PerformClick()
             Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
-            Assert.Contains("MSKU7777777", f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleVacios.Select(Function(v) v.numerocontenedor))
+            Dim guardado As WSEDIV2ControlEJB.ClsAduanaMultiple = f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0)
+            Assert.Equal("INGRESO DE VACIOS EN TERCER TURNO", guardado.comentarios)
+            Assert.Contains("MSKU7777777", guardado.aduanaMultipleVacios.Select(Function(v) v.numerocontenedor))
             forma.Close()
         End Sub
 
