@@ -64,6 +64,11 @@ namespace AduanaAvituallamiento {
           habilitaDeshabilitaControles(this, true);
           habilitaDeshabilitaControlesPorNombre(this, false, "txtReferenciaAduana");
           habilitaDeshabilitaControlesPorNombre(this, false, "txtobservacionessupervisor");
+          // What soloLectura set for a signed document, taken back when Nuevo opens one in the same window.
+          txtDescripcion.ReadOnly = false;
+          UcVehiculos1.paraEditar();
+          UcArchivos1.paraEditar();
+          gridRelacionEquipo.DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.True;
         } else {
           soloLectura();
           if (tieneElRolUsuario((int)enumRolesUsuario.Autoridad).Equals(PAR_ControlMensajes.RespuestaCorrecta)) {

@@ -1,5 +1,8 @@
+using System;
 using System.Data;
+using System.Drawing;
 using System.Linq;
+using System.Reflection;
 using System.Windows.Forms;
 using AduanaAvituallamiento;
 using MdlGeneralesEX;
@@ -50,14 +53,20 @@ namespace CsTests.Aduana002
             return ((DataSet)Control<Infragistics.Win.UltraWinGrid.UltraGrid>(forma, "gridRelacionEquipo").DataSource).Tables["RelacionAvituallamiento"];
         }
 
-        /// <summary>A new document: water and flour for voyage V-0231 of vessel 1, as the vessel search leaves it.</summary>
-        private static void Llenar(DocumentoAvituallamiento forma, string viaje)
+        /// <summary>Nuevo, and the voyage of vessel 1 as the vessel search leaves it, with a description.</summary>
+        private static void Encabezado(DocumentoAvituallamiento forma, string viaje)
         {
             forma.BarraSuperior1.tlbarBtnNuevo.PerformClick();
             Control<Control>(forma, "txtNidBuque").Text = "1";
             Control<Control>(forma, "txtBuque").Text = "MSC AURORA";
             Control<Control>(forma, "txtViaje").Text = viaje;
             Control<Control>(forma, "txtDescripcion").Text = "VIVERES PARA LA TRIPULACION";
+        }
+
+        /// <summary>A new document: water and flour for voyage V-0231 of vessel 1, as the vessel search leaves it.</summary>
+        private static void Llenar(DocumentoAvituallamiento forma, string viaje)
+        {
+            Encabezado(forma, viaje);
             DataTable material = Material(forma);
             material.Rows.Add("AGUA POTABLE", 200, "2", 1500.5);
             material.Rows.Add("HARINA", 40, "1", 820);
@@ -96,6 +105,56 @@ namespace CsTests.Aduana002
             Assert.Equal(45, Material(leido).Rows[1]["Cantidad"]);
             Assert.Equal("CAJA", Material(leido).Rows[0]["nombreEmbalaje"]);
             leido.Close();
+        }
+
+        /// <summary>
+        /// The lines typed in the add row of "Relación Material", as the user does: a click on its first cell, each
+        /// value in the cell's editor and Tab to the next one, Enter after the last. The keys go through the
+        /// control's preprocessing, as the message loop hands them on.
+        /// </summary>
+        private static void Teclear(DocumentoAvituallamiento forma, string[][] lineas)
+        {
+            DataGridView plantilla = Control<Infragistics.Win.UltraWinGrid.UltraGrid>(forma, "gridRelacionEquipo").Controls.OfType<DataGridView>().Single();
+            MethodInfo wndProc = typeof(Control).GetMethod("WndProc", BindingFlags.NonPublic | BindingFlags.Instance);
+            foreach (string[] linea in lineas)
+            {
+                Rectangle celda = plantilla.GetCellDisplayRectangle(plantilla.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).First().Index, 0, false);
+                IntPtr punto = new IntPtr(((celda.Y + celda.Height / 2) << 16) | (celda.X + celda.Width / 2));
+                wndProc.Invoke(plantilla, new object[] { Message.Create(plantilla.Handle, 0x201, new IntPtr(1), punto) });
+                wndProc.Invoke(plantilla, new object[] { Message.Create(plantilla.Handle, 0x202, IntPtr.Zero, punto) });
+                for (int i = 0; i < linea.Length; i++)
+                {
+                    plantilla.BeginEdit(true);
+                    // A cell that takes no entry opens no editor: what is typed in it goes nowhere.
+                    if (plantilla.EditingControl == null) continue;
+                    plantilla.EditingControl.Text = linea[i];
+                    Message tecla = new Message { HWnd = plantilla.EditingControl.Handle, Msg = 0x100, WParam = new IntPtr((int)(i < linea.Length - 1 ? Keys.Tab : Keys.Enter)) };
+                    plantilla.EditingControl.PreProcessMessage(ref tecla);
+                    Application.DoEvents();
+                }
+            }
+        }
+
+        [Fact]
+        public void FirmadoElNuevoEnLaMismaVentanaTomaLineasTecleadasYSeGuarda()
+        {
+            f.Entrar("agente");
+            DocumentoAvituallamiento forma = Abrir();
+            Llenar(forma, "V-0231");
+            forma.BarraSuperior1.tlbarBtnGrabar.PerformClick();
+            forma.BarraSuperior1.tlbarBtnAprobar.PerformClick();
+            Assert.Equal("Aprobado", Control<Control>(forma, "txtEstado").Text);
+
+            Encabezado(forma, "V-0232");
+            Teclear(forma, new[] { new[] { "AGUA POTABLE", "20", "CAJA", "150" }, new[] { "VIVERES SECOS", "35", "BULTO", "80" } });
+            Assert.Equal(new[] { "AGUA POTABLE", "VIVERES SECOS" }, Material(forma).Rows.Cast<DataRow>().Select(r => (string)r["Descripcion"]));
+            f.Vistos();
+            forma.BarraSuperior1.tlbarBtnGrabar.PerformClick();
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos());
+            ClsAduanaMultipleAvitualla[] guardado = f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple[0].aduanaMultipleAvitualla;
+            Assert.Equal(new[] { "AGUA POTABLE", "VIVERES SECOS" }, guardado.Select(m => m.descripcion));
+            Assert.Equal(new[] { "CAJA", "BULTO" }, guardado.Select(m => m.tipo_de_embalaje));
+            forma.Close();
         }
 
         [Fact]
