@@ -552,6 +552,9 @@ namespace Infragistics.Win.UltraWinGrid
                 template.CellValueChanged += (s, e) => { if (!clearing && e.RowIndex == 0) AddFromTemplate(); };
                 template.Leave += (s, e) => { EndTemplate(); template.ClearSelection(); };
                 template.CellEndEdit += (s, e) => { if (LastShown(e.ColumnIndex)) EndTemplate(); };
+                // A click gives the add row the focus: Mono's click gives it only while the window holds the focus, which
+                // goes to no control once the one holding it is disabled (as the screens disable theirs to sign a document).
+                template.MouseDown += (s, e) => { if (!template.ContainsFocus) template.Focus(); };
                 plainHeaderHeight = ColumnHeadersHeight;
                 Controls.Add(template);
             }

@@ -108,31 +108,42 @@ namespace CsTests.Aduana002
         }
 
         /// <summary>
-        /// The lines typed in the add row of "Relación Material", as the user does: a click on its first cell, each
-        /// value in the cell's editor and Tab to the next one, Enter after the last. The keys go through the
-        /// control's preprocessing, as the message loop hands them on.
+        /// The lines typed in the add row of "Relación Material", as the user does: a click on its first cell, then each
+        /// value keyed to the control that holds the focus (its first key opens the cell's editor, which takes the rest)
+        /// and Tab to the next one, Enter after the last. Each key goes through the control's preprocessing, then to the
+        /// control, as the message loop hands it on; with nothing holding the focus it goes nowhere.
         /// </summary>
         private static void Teclear(DocumentoAvituallamiento forma, string[][] lineas)
         {
             DataGridView plantilla = Control<Infragistics.Win.UltraWinGrid.UltraGrid>(forma, "gridRelacionEquipo").Controls.OfType<DataGridView>().Single();
-            MethodInfo wndProc = typeof(Control).GetMethod("WndProc", BindingFlags.NonPublic | BindingFlags.Instance);
             foreach (string[] linea in lineas)
             {
                 Rectangle celda = plantilla.GetCellDisplayRectangle(plantilla.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).First().Index, 0, false);
                 IntPtr punto = new IntPtr(((celda.Y + celda.Height / 2) << 16) | (celda.X + celda.Width / 2));
-                wndProc.Invoke(plantilla, new object[] { Message.Create(plantilla.Handle, 0x201, new IntPtr(1), punto) });
-                wndProc.Invoke(plantilla, new object[] { Message.Create(plantilla.Handle, 0x202, IntPtr.Zero, punto) });
+                WndProc.Invoke(plantilla, new object[] { Message.Create(plantilla.Handle, 0x201, new IntPtr(1), punto) });
+                WndProc.Invoke(plantilla, new object[] { Message.Create(plantilla.Handle, 0x202, IntPtr.Zero, punto) });
                 for (int i = 0; i < linea.Length; i++)
                 {
-                    plantilla.BeginEdit(true);
+                    Tecla(forma, 0x100, linea[i][0]);
+                    Tecla(forma, 0x102, linea[i][0]);
                     // A cell that takes no entry opens no editor: what is typed in it goes nowhere.
                     if (plantilla.EditingControl == null) continue;
                     plantilla.EditingControl.Text = linea[i];
-                    Message tecla = new Message { HWnd = plantilla.EditingControl.Handle, Msg = 0x100, WParam = new IntPtr((int)(i < linea.Length - 1 ? Keys.Tab : Keys.Enter)) };
-                    plantilla.EditingControl.PreProcessMessage(ref tecla);
+                    Tecla(forma, 0x100, (int)(i < linea.Length - 1 ? Keys.Tab : Keys.Enter));
                     Application.DoEvents();
                 }
             }
+        }
+
+        private static readonly MethodInfo WndProc = typeof(Control).GetMethod("WndProc", BindingFlags.NonPublic | BindingFlags.Instance);
+
+        /// <summary>A key message (WM_KEYDOWN, WM_CHAR) to the form's control that holds the focus, if any.</summary>
+        private static void Tecla(Form forma, int mensaje, int codigo)
+        {
+            Control foco = AvituallamientoFixture.Controles(forma).FirstOrDefault(c => c.Focused);
+            if (foco == null) return;
+            Message tecla = Message.Create(foco.Handle, mensaje, new IntPtr(codigo), IntPtr.Zero);
+            if (!foco.PreProcessMessage(ref tecla)) WndProc.Invoke(foco, new object[] { tecla });
         }
 
         [Fact]
@@ -140,7 +151,8 @@ namespace CsTests.Aduana002
         {
             f.Entrar("agente");
             DocumentoAvituallamiento forma = Abrir();
-            Llenar(forma, "V-0231");
+            Encabezado(forma, "V-0231");
+            Teclear(forma, new[] { new[] { "AGUA POTABLE", "200", "CAJA", "1500" } });
             forma.BarraSuperior1.tlbarBtnGrabar.PerformClick();
             forma.BarraSuperior1.tlbarBtnAprobar.PerformClick();
             Assert.Equal("Aprobado", Control<Control>(forma, "txtEstado").Text);
