@@ -170,6 +170,14 @@ Namespace VbTests.Documentos
             Return d
         End Function
 
+        ''' <summary>Grabar, the window closed, and the stored plan opened again in a new one.</summary>
+        Private Function GrabadaYAbiertaDeNuevo(ByVal d As VALMELIX.documentoPlaneacion) As VALMELIX.documentoPlaneacion
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
+            f.Shell.EnUI(Sub() d.Close())
+            Return Abrir(nid)
+        End Function
+
         ' The stevedore company saves and signs the plan; the port authority (admin, role 7) takes it and
         ' approves it, the last signature. Returns the document's nid, with admin's session open.
         Private Function PlaneacionTerminada() As String
@@ -292,10 +300,7 @@ Namespace VbTests.Documentos
                          End Sub)
             Assert.Equal(1, d.GridEquiposExpo.Rows.Count)
 
-            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
-            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
-            f.Shell.EnUI(Sub() d.Close())
-            Dim otra As VALMELIX.documentoPlaneacion = Abrir(nid)
+            Dim otra As VALMELIX.documentoPlaneacion = GrabadaYAbiertaDeNuevo(d)
             Assert.Equal(1, otra.DS_Aux.EQUIPOSEXPO.Count)
             Assert.Equal("2", CStr(otra.DS_Aux.EQUIPOSEXPO.Rows(0)("CANTIDAD")))
             Assert.Equal("Turno nocturno", CStr(otra.DS_Aux.EQUIPOSEXPO.Rows(0)("OBSERVACIONES")))
@@ -356,10 +361,7 @@ Namespace VbTests.Documentos
                              d.btnEditarCargaExpo.PerformClick()
                          End Sub)
 
-            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
-            Dim nid As String = CType(DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento).nid
-            f.Shell.EnUI(Sub() d.Close())
-            Dim otra As VALMELIX.documentoPlaneacion = Abrir(nid)
+            Dim otra As VALMELIX.documentoPlaneacion = GrabadaYAbiertaDeNuevo(d)
             Assert.Equal(1, otra.DS_Aux.CARGASUEXPOIMO.Count)
             Assert.Equal(clase, CDbl(otra.DS_Aux.CARGASUEXPOIMO.Rows(0)("NIDIMODIVISION")))
             f.Shell.EnUI(Sub() otra.Close())
