@@ -346,13 +346,15 @@ Namespace VbTests.Documentos
         Public Sub Planeacion_LaClaseIMOMarcadaEnElEditorDeCargaSeGuarda()
             Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
             ' Carga General > Editar: a line filled as the user does; in the IMO list (100 px high, under its header and
-            ' add row) the second class is ticked with a click, and Grabar is clicked.
+            ' add row, whose heights follow the machine's fonts) the class the list shows first is ticked with a click,
+            ' and Grabar is clicked.
             Dim clase As Double
             f.Dialogo = Sub(x)
                             Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
                             LineaDeCarga(editor, "1", 5)
-                            Documentos2.Ayuda.Clic(editor.DGIMOS, editor.DGIMOS.GetCellDisplayRectangle(editor.DGIMOS.Columns("CHECKBOX").Index, 1, False))
-                            clase = CDbl(editor.DGIMOS.Rows(1).Cells("NIDIMODIVISION").Value)
+                            Dim fila As Integer = editor.DGIMOS.FirstDisplayedScrollingRowIndex
+                            Documentos2.Ayuda.Clic(editor.DGIMOS, editor.DGIMOS.GetCellDisplayRectangle(editor.DGIMOS.Columns("CHECKBOX").Index, fila, False))
+                            clase = CDbl(editor.DGIMOS.Rows(fila).Cells("NIDIMODIVISION").Value)
                             Documentos2.Ayuda.Clic(editor.tlbarBtnGrabar, editor.tlbarBtnGrabar.ClientRectangle)
                             editor.tlbarBtnCerrar.PerformClick()
                         End Sub
