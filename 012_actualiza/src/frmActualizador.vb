@@ -24,9 +24,10 @@ Public Class frmActualizador
     End Structure
     Public Sub ProcesoActualizacion(ByVal pTipo As String, ByVal pUbicacionExterna As String, ByVal pUbicacionInterna As String)
         Dim pTipoEjecutable As String = String.Empty
-        ' Called from the worker thread on that thread's own hidden default instance: do the work on the visible form.
+        ' Called from the worker thread on that thread's own hidden default instance: post the work to the visible form's thread
+        ' (BeginInvoke: under Mono, Invoke runs it on the calling thread while InvokeRequired is still False, just after Load).
         Dim visible As frmActualizador = Application.OpenForms("frmActualizador")
-        If visible IsNot Nothing AndAlso visible IsNot Me Then visible.Invoke(New Action(Of String, String, String)(AddressOf visible.ProcesoActualizacion), pTipo, pUbicacionExterna, pUbicacionInterna) : Return
+        If visible IsNot Nothing AndAlso visible IsNot Me Then visible.BeginInvoke(New Action(Of String, String, String)(AddressOf visible.ProcesoActualizacion), pTipo, pUbicacionExterna, pUbicacionInterna) : Return
         If pTipo.Equals("E") Then
             pTipoEjecutable = "VALMELIX-EXTERNO.zip"
         Else
