@@ -645,7 +645,7 @@ namespace AduanaAvituallamiento {
       this.txtNewCosto.AutoSize = false;
       this.txtNewCosto.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.Office2007;
       this.txtNewCosto.FormatProvider = new System.Globalization.CultureInfo("es-MX");
-      this.txtNewCosto.FormatString = "format(ElValor)";
+      this.txtNewCosto.FormatString = "#,##0.00";
       this.txtNewCosto.Location = new System.Drawing.Point(338, 128);
       this.txtNewCosto.MaskClipMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw;
       this.txtNewCosto.MaskDisplayMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Raw;
