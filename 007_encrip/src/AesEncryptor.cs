@@ -65,7 +65,7 @@ namespace encrip
       
       public byte[] EncryptMessage(string plainText)
       {
-         byte[] result = Encrypt(Encoding.ASCII.GetBytes(plainText));
+         byte[] result = Encrypt(Encoding.UTF8.GetBytes(plainText));
          return result;
       }
       
@@ -91,8 +91,8 @@ namespace encrip
       
       private static string ByteArrayToString(byte[] data) 
       {
-         char[] chars = new char[Encoding.ASCII.GetCharCount(data, 0, data.Length)];
-         Encoding.ASCII.GetChars(data, 0, data.Length, chars, 0);
+         char[] chars = new char[Encoding.UTF8.GetCharCount(data, 0, data.Length)];
+         Encoding.UTF8.GetChars(data, 0, data.Length, chars, 0);
          return new string(chars);
       }
       
