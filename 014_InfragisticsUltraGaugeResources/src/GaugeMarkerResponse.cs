@@ -88,12 +88,11 @@ namespace Infragistics.UltraGauge.Resources
 		
 				// The decay uses elapsed time since the start rather than tick counts, so timer
 				// jitter does not change the curve.
-				double v =  System.Math.Exp(- this.StopWatch.Elapsed.Ticks / f); 
+				double v =  System.Math.Exp(- this.StaticGain * this.StopWatch.Elapsed.Ticks / f); 
 				double v1 = prev;
-				double v2 = this.StaticGain * next;
-				// The value is pulled toward StaticGain * next. Because the starting point is
-				// overwritten each tick, the decay compounds, and a gain other than 1 settles away
-				// from the target.
+				double v2 = next;
+				// The value is pulled toward next, with StaticGain scaling the decay rate. Because
+				// the starting point is overwritten each tick, the decay compounds.
 				prev = ( v * (v1 - v2) ) + v2;
 
 				this.PreviousValue = axis.InverseNumericOf(prev);
