@@ -97,7 +97,9 @@ namespace Infragistics.UltraGauge.Resources
 					PointF pointCenter = new PointF(bounds.Width / 2f - this.Image.Width / 2f,
 						bounds.Height / 2f - this.Image.Height / 2f);
 					g.DrawImage(this.Image, pointCenter);
+					g.Dispose();
 					bitmap = new TextureBrush(bmpCenter);
+					bmpCenter.Dispose();
 					break;
 
 				case ImageFit.Tile:
@@ -108,7 +110,7 @@ namespace Infragistics.UltraGauge.Resources
 
 			// Moves the texture origin to the bounds corner so the pattern lines up with the
 			// shape, not with the surface origin.
-			bitmap.TranslateTransform(bounds.X, bounds.Y);
+			bitmap.TranslateTransform(bounds.X, bounds.Y, MatrixOrder.Append);
 
 			return bitmap;
 
