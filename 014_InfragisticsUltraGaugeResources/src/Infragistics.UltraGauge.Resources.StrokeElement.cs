@@ -258,7 +258,9 @@ namespace Infragistics.UltraGauge.Resources
 
 				// Setting Brush makes the pen take its fill from the brush, so the brush's look
 				// overrides the Color passed to the constructor.
-				p.Brush = this.BrushElement.GetBrush(bounds);
+				Brush brush = this.BrushElement.GetBrush(bounds);
+				if (brush != null)
+					p.Brush = brush;
 			}
 
 			// DashStyle is applied after the brush is set, so the dash pattern holds for
