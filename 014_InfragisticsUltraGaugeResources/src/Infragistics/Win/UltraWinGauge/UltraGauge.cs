@@ -517,8 +517,8 @@ namespace Infragistics.Win.UltraWinGauge
         private enum MouseEvent {MouseDown, MouseUp, MouseMove, Click, DoubleClick}
         private void ProcessState(Point point, MouseEvent mouseEvent)
         {
-            // Reverse changes the order of the shared list itself, not a copy. Every call flips
-            // the iteration order, and the next paint clears and refills the list.
+            // Reverse changes the order of the shared list itself, not a copy, so the original
+            // order is restored once the loop ends. The next paint clears and refills the list.
             this.SceneGraph.Reverse();
 
             // Iterate over the scene graph
@@ -615,6 +615,8 @@ namespace Infragistics.Win.UltraWinGauge
                     #endregion //DoubleClick
                 }
             }
+
+            this.SceneGraph.Reverse();
         }
         #endregion //Mouse State Method
 
