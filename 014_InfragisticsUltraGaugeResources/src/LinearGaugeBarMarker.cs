@@ -23,7 +23,7 @@ namespace Infragistics.UltraGauge.Resources
 		#region Private Members
 
 		// --- properties ---
-		private double _SegmentSpan = 1d;
+		private double _SegmentSpan = 100d;
 		private double _StartExtent;
 		private double _OuterExtent = 55d;
 		private double _InnerExtent = 45d;
@@ -285,8 +285,9 @@ namespace Infragistics.UltraGauge.Resources
 				}
 				else
 				{
-					// The vertical case passes SegmentSpan without the rescaling applied above.
-					segmentBoxes = box.Segment(this.SegmentSpan, Direction.Upward);
+					// The vertical case applies the same rescaling against the heights.
+					double segmentSpan = this.SegmentSpan / 100 / ((double)box.Bounds.Height / gaugeBounds.Height);
+					segmentBoxes = box.Segment(segmentSpan, Direction.Upward);
 				}
 
 				// When Segment returns null, nothing is added.
