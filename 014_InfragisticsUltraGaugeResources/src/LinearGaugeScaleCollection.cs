@@ -91,8 +91,10 @@ namespace Infragistics.UltraGauge.Resources
 			}
 			set
 			{
-				// Scales placed through the indexer go through SetItem, not AddItem, so this code
-				// does not set their gauge.
+				// Scales placed through the indexer go through SetItem, not AddItem, so their gauge
+				// is set here.
+				if ( null != value )
+					value.SetGauge( this.Gauge );
 				this.SetItem( index, value );
 			}
 		}
