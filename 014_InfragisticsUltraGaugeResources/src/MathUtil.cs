@@ -37,9 +37,9 @@ namespace Infragistics.UltraGauge.Resources
 		
 		public static double AsFraction(double value, double minValue, double maxValue)
 		{
-			// value / (maxValue - minValue) plus minValue. For example, (5, 0, 10) gives 0.5.
+			// (value - minValue) / (maxValue - minValue). For example, (5, 0, 10) gives 0.5.
 			// Equal bounds divide by zero.
-			return minValue + value / (maxValue - minValue);
+			return (value - minValue) / (maxValue - minValue);
 		}
 
 		public static double Round(double value, double precision)
