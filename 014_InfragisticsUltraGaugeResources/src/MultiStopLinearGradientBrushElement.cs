@@ -62,6 +62,9 @@ namespace Infragistics.UltraGauge.Resources
 			LinearGradientBrush linearGradientBrush = new LinearGradientBrush(bounds, ColorStops[0].Color, ColorStops[ColorStops.Count - 1].Color, Angle, true);
 
 			ColorBlend colorBlend = ColorStops.GetColorBlend();
+			// GDI+ requires the blend to start at 0 and end at 1, so the end stops are pinned there.
+			colorBlend.Positions[0] = 0f;
+			colorBlend.Positions[colorBlend.Positions.Length - 1] = 1f;
 			linearGradientBrush.InterpolationColors = colorBlend;
 
 			return linearGradientBrush;

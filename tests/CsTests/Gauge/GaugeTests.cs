@@ -98,6 +98,42 @@ namespace CsTests.Gauge
         }
 
         [Fact]
+        public void BarIsPaintedWithWhatItsBrushesGive()
+        {
+            LinearGauge gauge = new LinearGauge();
+            gauge.Bounds = new Rectangle(0, 0, 300, 100);
+            LinearGaugeScale scale = new LinearGaugeScale();
+            NumericAxis axis = new NumericAxis();
+            axis.EndValue = 100;
+            scale.Axis = axis;
+            LinearGaugeBarMarker bar = new LinearGaugeBarMarker();
+            bar.Value = 100d;
+            // Stops that do not lie at the gradient's ends still fill the whole bar.
+            MultiStopLinearGradientBrushElement gradient = new MultiStopLinearGradientBrushElement();
+            gradient.ColorStops.Add(new ColorStop { Color = Color.Green, Stop = 0.25f });
+            gradient.ColorStops.Add(new ColorStop { Color = Color.Green, Stop = 0.75f });
+            bar.BrushElement = gradient;
+            // The outline, along y 45, takes its stroke's brush, or its stroke's colour when that
+            // brush gives none (an image brush with no image).
+            bar.StrokeElement = new StrokeElement();
+            bar.StrokeElement.Thickness = 4;
+            bar.StrokeElement.Color = Color.Black;
+            bar.StrokeElement.BrushElement = new SolidFillBrushElement(Color.Red);
+            scale.Markers.Add(bar);
+            gauge.Scales.Add(scale);
+
+            using (Bitmap bitmap = Draw(gauge, 300, 100))
+            {
+                Assert.True(IsColor(bitmap, 75, 50, Color.Green));
+                Assert.True(IsColor(bitmap, 75, 45, Color.Red));
+            }
+
+            bar.StrokeElement.BrushElement = new ImageBrushElement();
+            using (Bitmap bitmap = Draw(gauge, 300, 100))
+                Assert.True(IsColor(bitmap, 75, 45, Color.Black));
+        }
+
+        [Fact]
         public void LinearTickmarksArePaintedBelowOrAboveTheMarkersAsZPositionSays()
         {
             LinearGauge gauge = new LinearGauge();
