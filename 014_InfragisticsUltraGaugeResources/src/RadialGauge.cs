@@ -51,11 +51,12 @@ namespace Infragistics.UltraGauge.Resources
 			// The dial and scales are assigned before SetComponent so that call passes the
 			// component down to the new copies.
 			toReturn._Dial = Dial.Clone();
+			// The field is set directly because Scales has no setter.
+			toReturn._Scales = Scales.Clone() as RadialGaugeScaleCollection;
+			toReturn.Scales.SetGauge(toReturn);
 			toReturn.SetComponent(GaugeComponent);
 			toReturn.Key = Key;
 			toReturn.RenderBounds = RenderBounds;
-			// The field is set directly because Scales has no setter.
-			toReturn._Scales = Scales.Clone() as RadialGaugeScaleCollection;
 			if (StrokeElement != null)
 				toReturn.StrokeElement = StrokeElement.Clone();
 			toReturn.Visible = Visible;
