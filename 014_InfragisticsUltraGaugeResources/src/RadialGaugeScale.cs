@@ -340,9 +340,9 @@ namespace Infragistics.UltraGauge.Resources
 			double dStartAngle = Geometry.SimplifyAngle( this.StartAngle );
 			double dEndAngle = Geometry.SimplifyAngle( this.EndAngle );
 
-			// Equal simplified angles mean a full sweep, so the end is pushed one turn past the
-			// start to keep the whole circle reachable.
-			if ( dStartAngle == dEndAngle )
+			// Equal simplified angles mean a full sweep, and an end below the start means the arc
+			// crosses zero, so the end is pushed one turn forward to keep the arc contiguous.
+			if ( dEndAngle <= dStartAngle )
 			{
 				dEndAngle += 360;
 			}
