@@ -210,7 +210,7 @@ namespace Infragistics.UltraGauge.Resources.Render
       int steps = (int)Math.Floor(Math.Abs(endAngle - startAngle) / OneDegreeInRadians);
       if (steps == 0) return;
 
-      PointF[] p = new PointF[steps];
+      PointF[] p = new PointF[Math.Max(steps, 2)];
 
       // The first and last points are pinned to the exact start and end positions, so the inner
       // edge meets both radial ends even when the sweep is not a whole number of degrees.
