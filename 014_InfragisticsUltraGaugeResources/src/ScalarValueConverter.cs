@@ -44,7 +44,7 @@ namespace Infragistics.UltraGauge.Resources
                         return DateTime.Parse(valueString);
                 }
             }
-            else if (valueString != null)
+            if (valueString != null)
             {
                 double doubleValue = double.NaN;
                 // A null provider means the current culture is used. NumberStyles.Any accepts
@@ -90,7 +90,7 @@ namespace Infragistics.UltraGauge.Resources
                 }
             }
             else if (value is double)
-                return new InstanceDescriptor(typeof(double).GetMethod("Parse", BindingFlags.Public | BindingFlags.Static, null, new Type[] { typeof(string) }, null), new object[] { ((double)value).ToString() });
+                return new InstanceDescriptor(typeof(double).GetMethod("Parse", BindingFlags.Public | BindingFlags.Static, null, new Type[] { typeof(string), typeof(IFormatProvider) }, null), new object[] { ((double)value).ToString("R", CultureInfo.InvariantCulture), CultureInfo.InvariantCulture });
             else if (value is DateTime)
                 return new InstanceDescriptor(typeof(DateTime).GetConstructor(new Type[] { typeof(long) }), new object[] { ((DateTime)value).Ticks });
             return base.CreateInstanceDescriptor(value);
