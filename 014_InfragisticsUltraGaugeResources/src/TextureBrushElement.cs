@@ -95,10 +95,10 @@ namespace Infragistics.UltraGauge.Resources
 			// Get the texture values for this texture
 			byte[,] textureValues = TextureValues.FromPreset(Texture);
 
-			// GetUpperBound gives the last index, not the length, so the bitmap is one pixel
-			// narrower and shorter than the table and the last row and column are never read.
-			int width = textureValues.GetUpperBound(1);
-			int height = textureValues.GetUpperBound(0);
+			// GetLength gives the number of entries in each dimension, so the bitmap is the
+			// same size as the table and every row and column is read.
+			int width = textureValues.GetLength(1);
+			int height = textureValues.GetLength(0);
 
 			// create a bitmap and set the pixels into it
 			Bitmap bitmap = new Bitmap(width, height);
