@@ -93,8 +93,8 @@ namespace Infragistics.UltraGauge.Resources
             ArrayList tickarks = new ArrayList();
 
 			// The step is interval ticks times frequency, truncated to long. A frequency that
-			// makes the step zero or negative would not end the loop.
-			for (DateTime datetime = this.StartValue + new TimeSpan((long)postInitial); datetime <= this.EndValue - new TimeSpan((long)preTerminal);
+			// makes the step zero or opposite in sign to the interval would not end the loop.
+			for (DateTime datetime = this.StartValue + new TimeSpan((long)postInitial); this.TickmarkInterval.Ticks > 0 ? datetime <= this.EndValue - new TimeSpan((long)preTerminal) : datetime >= this.EndValue - new TimeSpan((long)preTerminal);
 				datetime += new TimeSpan((long)(this.TickmarkInterval.Ticks * frequency)))
 			{
 				tickarks.Add(datetime);
