@@ -56,7 +56,7 @@ namespace Infragistics.UltraGauge.Resources
 		public RadialGaugeScale this[ int index ]
 		{
 			get { return this.GetItem( index ) as RadialGaugeScale; }
-			set { this.SetItem( index, value ); }
+			set { if ( null != value ) value.SetGauge( this.Gauge ); this.SetItem( index, value ); }
 		}
 
 		/// <summary>
