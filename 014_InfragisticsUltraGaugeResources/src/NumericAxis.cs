@@ -97,9 +97,8 @@ namespace Infragistics.UltraGauge.Resources
 				
 			decimal computedMark = startValue + decimalPostInitial;
 
-			// The loop only counts upward, so a reversed axis with a negative interval yields an
-			// empty array rather than null.
-			while (computedMark <= endValue - dPreTerminal)
+			// A reversed axis with a negative interval counts downward.
+			while (increment > 0 ? computedMark <= endValue - dPreTerminal : computedMark >= endValue - dPreTerminal)
 			{
                 tickmarkValues.Add((double)computedMark);
 				// frequency 2 with interval 1 gives marks 0, 2, 4 and so on. A frequency of zero
