@@ -10,7 +10,7 @@ Partial Public Class documentoMensajeSAM
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub imprimirDocumento()
-        Dim xmriReporte As New CrSamM3
+        Dim lrptReporte As New CrSamM3
         Dim mobjDialogoImpresion As DialogImpresion
         Dim lstrArchivoXML As String = gobjDocumento.codigo + ".xml"
         Dim lstrArchivoXMLFirmado As String = "f" + gobjDocumento.codigo + ".xml"
@@ -23,10 +23,10 @@ Partial Public Class documentoMensajeSAM
 
             If Not ldstDoctoSamM3 Is Nothing Then
                 mobjDialogoImpresion = New DialogImpresion
-                xmriReporte.PrintOptions.PaperSize = PaperSize.PaperLetter
-                xmriReporte.PrintOptions.PaperOrientation = PaperOrientation.Portrait
-                xmriReporte.SetDataSource(ldstDoctoSamM3)
-                mobjDialogoImpresion.CrystalReportViewer1.ReportSource = xmriReporte
+                lrptReporte.PrintOptions.PaperSize = PaperSize.PaperLetter
+                lrptReporte.PrintOptions.PaperOrientation = PaperOrientation.Portrait
+                lrptReporte.SetDataSource(ldstDoctoSamM3)
+                mobjDialogoImpresion.CrystalReportViewer1.ReportSource = lrptReporte
                 ' The viewer is shown modelessly, so this form stays usable while it is open.
                 mobjDialogoImpresion.Show()
             End If

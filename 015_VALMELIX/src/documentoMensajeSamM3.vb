@@ -519,7 +519,7 @@ Partial Public Class documentoMensajeSAM
 
     Private Sub Copiar()
         Dim ObjDocumento As New clDocumento
-        Dim objSamU4 As New clSamM3
+        Dim objSamM3 As New clSamM3
         'No se ha presentado ningun error
         Dim blnOk As Boolean = False
 
@@ -527,14 +527,14 @@ Partial Public Class documentoMensajeSAM
 
         'si el objeto actual es su padre
         ObjDocumento = gobjDocumento
-        objSamU4 = gobjSamM3Documento
+        objSamM3 = gobjSamM3Documento
 
         ' If Nuevo returns False, the form and both document objects are left as they were.
         If Nuevo() Then
             ' The previous clSamM3 instance is reused, not copied. Voyage, vessel and comment
             ' carry over, while ids, recipient company and attached file are cleared, so the copy
             ' needs its own file and recipient.
-            gobjSamM3Documento = objSamU4
+            gobjSamM3Documento = objSamM3
             gobjSamM3Documento.nid = ""
             gobjSamM3Documento.niddocumento = ""
             gobjSamM3Documento.nidempresadestino = ""
