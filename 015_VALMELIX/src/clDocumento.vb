@@ -390,7 +390,7 @@ Partial Public Class clDocumento
                             ' conversionObjetoAEdiDocumento for these types must expose it.
                             ' Otherwise the call throws and the inner Catch reports a connection
                             ' error.
-                            _identcifradodocumento = CStr(objDocumento.niddocumento.ToString())
+                            _identcifradodocumento = objDocumento.niddocumento.ToString()
                             _objcifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumento, _identcifradodocumento)
                             prstTransaccion = Mod_valmelix.WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(objDocumento, "I", _ClsValidaUsuario, _objcifrado)
                         ElseIf CDbl(Me.tipodocumento) = 19 Then
@@ -472,7 +472,7 @@ Partial Public Class clDocumento
                             CDbl(Me.tipodocumento) = 15 Or CDbl(Me.tipodocumento) = 18 Or
                             CDbl(Me.tipodocumento) = 17 Or CDbl(Me.tipodocumento) = 13 Or
                             CDbl(Me.tipodocumento) = 16 Then
-                            _identcifradodocumento = CStr(objDocumento.niddocumento.ToString())
+                            _identcifradodocumento = objDocumento.niddocumento.ToString()
                             _objcifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumento, _identcifradodocumento)
                             ' Customs types always send "U" whatever pstrTransaccion holds. Every
                             ' other branch forwards the caller's operation code.

@@ -467,7 +467,7 @@ Partial Public Class documentoAduanaMult
                 DS_Auxiliar.ARCHIVOS.AcceptChanges()
                 ' The binding source is reset to the table on each add, so the attachments grid
                 ' shows the new row.
-                ARCHIVOSBindingSource.DataSource = DirectCast(DS_Auxiliar.ARCHIVOS, DataTable)
+                ARCHIVOSBindingSource.DataSource = DS_Auxiliar.ARCHIVOS
             Else
                 MessageBox.Show("Archivo Duplicado por favor verifique")
             End If

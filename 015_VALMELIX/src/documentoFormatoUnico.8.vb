@@ -379,7 +379,7 @@ Partial Public Class documentoFormatoUnico
 
         For lngInd = 0 To gridColeccionPersonal.Rows.Count - 1
             ' Shows one message for each row whose validarCurp value is "1".
-            If CType(gridColeccionPersonal.Rows(lngInd).Cells("validarCurp").Value, Object).ToString = "1" Then
+            If gridColeccionPersonal.Rows(lngInd).Cells("validarCurp").Value.ToString = "1" Then
                 MsgBox("Validando Curp")
             End If
         Next
