@@ -215,7 +215,7 @@ Partial Public Class documentoMensajeSAM
                     ' gobjDocumento and gobjSamM3Documento are replaced on every pass, so after
                     ' the loop they hold the last item in the list.
                     gobjDocumento = New clDocumento
-                    gobjDocumento.tipodocumento = 4
+                    gobjDocumento.tipodocumento = enumTipoDocumento.SamM3
 
                     ' The parsed "emp[" and "usu[" values below overwrite these two user values.
                     gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa

@@ -345,7 +345,7 @@ Partial Public Class documentoSolMultiple
         Dim strTextoDocumento As String = ""
         Dim strNoDocumento As String = ""
         'Formamiento del contenido de la informacion del documento
-        gobjDocumento.tipodocumento = 10
+        gobjDocumento.tipodocumento = enumTipoDocumento.SolicitudMultiple
         gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa
         gobjDocumento.nidusuario = PAR_DatosUsuario.nidusuario
         gobjDocumento.fechacreacion = dtpFechaDeCreacion.Value.ToString

@@ -67,7 +67,7 @@ Partial Public Class pagoIntension
         Dim bRes As Boolean = False
         Dim strMsgResul As String = ""
         Dim strCodigo As String = ""
-        gobjDocumento.tipodocumento = 8
+        gobjDocumento.tipodocumento = enumTipoDocumento.IntensionDePago
         gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa
         gobjDocumento.nidusuario = PAR_DatosUsuario.nidusuario
         gobjDocumento.fechacreacion = dtpFechaDeCreacion.Value.ToString
