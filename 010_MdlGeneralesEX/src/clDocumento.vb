@@ -65,8 +65,8 @@ Public Class clDocumento1
     ''' </summary>
     Private Function validaTipoDocumentosOr() As Boolean
         Try
-            If tipodocumento = CStr(7) Or tipodocumento = CStr(11) Or tipodocumento = CStr(14) Or tipodocumento = CStr(15) Or tipodocumento = CStr(18) _
-            Or tipodocumento = CStr(12) Or tipodocumento = CStr(9) Or tipodocumento = CStr(17) Or tipodocumento = CStr(16) Or tipodocumento = CStr(13) Then
+            If tipodocumento = CStr(enumTipoDocumento.PlaneacionDeBuques) Or tipodocumento = CStr(enumTipoDocumento.EntradaEquipoComputo) Or tipodocumento = CStr(enumTipoDocumento.Avituallamiento) Or tipodocumento = CStr(enumTipoDocumento.CambioConsiganacion) Or tipodocumento = CStr(enumTipoDocumento.EmbarqueyDesembarque) _
+            Or tipodocumento = CStr(enumTipoDocumento.EntradaSalidaEquipo) Or tipodocumento = CStr(enumTipoDocumento.Etiquetados) Or tipodocumento = CStr(enumTipoDocumento.RevisionEquipaje) Or tipodocumento = CStr(enumTipoDocumento.TomaMuestras) Or tipodocumento = CStr(enumTipoDocumento.Traspaleo) Then
                 Return True
             Else
                 Return False
@@ -104,25 +104,25 @@ Public Class clDocumento1
                 For i As Integer = 1 To 1
                     Try
                         objCifrado.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumentoPlaneacion, cifrado)
-                        If tipodocumento = 5 Then
+                        If tipodocumento = enumTipoDocumento.ModProgramacion Then
                             resultado = WS_WSEDIV2Control.ModificacionAlaProgramacionDocumento(nidempresa, nidusuario, objDocumento, "I")
-                        ElseIf tipodocumento = 3 Then
+                        ElseIf tipodocumento = enumTipoDocumento.AvisoDeArribo Then
                             resultado = WS_WSEDIV2Control.AvisoArriboDocumento(nidempresa, nidusuario, objDocumento, "I")
-                        ElseIf tipodocumento = 4 Then
+                        ElseIf tipodocumento = enumTipoDocumento.SamM3 Then
                             resultado = WS_WSEDIV2Control.SamM3Documento(nidempresa, nidusuario, objDocumento, "I")
-                        ElseIf tipodocumento = 8 Then
+                        ElseIf tipodocumento = enumTipoDocumento.IntensionDePago Then
                             resultado = WS_WSEDIV2Control.IncidenciaPagoDocumento(nidempresa, nidusuario, objDocumento, "I")
-                        ElseIf tipodocumento = 7 Then
+                        ElseIf tipodocumento = enumTipoDocumento.PlaneacionDeBuques Then
                             resultado = WS_WSEDIV2ControlEJB.PlaneacionDocumento(objDocumento, "I", objValidaUsuario, objCifrado)
-                        ElseIf tipodocumento = 10 Then
+                        ElseIf tipodocumento = enumTipoDocumento.SolicitudMultiple Then
                             resultado = WS_WSEDIV2ControlEJB.SolicitudMultipleDocumento(nidempresa, nidusuario, objDocumento, "I")
-                        ElseIf tipodocumento = 11 Or tipodocumento = 9 Or tipodocumento = 12 Or tipodocumento = 14 Or _
-                      tipodocumento = 15 Or tipodocumento = 18 Or tipodocumento = 17 Or tipodocumento = 13 Or _
-                      tipodocumento = 16 Then
+                        ElseIf tipodocumento = enumTipoDocumento.EntradaEquipoComputo Or tipodocumento = enumTipoDocumento.Etiquetados Or tipodocumento = enumTipoDocumento.EntradaSalidaEquipo Or tipodocumento = enumTipoDocumento.Avituallamiento Or _
+                      tipodocumento = enumTipoDocumento.CambioConsiganacion Or tipodocumento = enumTipoDocumento.EmbarqueyDesembarque Or tipodocumento = enumTipoDocumento.RevisionEquipaje Or tipodocumento = enumTipoDocumento.Traspaleo Or _
+                      tipodocumento = enumTipoDocumento.TomaMuestras Then
                             cifrado = objDocumento.niddocumento.ToString
                             objCifrado.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, cifrado)
                             resultado = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(objDocumento, "I", objValidaUsuario, objCifrado)
-                        ElseIf tipodocumento = 19 Then
+                        ElseIf tipodocumento = enumTipoDocumento.FormatoUnicoDeAccesoAlPuerto Then
                             resultado = WS_WSEDIV2ControlEJB.FormatoUnicoDocumento(nidempresa, nidusuario, objDocumento, "I")
                         End If
                         ' A numeric reply means the insert succeeded. A reply containing INSERT is
@@ -185,8 +185,8 @@ Public Class clDocumento1
     ''' </summary>
     Private Function validaTipoDocumentosAnd() As Boolean
         Try
-            If tipodocumento <> CStr(7) And tipodocumento <> CStr(11) And tipodocumento <> CStr(14) And tipodocumento <> CStr(15) And tipodocumento <> CStr(18) _
-         And tipodocumento <> CStr(12) And tipodocumento <> CStr(9) And tipodocumento <> CStr(17) And tipodocumento <> CStr(16) And tipodocumento <> CStr(13) Then
+            If tipodocumento <> CStr(enumTipoDocumento.PlaneacionDeBuques) And tipodocumento <> CStr(enumTipoDocumento.EntradaEquipoComputo) And tipodocumento <> CStr(enumTipoDocumento.Avituallamiento) And tipodocumento <> CStr(enumTipoDocumento.CambioConsiganacion) And tipodocumento <> CStr(enumTipoDocumento.EmbarqueyDesembarque) _
+         And tipodocumento <> CStr(enumTipoDocumento.EntradaSalidaEquipo) And tipodocumento <> CStr(enumTipoDocumento.Etiquetados) And tipodocumento <> CStr(enumTipoDocumento.RevisionEquipaje) And tipodocumento <> CStr(enumTipoDocumento.TomaMuestras) And tipodocumento <> CStr(enumTipoDocumento.Traspaleo) Then
                 Return True
             Else
                 Return False
@@ -227,7 +227,7 @@ Public Class clDocumento1
                     ' For type 3, a numeric reply above 3 also counts as success, and that number
                     ' replaces the message. For example, the reply "27" returns True with mensajes
                     ' set to "27".
-                    If tipodocumento = 3 And CInt(resultado) > 3 Then
+                    If tipodocumento = enumTipoDocumento.AvisoDeArribo And CInt(resultado) > 3 Then
                         firmar = True
                         mensajes = resultado
                     End If
@@ -257,8 +257,8 @@ Public Class clDocumento1
                 Select Case resultado
                     Case "1"
                         rechazar = True
-                        estadodoc = 1
-                        nidestado_proceso = 1
+                        estadodoc = enumEstadoDeDocumento.Rechazado
+                        nidestado_proceso = enumEstadoDeDocumento.Rechazado
 
                         mensajes = "Proceso Exitoso!, documento Rechazado"
                     Case "2"
