@@ -12,7 +12,7 @@ namespace Infragistics.UltraGauge.Resources
 {
 	// Custom editor to handle value types other than double, such as for a datetime axis.
 	//
-	[ Editor( "Infragistics.UltraGauge.Resources.Editor.AxisEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof( UITypeEditor ) ) ]
+	[ Editor( "Infragistics.UltraGauge.Resources.Editor.AxisEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof( UITypeEditor ) ) ]
     public abstract class Axis : GaugeCollectionObject
 	{
 		/// <summary>

@@ -6,7 +6,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// <summary>
 	/// A custom collection used for the system to maintain a collection of <see cref="Axis"/> objects.
 	/// </summary>
-	[Editor("Infragistics.UltraGauge.Resources.Editor.ScaleCollectionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+	[Editor("Infragistics.UltraGauge.Resources.Editor.ScaleCollectionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 	public class AxisCollection : GaugeCollectionBase
 	{
 		#region Constructor

@@ -12,7 +12,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// <summary>
 	/// Provides instructions on the placement of colors in a <see cref="MultiStopRadialGradientBrushElement"/>
 	/// </summary>
-	[Editor("Infragistics.UltraGauge.Resources.Editor.ColorStopCollectionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(UITypeEditor))]
+	[Editor("Infragistics.UltraGauge.Resources.Editor.ColorStopCollectionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(UITypeEditor))]
 	public class ColorStopCollection : GaugeCollectionBase
 	{
 		/// <summary>

@@ -3,7 +3,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// <summary>
 	/// Defines a collection of <see cref="Gauge"/> instances.
 	/// </summary>
-	[System.ComponentModel.Editor(@"Infragistics.UltraGauge.Resources.Editor.GaugeCollectionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+	[System.ComponentModel.Editor(@"Infragistics.UltraGauge.Resources.Editor.GaugeCollectionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 	public class GaugeCollection : GaugeCollectionBase
 	{
 		/// <summary>

@@ -104,7 +104,7 @@ namespace Infragistics.UltraGauge.Resources
 		/// If the <see cref="GaugeMarkerResponse.Enabled"/> property is set to true on the <see cref="Response"/> instance, the marker does not jump to 
 		/// a new <see cref="Value"/> but responds to it over time.</p>
 		/// </remarks>
-		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 		[TypeConverter(typeof(ScalarValueConverter))]
 		public virtual object Value
 		{
@@ -138,7 +138,7 @@ namespace Infragistics.UltraGauge.Resources
 		/// </remarks>
 		[TypeConverter(typeof(ScalarValueConverter))]
 		[LocalizedDescription("SR_GaugeMarker_Precision")]
-		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 		public virtual object Precision
 		{
 			get { return this._Precision; }

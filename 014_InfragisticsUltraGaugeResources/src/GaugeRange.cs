@@ -72,7 +72,7 @@ namespace Infragistics.UltraGauge.Resources
 		///</p>
 		///</remarks>
 		[TypeConverter(typeof(ScalarValueConverter)) ]
-		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 		[LocalizedDescription("SR_GaugeRange_StartValue")]
 		public virtual object StartValue
 		{
@@ -98,7 +98,7 @@ namespace Infragistics.UltraGauge.Resources
 		///<see cref="EndValue"/> before the maximum value.
 		///</p>
 		///</remarks>
-		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+		[Editor(@"Infragistics.UltraGauge.Resources.Editor.ScalarValueEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 		[TypeConverter(typeof(ScalarValueConverter))]
 		[LocalizedDescription("SR_GaugeRange_EndValue")]
 		public virtual object EndValue

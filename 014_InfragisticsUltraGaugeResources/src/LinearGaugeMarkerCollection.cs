@@ -8,7 +8,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// Defines a collection of <see cref="LinearGaugeMarker"/> instances.
 	/// </summary>
 	/// <seealso cref="LinearGaugeMarker"/>
-	[System.ComponentModel.Editor(@"Infragistics.UltraGauge.Resources.Editor.LinearGaugeMarkerCollectionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
+	[System.ComponentModel.Editor(@"Infragistics.UltraGauge.Resources.Editor.LinearGaugeMarkerCollectionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(System.Drawing.Design.UITypeEditor))]
 	public class LinearGaugeMarkerCollection : GaugeCollectionBase
 	{
 		/// <summary>

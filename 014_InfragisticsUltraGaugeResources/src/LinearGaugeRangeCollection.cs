@@ -7,7 +7,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// <summary>
 	/// A collection of LinearGaugeRange objects
 	/// </summary>
-	[Editor("Infragistics.UltraGauge.Resources.Editor.LinearGaugeRangeColletionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(UITypeEditor))]
+	[Editor("Infragistics.UltraGauge.Resources.Editor.LinearGaugeRangeColletionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof(UITypeEditor))]
 	public class LinearGaugeRangeCollection : GaugeCollectionBase
 	{
 		#region Private Members

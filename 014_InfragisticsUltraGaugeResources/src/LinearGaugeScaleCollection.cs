@@ -8,7 +8,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// <summary>
 	/// Collection of linear scale objects.
 	/// </summary>
-	[ Editor( "Infragistics.UltraGauge.Resources.Editor.LinearGaugeScaleCollectionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof( System.Drawing.Design.UITypeEditor ) ) ]
+	[ Editor( "Infragistics.UltraGauge.Resources.Editor.LinearGaugeScaleCollectionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof( System.Drawing.Design.UITypeEditor ) ) ]
 	public class LinearGaugeScaleCollection : GaugeCollectionBase
 	{		
 		#region Private Vars

@@ -29,7 +29,7 @@ namespace Infragistics.Win.UltraWinGauge
     [UltraLicense("UltraGauge")]
     [LicenseProvider(typeof(UltraLicenseProvider))]
     [ToolboxBitmap(typeof(UltraGauge)), 
-    Designer("Infragistics.UltraGauge.Design.UltraWinGaugeDesigner, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb")]
+    Designer("Infragistics.UltraGauge.Design.UltraWinGaugeDesigner, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb")]
     public class UltraGauge : Control, IGaugeComponent, ISupportPresetSerialization, IUltraLicensedComponent
     {
         #region Member Variables
