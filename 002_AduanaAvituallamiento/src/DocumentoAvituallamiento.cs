@@ -12,7 +12,7 @@ namespace AduanaAvituallamiento {
   /// listed in "Relación Material" (description, quantity, packaging, cost), with the vehicles that bring
   /// them and the files attached. This half holds what the designer file leaves to the class: the
   /// properties over its fields (the controls with handlers wire them as Visual Basic's WithEvents
-  /// properties do), the constructor and Dispose. The screen's work is in DocumentoAvituallamiento.2.cs.
+  /// properties do), the constructor and Dispose. The screen's work is in DocumentoAvituallamiento.Acciones.cs.
   /// </summary>
   public partial class DocumentoAvituallamiento {
 
