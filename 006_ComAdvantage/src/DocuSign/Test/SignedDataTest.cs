@@ -44,7 +44,7 @@ namespace Com.Advantage.DocuSign.Test{
 			//Lee el archivo original
 			CmsDocument sd = new CmsDocument(originalFile);
 			//Agrega un firmante (PKCS12)
-			sd.AddSigner(1,certificate,certificatePwd);
+			sd.AddSigner(CmsDocument.PKCS12_CERTIFICATE,certificate,certificatePwd);
 			//Firma
 			sd.Sign(true);
 			//Escribe el archivo firmado
@@ -54,7 +54,7 @@ namespace Com.Advantage.DocuSign.Test{
 			//Lee el archivo
 			CmsDocument ed = new CmsDocument(originalFile);
 			//Agrega un receptor (X509)
-			ed.AddReciever(2,x509CertificateFile);
+			ed.AddReciever(CmsDocument.X509_CERTIFICATE,x509CertificateFile);
 			//Encripta
 			ed.Encrypt();
 			//Escribe el archivo encriptado
@@ -66,9 +66,9 @@ namespace Com.Advantage.DocuSign.Test{
 			//Lee el archivo
 			CmsDocument sed = new CmsDocument(originalFile);
 			//Agrega un firmante (PKCS12)
-			sed.AddSigner(1,certificate,certificatePwd);
+			sed.AddSigner(CmsDocument.PKCS12_CERTIFICATE,certificate,certificatePwd);
 			//Agrega un receptor (X509)
-			sed.AddReciever(2,x509CertificateFile);
+			sed.AddReciever(CmsDocument.X509_CERTIFICATE,x509CertificateFile);
 			//Firma y encripta
 			sed.SignAndEncrypt();
 			//Escribe el archivo firmado y encriptado
@@ -104,7 +104,7 @@ namespace Com.Advantage.DocuSign.Test{
 				// The PKCS12 certificate decrypts here, so the X509 certificate given as the
 				// receiver must be the public half of that same certificate, or decryption cannot
 				// succeed.
-				ed.Decrypt(1,certificate,certificatePwd);
+				ed.Decrypt(CmsDocument.PKCS12_CERTIFICATE,certificate,certificatePwd);
 				Console.WriteLine("El documento original es:");
 				Console.WriteLine(System.Text.Encoding.Default.GetString(ed.Document));
 			}
@@ -115,7 +115,7 @@ namespace Com.Advantage.DocuSign.Test{
 			// The content has to be decrypted before its signature can be checked, so
 			// IsSignedAndEncrypted is only tested after Decrypt.
 			if(sed.IsEncrypted){
-				sed.Decrypt(1,certificate,certificatePwd);
+				sed.Decrypt(CmsDocument.PKCS12_CERTIFICATE,certificate,certificatePwd);
 				if(sed.IsSignedAndEncrypted){
 					// Unlike LoadSigned, an exception here is not caught, so a failed CRL or OCSP
 					// check stops the program.

@@ -547,7 +547,7 @@ namespace Com.Advantage.Security.Beans
 
             Com.Advantage.Security.Cert.Pkcs12Manager pkcs12Manager = null;
 
-            if (certificateType == 1)
+            if (certificateType == PKCS12_CERTIFICATE)
             {
                 pkcs12Manager = Pkcs12Manager.LoadPkcs12(certificateUrl, pwd);
             }
@@ -643,12 +643,12 @@ namespace Com.Advantage.Security.Beans
             Org.BouncyCastle.X509.X509Certificate cert = null;
             try
             {
-                if (certificateType == 1)
+                if (certificateType == PKCS12_CERTIFICATE)
                 {
                     Com.Advantage.Security.Cert.Pkcs12Manager manager = Com.Advantage.Security.Cert.Pkcs12Manager.LoadPkcs12(certificateUrl, pwd);
                     cert = manager.X509;
                 }
-                else if (certificateType == 2)
+                else if (certificateType == X509_CERTIFICATE)
                 {
                     Com.Advantage.Security.Cert.X509Manager manager = new Com.Advantage.Security.Cert.X509Manager(new System.IO.FileInfo(certificateUrl));
                     cert = manager.X509Certificate;
@@ -765,7 +765,7 @@ namespace Com.Advantage.Security.Beans
             Com.Advantage.Security.Cert.Pkcs12Manager manager = null;
             try
             {
-                if (certificateType == 1) manager = Com.Advantage.Security.Cert.Pkcs12Manager.LoadPkcs12(certificateUrl, pwd);
+                if (certificateType == PKCS12_CERTIFICATE) manager = Com.Advantage.Security.Cert.Pkcs12Manager.LoadPkcs12(certificateUrl, pwd);
 
                 signGen.AddSigner(manager.PrivateKey, manager.X509, algorithm);
 
