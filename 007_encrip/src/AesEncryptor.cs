@@ -59,21 +59,18 @@ namespace encrip
       public byte[] Encrypt(byte[] plainText)
       {
          ICryptoTransform enc = AesCipher.CreateEncryptor();
-         byte[] result = enc.TransformFinalBlock(plainText, 0, plainText.Length);
-         return result;
+         return enc.TransformFinalBlock(plainText, 0, plainText.Length);
       }
       
       public byte[] EncryptMessage(string plainText)
       {
-         byte[] result = Encrypt(Encoding.UTF8.GetBytes(plainText));
-         return result;
+         return Encrypt(Encoding.UTF8.GetBytes(plainText));
       }
       
       public byte[] DecryptMessage(byte[] cipherText)
       {
          ICryptoTransform dec = AesCipher.CreateDecryptor();
-         byte[] result = dec.TransformFinalBlock(cipherText, 0, cipherText.Length);
-         return result;
+         return dec.TransformFinalBlock(cipherText, 0, cipherText.Length);
       }
       
       public string DecryptMessageToString(byte[] cipherText)

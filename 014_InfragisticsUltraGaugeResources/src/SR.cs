@@ -122,8 +122,7 @@ namespace Infragistics.UltraGauge.Resources
 				return null;
 			}
 			// The cast throws if the resource exists but is not a Bitmap.
-			Bitmap bitmap = (Bitmap)loader.resources.GetObject(name);
-			return bitmap;
+			return (Bitmap)loader.resources.GetObject(name);
 		}
 	}
 }

@@ -55,8 +55,7 @@ namespace Infragistics.UltraGauge.Resources
                 {
                     try
                     {
-                        DateTime dt = DateTime.Parse(valueString);
-                        return dt;
+                        return DateTime.Parse(valueString);
                     }
                     catch (FormatException)
                     { }

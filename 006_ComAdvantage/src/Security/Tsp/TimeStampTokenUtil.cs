@@ -99,9 +99,7 @@ namespace Com.Advantage.Security.Tsp
 
             response.Validate(request);
 
-            TimeStampToken token = response.TimeStampToken;
-
-            return token;
+            return response.TimeStampToken;
         }
 
         private static Org.BouncyCastle.Math.BigInteger GenerateNonce()
@@ -115,8 +113,7 @@ namespace Com.Advantage.Security.Tsp
         public static Org.BouncyCastle.Tsp.TimeStampToken GetTimeStampToken(String tokenString)
         {
             Org.BouncyCastle.Cms.CmsSignedData signed = new Org.BouncyCastle.Cms.CmsSignedData(System.Convert.FromBase64String(tokenString));
-            Org.BouncyCastle.Tsp.TimeStampToken token = new Org.BouncyCastle.Tsp.TimeStampToken(signed);
-            return token;
+            return new Org.BouncyCastle.Tsp.TimeStampToken(signed);
         }
 
         //Overloads
