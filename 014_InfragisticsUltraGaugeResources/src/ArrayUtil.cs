@@ -34,7 +34,7 @@ namespace Infragistics.UltraGauge.Resources
 				if ( null == arrayList || ! arrayList.Contains( val ) )
 					ret.Add( val );
 
-			return (Array)ret.ToArray( typeof( Object ) );
+			return ret.ToArray( typeof( Object ) );
 		}
 
 	}

@@ -81,7 +81,7 @@ namespace Infragistics.UltraGauge.Resources
 			double mapRange = mapMaximum - mapMinimum;
 			// Linear interpolation. For example, an axis of 0..10 mapped onto 0..270 puts the
 			// value 5 at 135. A zero-length axis divides by zero and gives NaN or Infinity.
-			return mapMinimum + mapRange * (NumericOf(value) - min) / (double)axisRange;
+			return mapMinimum + mapRange * (NumericOf(value) - min) / axisRange;
 		}
 
 
@@ -96,7 +96,7 @@ namespace Infragistics.UltraGauge.Resources
 			double axisRange = NumericOf(GetEndValue()) - min;
 			// Inverse of Map. A zero map range gives NaN or Infinity before InverseNumericOf is
 			// called.
-			return InverseNumericOf(min + (loc - mapMinimum) * axisRange / (double)mapRange);
+			return InverseNumericOf(min + (loc - mapMinimum) * axisRange / mapRange);
 		}
 
 

@@ -91,9 +91,9 @@ namespace Infragistics.UltraGauge.Resources
 					path.GraphicsPath.AddArc(bulbBounds, startAngle, -(360 - (endAngle - startAngle)));
 					// The tube's bottom edge, far end and top edge bring the outline back to the
 					// upper join point.
-					path.GraphicsPath.AddLine(lower, new Point((int) right, (int) bottom));
-					path.GraphicsPath.AddLine(new Point((int) right, (int) bottom), new Point((int) right, (int) top));
-					path.GraphicsPath.AddLine(new Point((int) right, (int) top), upper);
+					path.GraphicsPath.AddLine(lower, new Point(right, bottom));
+					path.GraphicsPath.AddLine(new Point(right, bottom), new Point(right, top));
+					path.GraphicsPath.AddLine(new Point(right, top), upper);
 				}
 				else
 				{
@@ -156,9 +156,9 @@ namespace Infragistics.UltraGauge.Resources
 					// point.
 					path.GraphicsPath.AddArc(bulbBounds, startAngle, 360 - (startAngle - endAngle));
 					// The tube's left side, top and right side return to the right join point.
-					path.GraphicsPath.AddLine(lower, new Point((int) left, (int) top));
-					path.GraphicsPath.AddLine(new Point((int) left, (int) top), new Point((int) right, (int) top));
-					path.GraphicsPath.AddLine(new Point((int) right, (int) top), upper);
+					path.GraphicsPath.AddLine(lower, new Point(left, top));
+					path.GraphicsPath.AddLine(new Point(left, top), new Point(right, top));
+					path.GraphicsPath.AddLine(new Point(right, top), upper);
 				}
 				else
 				{

@@ -523,7 +523,7 @@ namespace Infragistics.UltraGauge.Resources
 					double length = Math.Sqrt(
 						Math.Pow( dialBounds.Width / 2d * cx, 2 ) + Math.Pow( dialBounds.Height / 2d * cy, 2 ) );
 
-					double valLabelSpanWidth = (double) length * ( (double) Labels.SpanMaximum / 100 );
+					double valLabelSpanWidth = length * ( Labels.SpanMaximum / 100 );
 					double valLabelSpanHeight;
 
 					switch ( Labels.Orientation )
