@@ -456,7 +456,7 @@ Partial Public Class documentoAduanaSellos
     ''' </summary>
     Private Function validaDatos() As Boolean
         Dim intError As Integer
-        Dim blnHuboError As Boolean = False
+        Dim blnDatosCorrectos As Boolean = False
 
         intError = 0
 
@@ -470,11 +470,11 @@ Partial Public Class documentoAduanaSellos
         intError = ValidaCampos()
         If intError = 0 Then
             'datos correctos para grabar'  
-            blnHuboError = True
+            blnDatosCorrectos = True
         Else
-            blnHuboError = False
+            blnDatosCorrectos = False
         End If
-        Return blnHuboError
+        Return blnDatosCorrectos
     End Function
 #End Region
 

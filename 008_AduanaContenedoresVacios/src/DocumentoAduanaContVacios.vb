@@ -132,8 +132,8 @@ Public Class DocumentoAduanaContVacios
 
             ' The upper bound is Count - 1, so an empty grid gives an empty array. The (0) index
             ' further down then throws, and the inner Catch shows the connection message.
-            Dim ClsAduanaMultipleEmpresas(gridVacios.Rows.Count() - 1) As ClsAduanaMultipleVacios
-            gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVacios = ClsAduanaMultipleEmpresas
+            Dim vacios(gridVacios.Rows.Count() - 1) As ClsAduanaMultipleVacios
+            gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVacios = vacios
 
             For i = 0 To gridVacios.Rows.Count() - 1
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVacios(i) = New ClsAduanaMultipleVacios
@@ -889,8 +889,8 @@ Public Class DocumentoAduanaContVacios
 
 
                 'Definicion de los Contenedores Vacios'
-                Dim ClsAduanaMultipleEmpresas(gridVacios.Rows.Count() - 1) As ClsAduanaMultipleVacios
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVacios = ClsAduanaMultipleEmpresas
+                Dim vacios(gridVacios.Rows.Count() - 1) As ClsAduanaMultipleVacios
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVacios = vacios
 
                 For i = 0 To gridVacios.Rows.Count() - 1
                     gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVacios(i) = New ClsAduanaMultipleVacios
@@ -905,9 +905,9 @@ Public Class DocumentoAduanaContVacios
                 Dim WSnidVisita As String = ""
                 'Declaración de variables de la conexión a WS'
                 Dim strWSMensajeError As String = ""
-                Dim Cifrado As New ClsValidaUsuario
-                Cifrado.nidusuario = PAR_ValidaUsuario.nidusuario
-                Cifrado.nidempresa = PAR_ValidaUsuario.nidempresa
+                Dim credenciales As New ClsValidaUsuario
+                credenciales.nidusuario = PAR_ValidaUsuario.nidusuario
+                credenciales.nidempresa = PAR_ValidaUsuario.nidempresa
 
                 WSnidVisita = gobjEJBDocumento.nid.ToString
                 objCifrado.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, WSnidVisita)

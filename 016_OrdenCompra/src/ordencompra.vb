@@ -246,7 +246,7 @@ Public Class ordencompra
         EnlazarControles()
     End Sub
     Public Sub Aprobar()
-        Dim moverAIzq As String
+        Dim ladoFirma As String
         Dim mensajeErrorValidaDatos As String = ""
         Dim newNombreArchivo = ""
         Dim blnEstadoCompletoEsperaDeFirmaDeCliente As Boolean = False
@@ -283,26 +283,26 @@ Public Class ordencompra
                     ' Defaults are der and no wait flag. The blocks below are checked in order.
                     ' Company 1 keeps der and sets the flag only with role 17. Company 10 with
                     ' role 19 gets izq and the flag. Any other company or role keeps the defaults.
-                    moverAIzq = "der"
+                    ladoFirma = "der"
                     blnEstadoCompletoEsperaDeFirmaDeCliente = False
 
                     If Mod_valmelix.PAR_ValidaUsuario.nidempresa = 1 And revisaRol("17") = False Then
-                        moverAIzq = "der"
+                        ladoFirma = "der"
                         blnEstadoCompletoEsperaDeFirmaDeCliente = False
                     End If
 
                     If Mod_valmelix.PAR_ValidaUsuario.nidempresa = 1 And revisaRol("17") = True Then
-                        moverAIzq = "der"
+                        ladoFirma = "der"
                         blnEstadoCompletoEsperaDeFirmaDeCliente = True
                     End If
 
                     If Mod_valmelix.PAR_ValidaUsuario.nidempresa = 10 And revisaRol("19") = True Then
-                        moverAIzq = "izq"
+                        ladoFirma = "izq"
                         blnEstadoCompletoEsperaDeFirmaDeCliente = True
                     End If
 
 
-                    Dim f As New firmaGenerarFirma(path, moverAIzq, blnEstadoCompletoEsperaDeFirmaDeCliente, x, gobjEJBDocumento)
+                    Dim f As New firmaGenerarFirma(path, ladoFirma, blnEstadoCompletoEsperaDeFirmaDeCliente, x, gobjEJBDocumento)
 
                     f.ShowDialog()
 
