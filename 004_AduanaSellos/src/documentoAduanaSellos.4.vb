@@ -366,7 +366,7 @@ Partial Public Class documentoAduanaSellos
         End If
 
     End Sub
-    Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub documentoAduanaSellos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CrearDocumento copies this document type into the new document.
         gTipoDocumento = 24
     End Sub

@@ -300,7 +300,7 @@ Partial Public Class documentoAduanaMultSuministro
 
 #Region "Acciones de interfaz de usuario"
 
-    Private Sub documentoAduanaMultEtiquetados_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub documentoAduanaMultSuministro_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not (objParent Is Nothing) Then
             ' The parent query runs again so its list shows changes made in this form.
             objParent.ejecutarConsulta()

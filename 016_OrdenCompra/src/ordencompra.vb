@@ -884,7 +884,7 @@ Public Class ordencompra
     ''' pobjParent is Object, so ejecutarconsulta is late-bound. Any parent passed to Init must have
     ''' that member, or closing the form throws.
     ''' </summary>
-    Private Sub documentoAduanaSellos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub ordencompra_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not Me.pobjParent Is Nothing Then
             Me.pobjParent.ejecutarconsulta()
         End If
@@ -894,7 +894,7 @@ Public Class ordencompra
     ''' Load runs at first show, so this type replaces the one Init stored when Init is called
     ''' before Show.
     ''' </summary>
-    Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ordencompra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.gTipoDocumento = "35"
     End Sub
 
