@@ -28,7 +28,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
 
-            gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = CInt(9)
+            gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
             ' The fixed pattern uses a 24-hour clock with zero padding, so 3 pm is written as
             ' 15:00:00.
             gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
@@ -195,7 +195,7 @@ Partial Public Class documentoAduanaMultTraspaleo
                 gobjEJBDocumento.documentoAduanaMultiple(0) = New WSEDIV2ControlEJB.ClsAduanaMultiple
                 gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
 
-                gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = CInt(9)
+                gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
                 gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
                 gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
                 gobjEJBDocumento.documentoAduanaMultiple(0).comentarios = txtComentariosSolicitante.Text

@@ -268,7 +268,7 @@ Partial Public Class DocumentoMermasDesperdicios
         If validaDatos() = True Then
             If validaAutoAsignacion(False) = True Then
                 If actualizacionDeDocumento() = True Then
-                    If CBool(MyBase.firmarDocumentoDigitalmente()) = True Then
+                    If MyBase.firmarDocumentoDigitalmente() = True Then
                         If MyBase.ControlDeFlujos(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario) = True Then
                             gobjEJBDocumento.nidestado_documento = CStr(enumEstadoDeDocumento.Autorizado)
                             txtEstado.Text = "Aprobado"
