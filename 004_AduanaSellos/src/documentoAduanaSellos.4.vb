@@ -368,6 +368,6 @@ Partial Public Class documentoAduanaSellos
     End Sub
     Private Sub documentoAduanaSellos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CrearDocumento copies this document type into the new document.
-        gTipoDocumento = 24
+        gTipoDocumento = enumTipoDocumento.Sellos
     End Sub
 End Class

@@ -393,7 +393,7 @@ Partial Public Class documentoAduanaMultTraspaleo
 
     Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CrearDocumento copies this value into tipodocumento, so it must be set before creation.
-        gTipoDocumento = 13
+        gTipoDocumento = mdlGenerales.enumTipoDocumento.Traspaleo
 
 
     End Sub

@@ -44,7 +44,7 @@ Public Class DocumentoAduanaContVacios
 
             'Obtencion y Despliegues de datos de acuerdo'
             'al Estado del Documento'
-            If (penumEstadoDoc = 100) Then
+            If (penumEstadoDoc = enumEstadoDeDocumento.Nuevo) Then
                 mdlGenerales.habilitaDeshabilitaControles(Me, False)
                 'Deshabilita todos los controles visuales excluyendo los controles que trabajan en base a roles
             ElseIf (pObjDocumento = Nothing) Then

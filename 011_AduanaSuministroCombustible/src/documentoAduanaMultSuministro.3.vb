@@ -394,7 +394,7 @@ Partial Public Class documentoAduanaMultSuministro
     Private Sub documentoAduanaMultSuministro_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EnlazarControles()
         ' generacionDeDocumento reads gTipoDocumento, so it must be set before any save.
-        gTipoDocumento = 25
+        gTipoDocumento = mdlGenerales.enumTipoDocumento.Suministro_Combustible
     End Sub
 
     Private Sub txtCantidad_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)

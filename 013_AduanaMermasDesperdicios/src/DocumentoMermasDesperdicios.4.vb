@@ -119,7 +119,7 @@ Partial Public Class DocumentoMermasDesperdicios
                 RechazarDocumento()
                 ' The status text becomes "Rechazado" only when the state is 1 after
                 ' RechazarDocumento.
-                If gEstadoDocumentoActual = 1 Then
+                If gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Then
                     habilitarDeshabilitarCaptura()
                     MyBase.habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
                     txtEstado.Text = "Rechazado"
@@ -154,7 +154,7 @@ Partial Public Class DocumentoMermasDesperdicios
     Private Sub DocumentoMermasDesperdicios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The same 23 is passed to Init when an entry document is opened from
         ' txtCodigoDocumentoEntrada_ValueChanged.
-        gTipoDocumento = 23
+        gTipoDocumento = enumTipoDocumento.MERMASDESP
 
     End Sub
 
@@ -400,7 +400,7 @@ Partial Public Class DocumentoMermasDesperdicios
     Private Sub txtCodigoDocumentoEntrada_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCodigoDocumentoEntrada.ValueChanged
         Dim vfrm As New DocumentoMermasDesperdicios
         vfrm.MdiParent = MdlGeneralesEX.mdlGenerales.FPrincipal
-        vfrm.Init(4, 23, 1, Me.txtNidDocEntrada.Text, Nothing, 0)
+        vfrm.Init(enumEstadoDeDocumento.Terminado, enumTipoDocumento.MERMASDESP, enumRolesUsuario.Operador, Me.txtNidDocEntrada.Text, Nothing, enumAccionesDeDocumento.NULO)
         ' ShowDialog blocks this form until the opened entry document is closed.
         vfrm.ShowDialog()
         vfrm.TopMost = True

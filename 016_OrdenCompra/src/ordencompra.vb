@@ -224,7 +224,7 @@ Public Class ordencompra
             habilitaDeshabilitaControles(Me, True)
             ' 101 marks an unsaved new document, and Guardar uses it to choose creation over
             ' update.
-            Me.gEstadoDocumentoActual = 101
+            Me.gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar
 
             limpiarControles(Me)
             Me.txtEmisor.Text = PAR_ValidaUsuario.NUsuario
@@ -341,10 +341,10 @@ Public Class ordencompra
                                         ' State 3 is written both to the document and to
                                         ' gEstadoDocumentoActual. The button logic reads the
                                         ' latter, so the two must stay in step.
-                                        gobjEJBDocumento.nidestado_documento = 3
+                                        gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.Aprobado
                                         Me.txtEstado.Text = "Aprobado"
 
-                                        Me.gEstadoDocumentoActual = 3
+                                        Me.gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Aprobado
                                         habilitaDeshabilitaControles(Me, False)
                                         Me.habilitarDeshabilitarCaptura()
                                         Me.habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
@@ -475,11 +475,11 @@ Public Class ordencompra
         Me.Cursor = Cursors.WaitCursor
 
         If validaDatos() Then
-            If gEstadoDocumentoActual = 101 Then 'es nuevo entonces lo crea
+            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar Then 'es nuevo entonces lo crea
 
                 If CrearDocumento() Then
-                    gobjEJBDocumento.nidestado_documento = 2
-                    gEstadoDocumentoActual = 2
+                    gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
+                    gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
@@ -488,12 +488,12 @@ Public Class ordencompra
 
                 End If
 
-            ElseIf gEstadoDocumentoActual = 2 Or gEstadoDocumentoActual = 105 Then
+            ElseIf gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.EnEstadoDeActualizacion Then
                 'este si actualiza el documento
 
                 If actualizacionDeDocumento() Then
-                    gobjEJBDocumento.nidestado_documento = 2
-                    gEstadoDocumentoActual = 2
+                    gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
+                    gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
 
@@ -895,7 +895,7 @@ Public Class ordencompra
     ''' before Show.
     ''' </summary>
     Private Sub ordencompra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.gTipoDocumento = "35"
+        Me.gTipoDocumento = mdlGenerales.enumTipoDocumento.Orden_De_compra
     End Sub
 
     Private Sub btnBuscarViaje_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarViaje.Click
