@@ -11,7 +11,7 @@ namespace AduanaAvituallamiento {
 
   /// <summary>
   /// The screen's work, on the pattern of the Visual Basic customs screens (documentoComputo,
-  /// documentoAduanaMultSuministro): Init, the ZENBENOR members, the toolbar's actions and the document's
+  /// documentoAduanaMultSuministro): Init, the IPantallaDeDocumento members, the toolbar's actions and the document's
   /// create ("I"), update ("U") and load through AduanaMultipleDocumento / DocumentoConsulta. The document
   /// goes to customs (company 9); its detail is one ClsAduanaMultiple holding the vessel and one
   /// ClsAduanaMultipleAvitualla per material row, each with the voyage.

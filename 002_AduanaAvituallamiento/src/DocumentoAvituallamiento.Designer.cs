@@ -13,7 +13,7 @@ namespace AduanaAvituallamiento {
   using Infragistics.Win.UltraWinGrid;
   using Infragistics.Win.UltraWinTabControl;
 
-  public partial class DocumentoAvituallamiento : MdlGeneralesEX.DefaultForm, MdlGeneralesEX.ZENBENOR {
+  public partial class DocumentoAvituallamiento : MdlGeneralesEX.DefaultForm, MdlGeneralesEX.IPantallaDeDocumento {
 
     [System.Diagnostics.DebuggerStepThrough()]
     private void InitializeComponent() {

@@ -2,14 +2,14 @@ Imports MdlGeneralesEX
 
 Partial Public Class documentoComputo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
     ''' <summary>
     ''' Order matters: clear the controls, load the document, disable every capture field, then
     ''' enable buttons by state and role, and only then run the initial action requested by the
     ''' caller.
     ''' </summary>
-    Public Shadows Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = 0) Implements MdlGeneralesEX.ZENBENOR.Init
+    Public Shadows Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = 0) Implements MdlGeneralesEX.IPantallaDeDocumento.Init
 
         ' The new instance is replaced by whatever ActualizaControlMensajes returns, so the shared
         ' message control ends up holding that result.

@@ -9,7 +9,7 @@ Imports System.Windows.Forms
 Imports CrystalDecisions.Shared
 Partial Public Class documentoComputo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
 #Region " Metodos de la Barra de Herramientas "
     ''' <summary>
@@ -17,7 +17,7 @@ Partial Public Class documentoComputo
     ''' company owns the document. Owners of new or in-capture documents get full capture; every
     ''' other case is read-only except role-gated fields.
     ''' </summary>
-    Protected Sub habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
+    Protected Sub habilitarDeshabilitarCaptura() Implements IPantallaDeDocumento.habilitarDeshabilitarCaptura
         txtDescripcion.ReadOnly = False
         txtReferenciaAduana.ReadOnly = False
         txtobservacionessupervisor.ReadOnly = False
@@ -140,8 +140,8 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
     End Sub
 #End Region
 
-#Region "Interface ZENBENOR"
-    Public Sub Nuevo() Implements ZENBENOR.Nuevo
+#Region "Interface IPantallaDeDocumento"
+    Public Sub Nuevo() Implements IPantallaDeDocumento.Nuevo
         Dim bln As Boolean
         ' A fresh document replaces the loaded one even when creation permission is denied.
         gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
@@ -187,7 +187,7 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
     ''' edits, sign, change flow. A signature is never applied to unsaved data, and the state
     ''' becomes FirmadoPorEmpresa only after the flow change succeeds.
     ''' </summary>
-    Public Sub Aprobar() Implements ZENBENOR.Aprobar
+    Public Sub Aprobar() Implements IPantallaDeDocumento.Aprobar
         Dim negocio As String = ""
         Me.Cursor = Cursors.WaitCursor
 
@@ -224,7 +224,7 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
     End Sub
 
-    Public Sub Copiar() Implements ZENBENOR.Copiar
+    Public Sub Copiar() Implements IPantallaDeDocumento.Copiar
     End Sub
     Public Sub imprimirDocumento()
         Try
@@ -295,7 +295,7 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
     ''' Current edits are saved before rejecting. The form turns read-only only if RechazarDocumento
     ''' leaves the state as Rechazado.
     ''' </summary>
-    Public Sub Rechazar() Implements ZENBENOR.Rechazar
+    Public Sub Rechazar() Implements IPantallaDeDocumento.Rechazar
         If validaDatos() Then
             If actualizacionDeDocumento() Then
                 RechazarDocumento()
@@ -365,7 +365,7 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
     ''' Returns 0 when every check passes and 1 otherwise; an Integer function never assigned
     ''' returns 0. All checks run, so every missing field is flagged at once.
     ''' </summary>
-    Private Function ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Private Function ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
 
         If Me.cmbTipoMovimiento.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(Me.cmbTipoMovimiento, "Debe Seleccionar un tramite")

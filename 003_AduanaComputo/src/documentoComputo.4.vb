@@ -6,14 +6,14 @@ Imports MdlGeneralesEX.WSEDIV2ControlEJB
 
 Partial Public Class documentoComputo
     Inherits DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Copies the form onto the first detail of the loaded gobjEJBDocumento and sends it with
     ''' operation "U". Errors inside the send only show a message box, so capture is re-enabled and
     ''' the document is re-read from the service either way.
     ''' </summary>
-    Private Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements IPantallaDeDocumento.actualizacionDeDocumento
         Dim credenciales As ClsValidaUsuario
         Dim valor As Boolean = False
         Dim documentoCripto As ClsCifrado
@@ -236,7 +236,7 @@ Partial Public Class documentoComputo
         End Try
     End Function
 
-    Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements IPantallaDeDocumento.EnlazarControles
         ' The destination catalogue is read from catalogos\recintos.xml under the startup folder.
         ' A missing file throws out of the Load handler.
         DS_Auxiliar1.RECINTOS.Clear()

@@ -2,7 +2,7 @@ Imports MdlGeneralesEX
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class documentoComputo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Shadows hides any member named obj inherited from DefaultForm. Code in this class reaches

@@ -2,14 +2,14 @@ Imports MdlGeneralesEX.mdlGenerales
 Imports MdlGeneralesEX.Mod_valmelix
 Partial Public Class documentoAduanaSellos
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
     ''' <summary>
     ''' Loads or starts the document, sets controls and buttons from its state, type and user role,
     ''' then runs the requested first action. pObjDocumento 0 and pParent Nothing are the defaults;
     ''' with enumAccionesDeDocumento.ninguna no action runs.
     ''' </summary>
-    Public Sub Init(ByVal penumEstadoDoc As enumEstadoDeDocumento, ByVal pTipoDocumento As enumTipoDocumento, ByVal pTipoRolDocumento As enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As enumAccionesDeDocumento = enumAccionesDeDocumento.ninguna) Implements MdlGeneralesEX.ZENBENOR.Init
+    Public Sub Init(ByVal penumEstadoDoc As enumEstadoDeDocumento, ByVal pTipoDocumento As enumTipoDocumento, ByVal pTipoRolDocumento As enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As enumAccionesDeDocumento = enumAccionesDeDocumento.ninguna) Implements MdlGeneralesEX.IPantallaDeDocumento.Init
 
         PAR_ControlMensajes = New clControlMensajes()
         PAR_ControlMensajes = PAR_ControlMensajes.ActualizaControlMensajes()

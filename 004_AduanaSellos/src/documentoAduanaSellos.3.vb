@@ -7,7 +7,7 @@ Imports Infragistics.Win.UltraWinEditors
 
 Partial Public Class documentoAduanaSellos
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
     ''' <summary>
     ''' With blnInicializaBloqueEncabezado False, the code, creation date and state already on
@@ -146,7 +146,7 @@ Partial Public Class documentoAduanaSellos
     ''' <summary>
     ''' Interface entry point so shared code can refresh this form's field locking.
     ''' </summary>
-    Private Sub habilitarDeshabilitarCapturaMF() Implements MdlGeneralesEX.ZENBENOR.habilitarDeshabilitarCaptura
+    Private Sub habilitarDeshabilitarCapturaMF() Implements MdlGeneralesEX.IPantallaDeDocumento.habilitarDeshabilitarCaptura
         habilitarDeshabilitarCaptura()
     End Sub
     Public Sub Nuevo()
@@ -392,7 +392,7 @@ Partial Public Class documentoAduanaSellos
     ''' only the failing branches assign it. Each check runs on its own so that every bad field gets
     ''' its error icon in one pass, instead of stopping at the first.
     ''' </summary>
-    Private Function ValidaCampos() As Integer Implements MdlGeneralesEX.ZENBENOR.ValidaCampos
+    Private Function ValidaCampos() As Integer Implements MdlGeneralesEX.IPantallaDeDocumento.ValidaCampos
         ' RETONAMOS UN ENTERO 0 = No hubo Error
         ' 1 hubo Error
 

@@ -4,14 +4,14 @@ Imports MdlGeneralesEX.Mod_valmelix
 Imports MdlGeneralesEX.WSEDIV2ControlEJB
 Partial Public Class documentoAduanaSellos
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
 #Region "variables privadas"
 #End Region
 #Region "funcionesPrivadas"
 
 
-    Private Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements IPantallaDeDocumento.actualizacionDeDocumento
         Dim i As Integer
         Try
             ' The current user is recorded as assignee only when nobody is assigned yet and
@@ -267,7 +267,7 @@ Partial Public Class documentoAduanaSellos
 
     End Function
 
-    Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements IPantallaDeDocumento.EnlazarControles
         'Obtención de recintos
         DS_Auxiliar.RECINTOS.Clear()
         ' The catalogue is read from the catalogos folder next to the executable. A missing file

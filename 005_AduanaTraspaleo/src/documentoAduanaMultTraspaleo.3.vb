@@ -13,7 +13,7 @@ Imports CrystalDecisions.ReportSource
 Imports System.Drawing.Printing
 Partial Public Class documentoAduanaMultTraspaleo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
     ''' <summary>
     ''' The header block (code, creation date, status) is refreshed only when the flag is True,
@@ -137,10 +137,10 @@ Partial Public Class documentoAduanaMultTraspaleo
 
 
     ''' <summary>
-    ''' Entry point for the ZENBENOR interface, so the shared base form can reapply the capture rules of
+    ''' Entry point for the IPantallaDeDocumento interface, so the shared base form can reapply the capture rules of
     ''' this form.
     ''' </summary>
-    Private Sub ZENBENOR_habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.ZENBENOR.habilitarDeshabilitarCaptura
+    Private Sub IPantallaDeDocumento_habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.IPantallaDeDocumento.habilitarDeshabilitarCaptura
         habilitarDeshabilitarCaptura()
     End Sub
 
@@ -160,7 +160,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             gEstadoDocumentoActual = enumEstadoDeDocumento.SINFIRMA_1 'El primer estado porque aun no se guarda
             limpiarControles(Me)
 
-            ' Matches the rule in ZENBENOR_ValidaCampos that the operation cannot start before today.
+            ' Matches the rule in IPantallaDeDocumento_ValidaCampos that the operation cannot start before today.
             Me.dtpFechaDeInicio.MinDate = System.DateTime.Today
             Me.txtEmisor.Text = PAR_ValidaUsuario.NUsuario
             Me.txtEstado.Text = "Nuevo"
@@ -411,67 +411,67 @@ Partial Public Class documentoAduanaMultTraspaleo
     ''' one pass. The result stays at the Integer default 0 when nothing fails and becomes 1 on any
     ''' failure.
     ''' </summary>
-    Private Function ZENBENOR_ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Private Function IPantallaDeDocumento_ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
         ' Only a start date earlier than today fails. Today itself passes, which matches the
         ' MinDate set in Nuevo.
         If Today > dtpFechaDeInicio.Value Then
             errorProviderForm.SetError(dtpFechaDeInicio, "Verifique la fecha del traspaleo")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If cmbRecintos.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(cmbRecintos, "Debe Capturar el recinto")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtPatente.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtPatente, "Debe Capturar la patente")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtNombreAgenteAduanal.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtNombreAgenteAduanal, "Debe Capturar el nombre del agente aduanal")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtDescMerc.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtDescMerc, "Debe Capturar la descripcion de la mercancia")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         ' A weight of zero counts as not captured.
         If Me.txtPeso.Value = 0 Then
             errorProviderForm.SetError(txtPeso, "Debe Capturar el peso")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtMarca.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtMarca, "Debe Capturar la marca")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtNoGafete.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtNoGafete, "Debe Capturar el Numero de Gafete")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
 
         If Me.txtContenedorOrigen.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtContenedorOrigen, "Debe Capturar el contenedor origen")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtSelloOrigen.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtSelloOrigen, "Debe Capturar el sello origen")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtArticulo23.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtArticulo23, "Debe Capturar el articulo 23")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtContenedorDestino.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtContenedorDestino, "Debe Capturar el contenedor destino")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         If Me.txtSelloDestino.Text.Trim.Length = 0 Then
             errorProviderForm.SetError(txtSelloDestino, "Debe Capturar el sello destino")
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
         ' A False result from ValidarRutasArchivos marks an attachment problem and counts as a
         ' failure.
         If ValidarRutasArchivos(UcArchivos1) = False Then
-            ZENBENOR_ValidaCampos = 1
+            IPantallaDeDocumento_ValidaCampos = 1
         End If
 
     End Function
@@ -484,9 +484,9 @@ Partial Public Class documentoAduanaMultTraspaleo
         ' keep a stale error.
         limpiarMensajeroDeError(Me, errorProviderForm)
         errorProviderForm.Clear()
-        numerrores = ZENBENOR_ValidaCampos()
+        numerrores = IPantallaDeDocumento_ValidaCampos()
 
-        ' Success is no failure counted by ZENBENOR_ValidaCampos.
+        ' Success is no failure counted by IPantallaDeDocumento_ValidaCampos.
         If numerrores = 0 Then
             validaDatos = True
 

@@ -2,14 +2,14 @@ Imports MdlGeneralesEX
 
 Partial Public Class documentoAduanaMultTraspaleo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Requires a document already loaded by obtenerDocumento, since element 0 of
     ''' documentoAduanaMultiple and aduanaMultipleTraspaleo must exist. Otherwise indexing throws
     ''' and the method returns False. The record is sent with operation "U".
     ''' </summary>
-    Private Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements IPantallaDeDocumento.actualizacionDeDocumento
         Dim valor As Boolean = False
         Dim i As Integer
         Dim ultimoUsuarioMod As String = ""
@@ -277,7 +277,7 @@ Partial Public Class documentoAduanaMultTraspaleo
     ''' (obtenerDocumento calls this every time) do not duplicate catalog entries. The data must be
     ''' read before ResetBindings and DataBind so the combos see the new rows.
     ''' </summary>
-    Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements IPantallaDeDocumento.EnlazarControles
 
         'enlazando catalogo ******************************************************************
         'Cargar alguna tabla de catalogo... 

@@ -1,7 +1,7 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class documentoAduanaMultTraspaleo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
     ''' <summary>
     ''' The control fields below are declared without New, so each one is Nothing until

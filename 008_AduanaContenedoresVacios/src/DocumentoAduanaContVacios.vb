@@ -12,7 +12,7 @@ Imports MdlGeneralesEX.WSEDIV2ControlEJB
 ''' </summary>
 Public Class DocumentoAduanaContVacios
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
 
 
@@ -89,7 +89,7 @@ Public Class DocumentoAduanaContVacios
 
     End Sub
 
-    Public Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.ZENBENOR.actualizacionDeDocumento
+    Public Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.IPantallaDeDocumento.actualizacionDeDocumento
         Dim blDocActualiado As Boolean = False
         Dim i As Integer
         Dim Str As String = ""
@@ -223,7 +223,7 @@ Public Class DocumentoAduanaContVacios
     ''' Another company sees the document read-only, except that SupEdi may edit the supervisor
     ''' notes and ResAduana the customs reference.
     ''' </summary>
-    Public Sub habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.ZENBENOR.habilitarDeshabilitarCaptura
+    Public Sub habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.IPantallaDeDocumento.habilitarDeshabilitarCaptura
 
         ''Elaboracion y Pre-Asignado'
         If ((gEstadoDocumentoActual = enumEstadoDeDocumento.estadoElaboracion Or gEstadoDocumentoActual = enumEstadoDeDocumento.estadoPreAsignado) _
@@ -427,7 +427,7 @@ Public Class DocumentoAduanaContVacios
     ''' Returns 0 when everything passes and 1 otherwise. Every check runs, so all missing fields
     ''' are marked at once.
     ''' </summary>
-    Public Function ValidaCampos() As Integer Implements MdlGeneralesEX.ZENBENOR.ValidaCampos
+    Public Function ValidaCampos() As Integer Implements MdlGeneralesEX.IPantallaDeDocumento.ValidaCampos
 
         Dim i As Integer
 
@@ -472,7 +472,7 @@ Public Class DocumentoAduanaContVacios
 
     End Function
 
-    Private Sub EnlazarControles() Implements MdlGeneralesEX.ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements MdlGeneralesEX.IPantallaDeDocumento.EnlazarControles
 
         ' The files come from catalogos under the application folder. A missing file throws out of
         ' this method.
@@ -585,7 +585,7 @@ Public Class DocumentoAduanaContVacios
     ''' flow. The state becomes Aprobado locally only when every step succeeds, and each failure
     ''' stops with its own message.
     ''' </summary>
-    Public Sub Aprobar() Implements MdlGeneralesEX.ZENBENOR.Aprobar
+    Public Sub Aprobar() Implements MdlGeneralesEX.IPantallaDeDocumento.Aprobar
         Dim strValidacion As String = ""
         Me.Cursor = Cursors.WaitCursor
 
@@ -628,7 +628,7 @@ Public Class DocumentoAduanaContVacios
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
     End Sub
 
-    Public Sub Rechazar() Implements MdlGeneralesEX.ZENBENOR.Rechazar
+    Public Sub Rechazar() Implements MdlGeneralesEX.IPantallaDeDocumento.Rechazar
 
         ' The document is saved before it is rejected. If the save fails, RechazarDocumento is not
         ' called.
@@ -649,7 +649,7 @@ Public Class DocumentoAduanaContVacios
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
     End Sub
 
-    Public Sub Copiar() Implements MdlGeneralesEX.ZENBENOR.Copiar
+    Public Sub Copiar() Implements MdlGeneralesEX.IPantallaDeDocumento.Copiar
 
     End Sub
 
@@ -657,7 +657,7 @@ Public Class DocumentoAduanaContVacios
     ''' The container rows come from gobjEJBDocumento, so unsaved grid edits do not print. The
     ''' header and comments are read from the controls.
     ''' </summary>
-    Public Sub imprimirDocumento() Implements MdlGeneralesEX.ZENBENOR.imprimirDocumento
+    Public Sub imprimirDocumento() Implements MdlGeneralesEX.IPantallaDeDocumento.imprimirDocumento
 
         Try
 
@@ -703,7 +703,7 @@ Public Class DocumentoAduanaContVacios
         End Try
     End Sub
 
-    Public Sub Nuevo() Implements MdlGeneralesEX.ZENBENOR.Nuevo
+    Public Sub Nuevo() Implements MdlGeneralesEX.IPantallaDeDocumento.Nuevo
 
         ' The new object has no nid until CrearDocumento runs.
         gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento

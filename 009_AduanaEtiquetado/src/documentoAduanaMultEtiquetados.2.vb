@@ -3,7 +3,7 @@ Imports MdlGeneralesEX.mdlGenerales
 
 Partial Public Class documentoAduanaMultEtiquetados
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
     ''' <summary>
     ''' Prepares the form for one document: clears it, loads or creates the document, enables

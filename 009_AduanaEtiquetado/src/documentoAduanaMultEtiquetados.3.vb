@@ -4,11 +4,11 @@ Imports MdlGeneralesEX.mdlGenerales
 
 
 Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
 #Region "Funciones para Habilitar Rol y Deshabilitar"
 
-    Protected Sub habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
+    Protected Sub habilitarDeshabilitarCaptura() Implements IPantallaDeDocumento.habilitarDeshabilitarCaptura
         'Estado del control segun estado del documento
         'Segun el Estado del documento se Habilita o deshabilita la captura 
         '------------------------------------------------------------------------

@@ -13,11 +13,11 @@ Imports MdlGeneralesEX
 
 Partial Public Class documentoAduanaMultEtiquetados
     Inherits MdlGeneralesEX.DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
 #Region "Interfaces"
 
-    Private Function ZENBENOR_ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Private Function IPantallaDeDocumento_ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
         Dim rango As TimeSpan
 
         ' Each failing check sets 1 and the checks go on, so every invalid control is marked in
@@ -105,7 +105,7 @@ Partial Public Class documentoAduanaMultEtiquetados
 
     ''' <summary>
     ''' Earlier error marks are cleared first so icons from a previous attempt do not stay; True
-    ''' only when ZENBENOR_ValidaCampos returns 0.
+    ''' only when IPantallaDeDocumento_ValidaCampos returns 0.
     ''' </summary>
     Private Function validaDatos() As Boolean
         Dim resultado As Integer
@@ -114,7 +114,7 @@ Partial Public Class documentoAduanaMultEtiquetados
         limpiarMensajeroDeError(Me, errorProviderForm)
         Me.errorProviderForm.Clear()
 
-        resultado = ZENBENOR_ValidaCampos()
+        resultado = IPantallaDeDocumento_ValidaCampos()
         If resultado = 0 Then
             validaDatos = True
         Else
@@ -129,7 +129,7 @@ Partial Public Class documentoAduanaMultEtiquetados
     ''' aduanaMultipleEtiquetado(0), which must already exist from generacionDeDocumento or
     ''' obtenerDocumento; if they do not, the outer Catch returns False without a message.
     ''' </summary>
-    Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Function actualizacionDeDocumento() As Boolean Implements IPantallaDeDocumento.actualizacionDeDocumento
         '-----------------------------------------------------------
         'Fecha de Creación:17/09/2010
         'Fecha de Modificacion: 28/08/2013
@@ -396,7 +396,7 @@ Partial Public Class documentoAduanaMultEtiquetados
         gTipoDocumento = enumTipoDoc.solicitudEtiquetado
     End Sub
 
-    Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements IPantallaDeDocumento.EnlazarControles
         DS_Auxiliar.RECINTOS.Clear()
         DS_Auxiliar.ReadXml(Application.StartupPath & "\catalogos\RECINTOS.xml")
         RECINTOSBindingSource.ResetBindings(False)
@@ -416,7 +416,7 @@ Partial Public Class documentoAduanaMultEtiquetados
     ''' documentoAduanaMultiple(0) and aduanaMultipleEtiquetado(0) in the reply; on any failure a
     ''' message is shown and controls filled before the error keep their new values.
     ''' </summary>
-    Sub obtenerDocumento(ByVal nid As Integer) Implements ZENBENOR.obtenerDocumento
+    Sub obtenerDocumento(ByVal nid As Integer) Implements IPantallaDeDocumento.obtenerDocumento
 
         Dim objValidaUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado

@@ -2,7 +2,7 @@ Imports MdlGeneralesEX
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class documentoAduanaMultEtiquetados
     Inherits MdlGeneralesEX.DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer

@@ -9,7 +9,7 @@ Option Compare Text
 ''' </summary>
 Public Class DefaultForm
     Inherits System.Windows.Forms.Form
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     Public gobjEJBDocumento As New WSEDIV2ControlEJB.ClsDocumento
     Public gEstadoDocumentoActual As mdlGenerales.enumEstadoDeDocumento
@@ -79,10 +79,10 @@ Public Class DefaultForm
         lblDocumento.Text = gobjEJBDocumento.codigo_de_documento & vbCrLf & gobjEJBDocumento.descripcion_estado_documento & vbCrLf & gobjEJBDocumento.descripcion
     End Sub
 
-#Region "ZENBENOR"
+#Region "IPantallaDeDocumento"
 
     ''' <summary>Opens the screen on a document (pObjDocumento its nid) or on a new one (0).</summary>
-    Public Overridable Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = mdlGenerales.enumAccionesDeDocumento.SinAccion) Implements ZENBENOR.Init
+    Public Overridable Sub Init(ByVal penumEstadoDoc As mdlGenerales.enumEstadoDeDocumento, ByVal pTipoDocumento As mdlGenerales.enumTipoDocumento, ByVal pTipoRolDocumento As mdlGenerales.enumRolesUsuario, Optional ByVal pObjDocumento As Integer = 0, Optional ByVal pParent As Object = Nothing, Optional ByVal penumAccionInicialDeDocumento As mdlGenerales.enumAccionesDeDocumento = mdlGenerales.enumAccionesDeDocumento.SinAccion) Implements IPantallaDeDocumento.Init
         PAR_ControlMensajes = New clControlMensajes().ActualizaControlMensajes()
         gEstadoDocumentoActual = penumEstadoDoc
         gTipoDocumento = pTipoDocumento
@@ -91,14 +91,14 @@ Public Class DefaultForm
         If pObjDocumento = 0 Then
             gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         Else
-            CType(Me, ZENBENOR).obtenerDocumento(pObjDocumento)
+            CType(Me, IPantallaDeDocumento).obtenerDocumento(pObjDocumento)
         End If
         habilitaBotonesPorEstado(gEstadoDocumentoActual, Me.pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-        CType(Me, ZENBENOR).habilitarDeshabilitarCaptura()
+        CType(Me, IPantallaDeDocumento).habilitarDeshabilitarCaptura()
     End Sub
 
     ''' <summary>Capture is open while the document can still change and the user holds its role.</summary>
-    Public Overridable Sub habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
+    Public Overridable Sub habilitarDeshabilitarCaptura() Implements IPantallaDeDocumento.habilitarDeshabilitarCaptura
         Dim blnEditable As Boolean = (gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar _
             Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion _
             Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Rechazado) _
@@ -107,11 +107,11 @@ Public Class DefaultForm
     End Sub
 
     ''' <summary>The base form binds no controls of its own; each screen binds its fields.</summary>
-    Public Overridable Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+    Public Overridable Sub EnlazarControles() Implements IPantallaDeDocumento.EnlazarControles
     End Sub
 
     ''' <summary>Loads the document from the server into gobjEJBDocumento and takes its state.</summary>
-    Public Overridable Sub obtenerDocumento(ByVal nid As Integer) Implements ZENBENOR.obtenerDocumento
+    Public Overridable Sub obtenerDocumento(ByVal nid As Integer) Implements IPantallaDeDocumento.obtenerDocumento
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado
         objCifrado.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, CStr(nid))
         Dim documento As WSEDIV2ControlEJB.ClsDocumento = WS_WSEDIV2ControlEJB.DocumentoConsulta(nid, clDocumento1.crearObjetoValidausuario(), objCifrado)
@@ -123,19 +123,19 @@ Public Class DefaultForm
     End Sub
 
     ''' <summary>0 when every required field is filled, 1 otherwise (the fields are marked).</summary>
-    Public Overridable Function ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Public Overridable Function ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
         Dim strCampos As String = ""
         limpiarMensajeroDeError(Me, errorProviderForm)
         Return If(validaContenidos(Me, strCampos), 0, 1)
     End Function
 
     ''' <summary>Sends the document's customs detail with transaction "U".</summary>
-    Public Overridable Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Public Overridable Function actualizacionDeDocumento() As Boolean Implements IPantallaDeDocumento.actualizacionDeDocumento
         Return IsNumeric(crearClDocumento().actualizarDocumento(gobjEJBDocumento))
     End Function
 
     ''' <summary>Starts a new document of the screen's type, when the user may create it.</summary>
-    Public Overridable Sub Nuevo() Implements ZENBENOR.Nuevo
+    Public Overridable Sub Nuevo() Implements IPantallaDeDocumento.Nuevo
         If Not validaPermisoDeCreacion(gTipoDocumento) Then
             MsgBox("No cuenta con permisos para crear este documento")
             Return
@@ -147,21 +147,21 @@ Public Class DefaultForm
         gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar
         limpiarControles(Me)
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-        CType(Me, ZENBENOR).habilitarDeshabilitarCaptura()
+        CType(Me, IPantallaDeDocumento).habilitarDeshabilitarCaptura()
     End Sub
 
     ''' <summary>Signs the document digitally and passes it on through the flow.</summary>
-    Public Overridable Sub Aprobar() Implements ZENBENOR.Aprobar
+    Public Overridable Sub Aprobar() Implements IPantallaDeDocumento.Aprobar
         If validaAutoAsignacion(False) AndAlso firmarDocumentoDigitalmente() _
             AndAlso ControlDeFlujos(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario) Then
             gblnHuboCambios = True
-            CType(Me, ZENBENOR).obtenerDocumento(CInt(gobjEJBDocumento.nid))
+            CType(Me, IPantallaDeDocumento).obtenerDocumento(CInt(gobjEJBDocumento.nid))
         End If
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
     End Sub
 
     ''' <summary>Keeps the data of the document shown as a new one to be stored.</summary>
-    Public Overridable Sub Copiar() Implements ZENBENOR.Copiar
+    Public Overridable Sub Copiar() Implements IPantallaDeDocumento.Copiar
         If Not validaPermisoDeCreacion(gTipoDocumento) Then Return
         gobjEJBDocumento.nid = ""
         gobjEJBDocumento.codigo_de_documento = ""
@@ -169,16 +169,16 @@ Public Class DefaultForm
         gobjEJBDocumento.nidusuario = PAR_ValidaUsuario.nidusuario
         gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-        CType(Me, ZENBENOR).habilitarDeshabilitarCaptura()
+        CType(Me, IPantallaDeDocumento).habilitarDeshabilitarCaptura()
     End Sub
 
-    Public Overridable Sub Rechazar() Implements ZENBENOR.Rechazar
-        If RechazarDocumento() Then CType(Me, ZENBENOR).obtenerDocumento(CInt(gobjEJBDocumento.nid))
+    Public Overridable Sub Rechazar() Implements IPantallaDeDocumento.Rechazar
+        If RechazarDocumento() Then CType(Me, IPantallaDeDocumento).obtenerDocumento(CInt(gobjEJBDocumento.nid))
         habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
     End Sub
 
     ''' <summary>Shows the document's data (as it is signed) in the print window.</summary>
-    Public Overridable Sub imprimirDocumento() Implements ZENBENOR.imprimirDocumento, ZENBENOR.Imprimir
+    Public Overridable Sub imprimirDocumento() Implements IPantallaDeDocumento.imprimirDocumento, IPantallaDeDocumento.Imprimir
         Dim objReporte As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim objForma As New FormaDeImpresion
         objReporte.SetDataSource(crearDocumentoParaFirma())
@@ -388,7 +388,7 @@ Public Class DefaultForm
             gintPosicion = gintPosicion - 1
             BarraSuperior1.tlbarBtnDer.Enabled = True
         End If
-        CType(Me, ZENBENOR).obtenerDocumento(CInt(gobjParent.glstDocumentos(gintPosicion).nid))
+        CType(Me, IPantallaDeDocumento).obtenerDocumento(CInt(gobjParent.glstDocumentos(gintPosicion).nid))
     End Sub
 
     Public Sub undocumentoadelante()
@@ -400,7 +400,7 @@ Public Class DefaultForm
             gintPosicion = gintPosicion + 1
             BarraSuperior1.tlbarBtnIzq.Enabled = True
         End If
-        CType(Me, ZENBENOR).obtenerDocumento(CInt(gobjParent.glstDocumentos(gintPosicion).nid))
+        CType(Me, IPantallaDeDocumento).obtenerDocumento(CInt(gobjParent.glstDocumentos(gintPosicion).nid))
     End Sub
 
     ''' <summary>The session user and company, as the ControlEJB operations ask for them.</summary>

@@ -5,7 +5,7 @@ Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class documentoAduanaMultSuministro
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
     '**********************************************************************************
     'NOMBRE DEL FORMULARIO: DOCUMENTOADUANAMULTSUMINISTRO
     'Objetivo:Permitir Capturar todos los datos específicos del documento
@@ -152,7 +152,7 @@ Partial Public Class documentoAduanaMultSuministro
         Me.cmbTipoMovimiento.Enabled = False
     End Sub
 
-    Private Sub ZENBENOR_habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
+    Private Sub IPantallaDeDocumento_habilitarDeshabilitarCaptura() Implements IPantallaDeDocumento.habilitarDeshabilitarCaptura
         '**********************************************************************************
         'Nombre:habilitarDeshabilitarCaptura
         'Descripción: Se encarga de Habilitar y Deshabilitar los Controles de Captura
@@ -160,7 +160,7 @@ Partial Public Class documentoAduanaMultSuministro
         '**********************************************************************************
         Me.habilitarDeshabilitarCaptura()
     End Sub
-    Sub Nuevo() Implements ZENBENOR.Nuevo
+    Sub Nuevo() Implements IPantallaDeDocumento.Nuevo
         '**********************************************************************************
         'Nombre:Nuevo
         'Descripción: Se encarga de crear un nuevo documento Inicializando los controles
@@ -217,7 +217,7 @@ Partial Public Class documentoAduanaMultSuministro
         EnlazarControles()
     End Sub
 
-    Sub Aprobar() Implements ZENBENOR.Aprobar
+    Sub Aprobar() Implements IPantallaDeDocumento.Aprobar
         '**********************************************************************************
         'Nombre:Aprobar
         'Descripción: Se encargar de aprobar el documento bajo ciertas validaciones
@@ -300,14 +300,14 @@ Partial Public Class documentoAduanaMultSuministro
         End If
         Me.Cursor = Cursors.Default
     End Sub
-    Sub Copiar() Implements ZENBENOR.Copiar
+    Sub Copiar() Implements IPantallaDeDocumento.Copiar
         '**********************************************************************************
         'Nombre:Copiar
         'Descripción: Se Encarga de copiar los elementos de una autorización a Otra
         'Parámetros:
         '**********************************************************************************
     End Sub
-    Sub imprimirDocumento() Implements ZENBENOR.imprimirDocumento
+    Sub imprimirDocumento() Implements IPantallaDeDocumento.imprimirDocumento
         '**********************************************************************************
         'Nombre:imprimirDocumento
         'Descripción: Se encarga de Imprimir el documento
@@ -386,7 +386,7 @@ Partial Public Class documentoAduanaMultSuministro
         End Try
         Me.Cursor = Cursors.Default
     End Sub
-    Sub Rechazar() Implements ZENBENOR.Rechazar
+    Sub Rechazar() Implements IPantallaDeDocumento.Rechazar
         '**********************************************************************************
         'Nombre:Rechazar
         'Descripción: Procedimiento que se encargar de Rechazar un Documento
@@ -455,7 +455,7 @@ Partial Public Class documentoAduanaMultSuministro
         Nuevo()
     End Sub
 
-    Private Function ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Private Function ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
         '*************************************************************************
         'NOMBRE DE LA FUNCION: validaCampos
         'DESCRIPCION: Validar los campos del documento

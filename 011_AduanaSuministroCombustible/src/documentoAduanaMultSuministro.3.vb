@@ -10,7 +10,7 @@ Imports MdlGeneralesEX
 
 Partial Public Class documentoAduanaMultSuministro
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
 #Region "Variables Locales"
 
@@ -49,7 +49,7 @@ Partial Public Class documentoAduanaMultSuministro
     ''' False = falla en la actualización
     ''' True = Actualización satisfactoria
     ''' </returns>
-    Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.IPantallaDeDocumento.actualizacionDeDocumento
         Dim BRes As Boolean = False
         Dim i As Int32
         Dim sRes As String = ""
@@ -307,7 +307,7 @@ Partial Public Class documentoAduanaMultSuministro
         End If
     End Sub
 
-    Private Sub EnlazarControles() Implements MdlGeneralesEX.ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements MdlGeneralesEX.IPantallaDeDocumento.EnlazarControles
         'Tipo de combustible
         Me.DS_Auxiliar.TIPO_COMBUSTIBLE.Clear()
         ' Clearing first stops a repeated load from adding the catalogue rows again. If the file
@@ -317,7 +317,7 @@ Partial Public Class documentoAduanaMultSuministro
         Me.COMBUSTIBLEBinding.DataMember = "TIPO_COMBUSTIBLE"
         Me.cmbCombustible.DataBind()
     End Sub
-    Public Sub obtenerDocumento(ByVal nid As Int32) Implements MdlGeneralesEX.ZENBENOR.obtenerDocumento
+    Public Sub obtenerDocumento(ByVal nid As Int32) Implements MdlGeneralesEX.IPantallaDeDocumento.obtenerDocumento
         Dim objValidaCredenciales As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado
         Dim objDocumento As WSEDIV2ControlEJB.AduanaMultipleDocumento

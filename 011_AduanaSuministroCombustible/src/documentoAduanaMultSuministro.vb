@@ -10,7 +10,7 @@ Imports System.Windows.Forms.Form
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class documentoAduanaMultSuministro
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
 #Region "Declaraciones"
     ''' <summary>

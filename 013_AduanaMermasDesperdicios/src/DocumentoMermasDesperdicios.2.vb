@@ -5,7 +5,7 @@ Imports MdlGeneralesEX
 
 Partial Public Class DocumentoMermasDesperdicios
     Inherits DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Inicializa el objeto documento para que pueda ser consumido desde otra Forma
@@ -247,7 +247,7 @@ Partial Public Class DocumentoMermasDesperdicios
     End Sub
 
 
-    Protected Sub habilitarDeshabilitarCaptura() Implements ZENBENOR.habilitarDeshabilitarCaptura
+    Protected Sub habilitarDeshabilitarCaptura() Implements IPantallaDeDocumento.habilitarDeshabilitarCaptura
 
         txtpatente.Enabled = False
         txtComentariosSolicitante.ReadOnly = False

@@ -7,7 +7,7 @@ Imports MdlGeneralesEX.mdlGenerales
 
 Partial Public Class DocumentoMermasDesperdicios
     Inherits DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Loads document nid from the service and fills the form. Only the first entry of

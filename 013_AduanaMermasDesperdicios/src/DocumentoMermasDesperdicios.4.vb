@@ -4,11 +4,11 @@ Imports MdlGeneralesEX.mdlGenerales
 
 Partial Public Class DocumentoMermasDesperdicios
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
 
 
 #Region "IMPRIMIR DOCUMENTO"
-    Sub imprimirDocumento() Implements MdlGeneralesEX.ZENBENOR.Imprimir
+    Sub imprimirDocumento() Implements MdlGeneralesEX.IPantallaDeDocumento.Imprimir
 
 
         Dim vForma As New MdlGeneralesEX.FormaDeImpresion
@@ -111,7 +111,7 @@ Partial Public Class DocumentoMermasDesperdicios
 #End Region
 
 #Region "RECHAZAR "
-    Sub Rechazar() Implements MdlGeneralesEX.ZENBENOR.Rechazar
+    Sub Rechazar() Implements MdlGeneralesEX.IPantallaDeDocumento.Rechazar
 
 
         If validaDatos() Then

@@ -4,12 +4,12 @@ Imports MdlGeneralesEX
 Imports MdlGeneralesEX.mdlGenerales
 
 ''' <summary>
-''' Supplier purchase-order form. It implements ZENBENOR so the shared document framework can call its
+''' Supplier purchase-order form. It implements IPantallaDeDocumento so the shared document framework can call its
 ''' capture, validation, update, binding and fetch members.
 ''' </summary>
 Public Class ordencompra
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
     ''' <summary>
     ''' Only passed through to mostrarContenidoDeArchivo.
     ''' </summary>
@@ -208,7 +208,7 @@ Public Class ordencompra
         Me.txtpath.Enabled = True
     End Sub
 
-    Private Sub ZENBENOR_habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.ZENBENOR.habilitarDeshabilitarCaptura
+    Private Sub IPantallaDeDocumento_habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.IPantallaDeDocumento.habilitarDeshabilitarCaptura
         Me.habilitarDeshabilitarCaptura()
     End Sub
     Public Sub Nuevo()
@@ -593,7 +593,7 @@ Public Class ordencompra
     ''' Returns 1 when any field is missing and 0 otherwise. All three checks run, so every missing
     ''' field gets its own marker.
     ''' </summary>
-    Private Function ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Private Function ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
 
         If Me.txtpath.Text = "" Then
             Me.errorProviderForm.SetError(Me.txtpath, "Debe Capturar un Archivo")
@@ -633,7 +633,7 @@ Public Class ordencompra
         End If
 
     End Function
-    Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.IPantallaDeDocumento.actualizacionDeDocumento
         Dim membresia() As WSEDIV2ControlEJB.ClsEmpresas
         Dim idMDD As String = ""
         Try
@@ -808,7 +808,7 @@ Public Class ordencompra
         End Try
 
     End Function
-    Private Sub EnlazarControles() Implements MdlGeneralesEX.ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements MdlGeneralesEX.IPantallaDeDocumento.EnlazarControles
 
         ' ReadXml adds rows to the existing table, so it is cleared first to keep repeated loads
         ' from stacking copies of each supplier.
@@ -823,7 +823,7 @@ Public Class ordencompra
 
     End Sub
 
-    Public Sub obtenerDocumento(ByVal nid As Integer) Implements MdlGeneralesEX.ZENBENOR.obtenerDocumento
+    Public Sub obtenerDocumento(ByVal nid As Integer) Implements MdlGeneralesEX.IPantallaDeDocumento.obtenerDocumento
         Dim cliente As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado()
         Dim objtemp As WSEDIV2ControlEJB.AduanaMultipleDocumento
