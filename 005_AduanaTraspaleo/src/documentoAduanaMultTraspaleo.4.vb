@@ -2,14 +2,14 @@ Imports MdlGeneralesEX
 
 Partial Public Class documentoAduanaMultTraspaleo
     Inherits MdlGeneralesEX.DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Requires a document already loaded by obtenerDocumento, since element 0 of
     ''' documentoAduanaMultiple and aduanaMultipleTraspaleo must exist. Otherwise indexing throws
     ''' and the method returns False. The record is sent with operation "U".
     ''' </summary>
-    Private Function actualizacionDeDocumento() As Boolean Implements ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements IPantallaDeDocumento.actualizacionDeDocumento
         Dim valor As Boolean = False
         Dim i As Integer
         Dim ultimoUsuarioMod As String = ""
@@ -28,7 +28,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
 
-            gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = CInt(9)
+            gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
             ' The fixed pattern uses a 24-hour clock with zero padding, so 3 pm is written as
             ' 15:00:00.
             gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
@@ -195,7 +195,7 @@ Partial Public Class documentoAduanaMultTraspaleo
                 gobjEJBDocumento.documentoAduanaMultiple(0) = New WSEDIV2ControlEJB.ClsAduanaMultiple
                 gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
 
-                gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = CInt(9)
+                gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9
                 gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
                 gobjEJBDocumento.documentoAduanaMultiple(0).ffinOperacion = Format(dtpFechaDeInicio.Value, "yyyy-MM-dd HH:mm:ss")
                 gobjEJBDocumento.documentoAduanaMultiple(0).comentarios = txtComentariosSolicitante.Text
@@ -277,7 +277,7 @@ Partial Public Class documentoAduanaMultTraspaleo
     ''' (obtenerDocumento calls this every time) do not duplicate catalog entries. The data must be
     ''' read before ResetBindings and DataBind so the combos see the new rows.
     ''' </summary>
-    Private Sub EnlazarControles() Implements ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements IPantallaDeDocumento.EnlazarControles
 
         'enlazando catalogo ******************************************************************
         'Cargar alguna tabla de catalogo... 
@@ -393,7 +393,7 @@ Partial Public Class documentoAduanaMultTraspaleo
 
     Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CrearDocumento copies this value into tipodocumento, so it must be set before creation.
-        gTipoDocumento = 13
+        gTipoDocumento = mdlGenerales.enumTipoDocumento.Traspaleo
 
 
     End Sub

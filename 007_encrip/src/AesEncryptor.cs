@@ -59,21 +59,18 @@ namespace encrip
       public byte[] Encrypt(byte[] plainText)
       {
          ICryptoTransform enc = AesCipher.CreateEncryptor();
-         byte[] result = enc.TransformFinalBlock(plainText, 0, plainText.Length);
-         return result;
+         return enc.TransformFinalBlock(plainText, 0, plainText.Length);
       }
       
       public byte[] EncryptMessage(string plainText)
       {
-         byte[] result = Encrypt(Encoding.ASCII.GetBytes(plainText));
-         return result;
+         return Encrypt(Encoding.UTF8.GetBytes(plainText));
       }
       
       public byte[] DecryptMessage(byte[] cipherText)
       {
          ICryptoTransform dec = AesCipher.CreateDecryptor();
-         byte[] result = dec.TransformFinalBlock(cipherText, 0, cipherText.Length);
-         return result;
+         return dec.TransformFinalBlock(cipherText, 0, cipherText.Length);
       }
       
       public string DecryptMessageToString(byte[] cipherText)
@@ -91,8 +88,8 @@ namespace encrip
       
       private static string ByteArrayToString(byte[] data) 
       {
-         char[] chars = new char[Encoding.ASCII.GetCharCount(data, 0, data.Length)];
-         Encoding.ASCII.GetChars(data, 0, data.Length, chars, 0);
+         char[] chars = new char[Encoding.UTF8.GetCharCount(data, 0, data.Length)];
+         Encoding.UTF8.GetChars(data, 0, data.Length, chars, 0);
          return new string(chars);
       }
       

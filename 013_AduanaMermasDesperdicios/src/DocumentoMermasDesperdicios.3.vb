@@ -7,7 +7,7 @@ Imports MdlGeneralesEX.mdlGenerales
 
 Partial Public Class DocumentoMermasDesperdicios
     Inherits DefaultForm
-    Implements ZENBENOR
+    Implements IPantallaDeDocumento
 
     ''' <summary>
     ''' Loads document nid from the service and fills the form. Only the first entry of
@@ -268,7 +268,7 @@ Partial Public Class DocumentoMermasDesperdicios
         If validaDatos() = True Then
             If validaAutoAsignacion(False) = True Then
                 If actualizacionDeDocumento() = True Then
-                    If CBool(MyBase.firmarDocumentoDigitalmente()) = True Then
+                    If MyBase.firmarDocumentoDigitalmente() = True Then
                         If MyBase.ControlDeFlujos(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario) = True Then
                             gobjEJBDocumento.nidestado_documento = CStr(enumEstadoDeDocumento.Autorizado)
                             txtEstado.Text = "Aprobado"

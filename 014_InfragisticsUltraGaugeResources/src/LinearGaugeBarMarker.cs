@@ -23,7 +23,7 @@ namespace Infragistics.UltraGauge.Resources
 		#region Private Members
 
 		// --- properties ---
-		private double _SegmentSpan = 1d;
+		private double _SegmentSpan = 100d;
 		private double _StartExtent;
 		private double _OuterExtent = 55d;
 		private double _InnerExtent = 45d;
@@ -91,9 +91,9 @@ namespace Infragistics.UltraGauge.Resources
 					path.GraphicsPath.AddArc(bulbBounds, startAngle, -(360 - (endAngle - startAngle)));
 					// The tube's bottom edge, far end and top edge bring the outline back to the
 					// upper join point.
-					path.GraphicsPath.AddLine(lower, new Point((int) right, (int) bottom));
-					path.GraphicsPath.AddLine(new Point((int) right, (int) bottom), new Point((int) right, (int) top));
-					path.GraphicsPath.AddLine(new Point((int) right, (int) top), upper);
+					path.GraphicsPath.AddLine(lower, new Point(right, bottom));
+					path.GraphicsPath.AddLine(new Point(right, bottom), new Point(right, top));
+					path.GraphicsPath.AddLine(new Point(right, top), upper);
 				}
 				else
 				{
@@ -156,9 +156,9 @@ namespace Infragistics.UltraGauge.Resources
 					// point.
 					path.GraphicsPath.AddArc(bulbBounds, startAngle, 360 - (startAngle - endAngle));
 					// The tube's left side, top and right side return to the right join point.
-					path.GraphicsPath.AddLine(lower, new Point((int) left, (int) top));
-					path.GraphicsPath.AddLine(new Point((int) left, (int) top), new Point((int) right, (int) top));
-					path.GraphicsPath.AddLine(new Point((int) right, (int) top), upper);
+					path.GraphicsPath.AddLine(lower, new Point(left, top));
+					path.GraphicsPath.AddLine(new Point(left, top), new Point(right, top));
+					path.GraphicsPath.AddLine(new Point(right, top), upper);
 				}
 				else
 				{
@@ -285,8 +285,9 @@ namespace Infragistics.UltraGauge.Resources
 				}
 				else
 				{
-					// The vertical case passes SegmentSpan without the rescaling applied above.
-					segmentBoxes = box.Segment(this.SegmentSpan, Direction.Upward);
+					// The vertical case applies the same rescaling against the heights.
+					double segmentSpan = this.SegmentSpan / 100 / ((double)box.Bounds.Height / gaugeBounds.Height);
+					segmentBoxes = box.Segment(segmentSpan, Direction.Upward);
 				}
 
 				// When Segment returns null, nothing is added.

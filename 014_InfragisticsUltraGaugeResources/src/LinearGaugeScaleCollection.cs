@@ -8,7 +8,7 @@ namespace Infragistics.UltraGauge.Resources
 	/// <summary>
 	/// Collection of linear scale objects.
 	/// </summary>
-	[ Editor( "Infragistics.UltraGauge.Resources.Editor.LinearGaugeScaleCollectionEditor, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof( System.Drawing.Design.UITypeEditor ) ) ]
+	[ Editor( "Infragistics.UltraGauge.Resources.Editor.LinearGaugeScaleCollectionEditor, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb", typeof( System.Drawing.Design.UITypeEditor ) ) ]
 	public class LinearGaugeScaleCollection : GaugeCollectionBase
 	{		
 		#region Private Vars
@@ -91,8 +91,10 @@ namespace Infragistics.UltraGauge.Resources
 			}
 			set
 			{
-				// Scales placed through the indexer go through SetItem, not AddItem, so this code
-				// does not set their gauge.
+				// Scales placed through the indexer go through SetItem, not AddItem, so their gauge
+				// is set here.
+				if ( null != value )
+					value.SetGauge( this.Gauge );
 				this.SetItem( index, value );
 			}
 		}

@@ -4,12 +4,12 @@ Imports MdlGeneralesEX
 Imports MdlGeneralesEX.mdlGenerales
 
 ''' <summary>
-''' Supplier purchase-order form. It implements ZENBENOR so the shared document framework can call its
+''' Supplier purchase-order form. It implements IPantallaDeDocumento so the shared document framework can call its
 ''' capture, validation, update, binding and fetch members.
 ''' </summary>
 Public Class ordencompra
     Inherits MdlGeneralesEX.DefaultForm
-    Implements MdlGeneralesEX.ZENBENOR
+    Implements MdlGeneralesEX.IPantallaDeDocumento
     ''' <summary>
     ''' Only passed through to mostrarContenidoDeArchivo.
     ''' </summary>
@@ -208,7 +208,7 @@ Public Class ordencompra
         Me.txtpath.Enabled = True
     End Sub
 
-    Private Sub ZENBENOR_habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.ZENBENOR.habilitarDeshabilitarCaptura
+    Private Sub IPantallaDeDocumento_habilitarDeshabilitarCaptura() Implements MdlGeneralesEX.IPantallaDeDocumento.habilitarDeshabilitarCaptura
         Me.habilitarDeshabilitarCaptura()
     End Sub
     Public Sub Nuevo()
@@ -224,7 +224,7 @@ Public Class ordencompra
             habilitaDeshabilitaControles(Me, True)
             ' 101 marks an unsaved new document, and Guardar uses it to choose creation over
             ' update.
-            Me.gEstadoDocumentoActual = 101
+            Me.gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar
 
             limpiarControles(Me)
             Me.txtEmisor.Text = PAR_ValidaUsuario.NUsuario
@@ -246,7 +246,7 @@ Public Class ordencompra
         EnlazarControles()
     End Sub
     Public Sub Aprobar()
-        Dim moverAIzq As String
+        Dim ladoFirma As String
         Dim mensajeErrorValidaDatos As String = ""
         Dim newNombreArchivo = ""
         Dim blnEstadoCompletoEsperaDeFirmaDeCliente As Boolean = False
@@ -283,26 +283,26 @@ Public Class ordencompra
                     ' Defaults are der and no wait flag. The blocks below are checked in order.
                     ' Company 1 keeps der and sets the flag only with role 17. Company 10 with
                     ' role 19 gets izq and the flag. Any other company or role keeps the defaults.
-                    moverAIzq = "der"
+                    ladoFirma = "der"
                     blnEstadoCompletoEsperaDeFirmaDeCliente = False
 
                     If Mod_valmelix.PAR_ValidaUsuario.nidempresa = 1 And revisaRol("17") = False Then
-                        moverAIzq = "der"
+                        ladoFirma = "der"
                         blnEstadoCompletoEsperaDeFirmaDeCliente = False
                     End If
 
                     If Mod_valmelix.PAR_ValidaUsuario.nidempresa = 1 And revisaRol("17") = True Then
-                        moverAIzq = "der"
+                        ladoFirma = "der"
                         blnEstadoCompletoEsperaDeFirmaDeCliente = True
                     End If
 
                     If Mod_valmelix.PAR_ValidaUsuario.nidempresa = 10 And revisaRol("19") = True Then
-                        moverAIzq = "izq"
+                        ladoFirma = "izq"
                         blnEstadoCompletoEsperaDeFirmaDeCliente = True
                     End If
 
 
-                    Dim f As New firmaGenerarFirma(path, moverAIzq, blnEstadoCompletoEsperaDeFirmaDeCliente, x, gobjEJBDocumento)
+                    Dim f As New firmaGenerarFirma(path, ladoFirma, blnEstadoCompletoEsperaDeFirmaDeCliente, x, gobjEJBDocumento)
 
                     f.ShowDialog()
 
@@ -341,10 +341,10 @@ Public Class ordencompra
                                         ' State 3 is written both to the document and to
                                         ' gEstadoDocumentoActual. The button logic reads the
                                         ' latter, so the two must stay in step.
-                                        gobjEJBDocumento.nidestado_documento = 3
+                                        gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.Aprobado
                                         Me.txtEstado.Text = "Aprobado"
 
-                                        Me.gEstadoDocumentoActual = 3
+                                        Me.gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.Aprobado
                                         habilitaDeshabilitaControles(Me, False)
                                         Me.habilitarDeshabilitarCaptura()
                                         Me.habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
@@ -475,11 +475,11 @@ Public Class ordencompra
         Me.Cursor = Cursors.WaitCursor
 
         If validaDatos() Then
-            If gEstadoDocumentoActual = 101 Then 'es nuevo entonces lo crea
+            If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar Then 'es nuevo entonces lo crea
 
                 If CrearDocumento() Then
-                    gobjEJBDocumento.nidestado_documento = 2
-                    gEstadoDocumentoActual = 2
+                    gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
+                    gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
@@ -488,12 +488,12 @@ Public Class ordencompra
 
                 End If
 
-            ElseIf gEstadoDocumentoActual = 2 Or gEstadoDocumentoActual = 105 Then
+            ElseIf gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion Or gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.EnEstadoDeActualizacion Then
                 'este si actualiza el documento
 
                 If actualizacionDeDocumento() Then
-                    gobjEJBDocumento.nidestado_documento = 2
-                    gEstadoDocumentoActual = 2
+                    gobjEJBDocumento.nidestado_documento = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
+                    gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
 
@@ -593,7 +593,7 @@ Public Class ordencompra
     ''' Returns 1 when any field is missing and 0 otherwise. All three checks run, so every missing
     ''' field gets its own marker.
     ''' </summary>
-    Private Function ValidaCampos() As Integer Implements ZENBENOR.ValidaCampos
+    Private Function ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
 
         If Me.txtpath.Text = "" Then
             Me.errorProviderForm.SetError(Me.txtpath, "Debe Capturar un Archivo")
@@ -633,7 +633,7 @@ Public Class ordencompra
         End If
 
     End Function
-    Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.ZENBENOR.actualizacionDeDocumento
+    Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.IPantallaDeDocumento.actualizacionDeDocumento
         Dim membresia() As WSEDIV2ControlEJB.ClsEmpresas
         Dim idMDD As String = ""
         Try
@@ -808,7 +808,7 @@ Public Class ordencompra
         End Try
 
     End Function
-    Private Sub EnlazarControles() Implements MdlGeneralesEX.ZENBENOR.EnlazarControles
+    Private Sub EnlazarControles() Implements MdlGeneralesEX.IPantallaDeDocumento.EnlazarControles
 
         ' ReadXml adds rows to the existing table, so it is cleared first to keep repeated loads
         ' from stacking copies of each supplier.
@@ -823,7 +823,7 @@ Public Class ordencompra
 
     End Sub
 
-    Public Sub obtenerDocumento(ByVal nid As Integer) Implements MdlGeneralesEX.ZENBENOR.obtenerDocumento
+    Public Sub obtenerDocumento(ByVal nid As Integer) Implements MdlGeneralesEX.IPantallaDeDocumento.obtenerDocumento
         Dim cliente As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado()
         Dim objtemp As WSEDIV2ControlEJB.AduanaMultipleDocumento
@@ -884,7 +884,7 @@ Public Class ordencompra
     ''' pobjParent is Object, so ejecutarconsulta is late-bound. Any parent passed to Init must have
     ''' that member, or closing the form throws.
     ''' </summary>
-    Private Sub documentoAduanaSellos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub ordencompra_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not Me.pobjParent Is Nothing Then
             Me.pobjParent.ejecutarconsulta()
         End If
@@ -894,8 +894,8 @@ Public Class ordencompra
     ''' Load runs at first show, so this type replaces the one Init stored when Init is called
     ''' before Show.
     ''' </summary>
-    Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.gTipoDocumento = "35"
+    Private Sub ordencompra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.gTipoDocumento = mdlGenerales.enumTipoDocumento.Orden_De_compra
     End Sub
 
     Private Sub btnBuscarViaje_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarViaje.Click

@@ -29,7 +29,7 @@ namespace Infragistics.Win.UltraWinGauge
     [UltraLicense("UltraGauge")]
     [LicenseProvider(typeof(UltraLicenseProvider))]
     [ToolboxBitmap(typeof(UltraGauge)), 
-    Designer("Infragistics.UltraGauge.Design.UltraWinGaugeDesigner, Pelvalio.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb")]
+    Designer("Infragistics.UltraGauge.Design.UltraWinGaugeDesigner, Infragistics.Win.UltraGauge.v7.1.Design, Version=7.1.20071.40, Culture=neutral, PublicKeyToken=7dd5c3163f2cd0cb")]
     public class UltraGauge : Control, IGaugeComponent, ISupportPresetSerialization, IUltraLicensedComponent
     {
         #region Member Variables
@@ -517,8 +517,8 @@ namespace Infragistics.Win.UltraWinGauge
         private enum MouseEvent {MouseDown, MouseUp, MouseMove, Click, DoubleClick}
         private void ProcessState(Point point, MouseEvent mouseEvent)
         {
-            // Reverse changes the order of the shared list itself, not a copy. Every call flips
-            // the iteration order, and the next paint clears and refills the list.
+            // Reverse changes the order of the shared list itself, not a copy, so the original
+            // order is restored once the loop ends. The next paint clears and refills the list.
             this.SceneGraph.Reverse();
 
             // Iterate over the scene graph
@@ -615,6 +615,8 @@ namespace Infragistics.Win.UltraWinGauge
                     #endregion //DoubleClick
                 }
             }
+
+            this.SceneGraph.Reverse();
         }
         #endregion //Mouse State Method
 
