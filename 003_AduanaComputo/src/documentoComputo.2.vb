@@ -84,8 +84,8 @@ Partial Public Class documentoComputo
 
     ''' <summary>
     ''' With blnInicializaBloqueEncabezado = False the code, creation date and state boxes keep
-    ''' their current values. Errors are swallowed by the outer Catch, so a failure simply leaves
-    ''' the remaining fields unfilled.
+    ''' their current values. Errors reach the outer Catch, which shows a message; the remaining
+    ''' fields stay unfilled.
     ''' </summary>
     Private Sub mostrarDatos(Optional ByVal blnInicializaBloqueEncabezado As Boolean = True)
         Dim cantidadDeRenglones As Integer = 0
@@ -139,7 +139,7 @@ Partial Public Class documentoComputo
 
 
         Catch ex As Exception
-
+            MessageBox.Show("Problema al mostrar los datos del documento, Informe al administrador del sistema: " & ex.Message)
         End Try
 
 
