@@ -104,6 +104,7 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
     ''' </summary>
     Private Sub Guardar()
         Dim negocio As String = ""
+        Dim blnRecargar As Boolean = True
         Me.Cursor = Cursors.WaitCursor
         If validaDatos() Then
             If gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo Then
@@ -127,12 +128,17 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
 
+                Else
+                    blnRecargar = False
+                    MsgBox("Error al actualizar el Documento")
                 End If
             End If
             ' Runs after every valid save attempt, then reloads the stored document so the form
-            ' shows what was persisted.
+            ' shows what was persisted, unless an update failed and the edits must be kept.
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            obtenerDocumento(gobjEJBDocumento.nid)
+            If blnRecargar Then
+                obtenerDocumento(gobjEJBDocumento.nid)
+            End If
         Else
             MsgBox("Debe llenar todos los campos " & negocio)
         End If
@@ -143,10 +149,10 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
 #Region "Interface IPantallaDeDocumento"
     Public Sub Nuevo() Implements IPantallaDeDocumento.Nuevo
         Dim bln As Boolean
-        ' A fresh document replaces the loaded one even when creation permission is denied.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
+        ' A fresh document replaces the loaded one only when creation permission is granted.
         bln = True
         If mdlGenerales.validaPermisoDeCreacion(enumTipoDocumento.DCTBI) Then
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
             ' The owner company must be set before habilitarDeshabilitarCaptura, which compares it
             ' with the user's company to grant full capture.
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
@@ -413,8 +419,8 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
                 errorProviderForm.SetError(gridRelacionEquipo, "Faltan datos en el campo: Descripcion")
                 ValidaCampos = 1
             End If
-            ' The supervisor check sits inside the row loop, so it only runs when there is at
-            ' least one row.
+            ' The supervisor check sits inside the row loop; an empty grid is checked after the
+            ' loop.
             If pTipoRolDocumento = 5 Then
                 If txtobservacionessupervisor.TextLength = 0 Then
                     errorProviderForm.SetError(txtobservacionessupervisor, "Comentarios del Supervisor Obligatorios")
@@ -429,6 +435,11 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
             Dim Factura As String = gridRelacionEquipo.Rows(i).Cells("FACTURA").Value.ToString
             Dim observaciones As String = gridRelacionEquipo.Rows(i).Cells("OBSERVACIONES").Value.ToString
         Next
+        If pTipoRolDocumento = 5 AndAlso gridRelacionEquipo.Rows.Count = 0 AndAlso txtobservacionessupervisor.TextLength = 0 Then
+            errorProviderForm.SetError(txtobservacionessupervisor, "Comentarios del Supervisor Obligatorios")
+            txtobservacionessupervisor.Focus()
+            ValidaCampos = 1
+        End If
 
     End Function
     ''' <summary>
