@@ -58,9 +58,10 @@ Partial Public Class documentoComputo
 
             End If
 
-            ' Writes into the elements already in aduanaMultipleComputo. This array is not resized
-            ' here, so it must hold at least as many elements as the grid has rows.
+            ' aduanaMultipleComputo is rebuilt here with one new element per grid row.
+            ReDim gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleComputo(gridRelacionEquipo.Rows.Count - 1)
             For j As Integer = 0 To (gridRelacionEquipo.Rows.Count - 1)
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleComputo(j) = New ClsAduanaMultipleComputo
                 ' A cell whose Value is Nothing makes ToString throw. The outer Catch then returns
                 ' False before anything is sent.
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleComputo(j).descripcion = gridRelacionEquipo.Rows(j).Cells("DESCRIPCION").Value.ToString
@@ -124,7 +125,7 @@ Partial Public Class documentoComputo
 
     Private Function validaExistenciaDeDocumento() As Boolean
         Dim valor As Boolean = True
-        If (gobjEJBDocumento.nid <> "") And (gobjEJBDocumento.nid = "") Then
+        If gobjEJBDocumento.nid = "" Then
             valor = False
         Else
 
@@ -288,9 +289,10 @@ Partial Public Class documentoComputo
             cmbTipoMovimiento.Value = gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento
             cmbRecinto.Value = gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino
             ' The entry-document code is filled only when an entry nid exists. Otherwise the code
-            ' box keeps its previous text.
+            ' box is cleared.
             If gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada Is Nothing Then
                 txtNidDocEntrada.Text = ""
+                txtCodigoDocumentoEntrada.Text = ""
             Else
                 txtNidDocEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada.ToString
                 txtCodigoDocumentoEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).codigoDocEntrada.ToString
