@@ -61,6 +61,7 @@ Partial Public Class documentoAduanaSellos
             End Try
 
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
         End Try
 
     End Sub
@@ -233,6 +234,7 @@ Partial Public Class documentoAduanaSellos
     End Sub
     Private Sub Guardar()
         Dim strError As String = ""
+        Dim blnGuardado As Boolean = False
         Me.Cursor = Cursors.WaitCursor
         If validaDatos() Then
             ' A document still in capture is created. One in first review or with the coordinator
@@ -244,6 +246,7 @@ Partial Public Class documentoAduanaSellos
                     gEstadoDocumentoActual = enumEstadoDeDocumento.POR_AUTORIZAR_PRIMER_REVISION
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
+                    blnGuardado = True
 
                 Else
                     ' State 0 marks the document as not created, so it stays without a server
@@ -256,12 +259,17 @@ Partial Public Class documentoAduanaSellos
                     gobjEJBDocumento.nidestado_documento = enumEstadoDeDocumento.POR_AUTORIZAR_PRIMER_REVISION
                     gEstadoDocumentoActual = enumEstadoDeDocumento.POR_AUTORIZAR_PRIMER_REVISION
                     gblnHuboCambios = True
+                    blnGuardado = True
                     MsgBox("Documento actualizado, No olvide Firmar")
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            ' Reloads from the server by nid, so the form shows the stored values after the save.
-            obtenerDocumento(gobjEJBDocumento.nid)
+            ' Reloads from the server by nid, so the form shows the stored values after a successful save.
+            If blnGuardado Then
+                obtenerDocumento(gobjEJBDocumento.nid)
+            End If
         Else
             MsgBox("Debe llenar todos los campos " + strError)
         End If
@@ -396,7 +404,7 @@ Partial Public Class documentoAduanaSellos
         ' RETONAMOS UN ENTERO 0 = No hubo Error
         ' 1 hubo Error
 
-        If Today > dtpFechaDeInicio.Value Or dtpFechaDeInicio.Value < Date.Today Then
+        If gEstadoDocumentoActual = enumEstadoDeDocumento.EN_CAPTURA AndAlso (Today > dtpFechaDeInicio.Value Or dtpFechaDeInicio.Value < Date.Today) Then
             Me.errorProviderForm.SetError(Me.dtpFechaDeInicio, "Verifique la fecha")
             ValidaCampos = 1
         End If
@@ -412,6 +420,7 @@ Partial Public Class documentoAduanaSellos
         Else
             If Me.cmbTipoMovimiento.Value = 4 And Me.txtViaje.Text = "" Then
                 Me.errorProviderForm.SetError(Me.txtViaje, "Seleccione el viaje")
+                ValidaCampos = 1
 
             End If
 
