@@ -257,6 +257,9 @@ Partial Public Class documentoAduanaMultTraspaleo
                     gEstadoDocumentoActual = enumEstadoDeDocumento.CREADO_2
                     MsgBox("Documento creado con éxito, No olvide Firmar", MsgBoxStyle.OkOnly)
                     gblnHuboCambios = True
+                    ' The document is reloaded by nid after a successful save, so the form shows
+                    ' what the server holds.
+                    obtenerDocumento(gobjEJBDocumento.nid)
 
                 Else
                     ' A failed creation resets the stored state to "0" while
@@ -273,14 +276,14 @@ Partial Public Class documentoAduanaMultTraspaleo
                     gEstadoDocumentoActual = enumEstadoDeDocumento.CREADO_2
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar", MsgBoxStyle.OkOnly)
+                    obtenerDocumento(gobjEJBDocumento.nid)
+                Else
+                    MsgBox("Problemas al Actualizar el Documento", MsgBoxStyle.OkOnly)
                 End If
 
             End If
 
             habilitaBotonesPorEstado(gEstadoDocumentoActual, Me.pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            ' The document is reloaded by nid after saving, so the form shows what the server
-            ' holds.
-            obtenerDocumento(gobjEJBDocumento.nid)
         Else
             MsgBox("Debe llenar todos los campos " & mensaje, MsgBoxStyle.OkOnly)
         End If
