@@ -15,9 +15,8 @@ Partial Public Class documentoAduanaMultTraspaleo
         Dim ultimoUsuarioMod As String = ""
         Dim ultimaFMod As String = ""
         Try
-            ' Unlike creation, this uses the current culture's date format rather than yyyy-MM-dd
-            ' HH:mm:ss.
-            gobjEJBDocumento.fechacreacion = dtpFechaDeCreacion.Value.ToString
+            ' Like creation, this uses the fixed yyyy-MM-dd HH:mm:ss format.
+            gobjEJBDocumento.fechacreacion = Format(dtpFechaDeCreacion.Value, "yyyy-MM-dd HH:mm:ss")
 
             gobjEJBDocumento.descripcion = txtComentariosSolicitante.Text
 
@@ -244,9 +243,10 @@ Partial Public Class documentoAduanaMultTraspaleo
                 PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
 
-                ' The reply is not inspected. Creation counts as successful whenever this call and
-                ' the file uploads finish without an exception.
+                ' Creation counts as successful only when the reply is true and the file uploads
+                ' finish without an exception.
                 wsDocumento = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, obCifrado)
+                If Not CBool(wsDocumento) Then Return False
                 'respuesta esta ok. Ahora a cargar archivos
 
 
