@@ -142,12 +142,11 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
 
 
     Public Sub Nuevo()
-        ' The current document is replaced before the permission check. A refused user also loses
-        ' the one on screen.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
+        ' The current document is replaced only once the permission check passes.
         Dim resultadoDeCreacion As Boolean = True
 
         If validaPermisoDeCreacion(enumTipoDocumento.DocumentoAduanaMultiple) Then
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
@@ -226,14 +225,14 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
         Cursor = Cursors.WaitCursor
         If validaDatos() Then
 
-            ' A failed creation sets the state to Ninguno, not back to Nuevo.
+            ' A failed creation keeps the state in Nuevo, so the data can be saved again.
             If gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo Then
                 If generacionDeDocumento() Then
                     gEstadoDocumentoActual = enumEstadoDeDocumento.En_Elaboracion
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
-                    gEstadoDocumentoActual = enumEstadoDeDocumento.Ninguno
+                    gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo
                     MsgBox("Problemas al Crear el Documento")
                 End If
             ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.En_Elaboracion Or
@@ -244,9 +243,11 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
                     MsgBox("Documento actualizado, No olvide Firmar")
                 End If
             End If
-            ' The document is reloaded from the service after any save attempt, even when nothing
-            ' was written.
-            obtenerDocumento(gobjEJBDocumento.nid)
+            ' The document is reloaded from the service after any save attempt on an existing
+            ' document, even when nothing was written.
+            If gEstadoDocumentoActual <> enumEstadoDeDocumento.Nuevo Then
+                obtenerDocumento(gobjEJBDocumento.nid)
+            End If
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
         Else
             MsgBox("Debe llenar todos los campos " & log)
@@ -309,7 +310,8 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
     End Sub
 
     Public Sub imprimirDocumento()
-        Dim objforma As New FormaDeImpresion
+        Dim objforma As FormaDeImpresion = Nothing
+        Dim mostrado As Boolean = False
         Dim objReporte As New CrEtiquetado
         Dim mensaje As String = ""
         Dim detenerImpresion As Boolean = False
@@ -356,7 +358,6 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
                 objReporte.SetParameterValue("comentario2", txtReferenciaAduana.Text)
                 objReporte.SetParameterValue("comentario3", txtobservacionessupervisor.Text)
 
-                objforma.CrystalReportViewer1.ReportSource = objReporte
                 objforma = New FormaDeImpresion
                 objforma.CrystalReportViewer1.ReportSource = objReporte
 
@@ -365,7 +366,12 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
                 objReporte.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.PaperLetter
                 objReporte.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.Portrait
 
+                AddHandler objforma.FormClosed, Sub(s As Object, ev As FormClosedEventArgs)
+                                                    objReporte.Close()
+                                                    objReporte.Dispose()
+                                                End Sub
                 objforma.Show()
+                mostrado = True
             Else
                 MsgBox("Verifique que el documento no se encuentra Aprobado aun por la Administración Portuaria")
             End If
@@ -373,6 +379,11 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
         Catch ex As Exception
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
         End Try
+        If Not mostrado Then
+            If objforma IsNot Nothing Then objforma.Dispose()
+            objReporte.Close()
+            objReporte.Dispose()
+        End If
         Cursor = Cursors.Default
     End Sub
 
