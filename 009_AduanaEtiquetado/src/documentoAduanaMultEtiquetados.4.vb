@@ -281,7 +281,7 @@ Partial Public Class documentoAduanaMultEtiquetados
 
         Dim resultado As Boolean = True
 
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             resultado = False
         End If
         Return resultado
