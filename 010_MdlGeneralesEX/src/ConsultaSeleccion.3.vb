@@ -160,7 +160,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.BUQUESPROGRAMADOS.Clear()
                 pDsc.BUQUESPROGRAMADOS.AcceptChanges()
 
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
                 For cont = 0 To Catalogo.Length - 1
@@ -206,9 +206,10 @@ Partial Public Class ConsultaSeleccion
             Next
 
             ' Berthed entries are appended to the same table after the scheduled ones. If the
-            ' scheduled fetch returned Nothing, the table was never cleared, so these rows are
-            ' added to whatever it held before.
+            ' scheduled fetch returned Nothing, the table is cleared here before these rows are
+            ' added.
             If Not Catalogo2 Is Nothing Then
+                If Catalogo Is Nothing Then pDsc.BUQUESPROGRAMADOS.Clear()
                 ' This loop does not step the progress bar, which stays where the scheduled loop
                 ' left it.
                 For cont = 0 To Catalogo2.Length - 1
@@ -275,11 +276,12 @@ Partial Public Class ConsultaSeleccion
                     End If
                 Catch err As Exception
                     Catalogo = Nothing
+                    Throw
                 End Try
             Next
 
             If Not Catalogo Is Nothing Then
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
 
@@ -355,6 +357,7 @@ Partial Public Class ConsultaSeleccion
                     End If
                 Catch err As Exception
                     Catalogo = Nothing
+                    Throw
                 End Try
             Next
 
@@ -472,11 +475,10 @@ Partial Public Class ConsultaSeleccion
         Try
             arRs = pDsc.PUERTOS.Select()
             max = pDsc.PUERTOS.Count - 1
-            ' If PUERTOS is empty, max becomes -1, the index is clamped to 0 and arRs(0) throws on
-            ' the empty array, so the outer handler shows the message and no ports are fetched.
+            ' If PUERTOS is empty, max becomes -1 and 0 is sent to the service instead.
             ' Otherwise the "puerto" value of the last row returned by Select() is converted to
             ' Integer and sent to the service; a non-numeric value also ends in the message.
-            max = arRs(IIf(max < 0, 0, max))("puerto")
+            If max < 0 Then max = 0 Else max = arRs(max)("puerto")
 
             For x As Integer = 1 To 1
                 Try
