@@ -57,7 +57,7 @@ Partial Public Class ConsultaSeleccion
             configurarColumnas()
             MsgBox("Catálogo Actualizado")
         Catch ex As Exception
-
+            MessageBox.Show("Error al actualizar el catálogo: " & ex.Message)
         End Try
     End Sub
 
@@ -179,6 +179,7 @@ Partial Public Class ConsultaSeleccion
 
 
                     For lintMaxLoops = 0 To lstDocumentoTMP.Length - 1
+                        glstDocumentos(lintMaxLoops) = New clDocumento1 With {.nid = DesEncriptado(lstDocumentoTMP(lintMaxLoops).nid, pVariantePassword)}
                         ' A field that is Nothing or empty is stored as "" and is not decrypted.
                         If lstDocumentoTMP(lintMaxLoops).asunto Is Nothing OrElse lstDocumentoTMP(lintMaxLoops).asunto.ToString.Length = 0 Then
                             strDesasunto = ""
