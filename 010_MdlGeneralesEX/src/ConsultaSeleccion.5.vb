@@ -6,8 +6,8 @@ Partial Public Class ConsultaSeleccion
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Late-bound, so member errors on gdsX only surface at run time and are swallowed by the outer
-    ''' Catch.
+    ''' Late-bound, so member errors on gdsX only surface at run time and are reported to the user by
+    ''' the outer Catch.
     ''' </summary>
     Dim gdsX As Object
 
@@ -38,7 +38,8 @@ Partial Public Class ConsultaSeleccion
                 Next
             End If
             gdsX.AcceptChanges()
-        Catch
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
