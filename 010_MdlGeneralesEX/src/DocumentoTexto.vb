@@ -146,14 +146,14 @@ Public Class documentoTexto
                 If .ShowDialog() = DialogResult.OK Then
 
 
+                    '' Obtiene el arreglo de bytes para saber su tamaño
+                    astrDatos = My.Computer.FileSystem.ReadAllBytes(gstrFileName)
+
                     '' Obtiene el flujo del archivo con la dirección proporcionada por el usuario
                     flujoDeArchivo = .OpenFile()
 
                     'mandando el archvio al dialogo de guardado
                     If Not flujoDeArchivo Is Nothing Then
-
-                        '' Obtiene el arreglo de bytes para saber su tamaño
-                        astrDatos = My.Computer.FileSystem.ReadAllBytes(gstrFileName)
 
                         If astrDatos Is Nothing = False Then
 
