@@ -39,7 +39,7 @@ Public Class clDocuSign
             Dim documentStream As System.IO.Stream = objCmsDocument.GetDocumentToArray()
             Dim len As Integer = Convert.ToInt32(documentStream.Length)
             nReadResult = 0
-            ReDim bytes(len)
+            ReDim bytes(len - 1)
             documentStream.Read(bytes, 0, len)
             documentStream.Position = 0
             nReadResult = documentStream.Read(bytes, nReadResult, len)
