@@ -313,9 +313,9 @@ Public Class firmaGenerarFirma
     Private Sub btnBuscarCertificado_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarCertificado.Click
         OpenFileDialog.InitialDirectory = Application.StartupPath
         OpenFileDialog.Filter = "Pfx files (*.pfx)|*.pfx|All files|*.*"
-        OpenFileDialog.ShowDialog()
-
-        txtcertificadofirma.Text = OpenFileDialog.FileName
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            txtcertificadofirma.Text = OpenFileDialog.FileName
+        End If
     End Sub
 
     Private Sub tlbarBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnCerrar.Click
