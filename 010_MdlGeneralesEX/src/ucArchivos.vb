@@ -29,7 +29,7 @@ Public Class ucArchivos
     End Sub
 
     Private Sub btnLocalizarArchivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocalizarArchivo.Click
-        Dim contenido As String
+        Dim contenido As String = txtArchivo.Text
 
         If btnLocalizarArchivo.Text = "Ver Archivo" Then
             If contenido <> "" Then
