@@ -280,8 +280,8 @@ Partial Public Class documentoAduanaMultSuministro
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
-                    ' A failed creation leaves the state as NoDefinido rather than En_Creacion.
-                    gEstadoDocumentoActual = enumEstadoDeDocumento.NoDefinido
+                    ' A failed creation keeps the state as En_Creacion so the save can be retried.
+                    gEstadoDocumentoActual = enumEstadoDeDocumento.En_Creacion
                     MsgBox("Problemas al Crear el Documento, Verifique el Numero de Viaje")
                 End If
             ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo Or gEstadoDocumentoActual = enumEstadoDeDocumento.Por_Corregir Then
@@ -294,7 +294,9 @@ Partial Public Class documentoAduanaMultSuministro
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
             ' The document is reloaded from the server by nid, so the form shows what was actually
             ' stored.
-            obtenerDocumento(gobjEJBDocumento.nid)
+            If gEstadoDocumentoActual <> enumEstadoDeDocumento.En_Creacion Then
+                obtenerDocumento(gobjEJBDocumento.nid)
+            End If
         Else
             MsgBox("Debe llenar todos los campos " & vstrMsgDatosIncompletos)
         End If
@@ -326,6 +328,7 @@ Partial Public Class documentoAduanaMultSuministro
             objReporte.PrintOptions.PaperSize = PaperSize.PaperLetter
             objReporte.PrintOptions.PaperOrientation = PaperOrientation.Portrait
             ' One report row is added to RelacionVehiculos for each vehicle in the control.
+            Me.DS_Auxiliar.RelacionVehiculos.Clear()
             For I As Integer = 0 To UcVehiculos1.Cuantos - 1
                 placa = UcVehiculos1.Placa(I)
                 marca = UcVehiculos1.Marca(I)
