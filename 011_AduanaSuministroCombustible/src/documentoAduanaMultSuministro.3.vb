@@ -181,7 +181,7 @@ Partial Public Class documentoAduanaMultSuministro
 
         Dim bRes As Boolean = True
 
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             bRes = False
         End If
 
