@@ -91,6 +91,7 @@ Partial Public Class DocumentoMermasDesperdicios
             vForma.CrystalReportViewer1.ReportSource = RptRepDanos
 
             ' This fresh print form is the one given the report and shown.
+            vForma.Dispose()
             vForma = New MdlGeneralesEX.FormaDeImpresion()
             vForma.CrystalReportViewer1.ReportSource = RptRepDanos
 
@@ -216,8 +217,12 @@ Partial Public Class DocumentoMermasDesperdicios
 
                 ReDim gobjEJBDocumento.documentoAduanaMultiple(0).AduanaMultipleMerma(0)
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0) = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsAduanaMultipleMerma
-                ' The entry document id is always sent as "0", whatever txtNidDocEntrada holds.
-                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
+                ' The entry document id comes from txtNidDocEntrada, or "0" when none is selected.
+                If txtNidDocEntrada.Text = "" Then
+                    gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
+                Else
+                    gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtNidDocEntrada.Text
+                End If
 
                 gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento = cmbTipoMovimiento.Value
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleMerma(0).proceso_destruccion = txtProceso.Text
@@ -311,8 +316,8 @@ Partial Public Class DocumentoMermasDesperdicios
     Private Function ArchivosActualizaLista() As Boolean
         Dim i As Integer = 0
         Try
-            ' An exception stops storing the remaining files without notice to the user. The
-            ' caller does not use the result.
+            ' An exception stops storing the remaining files; the user is told and False is
+            ' returned to the caller.
             If UcArchivos1.Cuantos > 0 Then
                 i = 0
                 For i = 0 To UcArchivos1.Cuantos - 1
@@ -320,9 +325,10 @@ Partial Public Class DocumentoMermasDesperdicios
                     almacenarArchivo(UcArchivos1.Descripcion(i), "N", UcArchivos1.Descripcion(i))
                 Next
             End If
-
+            Return True
         Catch ex As Exception
-
+            MessageBox.Show("Problemas al almacenar los archivos del documento")
+            Return False
         End Try
 
 
@@ -337,8 +343,8 @@ Partial Public Class DocumentoMermasDesperdicios
         ' Collection is 1-based here: item 1 is the document nid and item 2 is its code.
         If Not vDocumentosEntrada Is Nothing Then
             If vDocumentosEntrada.Count > 0 Then
-                Me.txtCodigoDocumentoEntrada.Text = vDocumentosEntrada(2)
                 Me.txtNidDocEntrada.Text = vDocumentosEntrada(1)
+                Me.txtCodigoDocumentoEntrada.Text = vDocumentosEntrada(2)
             Else
                 MsgBox("No existen Documentos de Entrada")
             End If
@@ -398,11 +404,14 @@ Partial Public Class DocumentoMermasDesperdicios
 
 
     Private Sub txtCodigoDocumentoEntrada_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCodigoDocumentoEntrada.ValueChanged
+        If txtCodigoDocumentoEntrada.Text = "" Then
+            Exit Sub
+        End If
         Dim vfrm As New DocumentoMermasDesperdicios
         vfrm.MdiParent = MdlGeneralesEX.mdlGenerales.FPrincipal
         vfrm.Init(enumEstadoDeDocumento.Terminado, enumTipoDocumento.MERMASDESP, enumRolesUsuario.Operador, Me.txtNidDocEntrada.Text, Nothing, enumAccionesDeDocumento.NULO)
-        ' ShowDialog blocks this form until the opened entry document is closed.
-        vfrm.ShowDialog()
+        ' The entry document opens as an MDI child of the main window.
+        vfrm.Show()
         vfrm.TopMost = True
     End Sub
 
@@ -452,10 +461,10 @@ Partial Public Class DocumentoMermasDesperdicios
         Try
 
             ' The percentage is recalculated only when both quantities are positive and the
-            ' declared total exceeds the quantity. This guard also prevents division by zero.
+            ' declared total is at least the quantity. This guard also prevents division by zero.
             ' Example: 25 of a declared 200 gives 12.5. In any other case the previous percentage
             ' stays.
-            If txtCantidad.Value > 0 AndAlso cantidadDeclarada.Value > 0 AndAlso cantidadDeclarada.Value > txtCantidad.Value Then
+            If txtCantidad.Value > 0 AndAlso cantidadDeclarada.Value > 0 AndAlso cantidadDeclarada.Value >= txtCantidad.Value Then
                 txtPorcentaje.Value = 100 * txtCantidad.Value / cantidadDeclarada.Value
             End If
             ' The alarm check runs even when no new percentage was computed.
