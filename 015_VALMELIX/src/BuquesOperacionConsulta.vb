@@ -36,23 +36,24 @@ Public Class BuquesOperacionConsulta
             End If
 
             adm = PAR_DatosUsuario
-            ' This makes a single attempt. Any exception from the service is turned into Nothing,
-            ' so it shows the same message as an empty result.
+            ' This makes a single attempt. Any exception from the service is shown to the user
+            ' and the query stops, leaving the grid as it was.
             For conErr = 1 To 1
                 Try
                     arrayDatos = WS_WSEDIV2ControlEJB.EstadisticaConsulta(0, 0, filt.finicio, filt.ffin, PAR_DatosUsuario.sip_maniobrista)
 
                 Catch ex As Exception
-                    arrayDatos = Nothing
+                    MessageBox.Show("Error al ejecutar la consulta: " & ex.Message)
+                    Exit Sub
 
                 End Try
                 If Not arrayDatos Is Nothing Then Exit For
             Next
-            ' The list is emptied before the result is checked, so a failed query also clears the
+            ' The list is emptied before the result is checked, so an empty result also clears the
             ' grid.
             dsConsulta.ENCBUQUES.Clear()
 
-            If Not arrayDatos Is Nothing Then
+            If Not arrayDatos Is Nothing AndAlso arrayDatos.Length > 0 Then
                 pbarProgreso.Maximum = arrayDatos.Length - 1
                 pbarProgreso.Value = 0
                 pbarProgreso.Step = 1
