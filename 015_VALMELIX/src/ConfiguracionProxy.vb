@@ -30,6 +30,14 @@ Public Class ConfiguracionProxy
 
         Mostrar()
 
+        Dim dsLocal As New DS_configuracionLocal
+        If IO.File.Exists(Application.StartupPath & "\configuracionLocal.xml") Then
+            dsLocal.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
+            If dsLocal.opcionesdesktop.Rows.Count > 0 Then
+                Me.chkproxy.Checked = (dsLocal.opcionesdesktop.Rows(0).Item(2).ToString.Trim = "1")
+            End If
+        End If
+
     End Sub
 
     Private Sub Mostrar()
