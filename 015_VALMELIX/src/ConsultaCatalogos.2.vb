@@ -175,6 +175,7 @@ Partial Public Class ConsultaCatalogos
 
                 Next
             Next
+            chk = Nothing
 
             ' These catalogs are refreshed on every run, whether or not any box is checked.
             terminoCarga()
@@ -249,7 +250,11 @@ Partial Public Class ConsultaCatalogos
             pbarProgresoIndividual.Value = 0
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString & " en catalogo " & chk.Text)
+            If chk IsNot Nothing Then
+                MsgBox(ex.Message.ToString & " en catalogo " & chk.Text)
+            Else
+                MsgBox(ex.Message.ToString)
+            End If
         End Try
         Me.Cursor = Cursors.Default
     End Sub
@@ -402,6 +407,7 @@ Partial Public Class ConsultaCatalogos
 
     Private Sub imos()
         Dim _imos() As WSEDIV2Catalogos.Imo = Nothing
+        Dim _divisiones_previas As DataTable = dsc.IMODIVISION.Copy()
         Dim intentos As Integer = 0
 
         Try
@@ -445,6 +451,7 @@ Partial Public Class ConsultaCatalogos
             ' This runs even when the IMO download failed, so divisions may be rebuilt against the
             ' IMO rows loaded from the file.
             imosDivision()
+            If dsc.IMODIVISION.Rows.Count = 0 Then dsc.IMODIVISION.Merge(_divisiones_previas)
 
         Catch ex As Exception
             MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": IMOS")
@@ -544,6 +551,7 @@ Partial Public Class ConsultaCatalogos
 
     Private Sub demoras()
         Dim _demoras() As WSEDIV2Catalogos.Demoras = Nothing
+        Dim _sucesos_previos As DataTable = dsc.SUCESOS.Copy()
         Dim intentos As Integer
 
         Try
@@ -583,6 +591,7 @@ Partial Public Class ConsultaCatalogos
 
             ' SUCESOS is always reloaded after DEMORAS, even when the DEMORAS download failed.
             sucesos()
+            If dsc.SUCESOS.Rows.Count = 0 Then dsc.SUCESOS.Merge(_sucesos_previos)
 
         Catch ex As Exception
             MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": DEMORAS")
