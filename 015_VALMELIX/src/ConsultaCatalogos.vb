@@ -44,6 +44,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     emp = Nothing
+                    MessageBox.Show("Problema con el catalogo de pilotos")
                 End Try
             Next
             If Not emp Is Nothing Then
@@ -136,6 +137,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     mani = Nothing
+                    MessageBox.Show("Problema con el catalogo de maniobristas")
                 End Try
             Next
             If Not mani Is Nothing Then
