@@ -79,7 +79,7 @@ Partial Public Class ConsultaSeleccion
                     pExiste = False
                     ' Because the table was just cleared, this check only drops NIDs repeated
                     ' within the same response.
-                    Dim rowB As Data.DataRow() = pDsc.EMPRESAS.Select("NID='" & dtsW(i).nid & "'")
+                    Dim rowB As Data.DataRow() = pDsc.EMPRESAS.Select("NID='" & DesEncriptado(dtsW(i).nid, pVariantePassword) & "'")
                     If rowB IsNot Nothing AndAlso rowB.Length > 0 Then
                         pExiste = True
                     End If
@@ -108,7 +108,7 @@ Partial Public Class ConsultaSeleccion
             ' The timeout is in milliseconds, so 120000 ms is two minutes.
             WS_WSEDIV2Catalogos.Timeout = 120000
             ' The existing cache is loaded first so catalogues fetched here are merged into it. If
-            ' the file is missing, the exception is swallowed and nothing is written.
+            ' the file is missing, the exception is caught and reported, and nothing is written.
             DS_Catalogos.ReadXml(pstrPathXML, XmlReadMode.IgnoreSchema)
 
             Cursor = Cursors.WaitCursor
@@ -143,6 +143,8 @@ Partial Public Class ConsultaSeleccion
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
+            MessageBox.Show("Problema al actualizar los catalogos")
         End Try
 
     End Sub
@@ -233,7 +235,7 @@ Partial Public Class ConsultaSeleccion
 
             If Not dtsW Is Nothing Then
                 ' PerformStep runs once per vessel, and the bar stops at Maximum.
-                tStripProgBar.Maximum = dtsW.Length - 1
+                tStripProgBar.Maximum = Math.Max(0, dtsW.Length - 1)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
 
