@@ -34,7 +34,7 @@ Partial Public Class ConsultaSeleccion
             'Recorremos el arreglo de catalogos de buques -------------------
             If Not (arBuques Is Nothing) Then
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arBuques.Length - 1
+                tStripProgBar.Maximum = Math.Max(arBuques.Length - 1, 0)
                 ' The bar restarts at 0 for each catalog, so it shows progress of the current
                 ' catalog only.
                 tStripProgBar.Value = 0
@@ -109,7 +109,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.BUQUESPROGRAMADOS.Clear()
                 pDsc.BUQUESPROGRAMADOS.AcceptChanges()
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arBuques.Length - 1
+                tStripProgBar.Maximum = Math.Max(arBuques.Length - 1, 0)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
 
@@ -151,7 +151,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.BUQUESPROGRAMADOS.Clear()
                 pDsc.BUQUESPROGRAMADOS.AcceptChanges()
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arBuques.Length - 1
+                tStripProgBar.Maximum = Math.Max(arBuques.Length - 1, 0)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
 
@@ -163,8 +163,8 @@ Partial Public Class ConsultaSeleccion
                 pDsc.AcceptChanges()
             End If
 
-            ' This runs even when the scheduled call returned Nothing. In that case the table was
-            ' not cleared, so these rows are added to whatever it already held.
+            ' This runs even when the scheduled call returned Nothing. In that case the table still
+            ' holds its previous rows and is cleared below before these rows are added.
             For x = 1 To 1
                 Try
                     arBuquesAtracados = pWs.buquesAtracados()
@@ -176,6 +176,7 @@ Partial Public Class ConsultaSeleccion
 
             'Recorremos el arreglo de catalogos de buques -------------------
             If Not (arBuquesAtracados Is Nothing) Then
+                If arBuques Is Nothing Then pDsc.BUQUESPROGRAMADOS.Clear()
                 For itemsX As Integer = 0 To arBuquesAtracados.Length - 1
                     ' Berthed vessels are appended after the scheduled ones and share the same
                     ' progress bar setup. Blank strings fill the date, time and dock-id fields
@@ -213,13 +214,14 @@ Partial Public Class ConsultaSeleccion
                     If Not (arBuques Is Nothing) Then Exit For
                 Catch ex As Exception
                     arBuques = Nothing
+                    Throw
                 End Try
             Next
 
             'Recorremos el arreglo de catalogos de buques -------------------
             If Not (arBuques Is Nothing) Then
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arBuques.Length - 1
+                tStripProgBar.Maximum = Math.Max(arBuques.Length - 1, 0)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
                 For itemsX As Integer = 0 To arBuques.Length - 1
@@ -266,11 +268,6 @@ Partial Public Class ConsultaSeleccion
             puser.patente = PAR_DatosUsuario.patente
             puser.usuario = PAR_DatosUsuario.usuario
 
-            ' Cleared before the service call, so a failed or Nothing result leaves no stevedoring
-            ' companies. The other catalogs clear only after a non-null result.
-            pDsc.EMP_MANIOBRISTAS.Clear()
-            pDsc.EMP_MANIOBRISTAS.AcceptChanges()
-
             For x = 1 To 1
                 Try
                     arEmpresas = pWs.Empresas(puser, "3")
@@ -282,6 +279,10 @@ Partial Public Class ConsultaSeleccion
 
             'Recorremos el arreglo de catalogos de buques -------------------
             If Not (arEmpresas Is Nothing) Then
+                ' Cleared only after the service returned an array, so a failed call keeps the
+                ' previous stevedoring companies.
+                pDsc.EMP_MANIOBRISTAS.Clear()
+                pDsc.EMP_MANIOBRISTAS.AcceptChanges()
                 For itemsX As Integer = 0 To arEmpresas.Length - 1
                     pDsc.EMP_MANIOBRISTAS.AddEMP_MANIOBRISTASRow(arEmpresas(itemsX).nid, arEmpresas(itemsX).nombre, arEmpresas(itemsX).recinto)
                     pDsc.EMP_MANIOBRISTAS.AcceptChanges()
@@ -318,7 +319,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.MUELLES.Clear()
                 pDsc.MUELLES.AcceptChanges()
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arMuelles.Length - 1
+                tStripProgBar.Maximum = Math.Max(arMuelles.Length - 1, 0)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
                 For itemsX As Integer = 0 To arMuelles.Length - 1
@@ -355,7 +356,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.PAISES.Clear()
                 pDsc.PAISES.AcceptChanges()
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arPaises.Length - 1
+                tStripProgBar.Maximum = Math.Max(arPaises.Length - 1, 0)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
                 For itemsX As Integer = 0 To arPaises.Length - 1
@@ -380,12 +381,13 @@ Partial Public Class ConsultaSeleccion
         Dim lngTotal As Integer = 0
 
         Try
-            ' The "puerto" value of the table's last row is sent to the service. The returned
+            ' The "puerto" value of the table's last row is sent to the service, or 0 when the
+            ' table is empty. The returned
             ' ports are appended without clearing, so the local catalog grows from where it left
             ' off.
             Seleccion = pDsc.PUERTOS.Select
             lngUltimoPuerto = CInt(pDsc.PUERTOS.Count - 1)
-            lngUltimoPuerto = Seleccion(IIf(lngUltimoPuerto < 0, 0, lngUltimoPuerto))("puerto")
+            If Seleccion.Length > 0 Then lngUltimoPuerto = Seleccion(IIf(lngUltimoPuerto < 0, 0, lngUltimoPuerto))("puerto") Else lngUltimoPuerto = 0
 
             For x = 1 To 1
                 Try
@@ -400,7 +402,7 @@ Partial Public Class ConsultaSeleccion
             If Not (arPuertos Is Nothing) Then
                 lngTotal = arPuertos.Length - 1
                 'Se configura la barra de progreso
-                tStripProgBar.Maximum = arPuertos.Length - 1
+                tStripProgBar.Maximum = Math.Max(arPuertos.Length - 1, 0)
                 tStripProgBar.Value = 0
                 tStripProgBar.Step = 1
                 For itemsX As Integer = 0 To arPuertos.Length - 1
