@@ -48,8 +48,8 @@ Partial Public Class ConsultaSeleccion
 
     ''' <summary>
     ''' Both data sets are reloaded before the binding source is pointed at the catalogue tables.
-    ''' Any exception ends the refresh silently, so the confirmation appears only when every step
-    ''' succeeded.
+    ''' Any exception ends the refresh and shows its message, so the confirmation appears only when
+    ''' every step succeeded.
     ''' </summary>
     Private Sub tlbarBtnActualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnActualizar.Click
         Try
@@ -66,7 +66,7 @@ Partial Public Class ConsultaSeleccion
             Call configurarColumnas()
             MsgBox("Catálogo Actualizado")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -160,6 +160,7 @@ Partial Public Class ConsultaSeleccion
                         pLista = WS_WSEDIV2ControlEJB.ObtieneDocumentos(pFiltroA, PAR_ClsValidaUsuario, "")
                     Catch ex As Exception
                         pLista = Nothing
+                        MessageBox.Show(ex.Message)
                     End Try
                     If pLista Is Nothing = False Then Exit For ' se sale ya que no hay error
                 Next
