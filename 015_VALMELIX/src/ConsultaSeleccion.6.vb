@@ -7,7 +7,7 @@ Partial Public Class ConsultaSeleccion
 
     ''' <summary>
     ''' Reads filter values from items 1 to 3 of pobjFiltro. The call is late-bound, so a missing
-    ''' item fails only at run time and is swallowed by the outer Catch.
+    ''' item fails only at run time and is reported by the outer Catch.
     ''' </summary>
     Private Sub clientesFacturacion(ByVal pobjFiltro)
      
@@ -25,6 +25,7 @@ Partial Public Class ConsultaSeleccion
                     datos = WS_WSEDIV2CatalogosEJB.catClienteFacturacion("1", pobjFiltro.Item(1).ToString, pobjFiltro.Item(2).ToString, pobjFiltro.Item(3).ToString)
                 Catch ex As Exception
                     datos = Nothing
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
 
                 If Not datos Is Nothing Then Exit Do
@@ -53,6 +54,7 @@ Partial Public Class ConsultaSeleccion
             gdsX.AcceptChanges()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
