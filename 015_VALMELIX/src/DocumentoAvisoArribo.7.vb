@@ -27,9 +27,9 @@ Partial Public Class documentoAvisoArribo
                 End If
             End If
         Else
-            ' The last argument, 0 = 1, evaluates to False, so no Help button is shown.
-            ' DefaultDesktopOnly shows the box on the default desktop.
-            MessageBox.Show("Primero debe seleccionar un  país de origen", "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, 0 = 1)
+            ' No Help button is shown.
+            ' The form owns the box, so it opens over the form.
+            MessageBox.Show(Me, "Primero debe seleccionar un  país de origen", "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End If
     End Sub
     Private Sub btnBuscarPuertoDestino_Click(sender As Object, e As EventArgs) Handles btnBuscarPuertoDestino.Click
