@@ -282,7 +282,7 @@ Partial Public Class documentoPlaneacion
         Me.btnEditarNavieraCEnt.Text = "Editar"
         Appearance63.BackColor = System.Drawing.Color.Gainsboro
         Appearance63.Image = My.Resources.Resources.boton_quitar_16
-        Appearance63.ImageBackgroundDisabled = My.Resources.Resources.boton_quitar_16
+        Appearance63.ImageBackgroundDisabled = My.Resources.Resources.boton_quitar_disabled16
         Me.btnBorrrarNavieraCEnt.Appearance = Appearance63
         Me.btnBorrrarNavieraCEnt.ButtonStyle = Infragistics.Win.UIElementButtonStyle.Office2003ToolbarButton
         Me.btnBorrrarNavieraCEnt.Enabled = False
