@@ -39,7 +39,7 @@ Partial Public Class documentoPlaneacion
                     datosplaneacion(5) = dtpFechaFinOperacionExpo.Value.ToString
                     datosplaneacion(6) = dtpFechaDeAtraquePosible.Value.ToString
                     ' Value is assigned to a String by implicit conversion. A value that can't
-                    ' convert throws, which the Catch reports only as the generic message.
+                    ' convert throws, which the Catch reports with the exception message.
                     datosplaneacion(7) = txtNumericGanchosTotalesExpo.Value
                     datosplaneacion(8) = txtNumericToneladasTotalExpo.Value
                     datosplaneacion(9) = txtNumericPTCCamionesExpo.Value
@@ -81,8 +81,13 @@ Partial Public Class documentoPlaneacion
                     ' report has no subreport, and the Catch below handles that.
                     reporte.Subreports(0).SetDataSource(DS_Aux)
                     frmImpresion.CrystalReportViewer1.ReportSource = reporte
+                    AddHandler frmImpresion.FormClosed, Sub(s, e)
+                                                            reporte.Close()
+                                                            reporte.Dispose()
+                                                        End Sub
                     ' Show is not modal, so this method returns while the preview stays open.
                     frmImpresion.Show()
+                    RptBool = True
                 End If
 
             End If
@@ -90,8 +95,13 @@ Partial Public Class documentoPlaneacion
 
         Catch ex As Exception
             ' Every failure in this method, from reading fields through setting the data source,
-            ' ends here, and the exception detail is not shown.
-            MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
+            ' ends here, and the exception message is shown with the generic text.
+            MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar" & vbCrLf & ex.Message)
+        Finally
+            If Not RptBool Then
+                reporte.Close()
+                reporte.Dispose()
+            End If
         End Try
 
 
