@@ -62,11 +62,12 @@ Public Class documentoSolMultipleFrecuente
         'comparar los datos que existan con la edición de un documento
         For intIntentos = 1 To 1
             Try
-                ' A failed call is turned into Nothing, so a service error leaves an empty grid
-                ' with no message. Only errors while filling rows reach the message below.
+                ' A failed call is turned into Nothing and reported, so a service error leaves an
+                ' empty grid with a message. Errors while filling rows reach the message below.
                 m_SolMultipleConsultaAux = WS_WSEDIV2ControlEJB.SolicitudMultipleConsultaFrecuente(pstrPatente, pstrArticulo, pstrTipoManiobra)
             Catch ex As Exception
                 m_SolMultipleConsultaAux = Nothing
+                MessageBox.Show("Error al consultar documentos frecuentes, verifique!")
             End Try
             ' The loop runs once, so this exit only ends that single pass once data arrives.
             If Not m_SolMultipleConsultaAux Is Nothing Then
