@@ -47,23 +47,23 @@ Partial Public Class PlaneacionMercancias
 
                             txtNumericPeso.Value = gridMercancia.ActiveRow.Cells.Item("peso").Value.ToString
 
-                            cmbCapacidad.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            cmbCapacidad.Text = gridMercancia.ActiveRow.Cells.Item("capacidad").Value.ToString
 
-                            txtNumericGanchos.Value = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtNumericGanchos.Value = gridMercancia.ActiveRow.Cells.Item("ganchos").Value.ToString
 
-                            cmdEstado.Value = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            cmdEstado.Value = gridMercancia.ActiveRow.Cells.Item("estado").Value.ToString
 
-                            txtNumericCantidad.Value = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtNumericCantidad.Value = gridMercancia.ActiveRow.Cells.Item("cantidad").Value.ToString
 
-                            txtArea.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtArea.Text = gridMercancia.ActiveRow.Cells.Item("narea").Value.ToString
 
-                            txtProducto.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtProducto.Text = gridMercancia.ActiveRow.Cells.Item("nproducto").Value.ToString
 
-                            txtPuerto.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtPuerto.Text = gridMercancia.ActiveRow.Cells.Item("npuerto").Value.ToString
 
-                            idmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            idmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nidempresa").Value.ToString
 
-                            txtmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nempresa").Value.ToString
 
                             ' The NIDCARGA value is put into the filter unquoted, so it must be
                             ' numeric. An empty value makes the expression invalid, and the
@@ -282,17 +282,17 @@ Partial Public Class PlaneacionMercancias
                             IdPuerto.Text = gridMercancia.ActiveRow.Cells.Item("nidpuerto").Value.ToString
                             txtNumericPeso.Value = gridMercancia.ActiveRow.Cells.Item("peso").Value.ToString
 
-                            cmbCapacidad.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
-                            txtNumericGanchos.Value = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
-                            cmdEstado.Value = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
-                            txtNumericCantidad.Value = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
-                            txtArea.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
-                            txtProducto.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
-                            txtPuerto.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            cmbCapacidad.Text = gridMercancia.ActiveRow.Cells.Item("capacidad").Value.ToString
+                            txtNumericGanchos.Value = gridMercancia.ActiveRow.Cells.Item("ganchos").Value.ToString
+                            cmdEstado.Value = gridMercancia.ActiveRow.Cells.Item("estado").Value.ToString
+                            txtNumericCantidad.Value = gridMercancia.ActiveRow.Cells.Item("cantidad").Value.ToString
+                            txtArea.Text = gridMercancia.ActiveRow.Cells.Item("narea").Value.ToString
+                            txtProducto.Text = gridMercancia.ActiveRow.Cells.Item("nproducto").Value.ToString
+                            txtPuerto.Text = gridMercancia.ActiveRow.Cells.Item("npuerto").Value.ToString
 
-                            idmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            idmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nidempresa").Value.ToString
 
-                            txtmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nidarea").Value.ToString
+                            txtmaniobrista.Text = gridMercancia.ActiveRow.Cells.Item("nempresa").Value.ToString
 
                             ' Hazardous rows for export containers are linked by NIDCARGA in
                             ' CONTENEDORESEXPOIMO.
