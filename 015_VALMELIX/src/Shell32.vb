@@ -24,6 +24,8 @@ Public Class Shell32
     Private Declare Function SHGetFileInfo Lib "Shell32.dll" (ByVal pszPath As String, ByVal dwFileAttributes As UInteger, ByRef psfi As SHFILEINFO, _
 ByVal cbFileInfo As UInteger, ByVal uFlags As UInteger) As IntPtr
 
+    Private Declare Function DestroyIcon Lib "User32.dll" (ByVal hIcon As IntPtr) As Boolean
+
     ''' <summary>
     ''' Only the extension is passed, so every file of the same type gets the same icon whatever the
     ''' full path is.
@@ -37,7 +39,10 @@ ByVal cbFileInfo As UInteger, ByVal uFlags As UInteger) As IntPtr
         ' write.
         SHGetFileInfo(ext, 128, fi, Convert.ToUInt32(Marshal.SizeOf(fi)), Convert.ToUInt32(&H111))
 
-        ico = Icon.FromHandle(fi.hIcon)
+        Using tmp As Icon = Icon.FromHandle(fi.hIcon)
+            ico = DirectCast(tmp.Clone(), Icon)
+        End Using
+        DestroyIcon(fi.hIcon)
         Return ico
     End Function
 
