@@ -373,9 +373,8 @@ Partial Public Class clDocumento
                     Case Is = "1"
                         lbooRetorno = True
                         _nombre_autoasignado = PAR_DatosUsuario.NUsuario
-                        ' The assignee id comes from the record's _nidusuario, not from
-                        ' pNidUsuario. The name comes from the logged-in user.
-                        _nidautoasignado = _nidusuario
+                        ' The assignee id and name both come from the logged-in user.
+                        _nidautoasignado = PAR_DatosUsuario.nidusuario
                         _mensajes = "Proceso Exitoso!, documento Asignado a " & _nombre_autoasignado
                     ' Any result other than "1" or "0" returns False and leaves _mensajes
                     ' unchanged.
