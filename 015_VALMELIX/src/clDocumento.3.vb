@@ -54,9 +54,9 @@ Partial Public Class clDocumento
                     If operacionesCount > 0 Then
                         Dim operaciones As WSEDIV2Control.ModProgramacion_operaciones() = pEdiDocumento.operaciones
                         ' A VB array bound is an upper index, not a length. For 3 operations this
-                        ' allocates 4 slots (0 to 3), the loop fills 0 to 2, and slot 3 stays
-                        ' Nothing. Code reading the array meets that trailing Nothing.
-                        Dim operacionesDestino As clModProgramacionOperacion() = New clModProgramacionOperacion(operacionesCount) {}
+                        ' allocates 3 slots (0 to 2), and the loop fills 0 to 2. Code reading the
+                        ' array meets no trailing Nothing.
+                        Dim operacionesDestino As clModProgramacionOperacion() = New clModProgramacionOperacion(operacionesCount - 1) {}
                         For i = 0 To operacionesCount - 1
                             operacionesDestino(i) = New clModProgramacionOperacion()
                             operacionesDestino(i).nidmodprogramacion = operaciones(i).nidmodprogramacion
@@ -147,9 +147,9 @@ Partial Public Class clDocumento
                     OperacionesAvisoArriboCount = pEdiDocumento.AvisoArribooperaciones.Length
                     If OperacionesAvisoArriboCount > 0 Then
                         OperacionesAvisoArriboOrigen = pEdiDocumento.AvisoArribooperaciones
-                        ' Same upper-bound sizing as in case 5: the array holds one more slot than
-                        ' there are source operations, and the last slot stays Nothing.
-                        OperacionesAvisoArriboDestino = New clAvisoArriboOperacion(OperacionesAvisoArriboCount) {}
+                        ' Same upper-bound sizing as in case 5: the array holds one slot per
+                        ' source operation.
+                        OperacionesAvisoArriboDestino = New clAvisoArriboOperacion(OperacionesAvisoArriboCount - 1) {}
                         For i = 0 To OperacionesAvisoArriboCount - 1
                             OperacionesAvisoArriboDestino(i) = New clAvisoArriboOperacion()
                             OperacionesAvisoArriboDestino(i).nidavisoarribo = OperacionesAvisoArriboOrigen(i).nidavisoarribo
@@ -166,8 +166,8 @@ Partial Public Class clDocumento
                     OperacionesAvisoArriboCount = pEdiDocumento.AvisoArribomaniobristas.Length
                     If OperacionesAvisoArriboCount > 0 Then
                         ManiobristasAvisoArriboOrigen = pEdiDocumento.AvisoArribomaniobristas
-                        ' Sized count + 1, so the last crew slot stays Nothing.
-                        ManiobristasAvisoArriboDestino = New clAvisoArriboManiobrista(OperacionesAvisoArriboCount) {}
+                        ' Sized to the count, so every crew slot is filled.
+                        ManiobristasAvisoArriboDestino = New clAvisoArriboManiobrista(OperacionesAvisoArriboCount - 1) {}
                         For i = 0 To OperacionesAvisoArriboCount - 1
                             ManiobristasAvisoArriboDestino(i) = New clAvisoArriboManiobrista()
                             ManiobristasAvisoArriboDestino(i).nidavisoarribo = ManiobristasAvisoArriboOrigen(i).nidavisoarribo
@@ -182,8 +182,8 @@ Partial Public Class clDocumento
                     NavierasAvisoArriboCount = pEdiDocumento.AvisoArribonavieras.Length
                     If NavierasAvisoArriboCount > 0 Then
                         NavierasAvisoArriboOrigen = pEdiDocumento.AvisoArribonavieras
-                        ' Sized count + 1, so the last shipping-line slot stays Nothing.
-                        NavierasAvisoArriboDestino = New clAvisoArriboNaviera(NavierasAvisoArriboCount) {}
+                        ' Sized to the count, so every shipping-line slot is filled.
+                        NavierasAvisoArriboDestino = New clAvisoArriboNaviera(NavierasAvisoArriboCount - 1) {}
                         For i = 0 To NavierasAvisoArriboCount - 1
                             NavierasAvisoArriboDestino(i) = New clAvisoArriboNaviera()
                             NavierasAvisoArriboDestino(i).nidavisoarribo = NavierasAvisoArriboOrigen(i).nidavisoarribo
@@ -200,8 +200,8 @@ Partial Public Class clDocumento
                     ArchivosAvisoArriboCount = pEdiDocumento.AvisoArriboarchivos.Length
                     If ArchivosAvisoArriboCount > 0 Then
                         ArchivosAvisoArriboOrigen = pEdiDocumento.AvisoArriboarchivos
-                        ' Sized count + 1, so the last attachment slot stays Nothing.
-                        AnexosDestino = New clDocumentoAnexo(ArchivosAvisoArriboCount) {}
+                        ' Sized to the count, so every attachment slot is filled.
+                        AnexosDestino = New clDocumentoAnexo(ArchivosAvisoArriboCount - 1) {}
                         For i = 0 To ArchivosAvisoArriboCount - 1
                             AnexosDestino(i) = New clDocumentoAnexo()
                             AnexosDestino(i).nidarchivo = ArchivosAvisoArriboOrigen(i).nid
@@ -341,8 +341,8 @@ Partial Public Class clDocumento
                     IncidenciaPagoCount = pEdiDocumento.incidenciaPago_mercancias.Length
                     If IncidenciaPagoCount > 0 Then
                         IncidenciaPagoOrigen = pEdiDocumento.incidenciaPago_mercancias
-                        ' Sized count + 1, so the last goods slot stays Nothing.
-                        IncidenciasDestino = New clIntensionPagoMercancia(IncidenciaPagoCount) {}
+                        ' Sized to the count, so every goods slot is filled.
+                        IncidenciasDestino = New clIntensionPagoMercancia(IncidenciaPagoCount - 1) {}
                         For i = 0 To IncidenciaPagoCount - 1
                             IncidenciasDestino(i) = New clIntensionPagoMercancia()
                             IncidenciasDestino(i).buque = IncidenciaPagoOrigen(i).buque
@@ -380,8 +380,8 @@ Partial Public Class clDocumento
                     AnexosCount = pEdiDocumento.anexos.Length
                     If AnexosCount > 0 Then
                         AnexosOrigen = pEdiDocumento.anexos
-                        ' Sized count + 1, so the last attachment slot stays Nothing.
-                        AnexosDestino = New clDocumentoAnexo(AnexosCount) {}
+                        ' Sized to the count, so every attachment slot is filled.
+                        AnexosDestino = New clDocumentoAnexo(AnexosCount - 1) {}
                         For i = 0 To AnexosCount - 1
                             AnexosDestino(i) = New clDocumentoAnexo()
                             AnexosDestino(i).nidarchivo = AnexosOrigen(i).nid
@@ -489,9 +489,9 @@ Partial Public Class clDocumento
                     CargaCount = pEdiDocumento.carga.Length
                     If CargaCount > 0 Then
                         CargaOrigen = pEdiDocumento.carga
-                        ' Sized count + 1, so the last cargo slot stays Nothing. The counter
+                        ' Sized to the count, so every cargo slot is filled. The counter
                         ' CargaCount is reused for every child list that follows.
-                        CargaDestino = New clSolMultipleCarga(CargaCount) {}
+                        CargaDestino = New clSolMultipleCarga(CargaCount - 1) {}
                         For i = 0 To CargaCount - 1
                             CargaDestino(i) = New clSolMultipleCarga()
                             CargaDestino(i).Cantidad = CargaOrigen(i).cantidad
@@ -517,8 +517,8 @@ Partial Public Class clDocumento
                     CargaCount = pEdiDocumento.contenedores.Length
                     If CargaCount > 0 Then
                         ContenedoresOrigen = pEdiDocumento.contenedores
-                        ' Sized count + 1, so the last container slot stays Nothing.
-                        ContenedoresDestino = New clSolMultipleContenedor(CargaCount) {}
+                        ' Sized to the count, so every container slot is filled.
+                        ContenedoresDestino = New clSolMultipleContenedor(CargaCount - 1) {}
                         For i = 0 To CargaCount - 1
                             ContenedoresDestino(i) = New clSolMultipleContenedor()
                             ContenedoresDestino(i).Capacidad = ContenedoresOrigen(i).capacidad
@@ -541,8 +541,8 @@ Partial Public Class clDocumento
                     CargaCount = pEdiDocumento.vehiculos.Length
                     If CargaCount > 0 Then
                         VehiculosOrigen = pEdiDocumento.vehiculos
-                        ' Sized count + 1, so the last vehicle slot stays Nothing.
-                        VehiculosDestino = New clSolMultipleVehiculo(CargaCount) {}
+                        ' Sized to the count, so every vehicle slot is filled.
+                        VehiculosDestino = New clSolMultipleVehiculo(CargaCount - 1) {}
                         For i = 0 To CargaCount - 1
                             VehiculosDestino(i) = New clSolMultipleVehiculo()
                             VehiculosDestino(i).Marca = VehiculosOrigen(i).marca
@@ -590,8 +590,8 @@ Partial Public Class clDocumento
                     CargaCount = pEdiDocumento.movAlmacenes.Length
                     If CargaCount > 0 Then
                         AlmacenOrigen = pEdiDocumento.movAlmacenes
-                        ' Sized count + 1, so the last warehouse movement slot stays Nothing.
-                        AlmacenDestino = New clSolMultipleAlmacen(CargaCount) {}
+                        ' Sized to the count, so every warehouse movement slot is filled.
+                        AlmacenDestino = New clSolMultipleAlmacen(CargaCount - 1) {}
                         For i = 0 To CargaCount - 1
                             AlmacenDestino(i) = New clSolMultipleAlmacen()
                             AlmacenDestino(i).Almacen = AlmacenOrigen(i).almacen
@@ -621,8 +621,8 @@ Partial Public Class clDocumento
                     CargaCount = pEdiDocumento.rectificaciones.Length
                     If CargaCount > 0 Then
                         RectificacionOrigen = pEdiDocumento.rectificaciones
-                        ' Sized count + 1, so the last rectification slot stays Nothing.
-                        RectificacionDestino = New clSolMultipleRectificacion(CargaCount) {}
+                        ' Sized to the count, so every rectification slot is filled.
+                        RectificacionDestino = New clSolMultipleRectificacion(CargaCount - 1) {}
                         For i = 0 To CargaCount - 1
                             RectificacionDestino(i) = New clSolMultipleRectificacion()
                             RectificacionDestino(i).Fecha_rec = RectificacionOrigen(i).fecha_rec
@@ -706,8 +706,8 @@ Partial Public Class clDocumento
                     PersonalCount = pEdiDocumento.personal.Length
                     If PersonalCount > 0 Then
                         PersonalOrigen = pEdiDocumento.personal
-                        ' Sized count + 1, so the last person slot stays Nothing.
-                        PersonalDestino = New clFormatoUnicoPersonal(PersonalCount) {}
+                        ' Sized to the count, so every person slot is filled.
+                        PersonalDestino = New clFormatoUnicoPersonal(PersonalCount - 1) {}
                         For x = 0 To PersonalCount - 1
                             PersonalDestino(x) = New clFormatoUnicoPersonal()
                             PersonalDestino(x).ApellidoMat = PersonalOrigen(x).apellidomat
@@ -762,8 +762,8 @@ Partial Public Class clDocumento
                     VehiculoCount = pEdiDocumento.vehiculos.Length
                     If VehiculoCount > 0 Then
                         VehiculosOrigen = pEdiDocumento.vehiculos
-                        ' Sized count + 1, so the last vehicle slot stays Nothing.
-                        VehiculosDestino = New clFormatoUnicoVehiculo(VehiculoCount) {}
+                        ' Sized to the count, so every vehicle slot is filled.
+                        VehiculosDestino = New clFormatoUnicoVehiculo(VehiculoCount - 1) {}
                         For x = 0 To VehiculoCount - 1
                             VehiculosDestino(x) = New clFormatoUnicoVehiculo()
                             VehiculosDestino(x).Color = VehiculosOrigen(x).color
@@ -814,8 +814,8 @@ Partial Public Class clDocumento
                     ArchivoCount = pEdiDocumento.archivos.Length
                     If ArchivoCount > 0 Then
                         ArchivosOrigen = pEdiDocumento.Archivos
-                        ' Sized count + 1, so the last attachment slot stays Nothing.
-                        ArchivosDestino = New clDocumentoAnexo(ArchivoCount) {}
+                        ' Sized to the count, so every attachment slot is filled.
+                        ArchivosDestino = New clDocumentoAnexo(ArchivoCount - 1) {}
                         For x = 0 To ArchivoCount - 1
                             ArchivosDestino(x) = New clDocumentoAnexo()
                             ' Unlike the arrival notice, no file type is set here, so
