@@ -262,6 +262,7 @@ Partial Public Class clDocumento
                 _mensajes = "Error al crear el Documento, verifique su conecxión de internet" & vbNewLine & _
                             "Código:clDocumento(3)"
                 prstCodigo = ""
+                objEncabezadoDocumento = Nothing
             End Try
         Next intI
         ' The service values replace the local ones, including nidempresa, nidusuario and
