@@ -1,8 +1,8 @@
 Option Explicit On
 ''' <summary>
-''' Each property keeps its value as text in a String field but exposes it as Integer, and VB
-''' converts on every get and set. The fields are private and only these Integer setters write them,
-''' so a field holds either Nothing or the decimal text of an Integer, and every read converts back.
+''' Each property keeps its value as text in a String field; the numeric ones expose it as Integer, and VB
+''' converts on every get and set. The fields are private and only these setters write them,
+''' so a numeric field holds either Nothing or the decimal text of an Integer, and every read converts back.
 ''' </summary>
 Public Class clIntencionPago
     Private _nid As String
@@ -55,38 +55,38 @@ Public Class clIntencionPago
         End Set
     End Property
     Private _nombre_naviera As String
-    Public Property nombre_naviera() As Integer
+    Public Property nombre_naviera() As String
         Get
             Return _nombre_naviera
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _nombre_naviera = Value
         End Set
     End Property
     Private _nombre_ag_aduanal As String
-    Public Property nombre_ag_aduanal() As Integer
+    Public Property nombre_ag_aduanal() As String
         Get
             Return _nombre_ag_aduanal
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _nombre_ag_aduanal = Value
         End Set
     End Property
     Private _nombre_cliente As String
-    Public Property nombre_cliente() As Integer
+    Public Property nombre_cliente() As String
         Get
             Return _nombre_cliente
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _nombre_cliente = Value
         End Set
     End Property
     Private _rfc_cliente As String
-    Public Property rfc_cliente() As Integer
+    Public Property rfc_cliente() As String
         Get
             Return _rfc_cliente
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _rfc_cliente = Value
         End Set
     End Property
@@ -179,11 +179,11 @@ Public Class clIntencionPago
     Private _comentarios As String
 
 
-    Public Property comentarios() As Integer
+    Public Property comentarios() As String
         Get
             Return _comentarios
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _comentarios = Value
         End Set
     End Property
@@ -206,8 +206,8 @@ Public Class clIntencionPago
     
 End Class
 ''' <summary>
-''' One item line, with the same text-behind-Integer storage as clIntencionPago: an unset property
-''' reads 0, and any value set is kept as its decimal text.
+''' One item line, with the same text-behind-Integer storage as clIntencionPago for its numeric
+''' properties: an unset numeric property reads 0, and any value set is kept as its decimal text.
 ''' </summary>
 Public Class clIntencionPagoMercancia
     Private _nidincidenciapago As String
@@ -256,11 +256,11 @@ Public Class clIntencionPagoMercancia
         End Set
     End Property
     Private _desc_buque As String
-    Public Property desc_buque() As Integer
+    Public Property desc_buque() As String
         Get
             Return _desc_buque
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _desc_buque = Value
         End Set
     End Property
@@ -310,11 +310,11 @@ Public Class clIntencionPagoMercancia
         End Set
     End Property
     Private _desc_mercancia As String
-    Public Property desc_mercancia() As Integer
+    Public Property desc_mercancia() As String
         Get
             Return _desc_mercancia
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _desc_mercancia = Value
         End Set
     End Property
