@@ -275,7 +275,7 @@ Public Class clWidgets
             If FondeadosWs.Length > 0 Then
 
                 Do
-                    ' feta fills two consecutive columns: first read directly, then with an "NA"
+                    ' feta fills two consecutive columns, both with an "NA"
                     ' fallback. The missing-value text is "NA" for dates and times and "NO TIENE"
                     ' for tmanifiesto, tplaneacion and registro.
                     FondeadosDs.FONDEADOS.AddFONDEADOSRow(
@@ -285,7 +285,7 @@ Public Class clWidgets
                         FondeadosWs(x).dc.ToString(),
                         FondeadosWs(x).descripcarga.ToString(),
                         FondeadosWs(x).eslora.ToString(),
-                        FondeadosWs(x).feta.ToString(),
+                        IIf(FondeadosWs(x).feta Is Nothing, "NA", FondeadosWs(x).feta),
                         IIf(FondeadosWs(x).feta Is Nothing, "NA", FondeadosWs(x).feta),
                         IIf(FondeadosWs(x).ffondeo Is Nothing, "NA", FondeadosWs(x).ffondeo),
                         IIf(FondeadosWs(x).heta Is Nothing, "NA", FondeadosWs(x).heta),
@@ -329,10 +329,8 @@ Public Class clWidgets
         Dim FechaConsulta As DateTime
         Dim FondeadosDs As New DS_Fondeados
         x = 0
-        ' Today is turned into text in the current culture's short date form before parsing.
-        ' ParseExact needs that text to be exactly dd/MM/yyyy. This line is outside the Try, so
-        ' any other form raises to the caller.
-        FechaConsulta = Date.ParseExact(Date.Today(), "dd/MM/yyyy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
+        ' Today's date at midnight, the same time of day as the dates parsed from feta.
+        FechaConsulta = Date.Today()
         Dim y As Integer = 0
 
 
@@ -383,7 +381,7 @@ Public Class clWidgets
 
             ProgramadosWs = WS_WSEDIV2Catalogos.buquesProgramados()
 
-            Do
+            Do While y <= ProgramadosWs.Length() - 1
 
                 FechaArchivo = New DateTime
                 ' Each feta must be dd/MM/yyyy text. Any other form throws, which stops loading
@@ -420,7 +418,7 @@ Public Class clWidgets
                     FondeadosDs.PROGRAMADOS.AcceptChanges()
                 End If
                 y = y + 1
-            Loop Until y > ProgramadosWs.Length() - 1
+            Loop
 
             y = 0
 
