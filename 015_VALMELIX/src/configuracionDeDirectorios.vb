@@ -6,7 +6,9 @@ Public Class configuracionDeDirectorios
     Sub Init()
 
         dsConfig = New DS_configuracionLocal
-        dsConfig.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
+        If mdlGenerales.existeArchivo(Application.StartupPath & "\configuracionLocal.xml") Then
+            dsConfig.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
+        End If
 
         Try
             Dim drBuscar() As DataRow = dsConfig.firmas.Select()
@@ -142,10 +144,11 @@ Public Class configuracionDeDirectorios
     End Sub
     Private Sub btnBuscarDirectorios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarDirectorios.Click
         Dim objSelectDirectory As System.Windows.Forms.FolderBrowserDialog = FolderBrowserDialog1
-        objSelectDirectory.ShowDialog()
-        ' A trailing backslash is appended to the chosen path; an empty SelectedPath leaves the
-        ' field empty.
-        txtDirectorio.Text = IIf(objSelectDirectory.SelectedPath.Length > 0, objSelectDirectory.SelectedPath & "\", "")
+        If objSelectDirectory.ShowDialog() = DialogResult.OK Then
+            ' A trailing backslash is appended to the chosen path; an empty SelectedPath leaves the
+            ' field empty.
+            txtDirectorio.Text = IIf(objSelectDirectory.SelectedPath.Length > 0, objSelectDirectory.SelectedPath & "\", "")
+        End If
         objSelectDirectory = Nothing
     End Sub
 
