@@ -163,6 +163,7 @@ Partial Class configuracionDeFirmas
         UltraGridColumn2.Header.VisiblePosition = 1
         UltraGridColumn2.Width = 124
         UltraGridColumn3.Header.VisiblePosition = 2
+        UltraGridColumn3.Hidden = True
         UltraGridColumn3.Width = 81
         UltraGridColumn4.Header.VisiblePosition = 3
         UltraGridColumn4.Style = Infragistics.Win.UltraWinGrid.ColumnStyle.CheckBox
