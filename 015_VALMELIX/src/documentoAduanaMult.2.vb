@@ -89,7 +89,7 @@ Partial Public Class documentoAduanaMult
                     'No hace nada porque no trajo ninguna accion del documento, solo lo muestra.
             End Select
         Catch ex As Exception
-            MessageBox.Show("´Código(3):Problema al cargar el documento, Informe al administrador del sistema " & "documento:" & pObjDocumento.codigo)
+            MessageBox.Show("´Código(3):Problema al cargar el documento, Informe al administrador del sistema " & "documento:" & If(pObjDocumento IsNot Nothing, pObjDocumento.codigo, ""))
         End Try
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class documentoAduanaMult
             gobjDocumento.asunto = Text
 
             ' Only the first entry of documentoAduanaMultiple is shown; if it is empty or Nothing
-            ' the outer handler swallows the error and the remaining fields stay as cleared.
+            ' the outer handler reports the error and the remaining fields stay as cleared.
             dtpFechaDeFin.Value = gobjDocumentoAduana.documentoAduanaMultiple(0).ffinOperacion
             dtpFechaDeInicio.Value = gobjDocumentoAduana.documentoAduanaMultiple(0).finicioOperacion
             txtDescripcion.Text = gobjDocumentoAduana.documentoAduanaMultiple(0).comentarios
@@ -426,7 +426,7 @@ Partial Public Class documentoAduanaMult
 
 
         Catch ex As Exception
-
+            MessageBox.Show("Problema al mostrar los datos del documento, Informe al administrador del sistema: " & ex.Message)
         End Try
     End Sub
 
