@@ -50,7 +50,7 @@ Partial Public Class documentoAduanaMult
             gobjAduanaDocumento.niddocumento = gobjDocumento.nid
             gobjAduanaDocumento.observacionessupervisor = txtobservacionessupervisor.Text
             If gridEmpresasSeleccionada.Rows.Count > 0 Then
-                ReDim gobjEmpresas(gridEmpresasSeleccionada.Rows.Count)
+                ReDim gobjEmpresas(gridEmpresasSeleccionada.Rows.Count - 1)
                 lintIndice = 0
 
                 For lintI = 0 To gridEmpresasSeleccionada.Rows.Count - 1
@@ -175,7 +175,7 @@ Partial Public Class documentoAduanaMult
                     gobjAduanaDocumento.niddocumento = gobjDocumento.nid
 
                     If gridEmpresasSeleccionada.Rows.Count > 0 Then
-                        ReDim gobjEmpresas(gridEmpresasSeleccionada.Rows.Count)
+                        ReDim gobjEmpresas(gridEmpresasSeleccionada.Rows.Count - 1)
                         lintC = 0
 
                         For lintC = 0 To gridEmpresasSeleccionada.Rows.Count - 1
@@ -215,6 +215,7 @@ Partial Public Class documentoAduanaMult
 
                         gobjDocumentoAduana = CType(gobjDocumento.obtenerDocumento, ClsDocumento)
                         ArchivosActualizaLista()
+                        lblnResultado = True
                     Else
                         gEstadoDocumentoActual = enumEstadoDeDocumento.ErrorEnDocumento
                         Exit For
@@ -224,7 +225,7 @@ Partial Public Class documentoAduanaMult
                     Exit For
                 End If
             Next
-            Return True
+            Return lblnResultado
         Catch ex As Exception
             Return False
         End Try
