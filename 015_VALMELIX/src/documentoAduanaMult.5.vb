@@ -379,7 +379,6 @@ Partial Public Class documentoAduanaMult
         ' Procedimiento : unDocumentoAtras
         ' DateTime      : 05/12/2006 09:53
         '---------------------------------------------------------------------------------------
-        Dim gobjDocumento As clDocumento = Nothing
         Dim gintUltimaPosicionGlstInc As Integer = 0
 
         ' glstDocumentos is read late-bound from the parent form, so a parent without that member
@@ -393,8 +392,10 @@ Partial Public Class documentoAduanaMult
                 gintPosicion = 0
             Else
                 gintPosicion = gintPosicion - 1
+                tlbarBtnDer.Enabled = True
             End If
             gobjDocumento = gobjParent.glstDocumentos(gintPosicion)
+            Init(gobjDocumento.nidestado_proceso, gobjDocumento.tipodocumento, gobjDocumento.nidrolusuario, gobjDocumento, gobjParent)
         End If
 
     End Sub
@@ -403,7 +404,6 @@ Partial Public Class documentoAduanaMult
         ' Procedimiento : unDocumentoAdelante
         ' DateTime      : 05/12/2006 10:01
         '---------------------------------------------------------------------------------------
-        Dim gobjDocumento As clDocumento = Nothing
         Dim gintUltimaPosicionGlstInc As Integer = 0
 
 
@@ -426,6 +426,7 @@ Partial Public Class documentoAduanaMult
                 gintPosicion = gintPosicion + 1
             End If
             gobjDocumento = gobjParent.glstDocumentos(gintPosicion)
+            Init(gobjDocumento.nidestado_proceso, gobjDocumento.tipodocumento, gobjDocumento.nidrolusuario, gobjDocumento, gobjParent)
         End If
 
     End Sub
