@@ -82,6 +82,7 @@ Partial Public Class documentoAvisoArribo
         If gridSeleccion_Maniobrista.Rows.Count > 0 Then
             If Not gridSeleccion_Maniobrista.ActiveRow Is Nothing Then
                 gridSeleccion_Maniobrista.ActiveRow.Delete(False)
+                gblnSeModificaronManiobristas = True
             End If
         End If
     End Sub
@@ -194,14 +195,24 @@ Partial Public Class documentoAvisoArribo
         End Try
     End Function
 
+    Private Function obtenerUltimoIdArchivo() As Integer
+        Dim ultimo As Integer = 0
+        For Each fila As DataRow In DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.Rows
+            If fila.RowState <> DataRowState.Deleted AndAlso IsNumeric(fila(0)) AndAlso CInt(fila(0)) > ultimo Then
+                ultimo = CInt(fila(0))
+            End If
+        Next
+        Return ultimo
+    End Function
+
 
     'Para todos los eventos de los archivos se asume que debe existir x archivo de ese tipo
     Private Sub btnLocalizarArchivoShipParticulars_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocalizarArchivoShipParticulars.Click
         Dim existe As Boolean
         Dim bindSourceArchivo As System.Data.DataRowView = ARCHIVOSSELECTBindingSource.Current
         Dim i As Integer
-        ' The new row id is the current row count plus one, e.g. 3 attached files give id "4".
-        Dim ultimo_id As Integer = DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.Rows.Count
+        ' The new row id is the highest existing id plus one, e.g. ids 1 and 3 give id "4".
+        Dim ultimo_id As Integer = obtenerUltimoIdArchivo()
         Dim archivo() As Byte = Nothing
         Dim archivoNombre As String = ""
 
@@ -241,7 +252,7 @@ Partial Public Class documentoAvisoArribo
         Dim existe As Boolean
         Dim bindSourceArchivo As System.Data.DataRowView = ARCHIVOSSELECTBindingSource.Current
         Dim i As Integer
-        Dim ultimo_id As Integer = DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.Rows.Count
+        Dim ultimo_id As Integer = obtenerUltimoIdArchivo()
         Dim archivo() As Byte = Nothing
         Dim archivoNombre As String = ""
 
@@ -276,7 +287,7 @@ Partial Public Class documentoAvisoArribo
         Dim existe As Boolean
         Dim bindSourceArchivo As System.Data.DataRowView = ARCHIVOSSELECTBindingSource.Current
         Dim i As Integer
-        Dim ultimo_id As Integer = DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.Rows.Count
+        Dim ultimo_id As Integer = obtenerUltimoIdArchivo()
         Dim archivo() As Byte = Nothing
         Dim archivoNombre As String = ""
 
@@ -328,6 +339,7 @@ Partial Public Class documentoAvisoArribo
                 gintPosicion = 0
             Else
                 gintPosicion = gintPosicion - 1
+                tlbarBtnDer.Enabled = True
             End If
             objDocumento = gobjParent.glstDocumentos(gintPosicion)
             Me.Init(objDocumento.nidestado_proceso, objDocumento, gobjParent, enumAccionesDeDocumento.SinAccion)
@@ -353,6 +365,7 @@ Partial Public Class documentoAvisoArribo
                 gintPosicion = ultimaPosicion
             Else
                 gintPosicion = gintPosicion + 1
+                tlbarBtnIzq.Enabled = True
             End If
             objDocumento = gobjParent.glstDocumentos(gintPosicion)
             Me.Init(objDocumento.nidestado_proceso, objDocumento, gobjParent, enumAccionesDeDocumento.SinAccion)
@@ -400,9 +413,7 @@ Partial Public Class documentoAvisoArribo
         Try
             ' When the file is missing, an empty DiffGram is written first, so the read below
             ' always has a file to load.
-            If existeArchivo(Application.StartupPath & "\clientes.xml") Then
-                DS_ClientesLocales.ReadXml(Application.StartupPath & "\clientes.xml", XmlReadMode.IgnoreSchema)
-            Else
+            If Not existeArchivo(Application.StartupPath & "\clientes.xml") Then
                 DS_ClientesLocales.WriteXml(Application.StartupPath & "\clientes.xml", XmlWriteMode.DiffGram)
             End If
 
