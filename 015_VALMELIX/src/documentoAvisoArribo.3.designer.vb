@@ -610,7 +610,7 @@ Partial Class documentoAvisoArribo
         Me.txtMMSI.Size = New System.Drawing.Size(100, 21)
         Me.txtMMSI.TabIndex = 9
         Me.txtMMSI.Tag = ""
-        Me.txtMMSI.Text = "012345678"
+        Me.txtMMSI.Text = ""
         '
         'lblMMSI
         '
