@@ -287,6 +287,8 @@ Partial Public Class documentoAvisoArribo
                     End If
                 Next
             End If
+            Me.DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.Clear()
+            Me.DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.AcceptChanges()
             If Not gobjAnexos Is Nothing Then
                 For inti = 0 To gobjAnexos.Length - 1
                     If Not gobjAnexos(inti) Is Nothing Then
