@@ -429,6 +429,7 @@ Partial Public Class documentoAvisoArribo
     Private Sub limpiarMensajeroDeError()
         Me.errorProviderAvisoArribo.SetError(Me.txtViaje, "")
         Me.errorProviderAvisoArribo.SetError(Me.txtIdBuque, "")
+        Me.errorProviderAvisoArribo.SetError(Me.txtMMSI, "")
 
         Me.errorProviderAvisoArribo.SetError(Me.dtpFechaEstimadaPartida, "")
         Me.errorProviderAvisoArribo.SetError(Me.dtpFechaEstimadaArribo, "")
