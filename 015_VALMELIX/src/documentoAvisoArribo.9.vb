@@ -40,14 +40,15 @@ Partial Public Class documentoAvisoArribo
             ' taken whenever any operation text contains "CARGA". The coastal (cabotaje) fields
             ' are checked only when no operation text contains "CARGA".
             If InStr(strOperacionesConcatenadas, "DESCARGA", CompareMethod.Text) > 0 Or InStr(strOperacionesConcatenadas, "CARGA", CompareMethod.Text) > 0 Then
-                ' When some operation contains "DESCARGA", only the import fields are checked. The
-                ' export fields are not checked, even if another operation is a plain load.
+                ' When some operation contains "DESCARGA", the import fields are checked. The
+                ' export fields are checked when some "CARGA" remains outside every "DESCARGA".
                 If InStr(strOperacionesConcatenadas, "DESCARGA", CompareMethod.Text) > 0 Then
                     blnTieneCargaImpo = True
                     If txtIDTipo_Carga_Impo.Text = "" Or txtDescrip_CargaImpo.Text = "" Or txtTonelaje_Estimado_Impo.Text = "" Or txtDescarga_Prevista_Impo.Text = "" Then
                         blnEsCompleto = False
                     End If
-                ElseIf InStr(strOperacionesConcatenadas, "CARGA", CompareMethod.Text) > 0 Then
+                End If
+                If InStr(Replace(strOperacionesConcatenadas, "DESCARGA", ""), "CARGA", CompareMethod.Text) > 0 Then
                     blnTieneCargaOCab = True
                     If txtIDTipo_Carga_Expo.Text = "" Or txtDescrip_CargaExpo.Text = "" Or txtTonelaje_Estimado_Expo.Text = "" Or txtCarga_Prevista_Expo.Text = "" Then
                         blnEsCompleto = False
@@ -230,9 +231,14 @@ Partial Public Class documentoAvisoArribo
                 ' Show is non-modal, so this method returns while the viewer stays open with the
                 ' report as its source.
                 objDialogo.Show()
+            Else
+                myReportDocument.Close()
+                myReportDocument.Dispose()
             End If
 
         Catch ex As Exception
+            myReportDocument.Close()
+            myReportDocument.Dispose()
             ' Every exception here gives the same generic message; the exception text is not
             ' shown.
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
@@ -252,8 +258,7 @@ Partial Public Class documentoAvisoArribo
         Dim arrIncidencias As WSEDIV2Control.Incidencias() = Nothing
         dsIncidencias = New DS_AuxDoctoAvisoArribo
 
-        ' The loop makes exactly one attempt. A service exception is swallowed and handled the
-        ' same as no incidents.
+        ' The loop makes exactly one attempt. A service exception is passed on to the caller.
         For intIntento = 1 To 1
             Try
                 arrIncidencias = WS_WSEDIV2Control.IncidenciasConsulta(gobjDocumento.nidempresa, gobjDocumento.nidusuario, gobjDocumento.nid)
@@ -261,7 +266,7 @@ Partial Public Class documentoAvisoArribo
                     Exit For
                 End If
             Catch ex As Exception
-                arrIncidencias = Nothing
+                Throw
             End Try
         Next
 
@@ -272,7 +277,7 @@ Partial Public Class documentoAvisoArribo
                 dsIncidencias.INCIDENCIAS.AddINCIDENCIASRow(arrIncidencias(intIntento).FEMISION, arrIncidencias(intIntento).NUSUARIO, arrIncidencias(intIntento).DESCINC, arrIncidencias(intIntento).EMISOR)
             Next
         Else
-            ' This message appears whenever the service returned Nothing or threw, including
+            ' This message appears whenever the service returned Nothing, including
             ' during printing. An empty array adds no rows and shows no message.
             MsgBox("No existen incidencias para este documento")
         End If
@@ -543,8 +548,9 @@ Partial Public Class documentoAvisoArribo
             crearDocumentoParaFirma = dsImpresion
 
         Catch ex As Exception
-            ' A failure here shows no message. The caller only sees Nothing and reports the
+            ' A failure here shows the exception text. The caller sees Nothing and reports the
             ' signing as not done.
+            MsgBox(ex.Message)
             crearDocumentoParaFirma = Nothing
         End Try
     End Function
