@@ -9,7 +9,7 @@ Partial Public Class documentoConsultasAvanzadas
     ''' <summary>
     ''' Runs the advanced search. It builds the filter, calls the service, decrypts each record into
     ''' the EJBDocumentos table, fills glstDocumentos and binds the grid. Any exception raised
-    ''' inside the Try is caught and dropped, so the screen simply stays as it was.
+    ''' inside the Try is caught and reported in the status bar and a message box.
     ''' </summary>
     Public Sub ejecutarConsulta()
         Dim lclsFiltro As New WSEDIV2ControlEJB.ClsDocumentoConsultaFiltro
@@ -155,29 +155,30 @@ Partial Public Class documentoConsultasAvanzadas
                     pbarProgreso.Value = 0
                     pbarProgreso.Step = 1
                     ReDim glstDocumentos(lcontador)
-                    lblContador.Text = "Documentos: " & lcontador.ToString
+                    lblContador.Text = "Documentos: " & ldocumentos.Length.ToString
                     For li = 0 To ldocumentos.Length - 1
                         ' Records without nid are skipped. Their glstDocumentos slot stays Nothing
                         ' and the progress bar does not step.
                         If ldocumentos(li).nid IsNot Nothing Then
-                            If ldocumentos(li).asunto Is Nothing Or ldocumentos(li).asunto.ToString.Length = 0 Then
+                            If ldocumentos(li).asunto Is Nothing OrElse ldocumentos(li).asunto.ToString.Length = 0 Then
                                 asunto = ""
                             Else
                                 asunto = DesEncriptado(ldocumentos(li).asunto, "")
                             End If
-                            If ldocumentos(li).buque Is Nothing Or ldocumentos(li).buque.ToString.Length = 0 Then
+                            If ldocumentos(li).buque Is Nothing OrElse ldocumentos(li).buque.ToString.Length = 0 Then
                                 Buque = ""
                             Else
                                 Buque = DesEncriptado(ldocumentos(li).buque, "")
                             End If
 
-                            If ldocumentos(li).descripcion Is Nothing Or ldocumentos(li).descripcion.ToString.Length = 0 Then
+                            If ldocumentos(li).descripcion Is Nothing OrElse ldocumentos(li).descripcion.ToString.Length = 0 Then
                                 descripcion = ""
                             Else
                                 descripcion = DesEncriptado(ldocumentos(li).descripcion, "")
                             End If
-                            If ldocumentos(li).eta Is Nothing Or ldocumentos(li).eta.ToString.Length = 0 Then
+                            If ldocumentos(li).eta Is Nothing OrElse ldocumentos(li).eta.ToString.Length = 0 Then
                                 Eta = ""
+                                var = ""
                             Else
                                 Eta = DesEncriptado(ldocumentos(li).eta, "")
                                 var = ""
@@ -188,38 +189,38 @@ Partial Public Class documentoConsultasAvanzadas
                                 End If
                             End If
 
-                            If ldocumentos(li).folio_Entrada Is Nothing Or ldocumentos(li).folio_Entrada.ToString.Length = 0 Then
+                            If ldocumentos(li).folio_Entrada Is Nothing OrElse ldocumentos(li).folio_Entrada.ToString.Length = 0 Then
                                 Folio_Entrada = ""
                             Else
                                 Folio_Entrada = DesEncriptado(ldocumentos(li).folio_Entrada, "")
                             End If
 
 
-                            If ldocumentos(li).vid Is Nothing Or ldocumentos(li).vid.ToString.Length = 0 Then
+                            If ldocumentos(li).vid Is Nothing OrElse ldocumentos(li).vid.ToString.Length = 0 Then
                                 Viaje = ""
                             Else
                                 Viaje = DesEncriptado(ldocumentos(li).vid, "")
                             End If
 
-                            If ldocumentos(li).nid_Especifico Is Nothing Or ldocumentos(li).nid_Especifico.ToString.Length = 0 Then
+                            If ldocumentos(li).nid_Especifico Is Nothing OrElse ldocumentos(li).nid_Especifico.ToString.Length = 0 Then
                                 Nid_Especifico = ""
                             Else
                                 Nid_Especifico = DesEncriptado(ldocumentos(li).nid_Especifico, "")
                             End If
 
-                            If ldocumentos(li).nid_Autoasignado Is Nothing Or ldocumentos(li).nid_Autoasignado.ToString.Length = 0 Then
+                            If ldocumentos(li).nid_Autoasignado Is Nothing OrElse ldocumentos(li).nid_Autoasignado.ToString.Length = 0 Then
                                 nid_Autoasignado = ""
                             Else
                                 nid_Autoasignado = DesEncriptado(ldocumentos(li).nid_Autoasignado, "")
                             End If
 
-                            If ldocumentos(li).nombre_Autoasignado Is Nothing Or ldocumentos(li).nombre_Autoasignado.ToString.Length = 0 Then
+                            If ldocumentos(li).nombre_Autoasignado Is Nothing OrElse ldocumentos(li).nombre_Autoasignado.ToString.Length = 0 Then
                                 nombre_Autoaignado = ""
                             Else
                                 nombre_Autoaignado = DesEncriptado(ldocumentos(li).nombre_Autoasignado, "")
                             End If
 
-                            If ldocumentos(li).nombre_Buque Is Nothing Or ldocumentos(li).nombre_Buque.ToString.Length = 0 Then
+                            If ldocumentos(li).nombre_Buque Is Nothing OrElse ldocumentos(li).nombre_Buque.ToString.Length = 0 Then
                                 Nombre_Buque = ""
                             Else
                                 Nombre_Buque = DesEncriptado(ldocumentos(li).nombre_Buque, "")
@@ -255,11 +256,11 @@ Partial Public Class documentoConsultasAvanzadas
                                 nombre_Cliente = DesEncriptado(ldocumentos(li).nombre_Cliente, "")
                             End If
 
-                            If ldocumentos(li).folio_Entrada Is Nothing Then
+                            If ldocumentos(li).folio_Entrada IsNot Nothing Then
                                 If ldocumentos(li).folio_Entrada.Length = 0 Then
                                     Folio_Entrada = ""
                                 Else
-                                    Folio_Entrada = DesEncriptado(ldocumentos(li).nombre_Cliente, "")
+                                    Folio_Entrada = DesEncriptado(ldocumentos(li).folio_Entrada, "")
                                 End If
 
                             End If
@@ -293,6 +294,8 @@ Partial Public Class documentoConsultasAvanzadas
                 MessageBox.Show("Debe colocar los filtros, verifique!")
             End If
         Catch ex As Exception
+            statusbar.Text = "Error al consultar documentos"
+            MessageBox.Show("Error al consultar documentos: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
