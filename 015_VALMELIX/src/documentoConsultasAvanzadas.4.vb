@@ -23,11 +23,10 @@ Partial Public Class documentoConsultasAvanzadas
         ' When obtenerDocumentoSeleccionado gives Nothing, the guard below leaves the screen as it
         ' is, with no window and no message.
         lobjDocSeleccionado = obtenerDocumentoSeleccionado()
-        ' Both strings are converted to Date using the current culture's date order. They are read
-        ' as day/month/year only where the culture puts the day first. In a month-first culture
-        ' the conversion throws here, before any document opens.
-        lfecha = "15/07/2010"
-        lfechaAducNueva = "17/07/2010"
+        ' Both dates are built from an explicit year, month and day, so they do not depend on the
+        ' current culture's date order.
+        lfecha = New Date(2010, 7, 15)
+        lfechaAducNueva = New Date(2010, 7, 17)
 
         '-- Si hay un documento seleccionado
         If Not lobjDocSeleccionado Is Nothing Then
