@@ -457,7 +457,7 @@ Partial Public Class documentoFormatoUnico
                 Exit For
             End If
             'verificar que los folios solo contengan datos numericos
-            If Not IsNumeric("0" + Me.gridColeccionVehiculos.Rows(_intCont).Cells("Folio").Value.ToString) Then
+            If Not IsNumeric("0" + Me.gridColeccionVehiculos.Rows(_intCont).Cells("Folio").Value.ToString) And _blnValidaFolio Then
                 _blnDatoValido = False
                 Exit For
             End If
