@@ -97,6 +97,7 @@ Partial Public Class documentoFormatoUnico
             gintPosicion = maxposicion
          Else
             gintPosicion = gintPosicion + 1
+            tlbarBtnIzq.Enabled = True
          End If
 
          'obtener el documento deseado
@@ -125,6 +126,7 @@ Partial Public Class documentoFormatoUnico
             gintPosicion = 0
          Else
             gintPosicion = gintPosicion - 1
+            tlbarBtnDer.Enabled = True
          End If
 
          'obtener el documento deseado
@@ -502,10 +504,21 @@ Partial Public Class documentoFormatoUnico
 
    End Sub
 
+   Private Function siguientePartida(ByVal pTabla As System.Data.DataTable) As String
+      Dim intMax As Integer = 0
+      Dim intValor As Integer = 0
+      For Each dRow As System.Data.DataRow In pTabla.Rows
+         If dRow.RowState <> System.Data.DataRowState.Deleted AndAlso Integer.TryParse(dRow("Ptda").ToString, intValor) AndAlso intValor > intMax Then
+            intMax = intValor
+         End If
+      Next
+      Return (intMax + 1).ToString
+   End Function
+
    ''' <summary>
-   ''' Ptda is the grid row count plus one. For example, with 3 rows the new row gets "4". After a
-   ''' delete the number can repeat: delete row 2 of rows 1, 2, 3, then add, and the new row is
-   ''' again "3".
+   ''' Ptda is the highest existing Ptda plus one. For example, with rows 1, 2, 3 the new row gets
+   ''' "4". After a delete the number does not repeat: delete row 2 of rows 1, 2, 3, then add, and
+   ''' the new row is "4".
    ''' </summary>
    Private Sub btnAddPersonal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddPersonal.Click
 
@@ -515,7 +528,7 @@ Partial Public Class documentoFormatoUnico
       'agregar el personal
       'Di Columna
       Me.DS_AuxDoctoFormatoUnico.FORMATOUNICOPERSONAL.AddFORMATOUNICOPERSONALRow( _
-          (Me.gridColeccionPersonal.Rows.Count + 1).ToString, _
+          siguientePartida(Me.DS_AuxDoctoFormatoUnico.FORMATOUNICOPERSONAL), _
           "3", _
           "", _
           "2", _
@@ -542,7 +555,7 @@ Partial Public Class documentoFormatoUnico
       'agregar el vehiculo
       'Di Columna
       Me.DS_AuxDoctoFormatoUnico.FORMATOUNICOVEHICULOS.AddFORMATOUNICOVEHICULOSRow( _
-          (Me.gridColeccionVehiculos.Rows.Count + 1).ToString, _
+          siguientePartida(Me.DS_AuxDoctoFormatoUnico.FORMATOUNICOVEHICULOS), _
           "", _
           "", _
           "", _
