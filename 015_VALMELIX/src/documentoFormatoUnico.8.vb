@@ -401,6 +401,7 @@ Partial Public Class documentoFormatoUnico
 
         Me.Cursor = Cursors.WaitCursor
 
+        Try
         stmArrInput = New System.IO.StreamReader(pstrRuta)
         If Not stmArrInput Is Nothing Then
             pbarProgreso.Value = 1
@@ -444,8 +445,10 @@ Partial Public Class documentoFormatoUnico
             MsgBox("Archivo cargado con éxito")
         End If
 
-
-        Me.Cursor = Cursors.Default
+        Finally
+            If Not stmArrInput Is Nothing Then stmArrInput.Close()
+            Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
