@@ -62,6 +62,8 @@ Partial Public Class documentoFormatoUnico
             End If
         Catch ex As Exception
             MsgBox("Error de estructura en archivo")
+        Finally
+            If lobjStreamReader IsNot Nothing Then lobjStreamReader.Close()
         End Try
     End Function
     Private Sub btnXlsLoadPersonal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXlsLoadPersonal.Click
@@ -176,14 +178,19 @@ Partial Public Class documentoFormatoUnico
 
         lintUltimoID = DS_AuxDoctoFormatoUnico.ARCHIVOS.Rows.Count
         Try
+            For Each lrowArchivo As DataRow In DS_AuxDoctoFormatoUnico.ARCHIVOS.Rows
+                If lrowArchivo.RowState <> DataRowState.Deleted AndAlso CInt(Val(lrowArchivo("NID").ToString)) > lintUltimoID Then
+                    lintUltimoID = CInt(Val(lrowArchivo("NID").ToString))
+                End If
+            Next
             data = obtenerArchivoSeleccionado(lstrNombre, lstrExtension)
             If data IsNot Nothing Then
                 ' Single quotes are doubled because DataTable.Select takes names as quoted
                 ' literals. For example, a'b.pdf becomes 'a''b.pdf' in the filter.
                 larrRows = DS_AuxDoctoFormatoUnico.ARCHIVOS.Select("NOMBRE='" & Replace(lstrNombre, "'", "''") & "'")
                 If larrRows.Length = 0 Then
-                    ' The new NID is the row count plus one, as a string. With 3 rows, the new row
-                    ' gets "4".
+                    ' The new NID is one past the larger of the row count and the highest NID, as a
+                    ' string. With 3 rows numbered 1 to 3, the new row gets "4".
                     DS_AuxDoctoFormatoUnico.ARCHIVOS.AddARCHIVOSRow((lintUltimoID + 1).ToString, data, lstrNombre, lstrExtension, "0")
                     DS_AuxDoctoFormatoUnico.ARCHIVOS.AcceptChanges()
                     btnBorrarArchivos.Enabled = True
@@ -215,7 +222,7 @@ Partial Public Class documentoFormatoUnico
             ofdSaveFile.DefaultExt = "xls"
             ofdSaveFile.Filter = "XLS files (*.xls)|*.xls"
             ofdSaveFile.InitialDirectory = PAR_DIRECTORIOROOT
-            ofdSaveFile.ShowDialog()
+            If ofdSaveFile.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             ugridExcelExporter.Export(gridColeccionVehiculos, ofdSaveFile.FileName)
             MsgBox("Lista de Vehiculos exportada")
         Else
@@ -230,7 +237,7 @@ Partial Public Class documentoFormatoUnico
             ofdSaveFile.DefaultExt = "xls"
             ofdSaveFile.Filter = "XLS files (*.xls)|*.xls"
             ofdSaveFile.InitialDirectory = PAR_DIRECTORIOROOT
-            ofdSaveFile.ShowDialog()
+            If ofdSaveFile.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             ugridExcelExporter.Export(gridColeccionPersonal, ofdSaveFile.FileName)
             MsgBox("Lista de Personal exportada")
         Else
