@@ -27,15 +27,18 @@ Public Class documentoIncidencias
     Private Sub consultarIncidencias()
 
         Dim rgIncidencias() As WSEDIV2Control.Incidencias = Nothing
+        Dim blnErrorConsulta As Boolean = False
 
-        ' Runs only once. A thrown exception is caught and leaves rgIncidencias as Nothing, so a
-        ' failed call shows the same "no incidents" message as a missing result.
+        ' Runs only once. A thrown exception is caught, reported to the user and leaves
+        ' rgIncidencias as Nothing without showing the "no incidents" message.
         For i As Integer = 1 To 1
             Try
                 rgIncidencias = WS_WSEDIV2Control.IncidenciasConsulta(gobjDocumento.nidempresa, gobjDocumento.nidusuario, gobjDocumento.nid)
                 If Not rgIncidencias Is Nothing Then Exit For
             Catch ex As Exception
                 rgIncidencias = Nothing
+                blnErrorConsulta = True
+                MsgBox("Error al consultar las incidencias del documento: " & ex.Message, MsgBoxStyle.Critical)
             End Try
         Next
 
@@ -54,7 +57,7 @@ Public Class documentoIncidencias
                                                                             rgIncidencias(i).DESCINC, _
                                                                             rgIncidencias(i).EMISOR)
             Next
-        Else
+        ElseIf Not blnErrorConsulta Then
             MsgBox("No existen incidencias para este documento")
         End If
 
