@@ -395,7 +395,7 @@ Partial Public Class documentoMensajeSAM
         Dim lobjArrIncidencias() As WSEDIV2Control.Incidencias = Nothing
         Dim lDST_Retorno As New VALMELIX.DS_AuxDoctoSamM3
         Dim i As Integer
-        ' A single attempt. An exception is treated the same as no incidents.
+        ' A single attempt. An exception is passed on to the caller.
         For i = 1 To 1
             Try
                 lobjArrIncidencias = WS_WSEDIV2Control.IncidenciasConsulta(gobjDocumento.nidempresa, gobjDocumento.nidusuario, gobjDocumento.nid)
@@ -403,7 +403,7 @@ Partial Public Class documentoMensajeSAM
                     Exit For
                 End If
             Catch ex As Exception
-                lobjArrIncidencias = Nothing
+                Throw
             End Try
         Next
         '--> carga de dataset
@@ -413,7 +413,7 @@ Partial Public Class documentoMensajeSAM
                 lDST_Retorno.INCIDENCIAS.AddINCIDENCIASRow(lobjArrIncidencias(i).FEMISION, lobjArrIncidencias(i).NUSUARIO, lobjArrIncidencias(i).DESCINC, lobjArrIncidencias(i).EMISOR)
             Next
         Else
-            ' Shown both when there are no incidents and when the query failed. An empty array
+            ' Shown when the query returned no incidents. An empty array
             ' shows nothing and returns an empty table.
             MsgBox("No existen incidencias para este documento")
         End If
