@@ -259,6 +259,7 @@ Partial Public Class documentoMensajeSAM
 
                             ' The table is cleared first so it holds exactly one row, the one for
                             ' this item.
+                            ldstDoctoSamM3 = New DS_doctoSamM3
                             ldstDoctoSamM3.SAMM3.Clear()
                             ldstDoctoSamM3.SAMM3.AcceptChanges()
                             'Codigo, fecha, nombre_usuario, nidviaje, nidbuque, buques, archivo comentarios, nidempresa, empresadestino
@@ -335,13 +336,15 @@ Partial Public Class documentoMensajeSAM
         Dim larrTablas() As DataSet
 
         ' These names come from the document loaded before the call. In the new-document path,
-        ' crearDocumentoParaFirma then replaces gobjDocumento.
+        ' crearDocumentoParaFirma then replaces gobjDocumento, so they are taken again after it.
         lstrArchivoXML = gobjDocumento.codigo & ".xml"
         lstrArchivoXMLFirmado = "f" + gobjDocumento.codigo & ".xml"
 
         lblnExito = False
         larrTablas = Me.crearDocumentoParaFirma(lstrArchivoXML)
         If Not larrTablas Is Nothing Then
+            lstrArchivoXML = gobjDocumento.codigo & ".xml"
+            lstrArchivoXMLFirmado = "f" + gobjDocumento.codigo & ".xml"
             ' Only the last DataSet in the array goes to the signing step.
             lblnExito = mostrarProcesoDeFirma(larrTablas(larrTablas.Length - 1), _
                                   lstrArchivoXML, lstrArchivoXMLFirmado, Me, _
