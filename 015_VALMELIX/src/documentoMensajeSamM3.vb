@@ -41,10 +41,9 @@ Partial Public Class documentoMensajeSAM
             habilitarDeshabilitarCaptura(gEstadoDocumentoActual)
         End If
 
-        ' Toolbar buttons follow the state passed by the caller, while
-        ' habilitarDeshabilitarCaptura above used the state just read from the document, so the
-        ' two can differ.
-        habilitaBotones(penumEstadoDoc)
+        ' Toolbar buttons follow the current state, the same one habilitarDeshabilitarCaptura
+        ' above used when a document was read.
+        habilitaBotones(gEstadoDocumentoActual)
 
         'Si el parámetro penumAccionInicialDeDocumento es diferente de SinAccion 
         'entonces se debe disparar el evento seleccionado desde el Formulario de Bandeja de Entrada
