@@ -101,15 +101,15 @@ Partial Public Class documentoModProgramacion
         tlbarBtnIzq.Enabled = False
         tlbarBtnDer.Enabled = False
 
-        ' In VB, And binds tighter than Or, so the company and user checks apply only to
-        ' PendienteDeAprobacion. Nuevo and NuevoAGuardar always unlock capture. Or and And do not
-        ' short-circuit, so gobjDocumento is dereferenced in every state and must not be Nothing
-        ' when this runs.
-        If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Nuevo Or _
-           penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar Or _
-           penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion And _
-           gobjDocumento.nidempresa_proceso = PAR_DatosUsuario.nidempresa And _
-           gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa And _
+        ' In VB, AndAlso binds tighter than OrElse, so the company and user checks apply only to
+        ' PendienteDeAprobacion. Nuevo and NuevoAGuardar always unlock capture. OrElse and AndAlso
+        ' short-circuit, so gobjDocumento is read only for PendienteDeAprobacion and must not be
+        ' Nothing in that state.
+        If penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.Nuevo OrElse _
+           penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.NuevoAGuardar OrElse _
+           penEstadoDeDocto = mdlGenerales.enumEstadoDeDocumento.PendienteDeAprobacion AndAlso _
+           gobjDocumento.nidempresa_proceso = PAR_DatosUsuario.nidempresa AndAlso _
+           gobjDocumento.nidempresa = PAR_DatosUsuario.nidempresa AndAlso _
            gobjDocumento.nidusuario = PAR_DatosUsuario.nidusuario Then
             btnBuscarViajePorBuque.Enabled = True
             btnBuscarBuque.Enabled = True
