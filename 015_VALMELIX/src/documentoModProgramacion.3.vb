@@ -294,7 +294,7 @@ Partial Public Class documentoModProgramacion
         Dim Datos As New Collection
 
         'Realizamos la operación de busqueda común
-        Datos = busquedaEnCatalogo("BUQUESPROGRAMADOS", "", "WS", "", "CATALOGOS", "", "", Nothing, True, Nothing)
+        Datos = busquedaEnCatalogo("BUQUESPROGRAMADOS", "WS", "", "", "CATALOGOS", "", "", Nothing, True, Nothing)
         If Not Datos Is Nothing Then
             If Datos.Count > 0 Then
                 ' Collection indexes start at 1. They hold voyage, vessel id, vessel name,
