@@ -82,6 +82,7 @@ Partial Public Class documentoModProgramacion
             blnResultado = True
         Else
             gEstadoDocumentoActual = enumEstadoDeDocumento.ErrorEnDocumento
+            MsgBox("Error al actualizar el documento " & mensajeRegreso & vbNewLine & gobjDocumento.mensajes)
         End If
 
 
@@ -305,6 +306,7 @@ Partial Public Class documentoModProgramacion
         Dim frmImpresion As DialogImpresion
 
         Dim crModProg As New CrModProgramacion
+        Dim blnMostrado As Boolean = False
 
         Dim strArchivoOriginal As String
         Dim strArchivoFirmado As String
@@ -338,6 +340,7 @@ Partial Public Class documentoModProgramacion
                     crModProg.SetDataSource(dtsImpresion)
                     frmImpresion.CrystalReportViewer1.ReportSource = crModProg
                     frmImpresion.Show()
+                    blnMostrado = True
 
                 End If
             End If
@@ -349,15 +352,21 @@ Partial Public Class documentoModProgramacion
             ' dataset is built.
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
 
+        Finally
+
+            If Not blnMostrado Then
+                crModProg.Close()
+                crModProg.Dispose()
+            End If
+
         End Try
 
     End Sub
 
     ''' <summary>
-    ''' The loop runs exactly once, so the service is called a single time. An exception is
-    ''' swallowed and treated like no incidents, so the user sees "no incidents" even when the call
-    ''' failed. An empty array is not Nothing: it gives no rows and no message. A dataset is always
-    ''' returned, never Nothing.
+    ''' The loop runs exactly once, so the service is called a single time. An exception from the
+    ''' call is passed on to the caller. An empty array is not Nothing: it gives no rows and no
+    ''' message. When this returns, a dataset is returned, never Nothing.
     ''' </summary>
     Public Function consultarIncidencias() As DS_AuxDoctoModProg
         Dim dtsRegreso As DS_AuxDoctoModProg
@@ -372,6 +381,7 @@ Partial Public Class documentoModProgramacion
                 If Not aIncidencias Is Nothing Then Exit For
             Catch ex As Exception
                 aIncidencias = Nothing
+                Throw
             End Try
         Next
 
