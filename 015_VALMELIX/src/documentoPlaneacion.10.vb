@@ -124,8 +124,9 @@ Partial Public Class documentoPlaneacion
                     For I = 0 To Me.GridManiobristasImpo.Rows.Count - 1
                         ' InStr matches substrings, so a name already contained in the list, even
                         ' as part of a longer name, is not added again. The same substring test
-                        ' applies to every list built below.
-                        If InStr(vclManiobristas, Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString) = 0 Then
+                        ' applies to every list built below, except the combined stevedore list,
+                        ' which compares whole comma-separated names.
+                        If InStr("," & vclManiobristas, "," & Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristas = vclManiobristas + Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
                         If InStr(vclManiobristasImpo, Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString) = 0 Then
@@ -292,7 +293,7 @@ Partial Public Class documentoPlaneacion
                 ''''''''''''''''''''''''''''''''''''''''''''
                 If GridManiobristasExpo.Rows.Count > 0 Then
                     For I = 0 To Me.GridManiobristasExpo.Rows.Count - 1
-                        If InStr(vclManiobristas, Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString) = 0 Then
+                        If InStr("," & vclManiobristas, "," & Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristas = vclManiobristas + Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
                         If InStr(vclManiobristasExpo, Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString) = 0 Then
@@ -523,10 +524,9 @@ Partial Public Class documentoPlaneacion
                 ' here and ends in the catch.
                 vlnArreglos(6) = wsbuquesServIn(0).muelle
                 ' With no cargo rows in any of the six cargo grids the product list holds no
-                ' comma, so LastIndexOf returns -1 and Substring throws. The catch below then
-                ' shows its generic message and no preview opens. Otherwise this drops the final
+                ' comma, so it is passed as it is. Otherwise this drops the final
                 ' comma, e.g. "A,B," becomes "A,B".
-                vlnArreglos(7) = vclProductosImpo.Substring(0, vclProductosImpo.LastIndexOf(","))
+                vlnArreglos(7) = If(vclProductosImpo.LastIndexOf(",") >= 0, vclProductosImpo.Substring(0, vclProductosImpo.LastIndexOf(",")), vclProductosImpo)
                 vlnArreglos(8) = vclPctCamionesF
                 vlnArreglos(9) = vclFFCCTotales
                 'TONELADAS A JALAR
@@ -574,7 +574,7 @@ Partial Public Class documentoPlaneacion
 
                 vlnArreglos(35) = dtpFechaDeAtraquePosible.Value.ToString
 
-                dtFechaFinbuques.AddHours(CInt(wsbuquesServIn(0).horasoperadas))
+                dtFechaFinbuques = dtFechaFinbuques.AddHours(CInt(wsbuquesServIn(0).horasoperadas))
 
                 ' Day-first date with a 12-hour clock and AM/PM designator.
                 vlnArreglos(36) = Format(dtFechaFinbuques, "dd/MM/yyyy hh:mm:ss tt")
@@ -651,7 +651,7 @@ Partial Public Class documentoPlaneacion
 
         Catch ex As Exception
             ' Any failure ends here with this one message and no preview. That includes an empty
-            ' cell value, an empty service result or an empty product list.
+            ' cell value or an empty service result.
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
         End Try
 
