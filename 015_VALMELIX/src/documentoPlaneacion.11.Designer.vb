@@ -208,6 +208,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarRecintosCEnt.TabIndex = 119
         UltraToolTipInfo74.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_""><span style=""font-weight:bold_x003B_"">Permi" & _
             "te Borrar un Renglón</span>&edsp;</span>"
+        UltraToolTipInfo74.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarRecintosCEnt, UltraToolTipInfo74)
         '
         'btnAgregarRecintosCEnt
@@ -224,6 +225,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarRecintosCEnt.TabIndex = 118
         UltraToolTipInfo75.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Agregar u" & _
             "n nuevo Recinto para revisión de planeación</span>"
+        UltraToolTipInfo75.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarRecintosCEnt, UltraToolTipInfo75)
         '
         'GridRecintosCEnt
