@@ -55,9 +55,13 @@ Partial Public Class documentoPlaneacion
     End Sub
 
     Private Sub btnBorrarEquiposExpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarEquiposExpo.Click
-        ' The count check covers an empty list, but an empty list with no active row still throws,
-        ' since nothing here catches it.
+        ' The count check covers an empty list, and the active-row check covers a list with no
+        ' row selected.
         If EQUIPOSEXPOBindingSource.Count > 0 Then
+            If GridEquiposExpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             ' BindingSource.RemoveAt marks the row deleted, and AcceptChanges then drops it for
             ' good, so no pending delete is kept in DS_Aux.
             EQUIPOSEXPOBindingSource.RemoveAt(GridEquiposExpo.ActiveRow.Index)
@@ -69,6 +73,10 @@ Partial Public Class documentoPlaneacion
 
     Private Sub btnBorrarEquiposImpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarEquiposImpo.Click
         If EQUIPOSIMPOBindingSource.Count > 0 Then
+            If GridEquiposImpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             EQUIPOSIMPOBindingSource.RemoveAt(GridEquiposImpo.ActiveRow.Index)
             DS_Aux.EQUIPOSIMPO.AcceptChanges()
         Else
@@ -87,6 +95,10 @@ Partial Public Class documentoPlaneacion
 
     Private Sub btnBorrarAgAduanal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarAgAduanal.Click
         If GridAgAduanalExpo.Rows.Count > 0 Then
+            If GridAgAduanalExpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             ' The grid's active index is used as the table index, so both must list rows in the
             ' same order.
             DS_Aux.AGADUANALEXPO.Rows.RemoveAt(GridAgAduanalExpo.ActiveRow.Index)
@@ -99,6 +111,10 @@ Partial Public Class documentoPlaneacion
 
     Private Sub btnBorrarAgAduanalImpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarAgAduanalImpo.Click
         If GridAgAduanalImpo.Rows.Count > 0 Then
+            If GridAgAduanalImpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             DS_Aux.AGADUANALIMPO.Rows.RemoveAt(GridAgAduanalImpo.ActiveRow.Index)
             DS_Aux.AGADUANALIMPO.AcceptChanges()
         Else
@@ -354,6 +370,7 @@ Partial Public Class documentoPlaneacion
             habilitaBotonesPorEstado(Me, enumEstadoDeDocumento.NuevoAGuardar, pTipoRolDocumento, "7", gobjDocumento)
             buscarViajesPorBuque()
         Catch ex As Exception
+            MessageBox.Show(PAR_ControlMensajes.MensajeErrorenFuncion + vbLf + ex.Message)
             objDocumento = Nothing
         End Try
     End Sub
