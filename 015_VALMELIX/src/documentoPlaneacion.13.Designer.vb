@@ -428,7 +428,7 @@ Partial Class documentoPlaneacion
         '
         Appearance392.BackColor = System.Drawing.Color.Gainsboro
         Appearance392.Image = My.Resources.Resources.boton_quitar_16
-        Appearance392.ImageBackgroundDisabled = My.Resources.Resources.boton_quitar_16
+        Appearance392.ImageBackgroundDisabled = My.Resources.Resources.boton_quitar_disabled16
         Me.btnBorrrarNavieraCSal.Appearance = Appearance392
         Me.btnBorrrarNavieraCSal.ButtonStyle = Infragistics.Win.UIElementButtonStyle.WindowsXPCommandButton
         Me.btnBorrrarNavieraCSal.Enabled = False
