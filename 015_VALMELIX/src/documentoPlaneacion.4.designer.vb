@@ -194,7 +194,7 @@ Partial Class documentoPlaneacion
         '
         Appearance122.BackColor = System.Drawing.Color.Gainsboro
         Appearance122.Image = My.Resources.Resources.boton_quitar_16
-        Appearance122.ImageBackgroundDisabled = My.Resources.Resources.boton_quitar_16
+        Appearance122.ImageBackgroundDisabled = My.Resources.Resources.boton_quitar_disabled16
         Me.btnBorrrarNavieraExpo.Appearance = Appearance122
         Me.btnBorrrarNavieraExpo.ButtonStyle = Infragistics.Win.UIElementButtonStyle.OfficeXPToolbarButton
         Me.btnBorrrarNavieraExpo.Enabled = False
