@@ -173,14 +173,13 @@ Partial Public Class documentoPlaneacion
                             intNumeroElementosIMOS = gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).imos.Length - 1
 
                             For intCDR_LINEAS_IMO = 0 To intNumeroElementosIMOS
-                                ' The parent container row is looked up by position, using the
-                                ' same index as the source array. Rows(intCD_NU_CONTENEDOR) is the
-                                ' row for that container only while every earlier entry in
-                                ' contenedores was non-Nothing and so added a row. Entries inside
+                                ' The parent container row is looked up by position: it is the
+                                ' last row in the table, the one added just above for this
+                                ' container. Entries inside
                                 ' imos are not checked for Nothing.
                                 myDatos.CONTENEDORESIMOS.AddCONTENEDORESIMOSRow(CType(gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidpcontenedor, Integer), _
                                                                                 CType(gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidplaneacion, Integer), _
-                                                                                CType(myDatos.CONTENEDORES.Rows(intCD_NU_CONTENEDOR), DS_doctoPlaneacion.CONTENEDORESRow), _
+                                                                                CType(myDatos.CONTENEDORES.Rows(myDatos.CONTENEDORES.Rows.Count - 1), DS_doctoPlaneacion.CONTENEDORESRow), _
                                                                                 gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidimo, _
                                                                                 gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidimodivision, _
                                                                                 gobjPlaneacionContenedores(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).ndescripcion)
@@ -221,16 +220,16 @@ Partial Public Class documentoPlaneacion
                             intNumeroElementosIMOS = gobjPlaneacionCargaSuelta(intCD_NU_CONTENEDOR).imos.Length - 1
 
                             For intCDR_LINEAS_IMO = 0 To intNumeroElementosIMOS
-                                ' Same positional lookup as for containers:
-                                ' CARGASU.Rows(intCD_NU_CONTENEDOR) matches this load only while
-                                ' no earlier cargaSuelta entry was skipped. Here the parent row is
+                                ' Same positional lookup as for containers: the last
+                                ' CARGASU row is the one added just above for this load.
+                                ' Here the parent row is
                                 ' the fifth argument, not the third, because the argument order
                                 ' follows the column order of each typed table.
                                 myDatos.CARGASUELTAIMOS.AddCARGASUELTAIMOSRow(CType(gobjPlaneacionCargaSuelta(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidpcargasuelta, Integer), _
                                                                               CType(gobjPlaneacionCargaSuelta(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidplaneacion, Integer), _
                                                                               gobjPlaneacionCargaSuelta(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidimo, _
                                                                               gobjPlaneacionCargaSuelta(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).nidimodivision, _
-                                                                              CType(myDatos.CARGASU.Rows(intCD_NU_CONTENEDOR), DS_doctoPlaneacion.CARGASURow), _
+                                                                              CType(myDatos.CARGASU.Rows(myDatos.CARGASU.Rows.Count - 1), DS_doctoPlaneacion.CARGASURow), _
                                                                               gobjPlaneacionCargaSuelta(intCD_NU_CONTENEDOR).imos(intCDR_LINEAS_IMO).ndescripcion)
                                 myDatos.CARGASUELTAIMOS.AcceptChanges()
                             Next
