@@ -25,16 +25,18 @@ Partial Public Class documentoPlaneacion
             Return PAR_ControlMensajes.RespuestaInCorrecta
         End If
 
-        ' And does not short-circuit, so both checks always run. Each may show its own message
+        ' Both checks always run, once each. Each may show its own message
         ' before this combined one.
-        If validaDataGridExportacion() = False And validaDataGridImportacion() = False Then
+        Dim blnExpoValida As Boolean = validaDataGridExportacion()
+        Dim blnImpoValida As Boolean = validaDataGridImportacion()
+        If blnExpoValida = False And blnImpoValida = False Then
             MessageBox.Show("Faltan Datos de la Carga Planeada para Importación y Exportación", PAR_ControlMensajes.MensajeTituloVentanaValidacion, _
                                     MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return PAR_ControlMensajes.RespuestaInCorrecta
         End If
 
         ' Export must pass its resource check before any import check runs.
-        If Not validaDataGridExportacion() Then
+        If Not blnExpoValida Then
             Return PAR_ControlMensajes.RespuestaInCorrecta
         End If
 
@@ -104,8 +106,8 @@ Partial Public Class documentoPlaneacion
             intResultado = intResultado + 1
         End If
 
-        ' Import is checked only after export has passed every rule above.
-        If validaDataGridImportacion() = False Then
+        ' The import result is acted on only after export has passed every rule above.
+        If blnImpoValida = False Then
             Return PAR_ControlMensajes.RespuestaInCorrecta
         End If
 
