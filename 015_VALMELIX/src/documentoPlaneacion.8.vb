@@ -251,16 +251,19 @@ Partial Public Class documentoPlaneacion
             Me.dtpFechaArribo.Value = Nothing
             Me.dtpFechaZarpe.Value = Nothing
 
-            Me.dtpFechaArribo.Value = DateTime.ParseExact(objViajes(0).feta & " " & objViajes(0).heta, "dd/MM/yyyy HH:mm", CultureInfo.CurrentCulture, DateTimeStyles.None)
-            Me.dtpFechaZarpe.Value = DateTime.ParseExact(objViajes(0).fetf & " " & objViajes(0).hetf, "dd/MM/yyyy HH:mm", CultureInfo.CurrentCulture, DateTimeStyles.None)
+            Me.dtpFechaArribo.Value = DateTime.ParseExact(objViajes(0).feta & " " & objViajes(0).heta, "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None)
+            Me.dtpFechaZarpe.Value = DateTime.ParseExact(objViajes(0).fetf & " " & objViajes(0).hetf, "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None)
 
             blnRegreso = True
         End If
         Return blnRegreso
     End Function
 
+    Private blnFalloValidaPlaneacion As Boolean = False
+
     Private Function validaPlaneacion(ByVal pViaje As Long) As Boolean
         Dim strValidaPlaneacion As String = ""
+        blnFalloValidaPlaneacion = False
         Try
             ' INICIO CONTROL DE MENSAJES
             strValidaPlaneacion = WS_WSEDIV2ControlEJB.Planeacion_Valida(pViaje)
@@ -287,6 +290,8 @@ Partial Public Class documentoPlaneacion
             End If
             ' FIN CONTROL DE MENSAJES
         Catch ex As Exception
+            blnFalloValidaPlaneacion = True
+            MessageBox.Show("Notifique Administrador: Error WS Validación Planeación", "VALMELIX")
             Return False
         End Try
     End Function
@@ -311,7 +316,7 @@ Partial Public Class documentoPlaneacion
                     ' The possible berthing date defaults to the scheduled arrival.
                     Me.dtpFechaDeAtraquePosible.Value = DateTime.ParseExact(objColeccion(5) + " " + objColeccion(6), "dd/MM/yyyy HH:mm", CultureInfo.CurrentCulture, DateTimeStyles.None)
                     mostrarPlaneacionDeManifiesto(textViaje.Text)
-                Else
+                ElseIf Not blnFalloValidaPlaneacion Then
                     MsgBox("El buque ya esta planeado por favor verifique " & vbNewLine & "con el área de operaciones de la LORVOTIX")
                 End If
             Else
@@ -437,15 +442,14 @@ Partial Public Class documentoPlaneacion
                                                     Dim strRegresoWS As Nullable(Of Boolean)
                                                     strRegresoWS = WS_WSEDIV2ControlEJB.Planeacion_Integracion(etapaTarea(0).nid, Nothing, clsCifrado)
 
-                                                    ' The message appears only for an explicit False. An
-                                                    ' empty result shows nothing, and exceptions are
-                                                    ' ignored, so an integration failure can go
-                                                    ' unreported.
+                                                    ' The message appears for an explicit False or an
+                                                    ' exception. An empty result shows nothing.
                                                     If strRegresoWS.Equals(False) Then
                                                         MessageBox.Show("DocumentoPlaneación(3): Problemas al Integrar la Planeación", "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                                     End If
 
                                                 Catch ex As Exception
+                                                    MessageBox.Show("DocumentoPlaneación(3): Problemas al Integrar la Planeación", "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                                 End Try
                                             End If
                                         End If
