@@ -375,6 +375,7 @@ Partial Public Class documentoSolMultiple
                     gblnSeModificoMovimientos = lfrmMercancia.gblSeModificoColeccion
             End Select
         End If
+        lfrmMercancia.Dispose()
 
     End Sub
 
@@ -473,7 +474,7 @@ Partial Public Class documentoSolMultiple
             If lcolResultado.Count > 0 Then
                 txtRfcCliente.Text = lcolResultado.Item(1)
                 txtNombreCliente.Text = lcolResultado.Item(2)
-                txtDireccion.Text = lcolResultado.Item(4)
+                txtDireccion.Text = lcolResultado.Item(3)
                 txtCiudad.Text = lcolResultado.Item(4)
                 txtCp.Text = lcolResultado.Item(5)
             End If
