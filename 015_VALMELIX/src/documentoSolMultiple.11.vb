@@ -353,12 +353,12 @@ Partial Public Class documentoSolMultiple
                 DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEVEHICULO.AcceptChanges()
             End If
         ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.PendienteDeAprobacion Then
-            intAux = txtTipoDeArticulo.Text
+            intAux = CInt("0" & txtTipoDeArticulo.Text)
 
             ' Once the user has confirmed a change, later changes only reconfigure the form and do
             ' not ask again. A switch between types 1 and 2 never asks.
             If gblnSeRevisoTipoArticulo = False Then
-                If CInt(gobjSolicitudMultiple.Articulo) <> txtTipoDeArticulo.Value Then
+                If CInt(gobjSolicitudMultiple.Articulo) <> intAux Then
                     If Not ((CInt(gobjSolicitudMultiple.Articulo) = 1 Or CInt(gobjSolicitudMultiple.Articulo) = 2) And (intAux = 1 Or intAux = 2)) Then
 
                         If MsgBox("El tipo de Articulo cambio,¿ esta seguro de eliminar la información relacionada con el anterior articulo ?", MsgBoxStyle.YesNo, "ValmeLix Solicitud Múltiple") = MsgBoxResult.Yes Then
