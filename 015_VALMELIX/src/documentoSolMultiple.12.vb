@@ -198,20 +198,24 @@ Partial Public Class documentoSolMultiple
                 dsClientes.CLIENTES.AcceptChanges()
 
                 ' The responsible person is stored in the same table under its own RFC, with city,
-                ' address and postal code blank. If it has the same RFC as the client, this step
-                ' blanks the client's address fields saved just above.
-                rfcClientes = txtRFCResponsable.Text
-                nombreClientes = txtNombreResponsable.Text
-                newRowCliente = dsClientes.Tables("CLIENTES").Rows.Find(rfcClientes)
-                If newRowCliente Is Nothing Then
-                    dsClientes.CLIENTES.AddCLIENTESRow(rfcClientes, nombreClientes, "", "", "", "", txtRepresentanteResponsable.Text)
-                Else
-                    newRowCliente("RFC") = rfcClientes
-                    newRowCliente("CLIENTE") = nombreClientes
-                    newRowCliente("CIUDAD") = ""
-                    newRowCliente("DIRECCION") = ""
-                    newRowCliente("CP") = ""
-                    newRowCliente("REPRESENTANTE") = txtRepresentanteResponsable.Text
+                ' address and postal code blank. If it has the same RFC as the client, the
+                ' client's address fields saved just above are kept.
+                If txtRFCResponsable.Text <> "" Then
+                    rfcClientes = txtRFCResponsable.Text
+                    nombreClientes = txtNombreResponsable.Text
+                    newRowCliente = dsClientes.Tables("CLIENTES").Rows.Find(rfcClientes)
+                    If newRowCliente Is Nothing Then
+                        dsClientes.CLIENTES.AddCLIENTESRow(rfcClientes, nombreClientes, "", "", "", "", txtRepresentanteResponsable.Text)
+                    Else
+                        newRowCliente("RFC") = rfcClientes
+                        newRowCliente("CLIENTE") = nombreClientes
+                        If rfcClientes <> txtRfcCliente.Text Then
+                            newRowCliente("CIUDAD") = ""
+                            newRowCliente("DIRECCION") = ""
+                            newRowCliente("CP") = ""
+                        End If
+                        newRowCliente("REPRESENTANTE") = txtRepresentanteResponsable.Text
+                    End If
                 End If
 
                 dsClientes.CLIENTES.AcceptChanges()
