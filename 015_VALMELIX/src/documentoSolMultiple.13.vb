@@ -277,6 +277,7 @@ Partial Public Class documentoSolMultiple
                 muestraGridAutosOContenedores()
             End With
         End If
+        fdocMultipleFrecuents.Dispose()
     End Sub
 
     Private Sub btnXlsVehiculos_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnXlsVehiculos.Click
