@@ -217,7 +217,7 @@ Partial Public Class documentoSolMultiple
             tlbarBtnNuevo.Enabled = True
             tlbarBtnGrabar.Enabled = False
             tlbarBtnImpresion.Enabled = True
-            tlbarBtnAprobar.Enabled = True
+            tlbarBtnAprobar.Enabled = False
             tlbarBtnRechazar.Enabled = False
             tlbarBtnIncidencias.Enabled = True
             tlbarBtnCopiarDocumento.Enabled = False
