@@ -345,6 +345,9 @@ Partial Public Class documentoSolMultiple
                             mostrarDatos()
                             MsgBox("Documento actualizado, No olvide Firmar")
 
+                        Else
+                            gEstadoDocumentoActual = enumEstadoDeDocumento.ErrorEnDocumento
+                            MsgBox(gobjDocumento.mensajes)
                         End If
                     End If
                 Else
