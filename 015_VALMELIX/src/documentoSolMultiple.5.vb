@@ -67,8 +67,7 @@ Partial Public Class documentoSolMultiple
                                     ' Any other combination keeps the Aprobado state.
                                     If PAR_DatosUsuario.nidempresa.ToString <> "1" _
                                     AndAlso gobjSolicitudMultiple.Tipo_Maniobra.ToString = "E" AndAlso (gobjSolicitudMultiple.Articulo.ToString = "1" Or gobjSolicitudMultiple.Articulo.ToString = "2") Then
-                                        gobjDocumento.autoasignar("1", "1")
-                                        gobjDocumento.firmar("1", "1")
+                                        If gobjDocumento.autoasignar("1", "1") AndAlso gobjDocumento.firmar("1", "1") Then
                                         gobjSolicitudMultiple = gobjDocumento.obtenerDocumento
 
                                         gobjSMMercancias = gobjSolicitudMultiple.Mercancias
@@ -80,6 +79,9 @@ Partial Public Class documentoSolMultiple
                                         mostrarDatos(False)
 
                                         strResultado = "Proceso Exitoso!, documento Firmado, folio Generado " & gobjSolicitudMultiple.Folio_Entrada
+                                        Else
+                                            strResultado = "Error al firmar documento " & gobjDocumento.mensajes
+                                        End If
                                     End If
                                 End If
 
