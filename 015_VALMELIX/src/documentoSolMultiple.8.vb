@@ -44,8 +44,8 @@ Partial Public Class documentoSolMultiple
         Return valida
     End Function
     ''' <summary>
-    ''' The scan stops at the first row that matches either group, so only one of the two checks
-    ''' below can fail. A "1" row that comes after a listed code is never reached.
+    ''' The scan stops once a row from each group has been found, so both checks below can
+    ''' fail, whatever the order of the rows.
     ''' </summary>
     Private Function validaExistenciaDeContenedoresOAutosPorEmbalaje() As Boolean
         Dim valida As Boolean
@@ -59,11 +59,11 @@ Partial Public Class documentoSolMultiple
             If gridCarga.Rows(i).Cells("embalaje").Value.ToString = "16" Or gridCarga.Rows(i).Cells("embalaje").Value.ToString = "133" _
             Or gridCarga.Rows(i).Cells("embalaje").Value.ToString = "101" Or gridCarga.Rows(i).Cells("embalaje").Value.ToString = "109" Then
                 existeAsterisco = True
-                Exit For
+                If existeEmbalaje Then Exit For
             Else
                 If gridCarga.Rows(i).Cells("embalaje").Value.ToString = "1" Then
                     existeEmbalaje = True
-                    Exit For
+                    If existeAsterisco Then Exit For
                 End If
             End If
         Next
