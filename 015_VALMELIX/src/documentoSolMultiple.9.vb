@@ -104,7 +104,7 @@ Partial Public Class documentoSolMultiple
                         ldblPeso = ldblPeso + gobjSMVehiculos(lintCont).Peso
                     End If
                 Next
-                ldblCantidad = liSize
+                ldblCantidad = liSize + 1
             ElseIf Not gobjSolicitudMultiple.Mercancias Is Nothing Then
                 If gobjSolicitudMultiple.Mercancias.Length > 0 Then
                     gobjSMMercancias = gobjSolicitudMultiple.Mercancias
