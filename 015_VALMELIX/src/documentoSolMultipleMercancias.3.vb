@@ -367,7 +367,7 @@ Partial Public Class documentoSolMultipleMercancias
             If Not blnExiste Then
                 'agregamos vehículo
                 Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEVEHICULO.AddSOLMULTIPLEVEHICULORow("", "", txtVin.Text, txtMarca.Text, txtModelo.Text, txtPeso.Value)
-                Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECONTENEDOR.AcceptChanges()
+                Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEVEHICULO.AcceptChanges()
                 'Limpiamos
                 txtVin.Text = "" : txtMarca.Text = "" : txtModelo.Text = ""
                 txtPeso.Value = "0"
