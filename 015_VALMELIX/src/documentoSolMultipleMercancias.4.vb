@@ -183,7 +183,9 @@ Partial Class documentoSolMultipleMercancias
         If existeArchivo(txtArchivo.Text) Then
             SR = New System.IO.StreamReader(txtArchivo.Text)
             If Not SR Is Nothing Then
+                Try
                 vstrLineaLeida = SR.ReadLine
+                If vstrLineaLeida Is Nothing Then Exit Function
                 vstrLineasDeTexto = vstrLineaLeida.Split(",")
                 If pstrTipoDeCarga = "Contenedor" Then
                     ' The header is matched by position, trimmed and case-insensitive. A container
@@ -221,7 +223,9 @@ Partial Class documentoSolMultipleMercancias
                 Loop While (vstrLineaLeida <> Nothing)
 
                 'Cerrar el archivo de texto 1
-                SR.Close()
+                Finally
+                    SR.Close()
+                End Try
             End If
         End If
 
@@ -234,6 +238,7 @@ Partial Class documentoSolMultipleMercancias
         Dim indice As Integer = 0
 
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Try
         SR = New System.IO.StreamReader(txtArchivo.Text)
         If Not SR Is Nothing Then
 
@@ -246,7 +251,7 @@ Partial Class documentoSolMultipleMercancias
             ' row. Numbering starts at 1, so data rows are stored as 1, 2, 3… in file order.
             vstrLineaLeida = SR.ReadLine
             indice = 1
-            Do
+            Do While (vstrLineaLeida <> Nothing)
                 ' Fields are split on every comma with no quoting, so a value containing a comma
                 ' shifts the later columns. A container line is read from indexes 0 to 7, so it
                 ' needs eight fields. A vehicle line needs four. Each value is trimmed and
@@ -262,7 +267,7 @@ Partial Class documentoSolMultipleMercancias
                 pbarProgreso.PerformStep()
                 indice = indice + 1
 
-            Loop While (vstrLineaLeida <> Nothing)
+            Loop
 
             Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECONTENEDOR.AcceptChanges()
             Me.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEVEHICULO.AcceptChanges()
@@ -271,7 +276,10 @@ Partial Class documentoSolMultipleMercancias
             MsgBox("Archivo cargado con éxito")
 
         End If
-        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Finally
+            If Not SR Is Nothing Then SR.Close()
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+        End Try
     End Sub
 
     Private Sub btnCargarInformacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCargarInformacion.Click
@@ -492,7 +500,7 @@ Partial Class documentoSolMultipleMercancias
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
