@@ -5,8 +5,8 @@ Partial Public Class documentoSolMultipleMercancias
 
     ''' <summary>
     ''' Pulls the active grid row back into the entry fields for the current cargo type and takes it
-    ''' out of its table. An exception, such as having no active row, ends the edit with nothing
-    ''' changed on screen.
+    ''' out of its table. An exception, such as having no active row, is reported to the user and
+    ''' leaves the row in its table.
     ''' </summary>
     Private Sub mostrarInformacion()
         Try
@@ -88,7 +88,7 @@ Partial Public Class documentoSolMultipleMercancias
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
