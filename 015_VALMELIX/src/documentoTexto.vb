@@ -83,7 +83,7 @@ Public Class documentoTexto
     Private Sub guardarArchivoPorEmpresa()
         Dim strNombreArchivo As String = obtenerNombreDeArchivo(gstrFileName)
         Dim strExtension As String = ""
-        Dim lWriteStream As IO.Stream
+        Dim lWriteStream As IO.Stream = Nothing
         Dim lbytesArchivo() As Byte = Nothing
         Dim lbyte As Byte = 0
         Dim blnExisteDirectorioDefault As Boolean = False
@@ -159,6 +159,7 @@ Public Class documentoTexto
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+            If Not lWriteStream Is Nothing Then lWriteStream.Close()
             lWriteStream = Nothing
         End Try
     End Sub
@@ -261,6 +262,8 @@ Public Class documentoTexto
             Select Case pTipoDoc
                 Case enumTipoDocumento.SamM3
                     strClaveDefault = "Samm3"
+                Case enumTipoDocumento.EntradaEquipoComputo
+                    strClaveDefault = "EntradaySalidadeEquipodeComputo"
                 Case enumTipoDocumento.AvisoDeArribo
                     strClaveDefault = "ShipParticulars"
             End Select
@@ -328,11 +331,13 @@ Public Class documentoTexto
         Call Salir()
     End Sub
     Private Sub tlbarBtnGrabarComo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbarBtnGrabarComo.Click
-        ' Company "1" copies the local file with optional default folders; everyone else saves
-        ' through the browser's own Save As.
+        ' Company "1" copies the local file with optional default folders; everyone else copies
+        ' a local plain-text file or saves through the browser's own Save As.
         If PAR_DatosUsuario.nidempresa = "1" Then
             REM Si el usuario utiliza directorios predefinidos
             guardarArchivoPorEmpresa()
+        ElseIf gblnEsContenidoPlano And gstrTipoConsulta.Equals("L") Then
+            guardarArchivoPorUsuarios()
         Else
             Me.wbrDocumento.ShowSaveAsDialog()
         End If
