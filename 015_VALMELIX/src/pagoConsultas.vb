@@ -99,9 +99,9 @@ Public Class pagoConsultas
                 End If
 
                 If Not Me.chkCualquierFecha_Expo.Checked Then
-                    ' The date range is applied only when both combos have text and at least one
-                    ' of them is not "(none)". Equal start and end dates are accepted.
-                    If (Not dtpFechaDeEntradaIni_Expo.Text = "" And Not dtpFechaDeEntradaFin_Expo.Text = "") AndAlso (Not dtpFechaDeEntradaIni_Expo.Text = "(none)" Or Not dtpFechaDeEntradaFin_Expo.Text = "(none)") Then
+                    ' The date range is applied only when both combos have text and neither of
+                    ' them is "(none)". Equal start and end dates are accepted.
+                    If (Not dtpFechaDeEntradaIni_Expo.Text = "" And Not dtpFechaDeEntradaFin_Expo.Text = "") AndAlso (Not dtpFechaDeEntradaIni_Expo.Text = "(none)" And Not dtpFechaDeEntradaFin_Expo.Text = "(none)") Then
                         If dtpFechaDeEntradaIni_Expo.Value > dtpFechaDeEntradaFin_Expo.Value Then
                             MsgBox("Verifique el rango de fechas, la fecha final debe ser mayor que la inicial")
                             Exit Sub
@@ -120,13 +120,15 @@ Public Class pagoConsultas
             End If
 
             ' The condition is checked after i becomes 2, so the service is called exactly once.
-            ' Any exception from the call is treated as no result.
+            ' An exception from the call is shown and ends the query.
             i = 1
             Do
                 Try
                     objMercancia = WS_WSEDIV2Control.ObtieneMercancia(objValidacion, objMercanciaFiltro)
                 Catch ex As Exception
                     objMercancia = Nothing
+                    MessageBox.Show(ex.Message)
+                    Exit Sub
                 End Try
                 If Not objMercancia Is Nothing Then
                     Exit Do
@@ -141,7 +143,7 @@ Public Class pagoConsultas
                 dsEdC.AcceptChanges()
             End If
 
-            If Not objMercancia Is Nothing Then
+            If Not objMercancia Is Nothing AndAlso objMercancia.Length > 0 Then
                 pbarProgreso.Maximum = objMercancia.Length - 1
                 pbarProgreso.Value = 0
                 pbarProgreso.Step = 1
@@ -375,13 +377,13 @@ Public Class pagoConsultas
                 Next
             End If
 
-            ' The whole array is discarded when the first selected row was invoiced. The caller
-            ' then shows its "select at least one" message.
+            ' The slots of invoiced rows are dropped, and the whole array is discarded when every
+            ' selected row was invoiced. The caller then shows its "select at least one" message.
             If Not objMercancia Is Nothing Then
 
                 If objMercancia.Length > 0 Then
-                    ObjSC = objMercancia(0)
-                    If ObjSC Is Nothing Then
+                    objMercancia = Array.FindAll(objMercancia, Function(objItem) objItem IsNot Nothing)
+                    If objMercancia.Length = 0 Then
                         objMercancia = Nothing
                     End If
                 End If
@@ -425,8 +427,13 @@ Public Class pagoConsultas
             lblNombreBuque_Impo.Text = ""
         Else
             Dim objProgramado() As WSEDIV2Catalogos.Programados = Nothing
-            objProgramado = WS_WSEDIV2Catalogos.buquesProgramadosPorBuque(txtVIDBuque_Impo.Value.ToString, "")
-            If Not objProgramado Is Nothing Then
+            Try
+                objProgramado = WS_WSEDIV2Catalogos.buquesProgramadosPorBuque(txtVIDBuque_Impo.Value.ToString, "")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            End Try
+            If Not objProgramado Is Nothing AndAlso objProgramado.Length > 0 Then
                 ' Only the first programmed entry returned is used.
                 lblNombreBuque_Impo.Text = objProgramado(0).nombuque
                 lblNombreBuque_Impo.Tag = objProgramado(0).buque
