@@ -39,11 +39,11 @@ Partial Public Class pagoIntension
             End If
         End If
 
-        ' Toolbar buttons follow the state the caller passed in, while the capture fields above
-        ' may follow the state reloaded from the document. This call must stay after
+        ' Toolbar buttons follow the same state as the capture fields above, which is the state
+        ' reloaded from the document when one was given. This call must stay after
         ' habilitarDeshabilitarCaptura because it disables the search buttons again and so has the
         ' final say over them.
-        Call habilitaBotones(penumEstadoDoc)
+        Call habilitaBotones(gEstadoDocumentoActual)
     End Sub
 
     ''' <summary>
