@@ -111,8 +111,9 @@ Partial Public Class pagoIntension
     Function consultarIncidencias() As DS_Auxiliar
         Dim ws_Incidencias() As VALMELIX.WSEDIV2Control.Incidencias = Nothing
         Dim lobjIncidencias As New DS_Auxiliar
+        Dim lblnErrorConsulta As Boolean = False
         ' Runs exactly once. The Exit For only matters if the upper bound is raised to retry the
-        ' web service call. Any exception counts as no result.
+        ' web service call. Any exception counts as no result and is reported as a failed query.
         For i = 1 To 1 Step 1
             Try
 
@@ -123,17 +124,20 @@ Partial Public Class pagoIntension
                 End If
             Catch ex As Exception
                 ws_Incidencias = Nothing
+                lblnErrorConsulta = True
             End Try
         Next
 
         lobjIncidencias.INCIDENCIAS.Clear()
         ' A non-null empty array skips the message and returns an empty INCIDENCIAS table. Only a
-        ' null result or a failed call shows the "no incidents" message.
+        ' null result shows the "no incidents" message; a failed call shows an error message.
         If Not ws_Incidencias Is Nothing Then
             For i = 0 To ws_Incidencias.Length - 1 Step 1
                 lobjIncidencias.INCIDENCIAS.AddINCIDENCIASRow(ws_Incidencias(i).FEMISION, ws_Incidencias(i).NUSUARIO, _
                                                       ws_Incidencias(i).DESCINC, ws_Incidencias(i).EMISOR)
             Next
+        ElseIf lblnErrorConsulta Then
+            MsgBox("Error al consultar las incidencias del documento, intente nuevamente")
         Else
             MsgBox("No existen incidencias para este documento")
         End If
@@ -376,6 +380,7 @@ Partial Public Class pagoIntension
             lfrmRelacionCliente.Init(gobjDocumento, lcolClientes)
             lfrmRelacionCliente.ShowDialog()
             lobjDsRetorno = CType(lfrmRelacionCliente.gdsValorDeRetorno, DS_Auxiliar)
+            lfrmRelacionCliente.Dispose()
             If Not lobjDsRetorno Is Nothing Then
                 For X = 0 To lobjDsRetorno.MCIA_CLIENTE_SEL.Count - 1
                     For Y = 0 To gridMercancia.Rows.Count - 1
