@@ -181,9 +181,11 @@ Public Class pagoRelacionCliente
         rowCliente = Nothing
 
         Try
-            ' If clientes.xml is missing or unreadable, the exception is swallowed and no client
-            ' is saved, but Salir still returns the links.
-            dsClientes.ReadXml(Application.StartupPath & "\clientes.xml", XmlReadMode.IgnoreSchema)
+            ' If clientes.xml is missing, it is created below. If it cannot be read or written, the
+            ' error is shown and no client is saved, but Salir still returns the links.
+            If System.IO.File.Exists(Application.StartupPath & "\clientes.xml") Then
+                dsClientes.ReadXml(Application.StartupPath & "\clientes.xml", XmlReadMode.IgnoreSchema)
+            End If
             For j = 0 To Me.DS_Auxiliar.MCIA_CLIENTE_SEL.Count - 1
 
                 Rfc = DS_Auxiliar.MCIA_CLIENTE_SEL.Rows(j).Item("rfc_cliente").ToString
@@ -205,7 +207,7 @@ Public Class pagoRelacionCliente
 
             dsClientes = Nothing
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
