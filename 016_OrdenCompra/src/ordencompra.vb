@@ -331,7 +331,7 @@ Public Class ordencompra
                                     ' one.
                                     Me.txtpath.Text = Application.StartupPath + "\ANEXOS\" + newNombreArchivo
 
-                                    actualizacionDeDocumento()
+                                    If actualizacionDeDocumento() Then
 
                                     ' The flow change comes after the upload. When it fails, the
                                     ' signed file has already been sent but the state stays as it
@@ -352,6 +352,9 @@ Public Class ordencompra
 
                                     Else
                                         MsgBox("Problema con el Cambio de Flujo")
+                                    End If
+                                    Else
+                                        MsgBox("Error el documento no puede ser actualizado")
                                     End If
                                 End If
                             End If
