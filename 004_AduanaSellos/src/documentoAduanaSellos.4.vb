@@ -154,7 +154,7 @@ Partial Public Class documentoAduanaSellos
     Private Function validaExistenciaDeDocumento() As Boolean
         '/*Función que regresa un valor falso en caso de que el valor se comporte de manera usual*/
         Dim regreso As Boolean = True
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             regreso = False
         End If
         Return regreso
