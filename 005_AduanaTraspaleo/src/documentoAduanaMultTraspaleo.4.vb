@@ -146,7 +146,7 @@ Partial Public Class documentoAduanaMultTraspaleo
         Dim respuesta As Boolean = True
 
         'segun el estado de empaque.. Capturado, busco su existencia
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then  'o sea que se esta cargando uno existente..
+        If gobjEJBDocumento.nid = "" Then
             'si  tiene ID, y no tiene folio, entonces solo se esta 
             respuesta = False
         End If
