@@ -726,7 +726,7 @@ Public Class ordencompra
         validaExistenciaDeDocumento = True
 
 
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             validaExistenciaDeDocumento = False
         End If
 
