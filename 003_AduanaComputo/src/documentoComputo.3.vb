@@ -241,7 +241,7 @@ gEstadoDocumentoActual = enumEstadoDeDocumento.Rechazado Or gEstadoDocumentoActu
             Dim Toneladas As Integer
             Dim PLACA As String
 
-            Dim crslistadoExpedientesJuridicosASeleccionar As New FormaDeImpresion
+            Dim crslistadoExpedientesJuridicosASeleccionar As FormaDeImpresion
             Dim crListadoExpedientesJuridicosASeleccionar As New CrComputo
             Dim DS_Auxiliar As New DS_Auxiliar
 
