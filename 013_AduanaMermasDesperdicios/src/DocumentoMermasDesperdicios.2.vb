@@ -133,8 +133,8 @@ Partial Public Class DocumentoMermasDesperdicios
             gobjEJBDocumento.documentoAduanaMultiple(0).comentarios = txtComentariosSolicitante.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
-            ' This update always sends 0 as the entry document.
-            gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = 0
+            ' The entry document id comes from txtNidDocEntrada, or 0 when none is selected.
+            gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = If(txtNidDocEntrada.Text = "", "0", txtNidDocEntrada.Text)
             gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento = cmbTipoMovimiento.Value
 
 
