@@ -145,6 +145,17 @@ Namespace VbTests.Aduana003
             forma.Close()
         End Sub
 
+        <Fact>
+        Public Sub UnaLineaAnadidaAlGuardadoSeGuarda()
+            Dim forma As documentoComputo = Solicitud()
+            Equipo(forma).Rows.Add("MONITOR", "HP", "E24", "SN-E24-002", "OFICINA", "F-1002", "NINGUNA")
+            f.Vistos()
+            forma.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            Assert.Contains("Documento actualizado, No olvide Firmar", f.Vistos())
+            Assert.Equal(New String() {"SN-5420-001", "SN-E24-002"}, f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleComputo.Select(Function(c) c.serie).ToArray())
+            forma.Close()
+        End Sub
+
         ''' <summary>A new entry signed by the agent, then opened by customs from the tray; nid is the document's.</summary>
         Private Function FirmadaYEnLaBandejaDeLaAduana(ByRef nid As String) As documentoComputo
             Dim forma As documentoComputo = Solicitud()
