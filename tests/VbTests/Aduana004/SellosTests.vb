@@ -163,6 +163,24 @@ Namespace VbTests.Aduana004
             Assert.Equal("1", f.Consultar(nid).nidestado_documento)
         End Sub
 
+        ''' <summary>Customs reviews a request the day after its start date.</summary>
+        <Fact>
+        Public Sub LaAduanaRechazaUnaSolicitudYaIniciada()
+            Dim nid As String = Aprobado()
+            Dim detalle As WSEDIV2ControlEJB.ClsAduanaMultiple = f.Consultar(nid).documentoAduanaMultiple(0)
+            detalle.finicioOperacion = Format(Date.Today.AddDays(-1), "yyyy-MM-dd HH:mm:ss")
+            Dim cifrado As New WSEDIV2ControlEJB.ClsCifrado With {.PCifrado = MdlGeneralesEX.mdlGenerales.Encriptado(Mod_valmelix.PAR_ControlMensajes.CifradoDocumento, nid)}
+            Mod_valmelix.WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(detalle, "U", Mod_valmelix.PAR_ClsValidaUsuario, cifrado)
+            f.Entrar("aduana")
+            Dim forma As documentoAduanaSellos = AbrirDeLaBandeja(f.Consultar(nid))
+
+            forma.BarraSuperior1.tlbarBtnRechazar.PerformClick()
+
+            Assert.Contains("Proceso Exitoso!, documento Rechazado", f.Vistos())
+            forma.Close()
+            Assert.Equal("1", f.Consultar(nid).nidestado_documento)
+        End Sub
+
         <Fact>
         Public Sub ImprimeCrSellosConSusVehiculos()
             Dim nid As String = Aprobado()
