@@ -135,6 +135,15 @@ Namespace VbTests.Aduana013
         End Sub
 
         <Fact>
+        Public Sub TodaLaCantidadDelBLEsElCienPorCiento()
+            Dim forma As DocumentoMermasDesperdicios = Solicitud(cantidad:=200)
+
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Vistos())
+            Assert.Equal("100", f.Consultar(forma.gobjEJBDocumento.nid).documentoAduanaMultiple(0).aduanaMultipleMerma(0).porcentaje_del_total)
+            forma.Close()
+        End Sub
+
+        <Fact>
         Public Sub LaAduanaLoRechazaYVuelveAlSolicitante()
             Dim forma As DocumentoMermasDesperdicios = Solicitud()
             forma.BarraSuperior1.tlbarBtnAprobar.PerformClick()
