@@ -58,6 +58,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             End Try
 
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
         End Try
     End Sub
 
