@@ -156,6 +156,7 @@ Public Class ordencompra
             Catch ex As Exception
             End Try
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
 
         End Try
 
