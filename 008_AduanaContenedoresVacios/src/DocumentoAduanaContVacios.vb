@@ -575,6 +575,7 @@ Public Class DocumentoAduanaContVacios
             End Try
 
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
 
         End Try
 
@@ -802,6 +803,8 @@ Public Class DocumentoAduanaContVacios
 
                     MsgBox("Documento actualizado, No olvide Firmar")
 
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
 
             End If
