@@ -241,6 +241,8 @@ Partial Public Class documentoAduanaMultEtiquetados : Inherits DefaultForm
                     gEstadoDocumentoActual = enumEstadoDeDocumento.En_Elaboracion
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
             ' The document is reloaded from the service after any save attempt on an existing
