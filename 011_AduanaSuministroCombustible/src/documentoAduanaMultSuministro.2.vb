@@ -289,6 +289,8 @@ Partial Public Class documentoAduanaMultSuministro
                     gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
