@@ -327,6 +327,8 @@ Partial Public Class DocumentoMermasDesperdicios
                     gEstadoDocumentoActual = enumEstadoDeDocumento.Generado
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
             ' Buttons are refreshed for the new state and the document is reloaded by its nid, so
