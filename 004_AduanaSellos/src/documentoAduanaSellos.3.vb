@@ -151,15 +151,14 @@ Partial Public Class documentoAduanaSellos
         habilitarDeshabilitarCaptura()
     End Sub
     Public Sub Nuevo()
-        ' The previous document object is dropped before the permission check, so even a denied
-        ' Nuevo leaves an empty document bound by EnlazarControles.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento()
         Dim blnTerminoCorrectamente As Boolean = True
         ' Past dates cannot be picked for start or end.
         dtpFechaDeInicio.MinDate = Date.Today
         dtpFechaDeFin.MinDate = Date.Today
 
         If validaPermisoDeCreacion(enumTipoDocumento.DESCONOCIDO) Then
+            ' The previous document object is replaced only once the permission check passes.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento()
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
             habilitaDeshabilitaControles(Me, True)
             ' Must be set before habilitarDeshabilitarCaptura and habilitaBotonesPorEstado, which
