@@ -706,14 +706,13 @@ Public Class DocumentoAduanaContVacios
 
     Public Sub Nuevo() Implements MdlGeneralesEX.IPantallaDeDocumento.Nuevo
 
-        ' The new object has no nid until CrearDocumento runs.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
-
         Dim blnRetorno As Boolean = True
 
         ' If creation is not permitted, only the message shows, but EnlazarControles still runs at
         ' the end.
         If validaPermisoDeCreacion(mdlGenerales.enumTipoDocumento.AduanaMultipleVacios) Then
+            ' The new object has no nid until CrearDocumento runs.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             'True para no edicion
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
