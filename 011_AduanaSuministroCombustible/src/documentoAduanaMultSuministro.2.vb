@@ -166,10 +166,10 @@ Partial Public Class documentoAduanaMultSuministro
         'Descripción: Se encarga de crear un nuevo documento Inicializando los controles
         'Parámetros: 
         '**********************************************************************************
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         Dim vblnResultadoValidacion As Boolean
         vblnResultadoValidacion = True
         If validaPermisoDeCreacion(enumTipoDocumento.Suministro_Combustible) Then
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
             gEstadoDocumentoActual = enumEstadoDeDocumento.En_Creacion
             ' The document takes the user's company, which is the same value
             ' habilitarDeshabilitarCaptura compares to grant editing.
