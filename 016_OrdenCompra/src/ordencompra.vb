@@ -214,12 +214,11 @@ Public Class ordencompra
     End Sub
     Public Sub Nuevo()
 
-        ' A fresh document object replaces the current one before the permission check, so a
-        ' denied Nuevo still drops the loaded document.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         Dim blnEsPosibleCrearDocumento As Boolean = True
 
         If mdlGenerales.validaPermisoDeCreacion(enumTipoDocumento.Orden_De_compra) Then 'Validacion de permiso a nivel groso
+            ' A fresh document object replaces the current one only once the permission check passes.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa 'Dados estos valores solo necesitamos que usen la forma
             habilitaDeshabilitaControles(Me, True)
