@@ -147,12 +147,12 @@ Partial Public Class documentoAduanaMultTraspaleo
 
     Public Sub Nuevo()
         Dim blnHabilitaForma As Boolean
-        ' Any previously loaded document is replaced by an empty one.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         blnHabilitaForma = True
         ' Habilita la Captura 
 
         If validaPermisoDeCreacion(enumTipoDocumento.DocumentoSolicitudAduanaTraspaleo_13) = True Then
+            ' Any previously loaded document is replaced by an empty one.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             ' The new document belongs to the user's company, so the ownership check in
             ' habilitarDeshabilitarCaptura gives this user full capture.
