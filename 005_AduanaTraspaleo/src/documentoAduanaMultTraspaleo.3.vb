@@ -416,9 +416,9 @@ Partial Public Class documentoAduanaMultTraspaleo
     ''' failure.
     ''' </summary>
     Private Function IPantallaDeDocumento_ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
-        ' Only a start date earlier than today fails. Today itself passes, which matches the
-        ' MinDate set in Nuevo.
-        If Today > dtpFechaDeInicio.Value Then
+        ' Only a new document's start date earlier than today fails. Today itself passes, which
+        ' matches the MinDate set in Nuevo.
+        If gEstadoDocumentoActual = enumEstadoDeDocumento.SINFIRMA_1 AndAlso Today > dtpFechaDeInicio.Value Then
             errorProviderForm.SetError(dtpFechaDeInicio, "Verifique la fecha del traspaleo")
             IPantallaDeDocumento_ValidaCampos = 1
         End If
