@@ -221,13 +221,13 @@ Partial Public Class DocumentoMermasDesperdicios
 
 
         Dim Retorno As Boolean
-        gobjEJBDocumento = New ClsDocumento
         Retorno = True
         ''obtener la fecha
         dtpFechaDeInicio.MinDate = Date.Today
         dtpFechaDeFin.MinDate = Date.Today
 
         If validaPermisoDeCreacion(enumTipoDocumento.MERMASDESP) = True Then
+            gobjEJBDocumento = New ClsDocumento
             gEstadoDocumentoActual = enumEstadoDeDocumento.EnElaboracion
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
             gobjEJBDocumento.tipodocumento = CStr(enumTipoDocumento.MERMASDESP)
