@@ -317,9 +317,8 @@ Partial Public Class DocumentoMermasDesperdicios
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
-                    ' A failed creation leaves the state undefined rather than still in
-                    ' elaboration.
-                    gEstadoDocumentoActual = enumEstadoDeDocumento.sindefinir
+                    ' A failed creation keeps the state in elaboration, so the save can be retried.
+                    gEstadoDocumentoActual = enumEstadoDeDocumento.EnElaboracion
                     MsgBox("Problemas al Crear el Documento, Verifique el Numero de Viaje")
                 End If
             ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.Generado Or gEstadoDocumentoActual = enumEstadoDeDocumento.RegresadoPorSupervisor Then
@@ -331,10 +330,12 @@ Partial Public Class DocumentoMermasDesperdicios
                     MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
-            ' Buttons are refreshed for the new state and the document is reloaded by its nid, so
-            ' the form shows the stored values.
+            ' Buttons are refreshed for the new state and a stored document is reloaded by its nid,
+            ' so the form shows the stored values.
             Call habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            Call CType(Me, DefaultForm).obtenerDocumento(CInt(gobjEJBDocumento.nid))
+            If gEstadoDocumentoActual <> enumEstadoDeDocumento.EnElaboracion Then
+                Call CType(Me, DefaultForm).obtenerDocumento(CInt(gobjEJBDocumento.nid))
+            End If
         Else
             MsgBox("Debe llenar todos los campos " & mensaje)
         End If
