@@ -217,9 +217,10 @@ Partial Public Class documentoComputo
                 ' the session user first.
                 PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
-                ' Success means the call returned without an exception. The returned rcc is not
-                ' inspected.
+                ' Success means the call returned without an exception and the returned rcc is
+                ' true.
                 rcc = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, documentoCripto)
+                If Not CBool(rcc) Then Return False
                 If UcArchivos1.Cuantos > 0 Then
                     For i = 0 To UcArchivos1.Cuantos - 1
                         almacenarArchivo(UcArchivos1.Descripcion(i), "N", UcArchivos1.Descripcion(i))
