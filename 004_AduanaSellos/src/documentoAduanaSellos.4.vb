@@ -245,6 +245,7 @@ Partial Public Class documentoAduanaSellos
                 PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
                 RetornoIngreso = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, w_cifrado)
+                If Not CBool(RetornoIngreso) Then Return False
                 ' The insert reply is kept as the seal record's link to the customs record.
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nidaduanamultiple = RetornoIngreso
 
