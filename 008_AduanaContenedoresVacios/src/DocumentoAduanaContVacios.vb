@@ -918,6 +918,7 @@ Public Class DocumentoAduanaContVacios
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
 
                 strWSMensajeError = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, objCifrado)
+                If Not CBool(strWSMensajeError) Then Return False
 
                 ' The insert reply is stored as the first container's nid. An empty grid throws
                 ' here, and CrearDocumento returns False.
