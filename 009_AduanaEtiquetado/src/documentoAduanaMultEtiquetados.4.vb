@@ -369,6 +369,7 @@ Partial Public Class documentoAduanaMultEtiquetados
                 ' Sent with "I" for insert; the file list is rebuilt afterwards from the pending
                 ' files.
                 salida = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, objCifrado)
+                If Not CBool(salida) Then Return False
                 ArchivosActualizaLista()
             Else
                 gobjEJBDocumento.nidestado_documento = 0
