@@ -279,6 +279,7 @@ Partial Public Class documentoAduanaMultSuministro
 
                 ' "I" inserts the document; the update path sends "U" with the same payload shape.
                 sToken = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, objCifrado)
+                If Not CBool(sToken) Then Return False
                 If Me.UcArchivos1.Cuantos > 0 Then
                     For i = 0 To Me.UcArchivos1.Cuantos - 1
                         almacenarArchivo(Me.UcArchivos1.Descripcion(i), "N", Me.UcArchivos1.Descripcion(i))
