@@ -290,6 +290,7 @@ Partial Public Class DocumentoMermasDesperdicios
                 ' are filled and PCifrado holds the encrypted document nid. The "I" operation's
                 ' returned string is kept below as the merma's nidaduanamultiple.
                 vcadenaxml = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, clscifrado)
+                If Not CBool(vcadenaxml) Then Return False
                 gobjEJBDocumento.documentoAduanaMultiple(0).AduanaMultipleMerma(0).nidaduanamultiple = vcadenaxml
                 ' Attached files are stored only after the service call succeeds, and
                 ' obtenerDocumento then reloads the document by nid, so the form shows what was
