@@ -381,8 +381,8 @@ Partial Public Class documentoSolMultiple
 
     ''' <summary>
     ''' Shows the vehicles or the containers tab from the packaging codes in the cargo grid. The
-    ''' loop stops at the first row whose code matches either group, so at most one tab is shown by
-    ''' it, and it never hides a tab.
+    ''' loop stops once both tabs are shown, so a row of either group shows its tab whatever the
+    ''' order of the rows, and it never hides a tab.
     ''' </summary>
     Private Sub muestraGridAutosOContenedores()
         Dim li As Integer = 0
@@ -393,10 +393,10 @@ Partial Public Class documentoSolMultiple
                     gridCarga.Rows(li).Cells("embalaje").Value.ToString = "101" Or _
                     gridCarga.Rows(li).Cells("embalaje").Value.ToString = "109" Then
                     utabVehiculos.Tab.Visible = True
-                    Exit For
+                    If utabContenedores.Tab.Visible Then Exit For
                 ElseIf gridCarga.Rows(li).Cells("embalaje").Value.ToString = "1" Then
                     utabContenedores.Tab.Visible = True
-                    Exit For
+                    If utabVehiculos.Tab.Visible Then Exit For
                 End If
             Next
         End If
