@@ -339,7 +339,7 @@ Partial Public Class documentoAduanaMult
         Dim columColeccion As Collection
         columColeccion = New Collection
         '---------------------------------------------------
-        columColeccion = busquedaEnCatalogo("BUQUESPROGRAMADOS", , "DS", , , , , , True)
+        columColeccion = busquedaEnCatalogo("BUQUESPROGRAMADOS", "DS", , , , , , , True)
         If Not columColeccion Is Nothing Then
             If columColeccion.Count > 0 Then
 
