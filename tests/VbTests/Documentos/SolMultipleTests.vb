@@ -301,6 +301,21 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub SolMultiple_CargaDeVehiculosYContenedoresSinContenedoresNoSeGuarda()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            ' A vehicle line (packaging 16) before a container line (packaging 1), with vehicles but no containers.
+            f.Shell.EnUI(Sub()
+                             d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AddSOLMULTIPLECARGARow("", "1", "16", "VEHICULO", "AUTOS", "Automóviles", "1", "1500", "N", "N", "", "")
+                             d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AddSOLMULTIPLECARGARow("", "2", "1", "CONTENEDOR", "CAFE", "Café en contenedor", "1", "20000", "N", "N", "", "")
+                             d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEVEHICULO.AddSOLMULTIPLEVEHICULORow("", "1", "1HGCM82633A004352", "HONDA", "ACCORD", "1500")
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains(f.Mensajes(), Function(m) m.Contains("Detalle de Contenedores o Vehiculos"))
+            Assert.Equal("En Elaboración", d.txtCodigo.Text)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
