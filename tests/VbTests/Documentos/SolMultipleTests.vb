@@ -316,6 +316,21 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub SolMultiple_ElResponsableConElRfcDelClienteNoBorraLaDireccionGuardada()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
+            f.Shell.EnUI(Sub()
+                             d.txtRFCResponsable.Text = "EXP300303CC3"
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
+            ' The client catalog that the program keeps beside itself (guardarClienteLocal).
+            Dim clientes As New MdlGeneralesEX.DS_ClientesLocales
+            clientes.ReadXml(Path.Combine(Application.StartupPath, "clientes.xml"), XmlReadMode.IgnoreSchema)
+            Assert.Equal("Veracruz", CStr(clientes.CLIENTES.Rows.Find("EXP300303CC3")("CIUDAD")))
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
