@@ -331,6 +331,31 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub SolMultiple_UnArchivoDeVehiculosVacioSeRechazaConSuMensaje()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            Dim vacio As String = Path.GetTempFileName()
+            Dim enEditor As New List(Of String)
+            ' The vehicles editor's file tab, given an empty file to load.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
+                            editor.grpCuerpo2.SelectedTab = editor.utabFiles.Tab
+                            editor.txtArchivo.Text = vacio
+                            editor.btnCargarInformacion.PerformClick()
+                            enEditor.AddRange(f.Mensajes())
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.utabVehiculos.Tab.Visible = True
+                             d.grpCuerpoMercancia.SelectedTab = d.utabVehiculos.Tab
+                             d.btnEditarVehiculo.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            File.Delete(vacio)
+            Assert.Contains("Error en la estructura del archivo verifique", enEditor)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
