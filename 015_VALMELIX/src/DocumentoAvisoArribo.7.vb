@@ -44,7 +44,7 @@ Partial Public Class documentoAvisoArribo
                 End If
             End If
         Else
-            MessageBox.Show("Primero debe seleccionar un  país de destino", "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, 0 = 1)
+            MessageBox.Show(Me, "Primero debe seleccionar un  país de destino", "VALMELIX", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End If
     End Sub
     Private Sub btnBuscarTipoCargaImportacion_Click(sender As Object, e As EventArgs) Handles btnBuscarTipoCargaImportacion.Click
