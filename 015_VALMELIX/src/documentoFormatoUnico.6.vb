@@ -179,8 +179,8 @@ Partial Public Class documentoFormatoUnico
         Dim pdsAuxiliar As New DS_Auxiliar
         'Procesa el documento obteniendo el documento del servicio web
         Dim pobjIncidencias() As WSEDIV2Control.Incidencias = Nothing
-        ' This loop makes a single attempt. If the call throws, or returns nothing,
-        ' pobjIncidencias is left as Nothing.
+        ' This loop makes a single attempt. If the call returns nothing, pobjIncidencias is left
+        ' as Nothing. A service exception is passed on to the caller.
         For pint = 1 To 1
             Try
                 pobjIncidencias = WS_WSEDIV2Control.IncidenciasConsulta(gobjDocumento.nidempresa, gobjDocumento.nidusuario, gobjDocumento.nid)
@@ -188,7 +188,7 @@ Partial Public Class documentoFormatoUnico
                     Exit For
                 End If
             Catch ex As Exception
-                pobjIncidencias = Nothing
+                Throw
             End Try
         Next
         pdsAuxiliar.INCIDENCIAS.Clear()
@@ -197,8 +197,7 @@ Partial Public Class documentoFormatoUnico
                 pdsAuxiliar.INCIDENCIAS.AddINCIDENCIASRow(pobjIncidencias(i).FEMISION, pobjIncidencias(i).NUSUARIO, pobjIncidencias(i).DESCINC, pobjIncidencias(i).EMISOR)
             Next
         Else
-            ' A failed service call and a document with no incidents both lead to this same
-            ' message.
+            ' A document with no incidents leads to this message.
             MsgBox("No existen incidencias para este documento")
         End If
         ' Rows are accepted so the returned dataset has no pending changes. It is returned even
