@@ -29,8 +29,13 @@ Partial Public Class documentoMensajeSAM
                 mobjDialogoImpresion.CrystalReportViewer1.ReportSource = lrptReporte
                 ' The viewer is shown modelessly, so this form stays usable while it is open.
                 mobjDialogoImpresion.Show()
+            Else
+                lrptReporte.Close()
+                lrptReporte.Dispose()
             End If
         Catch ex As Exception
+            lrptReporte.Close()
+            lrptReporte.Dispose()
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
         End Try
 
