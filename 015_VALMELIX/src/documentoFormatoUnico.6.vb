@@ -164,11 +164,17 @@ Partial Public Class documentoFormatoUnico
                     pFrmDialogo.CrystalReportViewer1.ReportSource = pobjCrRep
                     pFrmDialogo.MdiParent = FPrincipal
                     pFrmDialogo.Show()
+                Else
+                    pobjCrRep.Close()
+                    pobjCrRep.Dispose()
                 End If
             Catch ex As Exception
+                pobjCrRep.Close()
+                pobjCrRep.Dispose()
                 MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
             End Try
         Else
+            pobjCrRep.Dispose()
             MsgBox("Verifique que el documento no se encuentra Aprobado aun por la Administración Portuaria")
         End If
 
