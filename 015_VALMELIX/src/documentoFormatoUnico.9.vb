@@ -95,7 +95,7 @@ Partial Public Class documentoFormatoUnico
                 ofdControlArchivos.InitialDirectory = PAR_DIRECTORIOROOT
                 ofdControlArchivos.Filter = "Csv files (*.csv)|*.csv|Txt files (*.txt)|*.txt|All files|*.*"
                 ofdControlArchivos.DefaultExt = "Csv"
-                ofdControlArchivos.ShowDialog()
+                If ofdControlArchivos.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 lstrRuta = ofdControlArchivos.FileName
                 If validaEstructura("Personal", lstrRuta) Then
                     cargaArchivo("Personal", lstrRuta)
@@ -138,7 +138,7 @@ Partial Public Class documentoFormatoUnico
                 ofdControlArchivos.InitialDirectory = PAR_DIRECTORIOROOT
                 ofdControlArchivos.Filter = "Csv files (*.csv)|*.csv|Txt files (*.txt)|*.txt|All files|*.*"
                 ofdControlArchivos.DefaultExt = "Csv"
-                ofdControlArchivos.ShowDialog()
+                If ofdControlArchivos.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 lstrRuta = ofdControlArchivos.FileName
                 If validaEstructura("Vehiculo", lstrRuta) Then
                     cargaArchivo("Vehiculo", lstrRuta)
