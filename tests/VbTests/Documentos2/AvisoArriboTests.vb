@@ -152,6 +152,42 @@ Namespace VbTests.Documentos2
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        ' Sets a flag of the screen as the button that edits that list sets it.
+        Private Shared Sub Poner(ByVal d As Object, ByVal nombre As String, ByVal valor As Object)
+            d.GetType().GetField(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(d, valor)
+        End Sub
+
+        <Fact>
+        Public Sub Aviso_ElManiobristaQuitadoSeGuarda()
+            Dim d As VALMELIX.documentoAvisoArribo = NuevoAviso("BUQUE PRUEBA MANIOBRISTA")
+            f.Shell.EnUI(Sub()
+                             ' The stevedore, as btnManDerecha moves it from the catalog.
+                             d.DS_AuxDoctoAvisoArribo.MAN_SELECT.AddMAN_SELECTRow("3", "Maniobras Portuarias del Sur", "")
+                             Poner(d, "gblnSeModificaronManiobristas", True)
+                             d.tlbarBtnGrabar.PerformClick()
+                             d.Close()
+                         End Sub)
+            f.Mensajes()
+            Dim doc As VALMELIX.clDocumento = Consultar(f, CType(Documentos.DocumentosFixture.Campo(d, "gobjDocumento"), VALMELIX.clDocumento))
+            ' Opened again as the tray opens it, the stevedore taken out and the notice saved.
+            f.Shell.EnUI(Sub()
+                             d = New VALMELIX.documentoAvisoArribo
+                             d.MdiParent = f.Principal
+                             d.Init(CType(CInt(doc.nidestado_proceso), MdlGeneralesEX.mdlGenerales.enumEstadoDeDocumento), doc, Nothing, MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.SinAccion)
+                             d.Show()
+                             d.grpCuerpo2.SelectedTab = d.grpCuerpo2.Tabs(1)
+                             d.gridSeleccion_Maniobrista.ActiveRow = d.gridSeleccion_Maniobrista.Rows(0)
+                             d.btnManIzquierda.PerformClick()
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains("Documento actualizado, No olvide Firmar", f.Mensajes())
+            Dim cargado As VALMELIX.clDocumento = Consultar(f, doc)
+            Dim aviso As VALMELIX.clAvisoDeArribo = Nothing
+            f.Shell.EnUI(Sub() aviso = CType(cargado.obtenerDocumento(), VALMELIX.clAvisoDeArribo))
+            Assert.True(aviso.Maniobristas Is Nothing OrElse aviso.Maniobristas.Length = 0)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
