@@ -188,6 +188,22 @@ Namespace VbTests.Documentos2
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub Aviso_AlFirmarNoSeRepitenLosAnexos()
+            Dim d As VALMELIX.documentoAvisoArribo = NuevoAviso("BUQUE PRUEBA ANEXO")
+            f.Shell.EnUI(Sub()
+                             ' The file, as btnLocalizarArchivoShipParticulars attaches it.
+                             d.DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.AddARCHIVOS_SELECTRow("1", "ship.pdf", "1", "Shipparticular", New Byte() {1, 2, 3})
+                             d.DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.AcceptChanges()
+                             Poner(d, "gblnSeModificaronArchivos", True)
+                             d.tlbarBtnGrabar.PerformClick()
+                             d.tlbarBtnAprobar.PerformClick()
+                         End Sub)
+            Assert.Contains(f.Mensajes(), Function(m) m.StartsWith("Proceso Exitoso!, documento Firmado"))
+            Assert.Equal(1, d.DS_AuxDoctoAvisoArribo.ARCHIVOS_SELECT.Count)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
