@@ -120,6 +120,25 @@ Namespace VbTests.Documentos2
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub Formato_LaPersonaAgregadaTrasBorrarNoRepiteSuPartida()
+            Dim d As VALMELIX.documentoFormatoUnico = NuevoFormato("JUAN")
+            Dim partidas As New List(Of String)
+            f.Shell.EnUI(Sub()
+                             d.btnAddPersonal.PerformClick()
+                             d.btnAddPersonal.PerformClick()
+                             ' The second person taken out, as btnDelPesonal deletes the selected row.
+                             d.DS_AuxDoctoFormatoUnico.FORMATOUNICOPERSONAL(1).Delete()
+                             d.btnAddPersonal.PerformClick()
+                             For Each r As DataRow In d.DS_AuxDoctoFormatoUnico.FORMATOUNICOPERSONAL.Select()
+                                 partidas.Add(r("Ptda").ToString)
+                             Next
+                             d.Close()
+                         End Sub)
+            Assert.Equal(3, partidas.Count)
+            Assert.Equal(partidas.Count, partidas.Distinct().Count())
+        End Sub
+
     End Class
 
 End Namespace
