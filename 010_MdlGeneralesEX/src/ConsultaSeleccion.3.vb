@@ -25,9 +25,8 @@ Partial Public Class ConsultaSeleccion
 
 
             If Not Catalogo Is Nothing Then
-                ' An empty array makes Maximum -1, which the progress bar rejects with an
-                ' exception. The outer handler then shows the message.
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                ' An empty array keeps Maximum at 0, since the progress bar rejects -1.
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
                 For cont = 0 To pDsc.BUQUES.Count - 1
@@ -96,10 +95,9 @@ Partial Public Class ConsultaSeleccion
                 pDsc.BUQUESPROGRAMADOS.Clear()
                 pDsc.BUQUESPROGRAMADOS.AcceptChanges()
 
-                ' An empty result reaches this line after the Clear above. The progress bar then
-                ' rejects Maximum -1, so the table is left empty and the failure message is still
-                ' shown.
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                ' An empty result reaches this line after the Clear above and keeps Maximum at 0,
+                ' since the progress bar rejects -1.
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
                 For cont = 0 To Catalogo.Length - 1
@@ -397,7 +395,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.MUELLES.Clear()
                 pDsc.MUELLES.AcceptChanges()
 
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
                 For cont = 0 To Catalogo.Length - 1
@@ -449,7 +447,7 @@ Partial Public Class ConsultaSeleccion
                 pDsc.PAISES.Clear()
                 pDsc.PAISES.AcceptChanges()
 
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
                 For cont = 0 To Catalogo.Length - 1
@@ -493,7 +491,7 @@ Partial Public Class ConsultaSeleccion
 
             If Not Catalogo Is Nothing Then
                 max2 = Catalogo.Length - 1
-                Me.tStripProgBar.Maximum = Catalogo.Length - 1
+                Me.tStripProgBar.Maximum = Math.Max(Catalogo.Length - 1, 0)
                 Me.tStripProgBar.Value = 0
                 Me.tStripProgBar.Step = 1
                 For cont = 0 To Catalogo.Length - 1
