@@ -183,6 +183,8 @@ Partial Public Class ConsultaSeleccion
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show("Problema al actualizar los catalogos")
         End Try
     End Sub
 
