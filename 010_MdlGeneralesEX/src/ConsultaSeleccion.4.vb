@@ -162,6 +162,7 @@ Partial Public Class ConsultaSeleccion
                         lstDocumentoTMP = WS_WSEDIV2ControlEJB.ObtieneDocumentos(pFiltro, PAR_ClsValidaUsuario, "")
                     Catch ex As Exception
                         lstDocumentoTMP = Nothing
+                        MessageBox.Show(ex.Message)
                     End Try
 
                     If lstDocumentoTMP IsNot Nothing Then Exit For
