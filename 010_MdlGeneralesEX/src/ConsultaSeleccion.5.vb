@@ -23,6 +23,7 @@ Partial Public Class ConsultaSeleccion
                     nr = WS_WSEDIV2CatalogosEJB.catClienteFacturacion("1", pobjFiltro.Item(1).ToString(), pobjFiltro.Item(2).ToString(), pobjFiltro.Item(3).ToString())
                 Catch ex As Exception
                     nr = Nothing
+                    System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
                 End Try
                 If Not nr Is Nothing Then Exit For
             Next
