@@ -166,7 +166,7 @@ Public Class documentoTexto
     Private Sub guardarArchivoPorUsuarios()
         Dim strNombreArchivo As String = obtenerNombreDeArchivo(gstrFileName)
         Dim strExtension As String = ""
-        Dim lWriteStream As IO.Stream
+        Dim lWriteStream As IO.Stream = Nothing
         Dim lbytesArchivo() As Byte = Nothing
         Dim lbyte As Byte = 0
         Try
@@ -196,6 +196,7 @@ Public Class documentoTexto
             End With
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+            If Not lWriteStream Is Nothing Then lWriteStream.Close()
         End Try
     End Sub
     Private Sub confirmacionGuardarDirectorio(ByVal pstrDirectorioSeleccionado As String)
