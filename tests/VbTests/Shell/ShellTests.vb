@@ -156,6 +156,23 @@ Namespace VbTests.Shell
         End Sub
 
         <Fact>
+        Public Sub Proxy_LaVentanaMuestraElProxyHabilitado()
+            Dim marcado As Boolean
+            CambiarProxy("1")
+            Try
+                f.EnUI(Sub()
+                           Dim d As New VALMELIX.ConfiguracionProxy
+                           d.Show()
+                           marcado = d.chkproxy.Checked
+                           d.Close()
+                       End Sub)
+                Assert.True(marcado)
+            Finally
+                CambiarProxy("0")
+            End Try
+        End Sub
+
+        <Fact>
         Public Sub Firmantes_SeGuardanComoLosLeeLaVentanaDeFirma()
             Dim certificado As String = Path.Combine(Path.GetTempPath(), "firmante.p12")
             f.EnUI(Sub()
