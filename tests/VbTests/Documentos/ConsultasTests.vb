@@ -107,6 +107,7 @@ Namespace VbTests.Documentos
                              b.tlbarBtnBuscar.PerformClick()
                          End Sub)
             Assert.Contains(b.gridConsulta.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)(), Function(r) CStr(r.Cells("Codigo").Value) = codigo)
+            Assert.Equal("Documentos: " & b.gridConsulta.Rows.Count, b.lblContador.Text)
             f.Shell.EnUI(Sub()
                              b.Close()
                              d.Close()
