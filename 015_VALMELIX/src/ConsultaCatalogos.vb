@@ -99,6 +99,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     emp = Nothing
+                    MessageBox.Show("Problema con el catalogo de remolques")
                 End Try
             Next
             If Not emp Is Nothing Then
@@ -171,6 +172,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     mar = Nothing
+                    MessageBox.Show("Problema con el catalogo de marcas")
                 End Try
             Next
             If Not mar Is Nothing Then
@@ -212,6 +214,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     emp = Nothing
+                    MessageBox.Show("Problema con el catalogo de navieras")
                 End Try
             Next
             If Not emp Is Nothing Then
@@ -252,6 +255,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     pilt = Nothing
+                    MessageBox.Show("Problema con el catalogo de pilotos")
                 End Try
             Next
             If Not pilt Is Nothing Then
@@ -318,6 +322,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     rol = Nothing
+                    MessageBox.Show("Problema con el catalogo de rolesUsuario")
                 End Try
             Next
             If Not rol Is Nothing Then
@@ -352,6 +357,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     roe = Nothing
+                    MessageBox.Show("Problema con el catalogo de rolesEmpresa")
                 End Try
             Next
             If Not roe Is Nothing Then
@@ -385,6 +391,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     tcont = Nothing
+                    MessageBox.Show("Problema con el catalogo de tiposContendor")
                 End Try
             Next
             If Not tcont Is Nothing Then
