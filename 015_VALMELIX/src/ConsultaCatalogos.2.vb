@@ -272,6 +272,7 @@ Partial Public Class ConsultaCatalogos
                     _causas_fondeo = WS_WSEDIV2CatalogosEJB.Causas_Fondeo("")
                 Catch ex As Exception
                     _causas_fondeo = Nothing
+                    MessageBox.Show("Problema con el catalogo: Causas de Fondeo")
                 End Try
                 If _causas_fondeo IsNot Nothing Then Exit For
             Next
@@ -318,6 +319,7 @@ Partial Public Class ConsultaCatalogos
                     _tipos_buques = WS_WSEDIV2CatalogosEJB.Tipos_Buques("")
                 Catch ex As Exception
                     _tipos_buques = Nothing
+                    MessageBox.Show("Problema con el catalogo: Tipo de buqes")
                 End Try
                 If _tipos_buques IsNot Nothing Then Exit For
             Next
@@ -421,6 +423,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _imos = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": IMOS")
                 End Try
             Next
 
@@ -471,6 +474,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _imos_division = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": IMOS DIVISION")
                 End Try
             Next
 
@@ -523,6 +527,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _modelos = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": MODELOS")
                 End Try
             Next
 
@@ -563,6 +568,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _demoras = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": DEMORAS")
                 End Try
             Next
 
@@ -611,6 +617,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _sucesos = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": SUCESOS")
                 End Try
             Next
 
