@@ -27,7 +27,8 @@ Partial Public Class ConsultaCatalogos
 
     ''' <summary>
     ''' Replaces the rows of pTabla with one row per element of the service's answer (pCampos gives
-    ''' the row's values in the table's column order). A service failure or Nothing keeps the rows.
+    ''' the row's values in the table's column order). A service failure or Nothing keeps the rows;
+    ''' a failure goes on to the caller, which names the catalog in its message.
     ''' </summary>
     Private Sub llenaTabla(ByVal pTabla As DataTable, ByVal pServicio As Func(Of Object), ByVal pCampos As Func(Of Object, Object()))
         Dim datos As Object = Nothing
@@ -37,6 +38,7 @@ Partial Public Class ConsultaCatalogos
                 If datos IsNot Nothing Then Exit For
             Catch ex As Exception
                 datos = Nothing
+                Throw
             End Try
         Next
         If datos Is Nothing Then Exit Sub
@@ -117,6 +119,7 @@ Partial Public Class ConsultaCatalogos
                     If agentes IsNot Nothing Then Exit For
                 Catch ex As Exception
                     agentes = Nothing
+                    Throw
                 End Try
             Next
             If agentes Is Nothing Then Exit Sub
@@ -147,6 +150,7 @@ Partial Public Class ConsultaCatalogos
                     If nuevos IsNot Nothing Then Exit For
                 Catch ex As Exception
                     nuevos = Nothing
+                    Throw
                 End Try
             Next
             If nuevos Is Nothing Then Exit Sub
@@ -171,6 +175,7 @@ Partial Public Class ConsultaCatalogos
                     If cambios IsNot Nothing Then Exit For
                 Catch ex As Exception
                     cambios = Nothing
+                    Throw
                 End Try
             Next
             If cambios Is Nothing Then Exit Sub
