@@ -119,8 +119,9 @@ Public Class configuracionDeFirmas
         ' every use.
         Me.OpenFileDialog.InitialDirectory = Application.StartupPath
         Me.OpenFileDialog.Filter = "Pfx files (*.pfx)|*.pfx|All files|*.*"
-        Me.OpenFileDialog.ShowDialog()
-        Me.txtCertificado.Text = Me.OpenFileDialog.FileName
+        If Me.OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            Me.txtCertificado.Text = Me.OpenFileDialog.FileName
+        End If
 
     End Sub
 
@@ -301,15 +302,17 @@ Public Class configuracionDeFirmas
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbuscarllaveprivada.Click
         Me.OpenFileDialog.InitialDirectory = Application.StartupPath
         Me.OpenFileDialog.Filter = "Key Files (*.key)|*.key|All files|*.*"
-        Me.OpenFileDialog.ShowDialog()
-        Me.txtllaveprivada.Text = Me.OpenFileDialog.FileName
+        If Me.OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            Me.txtllaveprivada.Text = Me.OpenFileDialog.FileName
+        End If
     End Sub
 
     Private Sub UltraButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbuscarllavepublica.Click
         Me.OpenFileDialog.InitialDirectory = Application.StartupPath
         Me.OpenFileDialog.Filter = "Cert Files (*.cer)|*.cer|All files|*.*"
-        Me.OpenFileDialog.ShowDialog()
-        Me.txtllalvepublica.Text = Me.OpenFileDialog.FileName
+        If Me.OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            Me.txtllalvepublica.Text = Me.OpenFileDialog.FileName
+        End If
     End Sub
 
     ''' <summary>
