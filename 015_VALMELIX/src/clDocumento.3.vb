@@ -562,7 +562,7 @@ Partial Public Class clDocumento
                     CargaCount = pEdiDocumento.VehiculosDuplicados.Length
                     If CargaCount > 0 Then
                         VehiculosDuplicadosOrigen = pEdiDocumento.VehiculosDuplicados
-                        VehiculosDuplicadosDestino = New clSolMultipleVehiculo(CargaCount) {}
+                        VehiculosDuplicadosDestino = New clSolMultipleVehiculo(CargaCount - 1) {}
                         For i = 0 To CargaCount - 1
                             ' Null source entries are skipped. Their destination slots stay
                             ' Nothing, so positions still match the source indexes.
@@ -733,9 +733,9 @@ Partial Public Class clDocumento
 
                                 If ArchivoPerCount > 0 Then
                                     FormatoUnicoPersonalArchivoOrigen = PersonalOrigen(x).archivos
-                                    ' Sized count + 1, so the last file slot of each person stays
-                                    ' Nothing.
-                                    FormatoUnicoPersonalArchivoDestino = New clFormatoUnicoPersonalArchivo(ArchivoPerCount) {}
+                                    ' Sized to the count, so every file slot of each person is
+                                    ' filled.
+                                    FormatoUnicoPersonalArchivoDestino = New clFormatoUnicoPersonalArchivo(ArchivoPerCount - 1) {}
                                     For y = 0 To ArchivoPerCount - 1
                                         FormatoUnicoPersonalArchivoDestino(y) = New clFormatoUnicoPersonalArchivo()
                                         FormatoUnicoPersonalArchivoDestino(y).Nid = FormatoUnicoPersonalArchivoOrigen(y).nid
@@ -787,9 +787,9 @@ Partial Public Class clDocumento
 
                                 If ArchivoPerCount > 0 Then
                                     FormatoUnicoVehiculoArchivoOrigen = VehiculosOrigen(x).archivos
-                                    ' Sized count + 1, so the last file slot of each vehicle stays
-                                    ' Nothing.
-                                    FormatoUnicoVehiculoArchivoDestino = New clFormatoUnicoVehiculoArchivo(ArchivoPerCount) {}
+                                    ' Sized to the count, so every file slot of each vehicle is
+                                    ' filled.
+                                    FormatoUnicoVehiculoArchivoDestino = New clFormatoUnicoVehiculoArchivo(ArchivoPerCount - 1) {}
                                     For y = 0 To ArchivoPerCount - 1
                                         FormatoUnicoVehiculoArchivoDestino(y) = New clFormatoUnicoVehiculoArchivo()
                                         FormatoUnicoVehiculoArchivoDestino(y).Nid = FormatoUnicoVehiculoArchivoOrigen(y).nid
