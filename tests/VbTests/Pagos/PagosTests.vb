@@ -192,6 +192,30 @@ Namespace VbTests.Pagos
             Assert.Equal(disponible, CDec(p.gridMercancia.Rows(0).Cells("cantidad").Value))
         End Sub
 
+        <Fact>
+        Public Sub Consulta_UnaFilaFacturadaNoDescartaLasPendientesElegidas()
+            ' The first of the two lines picked shows as invoiced: the other one still makes the intention.
+            f.Herramienta("PagoMuellaje")
+            Dim c As VALMELIX.pagoConsultas = f.Principal.gfrmConsultaParaPagos
+            Dim p As VALMELIX.pagoIntension = Nothing
+            f.Shell.EnUI(Sub()
+                             c.txtVIDBuque_Impo.Text = "5002"
+                             c.txtConocimiento_Impo.Text = "BL-5002-002"
+                             c.tlbarBtnBuscar.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            f.Shell.EnUI(Sub()
+                             c.chkTodos.Checked = True
+                             c.gridConsulta.Rows(0).Cells("estado_fact").Value = "Facturada"
+                             c.tlbarBtnEstadoDeCuenta.PerformClick()
+                             p = CType(PagosFixture.Campo(c, "gfrmpagoEstadoDeCuentas"), VALMELIX.pagoIntension)
+                             p.tlbarBtnNuevo.PerformClick()
+                         End Sub)
+            Assert.DoesNotContain(f.Mensajes(), Function(m) m.StartsWith("Debe seleccionar al menos un registro"))
+            Assert.Equal(1, p.gridMercancia.Rows.Count)
+            f.Shell.EnUI(Sub() p.Close())
+        End Sub
+
     End Class
 
 End Namespace
