@@ -393,8 +393,8 @@ Partial Public Class documentoMensajeSAM
         ' Same lookup as the WS search, but against the "BUQUESPROGRAMADOS" catalog with the "DS"
         ' source.
         lcolItems = busquedaEnCatalogo("BUQUESPROGRAMADOS", _
-                                        "", _
                                         "DS", _
+                                        "", _
                                         "", _
                                         "CATALOGOS", _
                                         "", _
