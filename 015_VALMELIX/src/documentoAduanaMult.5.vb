@@ -150,7 +150,7 @@ Partial Public Class documentoAduanaMult
         ' Procedimiento : btnLocalizarArchivo_Click
         ' DateTime      : 30/09/2006 12:16
         '---------------------------------------------------------------------------------------
-        Dim varRutaArchivoSinFirma As String
+        Dim varRutaArchivoSinFirma As String = txtArchivo.Text
         ' The button caption decides the mode: "Ver Archivo" shows a file, and any other caption
         ' opens the file picker.
         If btnLocalizarArchivo.Text = "Ver Archivo" Then
