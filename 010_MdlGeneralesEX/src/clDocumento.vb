@@ -33,6 +33,7 @@ Public Class clDocumento1
             Catch ex As Exception
                 mensajes = "Error al crear el Documento, verifique su conecxión de internet" & vbCrLf & "Código:clDocumento(3)"
                 resultado = ""
+                objDocument = Nothing
             End Try
         Next
         ' If the service returns Nothing, resultado stays empty and no field of this instance is
