@@ -277,9 +277,8 @@ Public Class clDocumento1
         Next
     End Function
     ''' <summary>
-    ''' A reply of "1" assigns the document to the session user's name and to this document's
-    ''' nidusuario, even when pNidUsuario was passed. A reply of "0" is a failure, and any other
-    ''' reply returns False with no message.
+    ''' A reply of "1" assigns the document to the session user, name and id. A reply of "0" is a
+    ''' failure, and any other reply returns False with no message.
     ''' </summary>
     Public Function autoasignar(Optional ByVal pNidEmpresa As String = "", Optional ByVal pNidUsuario As String = "") As Boolean
         Dim resultado As String = ""
@@ -296,7 +295,7 @@ Public Class clDocumento1
                 If resultado = "1" Then
                     autoasignar = True
                     nombre_autoasignado = PAR_DatosUsuario.NUsuario
-                    nidautoasignado = nidusuario
+                    nidautoasignado = PAR_ValidaUsuario.nidusuario
                     mensajes = "Proceso Exitoso!, documento Asignado a " & nombre_autoasignado
                     Exit For
                 ElseIf resultado = "0" Then
