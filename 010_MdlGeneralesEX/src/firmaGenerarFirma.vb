@@ -274,10 +274,10 @@ Public Class firmaGenerarFirma
             End If
 
         Catch ex As Exception
-            MessageBox.Show("Clave de Error: Generar Firma (1)",
+            MessageBox.Show(Me, "Clave de Error: Generar Firma (1)",
                                         "Control de Mensajes",
                                         MessageBoxButtons.OK, MessageBoxIcon.Hand,
-                                        MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
+                                        MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
