@@ -389,7 +389,8 @@ Partial Public Module mdlGenerales
         Try
             incidencias = WS_WSEDIV2Control.IncidenciasConsulta(CStr(pObjDocumento.nidempresa), CStr(pObjDocumento.nidusuario), CStr(pObjDocumento.nid))
         Catch ex As Exception
-            incidencias = Nothing
+            MsgBox("Error al consultar las incidencias del documento: " & ex.Message, MsgBoxStyle.Critical)
+            Return
         End Try
         If incidencias Is Nothing OrElse incidencias.Length = 0 Then
             MsgBox("No existen incidencias para este documento")
