@@ -105,8 +105,8 @@ namespace AduanaAvituallamiento {
 
     /// <summary>A new provisioning document of the user's company, to be programmed within 15 days.</summary>
     public override void Nuevo() {
-      gobjEJBDocumento = new ClsDocumento();
       if (validaPermisoDeCreacion(enumTipoDocumento.Avituallamiento)) {
+        gobjEJBDocumento = new ClsDocumento();
         gEstadoDocumentoActual = enumEstadoDeDocumento.En_Creacion;
         gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa;
         gobjEJBDocumento.tipodocumento = ((int)enumTipoDocumento.Avituallamiento).ToString();
