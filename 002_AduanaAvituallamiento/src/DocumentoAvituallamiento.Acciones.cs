@@ -312,7 +312,7 @@ namespace AduanaAvituallamiento {
         objCifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid);
         PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa;
         PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario;
-        WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple[0], "I", PAR_ClsValidaUsuario, objCifrado);
+        if (!Conversions.ToBoolean(WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple[0], "I", PAR_ClsValidaUsuario, objCifrado))) return false;
         for (int i = 0; i < UcArchivos1.Cuantos(); i++) {
           almacenarArchivo(UcArchivos1.Descripcion(i), "N", UcArchivos1.Descripcion(i));
         }
