@@ -311,10 +311,10 @@ Partial Public Class documentoPlaneacion
                     txtBuque.Text = objColeccion(3)
                     Me.dtpFechaArribo.Value = Nothing
                     Me.dtpFechaZarpe.Value = Nothing
-                    Me.dtpFechaArribo.Value = DateTime.ParseExact(objColeccion(5) + " " + objColeccion(6), "dd/MM/yyyy HH:mm", CultureInfo.CurrentCulture, DateTimeStyles.None)
-                    Me.dtpFechaZarpe.Value = DateTime.ParseExact(objColeccion(7) + " " + objColeccion(8), "dd/MM/yyyy HH:mm", CultureInfo.CurrentCulture, DateTimeStyles.None)
+                    Me.dtpFechaArribo.Value = DateTime.ParseExact(objColeccion(5) + " " + objColeccion(6), "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None)
+                    Me.dtpFechaZarpe.Value = DateTime.ParseExact(objColeccion(7) + " " + objColeccion(8), "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None)
                     ' The possible berthing date defaults to the scheduled arrival.
-                    Me.dtpFechaDeAtraquePosible.Value = DateTime.ParseExact(objColeccion(5) + " " + objColeccion(6), "dd/MM/yyyy HH:mm", CultureInfo.CurrentCulture, DateTimeStyles.None)
+                    Me.dtpFechaDeAtraquePosible.Value = DateTime.ParseExact(objColeccion(5) + " " + objColeccion(6), "dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture, DateTimeStyles.None)
                     mostrarPlaneacionDeManifiesto(textViaje.Text)
                 ElseIf Not blnFalloValidaPlaneacion Then
                     MsgBox("El buque ya esta planeado por favor verifique " & vbNewLine & "con el área de operaciones de la LORVOTIX")
