@@ -124,12 +124,12 @@ Partial Public Class documentoPlaneacion
                     For I = 0 To Me.GridManiobristasImpo.Rows.Count - 1
                         ' InStr matches substrings, so a name already contained in the list, even
                         ' as part of a longer name, is not added again. The same substring test
-                        ' applies to every list built below, except the combined stevedore list,
-                        ' which compares whole comma-separated names.
+                        ' applies to every list built below, except the stevedore lists, which
+                        ' compare whole comma-separated names.
                         If InStr("," & vclManiobristas, "," & Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristas = vclManiobristas + Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
-                        If InStr(vclManiobristasImpo, Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString) = 0 Then
+                        If InStr("," & vclManiobristasImpo, "," & Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristasImpo = vclManiobristasImpo + Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
                     Next
@@ -296,7 +296,7 @@ Partial Public Class documentoPlaneacion
                         If InStr("," & vclManiobristas, "," & Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristas = vclManiobristas + Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
-                        If InStr(vclManiobristasExpo, Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString) = 0 Then
+                        If InStr("," & vclManiobristasExpo, "," & Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristasExpo = vclManiobristasExpo + Me.GridManiobristasExpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
                     Next
