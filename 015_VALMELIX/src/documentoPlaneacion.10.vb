@@ -644,15 +644,21 @@ Partial Public Class documentoPlaneacion
 
 
                 imprimirPreview.CrystalReportViewer1.ReportSource = rwPlaneacion
+                AddHandler imprimirPreview.FormClosed, Sub(s, e)
+                                                           rwPlaneacion.Close()
+                                                           rwPlaneacion.Dispose()
+                                                       End Sub
                 ' Show is non-modal, so this method returns while the preview stays open with the
                 ' report object.
                 imprimirPreview.Show()
             End If
 
         Catch ex As Exception
-            ' Any failure ends here with this one message and no preview. That includes an empty
-            ' cell value or an empty service result.
-            MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
+            ' Any failure ends here with this message, the exception's own text and no preview.
+            ' That includes an empty cell value or an empty service result.
+            MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar" & vbCrLf & ex.Message)
+            rwPlaneacion.Close()
+            rwPlaneacion.Dispose()
         End Try
 
     End Sub
