@@ -257,6 +257,10 @@ Partial Public Class documentoPlaneacion
     Private Sub btnBorrarManiobristaExpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarManiobristaExpo.Click
 
         If GridManiobristasExpo.Rows.Count > 0 Then
+            If GridManiobristasExpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             Quitar_Detalle()
         Else
             MessageBox.Show("No tienes Registro")
@@ -269,7 +273,7 @@ Partial Public Class documentoPlaneacion
     ''' </summary>
     Private Sub Quitar_Detalle()
 
-        ' Throws if no row is active, and this path has no handler around it.
+        ' The caller has made sure a row is active.
         DS_Aux.MANIOBRISTASEXPO.Rows.RemoveAt(GridManiobristasExpo.ActiveRow.Index)
         DS_Aux.MANIOBRISTASEXPO.AcceptChanges()
 
@@ -286,6 +290,10 @@ Partial Public Class documentoPlaneacion
 
     Private Sub btnBorrarManiobristaImpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarManiobristaImpo.Click
         If GridManiobristasImpo.Rows.Count > 0 Then
+            If GridManiobristasImpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             DS_Aux.MANIOBRISTASIMPO.Rows.RemoveAt(GridManiobristasImpo.ActiveRow.Index)
             DS_Aux.MANIOBRISTASIMPO.AcceptChanges()
         Else
@@ -303,6 +311,10 @@ Partial Public Class documentoPlaneacion
     Private Sub btnBorrrarNavieraExpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrrarNavieraExpo.Click
 
         If GridNavierasExpo.Rows.Count > 0 Then
+            If GridNavierasExpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             DS_Aux.NAVIERAEXPO.Rows.RemoveAt(GridNavierasExpo.ActiveRow.Index)
             DS_Aux.NAVIERAEXPO.AcceptChanges()
         Else
@@ -318,6 +330,10 @@ Partial Public Class documentoPlaneacion
     Private Sub btnBorrarNavieraImpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarNavieraImpo.Click
 
         If GridNavierasImpo.Rows.Count > 0 Then
+            If GridNavierasImpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             DS_Aux.NAVIERAIMPO.Rows.RemoveAt(GridNavierasImpo.ActiveRow.Index)
             DS_Aux.NAVIERAIMPO.AcceptChanges()
         Else

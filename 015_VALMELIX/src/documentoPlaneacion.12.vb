@@ -304,6 +304,10 @@ Partial Public Class documentoPlaneacion
 
     Private Sub UltraButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarRecintosExpo.Click
         If GridRecintosExpo.Rows.Count > 0 Then
+            If GridRecintosExpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             DS_Aux.RECINTOSEXPO.Rows.RemoveAt(GridRecintosExpo.ActiveRow.Index)
             DS_Aux.RECINTOSEXPO.AcceptChanges()
         Else
@@ -317,6 +321,10 @@ Partial Public Class documentoPlaneacion
 
     Private Sub btnBorrarRecintosImpo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrarRecintosImpo.Click
         If GridRecintosImpo.Rows.Count > 0 Then
+            If GridRecintosImpo.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             DS_Aux.RECINTOSIMPO.Rows.RemoveAt(GridRecintosImpo.ActiveRow.Index)
             DS_Aux.RECINTOSIMPO.AcceptChanges()
         Else
