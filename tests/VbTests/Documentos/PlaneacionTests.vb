@@ -369,6 +369,58 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() otra.Close())
         End Sub
 
+        <Fact>
+        Public Sub Planeacion_UnContenedorDevueltoAlEditorTraeSusPropiosDatos()
+            Dim d As VALMELIX.documentoPlaneacion = NuevaPlaneacion(f)
+            Dim cantidad As Double = -1, capacidad As String = Nothing
+            ' A container line (full, 40 ft, 10 units, area 1) taken back into the fields by a double-click.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
+                            LineaDeCarga(editor, "1", 20)
+                            editor.cmbCapacidad.Text = "40"
+                            editor.cmdEstado.Value = "L"
+                            editor.btnAgregar.PerformClick()
+                            Dim rejilla As DataGridView = editor.gridMercancia
+                            Dim columna As Integer = rejilla.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index
+                            Documentos2.Ayuda.Clic(rejilla, rejilla.GetCellDisplayRectangle(columna, 0, False))
+                            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                .Invoke(rejilla, New Object() {New DataGridViewCellEventArgs(columna, 0)})
+                            cantidad = CDbl(editor.txtNumericCantidad.Value)
+                            capacidad = editor.cmbCapacidad.Text
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(1)
+                             d.btnEditarContenedorExpo.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            Assert.Equal(10.0, cantidad)
+            Assert.Equal("40", capacidad)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
+        Public Sub Planeacion_CargaDeImportacionSinRecursosAvisaUnaVez()
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            ' A loose-cargo import line, and no import equipment, stevedore or bonded site.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.PlaneacionMercancias = CType(x, VALMELIX.PlaneacionMercancias)
+                            LineaDeCarga(editor, "5", 30)
+                            editor.btnAgregar.PerformClick()
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.utabTipoDeManiobra.SelectedTab = d.utabTipoDeManiobra.Tabs("Importación")
+                             d.UTabImportacionDatos.SelectedTab = d.UTabImportacionDatos.Tabs(0)
+                             d.btnEditarCargaImpo.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            Assert.Single(f.Mensajes(), Function(m) m.StartsWith("Para la Carga de Importación debe Contener"))
+            Assert.Equal("En Elaboración", d.txtCodigo.Text)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
