@@ -421,6 +421,19 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub Planeacion_ElActaDaElZarpeTentativoTrasLasHorasOperadas()
+            ' Voyage 5001 runs 59 hours from arrival to departure (its horasoperadas); they follow the end of operation.
+            Dim d As VALMELIX.documentoPlaneacion = Abrir(PlaneacionTerminada())
+            f.Shell.EnUI(Sub() d.tlbarBtnImpresion.PerformClick())
+            Dim fin As Date = CDate(d.dtpFechaFinOperacionExpo.Value)
+            Assert.StartsWith(Format(fin.AddHours(59), "dd/MM/yyyy hh:mm:ss "), CStr(d.DS_Aux.ACTAPLANEACION.Rows(0)("TIEMPO_TENTA_ZARPE")))
+            f.Shell.EnUI(Sub()
+                             Application.OpenForms.OfType(Of VALMELIX.DialogImpresion)().Last().Close()
+                             d.Close()
+                         End Sub)
+        End Sub
+
     End Class
 
 End Namespace
