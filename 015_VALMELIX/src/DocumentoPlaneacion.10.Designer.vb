@@ -98,6 +98,7 @@ Partial Public Class documentoPlaneacion
         Me.btnBorrarEquiposCEnt.TabIndex = 114
         UltraToolTipInfo70.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo70.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarEquiposCEnt, UltraToolTipInfo70)
         Appearance67.BackColor = System.Drawing.Color.Gainsboro
         Appearance67.Image = My.Resources.Resources.boton_agregar_16
@@ -111,6 +112,7 @@ Partial Public Class documentoPlaneacion
         Me.btnAgregarEquiposCEnt.TabIndex = 113
         UltraToolTipInfo71.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_"">Permieta Agregar la relación de Equipo a u" & _
             "tilizar</span>"
+        UltraToolTipInfo71.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarEquiposCEnt, UltraToolTipInfo71)
         Me.UltraTabPageControl52.Controls.Add(Me.btnEditarManiobristaCEnt)
         Me.UltraTabPageControl52.Controls.Add(Me.btnBorrarManiobristaCEnt)
@@ -137,6 +139,7 @@ Partial Public Class documentoPlaneacion
         Me.btnBorrarManiobristaCEnt.TabIndex = 110
         UltraToolTipInfo0.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo0.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarManiobristaCEnt, UltraToolTipInfo0)
         Appearance1.BackColor = System.Drawing.Color.Gainsboro
         Appearance1.Image = My.Resources.Resources.boton_agregar_16
@@ -150,6 +153,7 @@ Partial Public Class documentoPlaneacion
         Me.btnAgregarManiobristaCEnt.TabIndex = 109
         UltraToolTipInfo1.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar una empresa Maniobrista</span>"
+        UltraToolTipInfo1.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarManiobristaCEnt, UltraToolTipInfo1)
         Me.GridManiobristasCEnt.DataSource = Me.MANIOBRISTASEXPOBindingSource
         Appearance2.BackColor = System.Drawing.Color.White
@@ -293,6 +297,7 @@ Partial Public Class documentoPlaneacion
         Me.btnBorrrarNavieraCEnt.TabIndex = 89
         UltraToolTipInfo68.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo68.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrrarNavieraCEnt, UltraToolTipInfo68)
         Me.GridNavierasCEnt.DataSource = Me.NAVIERAEXPOBindingSource
         Appearance64.BackColor = System.Drawing.Color.White
@@ -423,6 +428,7 @@ Partial Public Class documentoPlaneacion
         Me.btnAgregarNavieraCEnt.TabIndex = 88
         UltraToolTipInfo72.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar una nueva Naviera&edsp;</span>"
+        UltraToolTipInfo72.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarNavieraCEnt, UltraToolTipInfo72)
         Me.UltraTabPageControl53.Controls.Add(Me.btnEditarAgAduanalCEnt)
         Me.UltraTabPageControl53.Controls.Add(Me.btnBorrarAgAduanalCEnt)
@@ -449,6 +455,7 @@ Partial Public Class documentoPlaneacion
         Me.btnBorrarAgAduanalCEnt.TabIndex = 117
         UltraToolTipInfo73.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo73.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarAgAduanalCEnt, UltraToolTipInfo73)
         Appearance89.BackColor = System.Drawing.Color.Gainsboro
         Appearance89.Image = My.Resources.Resources.boton_agregar_16
@@ -462,6 +469,7 @@ Partial Public Class documentoPlaneacion
         Me.btnAgregarAgAduanalCEnt.TabIndex = 116
         UltraToolTipInfo74.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar un nuevo Agente Aduanal para revisión de planeación</span>"
+        UltraToolTipInfo74.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarAgAduanalCEnt, UltraToolTipInfo74)
         Me.GridAgAduanalCEnt.DataSource = Me.AGADUANALEXPOBindingSource
         Appearance90.BackColor = System.Drawing.Color.White
