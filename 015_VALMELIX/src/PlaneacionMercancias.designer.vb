@@ -536,6 +536,7 @@ Partial Class PlaneacionMercancias
         UltraToolTipInfo6.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_"">Ingresar solo la cantidad de mercancía, <br/>" & _
             "<span style=""color:Red_x003B__x0020_font-weight:bold_x003B_"">no ingrese la cantidad en " & _
             "TONELADAS</span>.</span>"
+        UltraToolTipInfo6.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.txtNumericCantidad, UltraToolTipInfo6)
         '
         'txtNumericGanchos
