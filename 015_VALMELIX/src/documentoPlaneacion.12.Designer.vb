@@ -130,6 +130,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarContenedoresCSal.TabIndex = 87
         UltraToolTipInfo40.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar un nuevo Tipo de Contenedor</span>"
+        UltraToolTipInfo40.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarContenedoresCSal, UltraToolTipInfo40)
         Appearance73.BackColor = System.Drawing.Color.Gainsboro
         Appearance73.Image = My.Resources.Resources.boton_quitar_16
@@ -144,6 +145,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarContenedoresCSal.TabIndex = 81
         UltraToolTipInfo41.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo41.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarContenedoresCSal, UltraToolTipInfo41)
         Me.GridContenedoresCSal.DataSource = Me.CONTENEDORESEXPOBindingSource
         Appearance169.BackColor = System.Drawing.Color.White
@@ -313,6 +315,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarVehiculosCSal.TabIndex = 96
         UltraToolTipInfo42.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo42.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarVehiculosCSal, UltraToolTipInfo42)
         Me.GridVehiculosCSal.DataSource = Me.VEHICULOSEXPOBindingSource
         Appearance75.BackColor = System.Drawing.Color.White
@@ -454,6 +457,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarVehiculosCSal.TabIndex = 95
         UltraToolTipInfo43.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar Nuevo registro de Vehiculos</span>"
+        UltraToolTipInfo43.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarVehiculosCSal, UltraToolTipInfo43)
         UltraTabPageControl56.Controls.Add(Me.btnEditarEquipoCSal)
         UltraTabPageControl56.Controls.Add(Me.GridEquiposCSal)
