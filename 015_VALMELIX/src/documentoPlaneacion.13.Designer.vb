@@ -217,6 +217,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarEquiposCSal.TabIndex = 114
         UltraToolTipInfo17.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        UltraToolTipInfo17.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarEquiposCSal, UltraToolTipInfo17)
         '
         'btnAgregarEquiposCSal
@@ -233,6 +234,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarEquiposCSal.TabIndex = 113
         UltraToolTipInfo18.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_"">Permieta Agregar la relación de Equipo a " & _
             "utilizar</span>"
+        UltraToolTipInfo18.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarEquiposCSal, UltraToolTipInfo18)
         '
         'UltraTabPageControl61
@@ -268,6 +270,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarManiobristaCSal.TabIndex = 110
         UltraToolTipInfo20.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        UltraToolTipInfo20.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarManiobristaCSal, UltraToolTipInfo20)
         '
         'btnAgregarManiobristaCSal
@@ -284,6 +287,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarManiobristaCSal.TabIndex = 109
         UltraToolTipInfo21.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar una empresa Maniobrista</span>"
+        UltraToolTipInfo21.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarManiobristaCSal, UltraToolTipInfo21)
         '
         'GridManiobristasCSal
@@ -439,6 +443,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrrarNavieraCSal.TabIndex = 89
         UltraToolTipInfo22.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        UltraToolTipInfo22.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrrarNavieraCSal, UltraToolTipInfo22)
         '
         'GridNavierasCSal
@@ -575,6 +580,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarNavieraCSal.TabIndex = 88
         UltraToolTipInfo19.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar una nueva Naviera&edsp;</span>"
+        UltraToolTipInfo19.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarNavieraCSal, UltraToolTipInfo19)
         '
         'UltraTabPageControl62
@@ -610,6 +616,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarAgAduanalCSal.TabIndex = 117
         UltraToolTipInfo23.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        UltraToolTipInfo23.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarAgAduanalCSal, UltraToolTipInfo23)
 
     End Sub
