@@ -94,6 +94,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarAgAduanalCSal.TabIndex = 116
         UltraToolTipInfo56.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Ag" & _
             "regar un nuevo Agente Aduanal para revisión de planeación</span>"
+        UltraToolTipInfo56.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarAgAduanalCSal, UltraToolTipInfo56)
         '
         'GridAgAduanalCSal
@@ -249,6 +250,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarRecintosCSal.TabIndex = 119
         UltraToolTipInfo57.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_""><span style=""font-weight:bold_x003B_"">Per" & _
             "mite Borrar un Renglón</span>&edsp;</span>"
+        UltraToolTipInfo57.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarRecintosCSal, UltraToolTipInfo57)
         '
         'btnAgregarRecintosCSal
@@ -265,6 +267,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarRecintosCSal.TabIndex = 118
         UltraToolTipInfo58.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Ag" & _
             "regar un nuevo Recinto para revisión de planeación</span>"
+        UltraToolTipInfo58.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarRecintosCSal, UltraToolTipInfo58)
         '
         'GridRecintosCSal
