@@ -118,6 +118,7 @@ Partial Class documentoPlaneacion
         Me.btnBuscarViaje.TabIndex = 0
         UltraToolTipInfo1.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Buscar bu" & _
             "que en los Viajes programados.</span>"
+        UltraToolTipInfo1.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBuscarViaje, UltraToolTipInfo1)
         Appearance65.BackColorDisabled = System.Drawing.Color.Beige
         Me.textViaje.Appearance = Appearance65
