@@ -413,6 +413,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarContenedoresExpo.TabIndex = 87
         UltraToolTipInfo9.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Ag" & _
             "regar un nuevo Tipo de Contenedor</span>"
+        UltraToolTipInfo9.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarContenedoresExpo, UltraToolTipInfo9)
         '
         'btnBorrarContenedoresExpo
@@ -430,6 +431,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarContenedoresExpo.TabIndex = 81
         UltraToolTipInfo10.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bor" & _
             "rar un Renglón&edsp;</span>"
+        UltraToolTipInfo10.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarContenedoresExpo, UltraToolTipInfo10)
         '
         'GridContenedoresExpo
