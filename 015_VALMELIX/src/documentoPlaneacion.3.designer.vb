@@ -112,6 +112,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarVehiculosExpo.TabIndex = 96
         ToolTipInfo59.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        ToolTipInfo59.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarVehiculosExpo, ToolTipInfo59)
         '
         'GridVehiculosExpo
@@ -264,6 +265,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarVehiculosExpo.TabIndex = 95
         ToolTipInfo60.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar Nuevo registro de Vehiculos</span>"
+        ToolTipInfo60.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarVehiculosExpo, ToolTipInfo60)
         '
         'UltraTabPageControl14
@@ -428,6 +430,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarEquiposExpo.TabIndex = 114
         ToolTipInfo61.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        ToolTipInfo61.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarEquiposExpo, ToolTipInfo61)
         '
         'btnAgregarEquiposExpo
@@ -444,6 +447,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarEquiposExpo.TabIndex = 113
         ToolTipInfo62.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_"">Permieta Agregar la relación de Equipo a " & _
             "utilizar</span>"
+        ToolTipInfo62.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarEquiposExpo, ToolTipInfo62)
         '
         'UltraTabPageControl37
@@ -479,6 +483,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarManiobristaExpo.TabIndex = 110
         ToolTipInfo63.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bo" & _
             "rrar un Renglón&edsp;</span>"
+        ToolTipInfo63.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarManiobristaExpo, ToolTipInfo63)
         '
         'btnAgregarManiobristaExpo
@@ -495,6 +500,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarManiobristaExpo.TabIndex = 109
         ToolTipInfo64.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar una empresa Maniobrista</span>"
+        ToolTipInfo64.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarManiobristaExpo, ToolTipInfo64)
         '
         'GridManiobristasExpo
