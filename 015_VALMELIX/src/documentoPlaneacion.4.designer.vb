@@ -205,6 +205,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrrarNavieraExpo.TabIndex = 89
         UltraToolTipInfo3.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo3.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrrarNavieraExpo, UltraToolTipInfo3)
         '
         'GridNavierasExpo
@@ -346,6 +347,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarNavieraExpo.TabIndex = 88
         UltraToolTipInfo4.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar una nueva Naviera&edsp;</span>"
+        UltraToolTipInfo4.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarNavieraExpo, UltraToolTipInfo4)
         '
         'UltraTabPageControl38
@@ -381,6 +383,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarAgAduanal.TabIndex = 117
         UltraToolTipInfo1.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite B" & _
             "orrar un Renglón&edsp;</span>"
+        UltraToolTipInfo1.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarAgAduanal, UltraToolTipInfo1)
         '
         'btnAgregarAgAduanal
@@ -397,6 +400,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarAgAduanal.TabIndex = 116
         UltraToolTipInfo2.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar un nuevo Agente Aduanal para revisión de planeación</span>"
+        UltraToolTipInfo2.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarAgAduanal, UltraToolTipInfo2)
         '
         'GridAgAduanalExpo
@@ -557,6 +561,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarRecintosExpo.TabIndex = 119
         UltraToolTipInfo5.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_""><span style=""font-weight:bold_x003B_""" & _
             ">Permite Borrar un Renglón</span>&edsp;</span>"
+        UltraToolTipInfo5.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarRecintosExpo, UltraToolTipInfo5)
         '
         'btnAgregarRecintosExpo
@@ -573,6 +578,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarRecintosExpo.TabIndex = 118
         UltraToolTipInfo6.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite A" & _
             "gregar un nuevo Recinto para revisión de planeación</span>"
+        UltraToolTipInfo6.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarRecintosExpo, UltraToolTipInfo6)
         '
         'GridRecintosExpo
