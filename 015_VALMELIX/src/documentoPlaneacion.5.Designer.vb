@@ -258,6 +258,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarCargaSuImpo.TabIndex = 84
         UltraToolTipInfo13.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Ag" & _
     "regar datos de Carga General</span>"
+        UltraToolTipInfo13.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarCargaSuImpo, UltraToolTipInfo13)
         '
         'btnBorrarCargaSuImpo
@@ -459,6 +460,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarContenedoresImpo.TabIndex = 110
         UltraToolTipInfo15.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_"">Permite Agregar la relación de Contenedore" & _
     "s</span>"
+        UltraToolTipInfo15.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarContenedoresImpo, UltraToolTipInfo15)
         '
         'btnBorrarContenedoresImpo
