@@ -362,6 +362,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarVehiculosImpo.TabIndex = 117
         UltraToolTipInfo9.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_"">Permite Agregar la relación de Vehículos</sp" & _
             "an>"
+        UltraToolTipInfo9.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarVehiculosImpo, UltraToolTipInfo9)
         '
         'UltraTabPageControl29
@@ -399,6 +400,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarEquiposImpo.Size = New System.Drawing.Size(28, 25)
         Me.btnBorrarEquiposImpo.TabIndex = 134
         UltraToolTipInfo7.ToolTipTextFormatted = "Permite borrar un renglón"
+        UltraToolTipInfo7.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarEquiposImpo, UltraToolTipInfo7)
         '
         'btnAgregarEquiposImpo
@@ -414,6 +416,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarEquiposImpo.Size = New System.Drawing.Size(28, 25)
         Me.btnAgregarEquiposImpo.TabIndex = 133
         UltraToolTipInfo8.ToolTipTextFormatted = "Permite Agregar la relación de Equipos"
+        UltraToolTipInfo8.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarEquiposImpo, UltraToolTipInfo8)
         '
         'GridEquiposImpo
