@@ -110,6 +110,7 @@ Partial Class documentoPlaneacion
         Me.BtnAgregarManiobristaImpo.Size = New System.Drawing.Size(28, 25)
         Me.BtnAgregarManiobristaImpo.TabIndex = 102
         UltraToolTipInfo7.ToolTipTextFormatted = "Permite Agregar la realción de Maniobristas"
+        UltraToolTipInfo7.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.BtnAgregarManiobristaImpo, UltraToolTipInfo7)
         Me.GridManiobristasImpo.DataSource = Me.MANIOBRISTASIMPOBindingSource
         Appearance106.BackColor = System.Drawing.Color.White
