@@ -539,6 +539,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarContenedoresCEnt.TabIndex = 87
         UltraToolTipInfo70.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Agr" & _
             "egar un nuevo Tipo de Contenedor</span>"
+        UltraToolTipInfo70.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarContenedoresCEnt, UltraToolTipInfo70)
         '
         'btnBorrarContenedoresCEnt
@@ -556,6 +557,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarContenedoresCEnt.TabIndex = 81
         UltraToolTipInfo71.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Bor" & _
             "rar un Renglón&edsp;</span>"
+        UltraToolTipInfo71.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarContenedoresCEnt, UltraToolTipInfo71)
         '
         'GridContenedoresCEnt
