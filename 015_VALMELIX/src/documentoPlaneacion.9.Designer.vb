@@ -268,6 +268,7 @@ Partial Class documentoPlaneacion
         Me.btnBorrarVehiculosCEnt.TabIndex = 96
         UltraToolTipInfo15.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Borr" & _
     "ar un Renglón&edsp;</span>"
+        UltraToolTipInfo15.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnBorrarVehiculosCEnt, UltraToolTipInfo15)
         Me.GridVehiculosCEnt.DataSource = Me.VEHICULOSEXPOBindingSource
         Appearance30.BackColor = System.Drawing.Color.White
@@ -409,6 +410,7 @@ Partial Class documentoPlaneacion
         Me.btnAgregarVehiculosCEnt.TabIndex = 95
         UltraToolTipInfo14.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B__x0020_font-weight:normal_x003B_"">Permite Agre" & _
     "gar Nuevo registro de Vehiculos</span>"
+        UltraToolTipInfo14.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.UltraToolTipManager1.SetUltraToolTip(Me.btnAgregarVehiculosCEnt, UltraToolTipInfo14)
         Me.UltraTabPageControl47.Controls.Add(Me.btnEditarEquipoCEnt)
         Me.UltraTabPageControl47.Controls.Add(Me.GridEquiposCEnt)
