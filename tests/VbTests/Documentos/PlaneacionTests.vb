@@ -434,6 +434,19 @@ Namespace VbTests.Documentos
                          End Sub)
         End Sub
 
+        <Fact>
+        Public Sub Planeacion_BorrarSinRenglonActivoLoPide()
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            f.Shell.EnUI(Sub()
+                             d.UTabExportacionDatos.SelectedTab = d.UTabExportacionDatos.Tabs(4)
+                             d.GridManiobristasExpo.ActiveRow = Nothing
+                             d.btnBorrarManiobristaExpo.PerformClick()
+                         End Sub)
+            Assert.Contains("Seleccione el renglón a borrar", f.Mensajes())
+            Assert.Equal(1, d.DS_Aux.MANIOBRISTASEXPO.Count)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
