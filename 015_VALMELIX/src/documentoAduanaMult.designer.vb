@@ -562,6 +562,7 @@ Partial Class documentoAduanaMult
         btnBorrarArchivos_ToolTipInfo.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_""><span style=""font-weight:bold_x003B_"">Bor" & _
             "rar Archivo</span><br/>- Debe seleccionar primero el archivo de la lista y desp" & _
             "ués clic en el botón.</span><br/>"
+        btnBorrarArchivos_ToolTipInfo.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.tooTipGeneral.SetUltraToolTip(Me.btnBorrarArchivos, btnBorrarArchivos_ToolTipInfo)
         '
         'btnLocalizarArchivo
@@ -578,6 +579,7 @@ Partial Class documentoAduanaMult
         btnLocalizarArchivo_ToolTipInfo.ToolTipTextFormatted = "<span style=""font-family:Arial_x003B_""><span style=""font-weight:bold_x003B_"">Adj" & _
             "untar Archivo</span><br/>- De clic en el botón, busque y seleccione el archi" & _
             "vo solicitado.<br/></span>"
+        btnLocalizarArchivo_ToolTipInfo.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.tooTipGeneral.SetUltraToolTip(Me.btnLocalizarArchivo, btnLocalizarArchivo_ToolTipInfo)
         '
         'btnBuscarDocumento
@@ -593,6 +595,7 @@ Partial Class documentoAduanaMult
         Me.btnBuscarDocumento.Size = New System.Drawing.Size(28, 26)
         Me.btnBuscarDocumento.TabIndex = 43
         btnBuscarDocumento_ToolTipInfo.ToolTipTextFormatted = resources.GetString("UltraToolTipInfo1.ToolTipTextFormatted")
+        btnBuscarDocumento_ToolTipInfo.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.tooTipGeneral.SetUltraToolTip(Me.btnBuscarDocumento, btnBuscarDocumento_ToolTipInfo)
         '
         'btnIzquierda
@@ -609,6 +612,7 @@ Partial Class documentoAduanaMult
         Me.btnIzquierda.TabIndex = 20
         btnIzquierda_ToolTipInfo.ToolTipTextFormatted = "<span style=""font-weight:bold_x003B_"">Quitar Empresas<br/><span style=""font-weight:normal_x003B_"">- Seleccione una empresa " & _
             "De clic para eliminar de la lista de distinatarios.</span></span>"
+        btnIzquierda_ToolTipInfo.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.tooTipGeneral.SetUltraToolTip(Me.btnIzquierda, btnIzquierda_ToolTipInfo)
         '
         'btnDerecha
@@ -626,6 +630,7 @@ Partial Class documentoAduanaMult
         btnDerecha_ToolTipInfo.ToolTipTextFormatted = "<span style=""font-weight:bold_x003B_"">Agregar Empresas<br/><span style=""font-weight:normal_x003B_"">- Sel" & _
             "eccione una empresa De clic para anexar a la lista de distinatarios.</span><br/></" & _
             "span>"
+        btnDerecha_ToolTipInfo.ToolTipTextStyle = Infragistics.Win.ToolTipTextStyle.Formatted
         Me.tooTipGeneral.SetUltraToolTip(Me.btnDerecha, btnDerecha_ToolTipInfo)
         '
         'txtReferencia
