@@ -154,7 +154,7 @@ Partial Public Class documentoAduanaSellos
     Private Function validaExistenciaDeDocumento() As Boolean
         '/*Función que regresa un valor falso en caso de que el valor se comporte de manera usual*/
         Dim regreso As Boolean = True
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             regreso = False
         End If
         Return regreso
@@ -245,6 +245,7 @@ Partial Public Class documentoAduanaSellos
                 PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
                 RetornoIngreso = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, w_cifrado)
+                If Not CBool(RetornoIngreso) Then Return False
                 ' The insert reply is kept as the seal record's link to the customs record.
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0).nidaduanamultiple = RetornoIngreso
 

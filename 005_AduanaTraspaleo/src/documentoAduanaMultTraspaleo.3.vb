@@ -58,6 +58,7 @@ Partial Public Class documentoAduanaMultTraspaleo
             End Try
 
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
         End Try
     End Sub
 
@@ -146,12 +147,12 @@ Partial Public Class documentoAduanaMultTraspaleo
 
     Public Sub Nuevo()
         Dim blnHabilitaForma As Boolean
-        ' Any previously loaded document is replaced by an empty one.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         blnHabilitaForma = True
         ' Habilita la Captura 
 
         If validaPermisoDeCreacion(enumTipoDocumento.DocumentoSolicitudAduanaTraspaleo_13) = True Then
+            ' Any previously loaded document is replaced by an empty one.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             ' The new document belongs to the user's company, so the ownership check in
             ' habilitarDeshabilitarCaptura gives this user full capture.
@@ -257,6 +258,9 @@ Partial Public Class documentoAduanaMultTraspaleo
                     gEstadoDocumentoActual = enumEstadoDeDocumento.CREADO_2
                     MsgBox("Documento creado con éxito, No olvide Firmar", MsgBoxStyle.OkOnly)
                     gblnHuboCambios = True
+                    ' The document is reloaded by nid after a successful save, so the form shows
+                    ' what the server holds.
+                    obtenerDocumento(gobjEJBDocumento.nid)
 
                 Else
                     ' A failed creation resets the stored state to "0" while
@@ -273,14 +277,14 @@ Partial Public Class documentoAduanaMultTraspaleo
                     gEstadoDocumentoActual = enumEstadoDeDocumento.CREADO_2
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar", MsgBoxStyle.OkOnly)
+                    obtenerDocumento(gobjEJBDocumento.nid)
+                Else
+                    MsgBox("Problemas al Actualizar el Documento", MsgBoxStyle.OkOnly)
                 End If
 
             End If
 
             habilitaBotonesPorEstado(gEstadoDocumentoActual, Me.pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            ' The document is reloaded by nid after saving, so the form shows what the server
-            ' holds.
-            obtenerDocumento(gobjEJBDocumento.nid)
         Else
             MsgBox("Debe llenar todos los campos " & mensaje, MsgBoxStyle.OkOnly)
         End If
@@ -412,9 +416,9 @@ Partial Public Class documentoAduanaMultTraspaleo
     ''' failure.
     ''' </summary>
     Private Function IPantallaDeDocumento_ValidaCampos() As Integer Implements IPantallaDeDocumento.ValidaCampos
-        ' Only a start date earlier than today fails. Today itself passes, which matches the
-        ' MinDate set in Nuevo.
-        If Today > dtpFechaDeInicio.Value Then
+        ' Only a new document's start date earlier than today fails. Today itself passes, which
+        ' matches the MinDate set in Nuevo.
+        If gEstadoDocumentoActual = enumEstadoDeDocumento.SINFIRMA_1 AndAlso Today > dtpFechaDeInicio.Value Then
             errorProviderForm.SetError(dtpFechaDeInicio, "Verifique la fecha del traspaleo")
             IPantallaDeDocumento_ValidaCampos = 1
         End If

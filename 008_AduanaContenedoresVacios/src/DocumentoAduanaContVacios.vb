@@ -575,6 +575,7 @@ Public Class DocumentoAduanaContVacios
             End Try
 
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
 
         End Try
 
@@ -705,14 +706,13 @@ Public Class DocumentoAduanaContVacios
 
     Public Sub Nuevo() Implements MdlGeneralesEX.IPantallaDeDocumento.Nuevo
 
-        ' The new object has no nid until CrearDocumento runs.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
-
         Dim blnRetorno As Boolean = True
 
         ' If creation is not permitted, only the message shows, but EnlazarControles still runs at
         ' the end.
         If validaPermisoDeCreacion(mdlGenerales.enumTipoDocumento.AduanaMultipleVacios) Then
+            ' The new object has no nid until CrearDocumento runs.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             'True para no edicion
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
@@ -802,6 +802,8 @@ Public Class DocumentoAduanaContVacios
 
                     MsgBox("Documento actualizado, No olvide Firmar")
 
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
 
             End If
@@ -916,6 +918,7 @@ Public Class DocumentoAduanaContVacios
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
 
                 strWSMensajeError = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "I", PAR_ClsValidaUsuario, objCifrado)
+                If Not CBool(strWSMensajeError) Then Return False
 
                 ' The insert reply is stored as the first container's nid. An empty grid throws
                 ' here, and CrearDocumento returns False.

@@ -6,8 +6,8 @@ Partial Public Class ConsultaSeleccion
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Late-bound, so member errors on gdsX only surface at run time and are swallowed by the outer
-    ''' Catch.
+    ''' Late-bound, so member errors on gdsX only surface at run time and are reported to the user by
+    ''' the outer Catch.
     ''' </summary>
     Dim gdsX As Object
 
@@ -23,6 +23,7 @@ Partial Public Class ConsultaSeleccion
                     nr = WS_WSEDIV2CatalogosEJB.catClienteFacturacion("1", pobjFiltro.Item(1).ToString(), pobjFiltro.Item(2).ToString(), pobjFiltro.Item(3).ToString())
                 Catch ex As Exception
                     nr = Nothing
+                    System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
                 End Try
                 If Not nr Is Nothing Then Exit For
             Next
@@ -38,7 +39,8 @@ Partial Public Class ConsultaSeleccion
                 Next
             End If
             gdsX.AcceptChanges()
-        Catch
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub

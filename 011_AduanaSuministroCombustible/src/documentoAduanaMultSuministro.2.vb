@@ -166,10 +166,10 @@ Partial Public Class documentoAduanaMultSuministro
         'Descripción: Se encarga de crear un nuevo documento Inicializando los controles
         'Parámetros: 
         '**********************************************************************************
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         Dim vblnResultadoValidacion As Boolean
         vblnResultadoValidacion = True
         If validaPermisoDeCreacion(enumTipoDocumento.Suministro_Combustible) Then
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
             gEstadoDocumentoActual = enumEstadoDeDocumento.En_Creacion
             ' The document takes the user's company, which is the same value
             ' habilitarDeshabilitarCaptura compares to grant editing.
@@ -280,8 +280,8 @@ Partial Public Class documentoAduanaMultSuministro
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
-                    ' A failed creation leaves the state as NoDefinido rather than En_Creacion.
-                    gEstadoDocumentoActual = enumEstadoDeDocumento.NoDefinido
+                    ' A failed creation keeps the state as En_Creacion so the save can be retried.
+                    gEstadoDocumentoActual = enumEstadoDeDocumento.En_Creacion
                     MsgBox("Problemas al Crear el Documento, Verifique el Numero de Viaje")
                 End If
             ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo Or gEstadoDocumentoActual = enumEstadoDeDocumento.Por_Corregir Then
@@ -289,12 +289,16 @@ Partial Public Class documentoAduanaMultSuministro
                     gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
             ' The document is reloaded from the server by nid, so the form shows what was actually
             ' stored.
-            obtenerDocumento(gobjEJBDocumento.nid)
+            If gEstadoDocumentoActual <> enumEstadoDeDocumento.En_Creacion Then
+                obtenerDocumento(gobjEJBDocumento.nid)
+            End If
         Else
             MsgBox("Debe llenar todos los campos " & vstrMsgDatosIncompletos)
         End If
@@ -326,6 +330,7 @@ Partial Public Class documentoAduanaMultSuministro
             objReporte.PrintOptions.PaperSize = PaperSize.PaperLetter
             objReporte.PrintOptions.PaperOrientation = PaperOrientation.Portrait
             ' One report row is added to RelacionVehiculos for each vehicle in the control.
+            Me.DS_Auxiliar.RelacionVehiculos.Clear()
             For I As Integer = 0 To UcVehiculos1.Cuantos - 1
                 placa = UcVehiculos1.Placa(I)
                 marca = UcVehiculos1.Marca(I)

@@ -221,13 +221,13 @@ Partial Public Class DocumentoMermasDesperdicios
 
 
         Dim Retorno As Boolean
-        gobjEJBDocumento = New ClsDocumento
         Retorno = True
         ''obtener la fecha
         dtpFechaDeInicio.MinDate = Date.Today
         dtpFechaDeFin.MinDate = Date.Today
 
         If validaPermisoDeCreacion(enumTipoDocumento.MERMASDESP) = True Then
+            gobjEJBDocumento = New ClsDocumento
             gEstadoDocumentoActual = enumEstadoDeDocumento.EnElaboracion
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
             gobjEJBDocumento.tipodocumento = CStr(enumTipoDocumento.MERMASDESP)
@@ -317,9 +317,8 @@ Partial Public Class DocumentoMermasDesperdicios
                     MsgBox("Documento creado con éxito, No olvide Firmar")
                     gblnHuboCambios = True
                 Else
-                    ' A failed creation leaves the state undefined rather than still in
-                    ' elaboration.
-                    gEstadoDocumentoActual = enumEstadoDeDocumento.sindefinir
+                    ' A failed creation keeps the state in elaboration, so the save can be retried.
+                    gEstadoDocumentoActual = enumEstadoDeDocumento.EnElaboracion
                     MsgBox("Problemas al Crear el Documento, Verifique el Numero de Viaje")
                 End If
             ElseIf gEstadoDocumentoActual = enumEstadoDeDocumento.Generado Or gEstadoDocumentoActual = enumEstadoDeDocumento.RegresadoPorSupervisor Then
@@ -327,12 +326,16 @@ Partial Public Class DocumentoMermasDesperdicios
                     gEstadoDocumentoActual = enumEstadoDeDocumento.Generado
                     gblnHuboCambios = True
                     MsgBox("Documento actualizado, No olvide Firmar")
+                Else
+                    MsgBox("Problemas al Actualizar el Documento")
                 End If
             End If
-            ' Buttons are refreshed for the new state and the document is reloaded by its nid, so
-            ' the form shows the stored values.
+            ' Buttons are refreshed for the new state and a stored document is reloaded by its nid,
+            ' so the form shows the stored values.
             Call habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
-            Call CType(Me, DefaultForm).obtenerDocumento(CInt(gobjEJBDocumento.nid))
+            If gEstadoDocumentoActual <> enumEstadoDeDocumento.EnElaboracion Then
+                Call CType(Me, DefaultForm).obtenerDocumento(CInt(gobjEJBDocumento.nid))
+            End If
         Else
             MsgBox("Debe llenar todos los campos " & mensaje)
         End If

@@ -175,6 +175,7 @@ Partial Public Class ConsultaCatalogos
 
                 Next
             Next
+            chk = Nothing
 
             ' These catalogs are refreshed on every run, whether or not any box is checked.
             terminoCarga()
@@ -249,7 +250,11 @@ Partial Public Class ConsultaCatalogos
             pbarProgresoIndividual.Value = 0
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString & " en catalogo " & chk.Text)
+            If chk IsNot Nothing Then
+                MsgBox(ex.Message.ToString & " en catalogo " & chk.Text)
+            Else
+                MsgBox(ex.Message.ToString)
+            End If
         End Try
         Me.Cursor = Cursors.Default
     End Sub
@@ -267,6 +272,7 @@ Partial Public Class ConsultaCatalogos
                     _causas_fondeo = WS_WSEDIV2CatalogosEJB.Causas_Fondeo("")
                 Catch ex As Exception
                     _causas_fondeo = Nothing
+                    MessageBox.Show("Problema con el catalogo: Causas de Fondeo")
                 End Try
                 If _causas_fondeo IsNot Nothing Then Exit For
             Next
@@ -313,6 +319,7 @@ Partial Public Class ConsultaCatalogos
                     _tipos_buques = WS_WSEDIV2CatalogosEJB.Tipos_Buques("")
                 Catch ex As Exception
                     _tipos_buques = Nothing
+                    MessageBox.Show("Problema con el catalogo: Tipo de buqes")
                 End Try
                 If _tipos_buques IsNot Nothing Then Exit For
             Next
@@ -402,6 +409,7 @@ Partial Public Class ConsultaCatalogos
 
     Private Sub imos()
         Dim _imos() As WSEDIV2Catalogos.Imo = Nothing
+        Dim _divisiones_previas As DataTable = dsc.IMODIVISION.Copy()
         Dim intentos As Integer = 0
 
         Try
@@ -415,6 +423,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _imos = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": IMOS")
                 End Try
             Next
 
@@ -445,6 +454,7 @@ Partial Public Class ConsultaCatalogos
             ' This runs even when the IMO download failed, so divisions may be rebuilt against the
             ' IMO rows loaded from the file.
             imosDivision()
+            If dsc.IMODIVISION.Rows.Count = 0 Then dsc.IMODIVISION.Merge(_divisiones_previas)
 
         Catch ex As Exception
             MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": IMOS")
@@ -464,6 +474,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _imos_division = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": IMOS DIVISION")
                 End Try
             Next
 
@@ -516,6 +527,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _modelos = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": MODELOS")
                 End Try
             Next
 
@@ -544,6 +556,7 @@ Partial Public Class ConsultaCatalogos
 
     Private Sub demoras()
         Dim _demoras() As WSEDIV2Catalogos.Demoras = Nothing
+        Dim _sucesos_previos As DataTable = dsc.SUCESOS.Copy()
         Dim intentos As Integer
 
         Try
@@ -555,6 +568,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _demoras = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": DEMORAS")
                 End Try
             Next
 
@@ -583,6 +597,7 @@ Partial Public Class ConsultaCatalogos
 
             ' SUCESOS is always reloaded after DEMORAS, even when the DEMORAS download failed.
             sucesos()
+            If dsc.SUCESOS.Rows.Count = 0 Then dsc.SUCESOS.Merge(_sucesos_previos)
 
         Catch ex As Exception
             MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": DEMORAS")
@@ -602,6 +617,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     _sucesos = Nothing
+                    MessageBox.Show(PAR_ControlMensajes.MensajeErrorEnValidacion + ": SUCESOS")
                 End Try
             Next
 

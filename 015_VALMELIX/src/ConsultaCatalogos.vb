@@ -44,6 +44,7 @@ Partial Public Class ConsultaCatalogos
                     End If
                 Catch ex As Exception
                     emp = Nothing
+                    MessageBox.Show("Problema con el catalogo de pilotos")
                 End Try
             Next
             If Not emp Is Nothing Then
@@ -98,6 +99,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     emp = Nothing
+                    MessageBox.Show("Problema con el catalogo de remolques")
                 End Try
             Next
             If Not emp Is Nothing Then
@@ -136,6 +138,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     mani = Nothing
+                    MessageBox.Show("Problema con el catalogo de maniobristas")
                 End Try
             Next
             If Not mani Is Nothing Then
@@ -169,6 +172,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     mar = Nothing
+                    MessageBox.Show("Problema con el catalogo de marcas")
                 End Try
             Next
             If Not mar Is Nothing Then
@@ -210,6 +214,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     emp = Nothing
+                    MessageBox.Show("Problema con el catalogo de navieras")
                 End Try
             Next
             If Not emp Is Nothing Then
@@ -250,6 +255,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     pilt = Nothing
+                    MessageBox.Show("Problema con el catalogo de pilotos")
                 End Try
             Next
             If Not pilt Is Nothing Then
@@ -316,6 +322,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     rol = Nothing
+                    MessageBox.Show("Problema con el catalogo de rolesUsuario")
                 End Try
             Next
             If Not rol Is Nothing Then
@@ -350,6 +357,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     roe = Nothing
+                    MessageBox.Show("Problema con el catalogo de rolesEmpresa")
                 End Try
             Next
             If Not roe Is Nothing Then
@@ -383,6 +391,7 @@ jmp:
                     End If
                 Catch ex As Exception
                     tcont = Nothing
+                    MessageBox.Show("Problema con el catalogo de tiposContendor")
                 End Try
             Next
             If Not tcont Is Nothing Then

@@ -150,7 +150,7 @@ Partial Public Class documentoAduanaMult
         ' Procedimiento : btnLocalizarArchivo_Click
         ' DateTime      : 30/09/2006 12:16
         '---------------------------------------------------------------------------------------
-        Dim varRutaArchivoSinFirma As String
+        Dim varRutaArchivoSinFirma As String = txtArchivo.Text
         ' The button caption decides the mode: "Ver Archivo" shows a file, and any other caption
         ' opens the file picker.
         If btnLocalizarArchivo.Text = "Ver Archivo" Then
@@ -339,7 +339,7 @@ Partial Public Class documentoAduanaMult
         Dim columColeccion As Collection
         columColeccion = New Collection
         '---------------------------------------------------
-        columColeccion = busquedaEnCatalogo("BUQUESPROGRAMADOS", , "DS", , , , , , True)
+        columColeccion = busquedaEnCatalogo("BUQUESPROGRAMADOS", "DS", , , , , , , True)
         If Not columColeccion Is Nothing Then
             If columColeccion.Count > 0 Then
 
@@ -379,7 +379,6 @@ Partial Public Class documentoAduanaMult
         ' Procedimiento : unDocumentoAtras
         ' DateTime      : 05/12/2006 09:53
         '---------------------------------------------------------------------------------------
-        Dim gobjDocumento As clDocumento = Nothing
         Dim gintUltimaPosicionGlstInc As Integer = 0
 
         ' glstDocumentos is read late-bound from the parent form, so a parent without that member
@@ -393,8 +392,10 @@ Partial Public Class documentoAduanaMult
                 gintPosicion = 0
             Else
                 gintPosicion = gintPosicion - 1
+                tlbarBtnDer.Enabled = True
             End If
             gobjDocumento = gobjParent.glstDocumentos(gintPosicion)
+            Init(gobjDocumento.nidestado_proceso, gobjDocumento.tipodocumento, gobjDocumento.nidrolusuario, gobjDocumento, gobjParent)
         End If
 
     End Sub
@@ -403,7 +404,6 @@ Partial Public Class documentoAduanaMult
         ' Procedimiento : unDocumentoAdelante
         ' DateTime      : 05/12/2006 10:01
         '---------------------------------------------------------------------------------------
-        Dim gobjDocumento As clDocumento = Nothing
         Dim gintUltimaPosicionGlstInc As Integer = 0
 
 
@@ -426,6 +426,7 @@ Partial Public Class documentoAduanaMult
                 gintPosicion = gintPosicion + 1
             End If
             gobjDocumento = gobjParent.glstDocumentos(gintPosicion)
+            Init(gobjDocumento.nidestado_proceso, gobjDocumento.tipodocumento, gobjDocumento.nidrolusuario, gobjDocumento, gobjParent)
         End If
 
     End Sub

@@ -29,8 +29,13 @@ Partial Public Class documentoMensajeSAM
                 mobjDialogoImpresion.CrystalReportViewer1.ReportSource = lrptReporte
                 ' The viewer is shown modelessly, so this form stays usable while it is open.
                 mobjDialogoImpresion.Show()
+            Else
+                lrptReporte.Close()
+                lrptReporte.Dispose()
             End If
         Catch ex As Exception
+            lrptReporte.Close()
+            lrptReporte.Dispose()
             MsgBox("Problemas en la información de Impresión, Comunique a la API para verificar")
         End Try
 
@@ -259,6 +264,7 @@ Partial Public Class documentoMensajeSAM
 
                             ' The table is cleared first so it holds exactly one row, the one for
                             ' this item.
+                            ldstDoctoSamM3 = New DS_doctoSamM3
                             ldstDoctoSamM3.SAMM3.Clear()
                             ldstDoctoSamM3.SAMM3.AcceptChanges()
                             'Codigo, fecha, nombre_usuario, nidviaje, nidbuque, buques, archivo comentarios, nidempresa, empresadestino
@@ -335,13 +341,15 @@ Partial Public Class documentoMensajeSAM
         Dim larrTablas() As DataSet
 
         ' These names come from the document loaded before the call. In the new-document path,
-        ' crearDocumentoParaFirma then replaces gobjDocumento.
+        ' crearDocumentoParaFirma then replaces gobjDocumento, so they are taken again after it.
         lstrArchivoXML = gobjDocumento.codigo & ".xml"
         lstrArchivoXMLFirmado = "f" + gobjDocumento.codigo & ".xml"
 
         lblnExito = False
         larrTablas = Me.crearDocumentoParaFirma(lstrArchivoXML)
         If Not larrTablas Is Nothing Then
+            lstrArchivoXML = gobjDocumento.codigo & ".xml"
+            lstrArchivoXMLFirmado = "f" + gobjDocumento.codigo & ".xml"
             ' Only the last DataSet in the array goes to the signing step.
             lblnExito = mostrarProcesoDeFirma(larrTablas(larrTablas.Length - 1), _
                                   lstrArchivoXML, lstrArchivoXMLFirmado, Me, _
@@ -385,8 +393,8 @@ Partial Public Class documentoMensajeSAM
         ' Same lookup as the WS search, but against the "BUQUESPROGRAMADOS" catalog with the "DS"
         ' source.
         lcolItems = busquedaEnCatalogo("BUQUESPROGRAMADOS", _
-                                        "", _
                                         "DS", _
+                                        "", _
                                         "", _
                                         "CATALOGOS", _
                                         "", _

@@ -156,6 +156,7 @@ Public Class ordencompra
             Catch ex As Exception
             End Try
         Catch ex As Exception
+            MsgBox("Problemas al mostrar la información del documento: " + ex.Message)
 
         End Try
 
@@ -213,12 +214,11 @@ Public Class ordencompra
     End Sub
     Public Sub Nuevo()
 
-        ' A fresh document object replaces the current one before the permission check, so a
-        ' denied Nuevo still drops the loaded document.
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         Dim blnEsPosibleCrearDocumento As Boolean = True
 
         If mdlGenerales.validaPermisoDeCreacion(enumTipoDocumento.Orden_De_compra) Then 'Validacion de permiso a nivel groso
+            ' A fresh document object replaces the current one only once the permission check passes.
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
 
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa 'Dados estos valores solo necesitamos que usen la forma
             habilitaDeshabilitaControles(Me, True)
@@ -331,7 +331,7 @@ Public Class ordencompra
                                     ' one.
                                     Me.txtpath.Text = Application.StartupPath + "\ANEXOS\" + newNombreArchivo
 
-                                    actualizacionDeDocumento()
+                                    If actualizacionDeDocumento() Then
 
                                     ' The flow change comes after the upload. When it fails, the
                                     ' signed file has already been sent but the state stays as it
@@ -352,6 +352,9 @@ Public Class ordencompra
 
                                     Else
                                         MsgBox("Problema con el Cambio de Flujo")
+                                    End If
+                                    Else
+                                        MsgBox("Error el documento no puede ser actualizado")
                                     End If
                                 End If
                             End If
@@ -723,7 +726,7 @@ Public Class ordencompra
         validaExistenciaDeDocumento = True
 
 
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             validaExistenciaDeDocumento = False
         End If
 

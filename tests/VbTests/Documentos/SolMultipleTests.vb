@@ -301,6 +301,61 @@ Namespace VbTests.Documentos
             f.Shell.EnUI(Sub() d.Close())
         End Sub
 
+        <Fact>
+        Public Sub SolMultiple_CargaDeVehiculosYContenedoresSinContenedoresNoSeGuarda()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            ' A vehicle line (packaging 16) before a container line (packaging 1), with vehicles but no containers.
+            f.Shell.EnUI(Sub()
+                             d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AddSOLMULTIPLECARGARow("", "1", "16", "VEHICULO", "AUTOS", "Automóviles", "1", "1500", "N", "N", "", "")
+                             d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AddSOLMULTIPLECARGARow("", "2", "1", "CONTENEDOR", "CAFE", "Café en contenedor", "1", "20000", "N", "N", "", "")
+                             d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLEVEHICULO.AddSOLMULTIPLEVEHICULORow("", "1", "1HGCM82633A004352", "HONDA", "ACCORD", "1500")
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains(f.Mensajes(), Function(m) m.Contains("Detalle de Contenedores o Vehiculos"))
+            Assert.Equal("En Elaboración", d.txtCodigo.Text)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
+        Public Sub SolMultiple_ElResponsableConElRfcDelClienteNoBorraLaDireccionGuardada()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
+            f.Shell.EnUI(Sub()
+                             d.txtRFCResponsable.Text = "EXP300303CC3"
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
+            ' The client catalog that the program keeps beside itself (guardarClienteLocal).
+            Dim clientes As New MdlGeneralesEX.DS_ClientesLocales
+            clientes.ReadXml(Path.Combine(Application.StartupPath, "clientes.xml"), XmlReadMode.IgnoreSchema)
+            Assert.Equal("Veracruz", CStr(clientes.CLIENTES.Rows.Find("EXP300303CC3")("CIUDAD")))
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
+        Public Sub SolMultiple_UnArchivoDeVehiculosVacioSeRechazaConSuMensaje()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            Dim vacio As String = Path.GetTempFileName()
+            Dim enEditor As New List(Of String)
+            ' The vehicles editor's file tab, given an empty file to load.
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
+                            editor.grpCuerpo2.SelectedTab = editor.utabFiles.Tab
+                            editor.txtArchivo.Text = vacio
+                            editor.btnCargarInformacion.PerformClick()
+                            enEditor.AddRange(f.Mensajes())
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.utabVehiculos.Tab.Visible = True
+                             d.grpCuerpoMercancia.SelectedTab = d.utabVehiculos.Tab
+                             d.btnEditarVehiculo.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            File.Delete(vacio)
+            Assert.Contains("Error en la estructura del archivo verifique", enEditor)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
     End Class
 
 End Namespace
