@@ -738,11 +738,12 @@ namespace Infragistics.Win.UltraWinGrid
             sortPending = true;
             if (!(ListSupportsSorting())) return;
             sortPending = false;
+            PropertyDescriptorCollection properties = ((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).GetItemProperties();
             foreach (UltraGridColumn c in layout.Bands[0].Columns)
             {
                 if (c.View == null || c.View.DataGridView != this) continue;
                 // A column kept from an earlier binding that the new list lacks can't be sorted on.
-                if (((CurrencyManager)BindingContext[base.DataSource, base.DataMember]).GetItemProperties()[c.View.DataPropertyName] == null) continue;
+                if (properties[c.View.DataPropertyName] == null) continue;
                 if (c.SortIndicator == SortIndicator.Ascending || c.SortIndicator == SortIndicator.Descending)
                 {
                     Sort(c.View, c.SortIndicator == SortIndicator.Ascending ? ListSortDirection.Ascending : ListSortDirection.Descending);
