@@ -30,12 +30,11 @@ Public Class ConfiguracionProxy
 
         Mostrar()
 
+        ' obtienInfoProxy above has read the file already, so it exists here.
         Dim dsLocal As New DS_configuracionLocal
-        If IO.File.Exists(Application.StartupPath & "\configuracionLocal.xml") Then
-            dsLocal.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
-            If dsLocal.opcionesdesktop.Rows.Count > 0 Then
-                Me.chkproxy.Checked = (dsLocal.opcionesdesktop.Rows(0).Item(2).ToString.Trim = "1")
-            End If
+        dsLocal.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
+        If dsLocal.opcionesdesktop.Rows.Count > 0 Then
+            Me.chkproxy.Checked = (dsLocal.opcionesdesktop.Rows(0).Item("habilitaproxy").ToString.Trim = "1")
         End If
 
     End Sub
