@@ -382,12 +382,11 @@ Partial Public Class ConsultaSeleccion
 
         Try
             ' The "puerto" value of the table's last row is sent to the service, or 0 when the
-            ' table is empty. The returned
-            ' ports are appended without clearing, so the local catalog grows from where it left
-            ' off.
+            ' table is empty. The returned ports are appended without clearing, so the local
+            ' catalog grows from where it left off.
             Seleccion = pDsc.PUERTOS.Select
             lngUltimoPuerto = CInt(pDsc.PUERTOS.Count - 1)
-            If Seleccion.Length > 0 Then lngUltimoPuerto = Seleccion(IIf(lngUltimoPuerto < 0, 0, lngUltimoPuerto))("puerto") Else lngUltimoPuerto = 0
+            If lngUltimoPuerto < 0 Then lngUltimoPuerto = 0 Else lngUltimoPuerto = Seleccion(lngUltimoPuerto)("puerto")
 
             For x = 1 To 1
                 Try
