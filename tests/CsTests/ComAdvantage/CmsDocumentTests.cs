@@ -110,5 +110,17 @@ namespace CsTests.ComAdvantage
             Assert.Equal(util.getDigest(), token.TimeStampInfo.GetMessageImprintDigest());
             util.Validate(Convert.ToBase64String(token.GetEncoded()));
         }
+
+        [Fact]
+        public void TimeStampTokenWithoutItsSignersCertificateFailsValidation()
+        {
+            // A request that does not ask for the certificate gets a token that carries none.
+            Org.BouncyCastle.Tsp.TimeStampRequest request = new Org.BouncyCastle.Tsp.TimeStampRequestGenerator()
+                .Generate(Org.BouncyCastle.Tsp.TspAlgorithms.Sha1, new TimeStampTokenUtil().generateDigest(content));
+            Org.BouncyCastle.Tsp.TimeStampToken token = new Org.BouncyCastle.Tsp.TimeStampResponse(
+                new PkiServer.Pki(pki.Dir).TimeStamp(request.GetEncoded())).TimeStampToken;
+
+            Assert.Throws<Org.BouncyCastle.Tsp.TspValidationException>(() => new TimeStampTokenUtil().Validate(token));
+        }
     }
 }

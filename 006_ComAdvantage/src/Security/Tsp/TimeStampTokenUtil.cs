@@ -154,6 +154,11 @@ namespace Com.Advantage.Security.Tsp
                 }
             }
 
+            if (tsaCert == null)
+            {
+                throw new Org.BouncyCastle.Tsp.TspValidationException("no certificate in the token matches its signer");
+            }
+
             token.Validate(tsaCert);
         }
 
