@@ -531,15 +531,15 @@ namespace Infragistics.UltraGauge.Resources
 		{
 			// The positive-size check keeps the shrink-to-fit step from working with a zero or
 			// negative space per label.
-			if ( null != majorLabelValues && 1 == majorLabelValues.Rank && scaleBounds.Width > 0 && scaleBounds.Height > 0 )
+			if ( null != majorLabelValues && 1 == majorLabelValues.Rank && 0 < majorLabelValues.Length && scaleBounds.Width > 0 && scaleBounds.Height > 0 )
 			{
 				// The hashtable supplies the keyword values to LabelFormatter. It is reused for
 				// every label, and DATA_VALUE is overwritten each time.
 				Hashtable hash = new Hashtable( );
 				
 				// Each label gets an equal share of the scale length. The division is done on
-				// integers, so it truncates: width 250 with 3 labels gives 83. An empty array does
-				// not reach this line with a length of 0, because the division would throw.
+				// integers, so it truncates: width 250 with 3 labels gives 83. An empty array is
+				// skipped above, because the division would throw.
 				float maxLabelLength = LinearOrientation.Horizontal == orientation 
 					? scaleBounds.Width / majorLabelValues.Length
 					: scaleBounds.Height / majorLabelValues.Length; 

@@ -167,6 +167,26 @@ namespace CsTests.Gauge
         }
 
         [Fact]
+        public void LinearScaleWhoseLabelsGetNoValuesIsStillDrawn()
+        {
+            LinearGauge gauge = new LinearGauge();
+            gauge.Bounds = new Rectangle(0, 0, 300, 100);
+            LinearGaugeScale scale = new LinearGaugeScale();
+            // On the axis 0..10, labels that start 5 in and stop 6 short have no value to show.
+            scale.Axis = new NumericAxis();
+            scale.Labels.PostInitial = 5;
+            scale.Labels.PreTerminal = 6;
+            LinearGaugeBarMarker bar = new LinearGaugeBarMarker();
+            bar.Value = 10d;
+            bar.BrushElement = new SolidFillBrushElement(Color.Green);
+            scale.Markers.Add(bar);
+            gauge.Scales.Add(scale);
+
+            using (Bitmap bitmap = Draw(gauge, 300, 100))
+                Assert.True(IsColor(bitmap, 75, 50, Color.Green));
+        }
+
+        [Fact]
         public void CreatingTheLicensedControlIsRefused()
         {
             Assert.Throws<LicenseException>(() => new UltraGauge());
