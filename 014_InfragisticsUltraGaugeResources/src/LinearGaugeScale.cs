@@ -625,10 +625,10 @@ namespace Infragistics.UltraGauge.Resources
 			if ( null != this.StrokeElement )
 				clone.StrokeElement = this.StrokeElement.Clone( );
 
-			// InnerExtent, OuterExtent and Ranges are not copied here. The clone keeps the default
-			// inner and outer extents (75 and 100) and starts with an empty range collection.
 			clone.StartExtent = this.StartExtent;
 			clone.EndExtent = this.EndExtent;
+			clone.InnerExtent = this.InnerExtent;
+			clone.OuterExtent = this.OuterExtent;
 
 			clone.Key = this.Key;
 
@@ -642,6 +642,7 @@ namespace Infragistics.UltraGauge.Resources
 				clone.Axis = this.Axis.OnClone( ) as Axis;
 
 			clone._Markers = this.Markers.Clone( ) as LinearGaugeMarkerCollection;
+			clone._Ranges = this.Ranges.Clone( ) as LinearGaugeRangeCollection;
 
 			return clone;
 		}

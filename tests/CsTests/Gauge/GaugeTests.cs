@@ -187,6 +187,34 @@ namespace CsTests.Gauge
         }
 
         [Fact]
+        public void ClonedLinearGaugeDrawsItsScaleExtentsAndRanges()
+        {
+            LinearGauge gauge = new LinearGauge();
+            gauge.Bounds = new Rectangle(0, 0, 300, 100);
+            LinearGaugeScale scale = new LinearGaugeScale();
+            scale.Axis = new NumericAxis();
+            // The scale bar lies 20% to 40% up the gauge (y 59..78), the range 60% to 80% (y 21..40)
+            // from 0 to 5, the left half of the scale.
+            scale.InnerExtent = 20;
+            scale.OuterExtent = 40;
+            scale.BrushElement = new SolidFillBrushElement(Color.Green);
+            LinearGaugeRange range = new LinearGaugeRange();
+            range.StartValue = 0d;
+            range.EndValue = 5d;
+            range.InnerExtent = 60;
+            range.OuterExtent = 80;
+            range.BrushElement = new SolidFillBrushElement(Color.Red);
+            scale.Ranges.Add(range);
+            gauge.Scales.Add(scale);
+
+            using (Bitmap bitmap = Draw(gauge.Clone(), 300, 100))
+            {
+                Assert.True(IsColor(bitmap, 75, 68, Color.Green));
+                Assert.True(IsColor(bitmap, 20, 30, Color.Red));
+            }
+        }
+
+        [Fact]
         public void CreatingTheLicensedControlIsRefused()
         {
             Assert.Throws<LicenseException>(() => new UltraGauge());
