@@ -10,7 +10,7 @@ namespace Infragistics.UltraGauge.Resources {
 	public abstract class GaugeAnnotation : GaugeCollectionObject
 	{
 		/// <summary>
-		/// Visible by default; changing it does not invalidate the gauge.
+		/// Visible by default; changing it invalidates the gauge.
 		/// </summary>
 		private bool _Visible = true;
 
@@ -36,6 +36,7 @@ namespace Infragistics.UltraGauge.Resources {
 			set
 			{
 				this._Visible = value;
+				this.Invalidate();
 			}
 		}
 

@@ -1,6 +1,8 @@
 using System;
 using System.ComponentModel;
 using System.Drawing;
+using System.Drawing.Drawing2D;
+using System.Drawing.Text;
 using Infragistics.UltraGauge.Resources;
 using Infragistics.UltraGauge.Resources.Render;
 using Infragistics.Win.UltraWinGauge;
@@ -26,6 +28,34 @@ namespace CsTests.Gauge
         private static bool IsColor(Bitmap bitmap, double x, double y, Color color)
         {
             return bitmap.GetPixel((int)Math.Round(x), (int)Math.Round(y)).ToArgb() == color.ToArgb();
+        }
+
+        // The licensed control that shows gauges is refused here: this owner stands in for it.
+        private class Owner : IGaugeComponent
+        {
+            public int Invalidations;
+            public readonly GaugeCollection gauges;
+            public readonly GaugeEffectCollection effects;
+            public readonly GaugeAnnotationCollection annotations;
+
+            public Owner()
+            {
+                gauges = new GaugeCollection(this);
+                effects = new GaugeEffectCollection(this);
+                annotations = new GaugeAnnotationCollection(this);
+            }
+
+            public void Invalidate() { Invalidations++; }
+            public ISite Site { get { return null; } }
+            public Rectangle Bounds { get { return new Rectangle(0, 0, 100, 100); } }
+            public string Version { get { return null; } }
+            public SmoothingMode SmoothingMode { get { return SmoothingMode.None; } }
+            public TextRenderingHint TextRenderingHint { get { return TextRenderingHint.SystemDefault; } }
+            public GaugeEffectCollection Effects { get { return effects; } }
+            public GaugeCollection Gauges { get { return gauges; } }
+            public GaugeAnnotationCollection Annotations { get { return annotations; } }
+            public bool DesignMode { get { return false; } }
+            public void OnRenderLabel(RenderLabelEventArgs e) { }
         }
 
         [Fact]
@@ -212,6 +242,18 @@ namespace CsTests.Gauge
                 Assert.True(IsColor(bitmap, 75, 68, Color.Green));
                 Assert.True(IsColor(bitmap, 20, 30, Color.Red));
             }
+        }
+
+        [Fact]
+        public void ShowingOrHidingAnAnnotationRedrawsItsGauge()
+        {
+            Owner owner = new Owner();
+            BoxAnnotation annotation = new BoxAnnotation(owner);
+            owner.Annotations.Add(annotation);
+            owner.Invalidations = 0;
+
+            annotation.Visible = false;
+            Assert.Equal(1, owner.Invalidations);
         }
 
         [Fact]
