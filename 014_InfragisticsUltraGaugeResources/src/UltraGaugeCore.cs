@@ -51,7 +51,8 @@ namespace Infragistics.UltraGauge.Resources
 			foreach( GaugeAnnotation 
 				annotation in this.GaugeComponent.Annotations )
 			{
-				annotation.Render( scene, bounds );
+				if (annotation.Visible)
+					annotation.Render( scene, bounds );
 			}
 
 			foreach ( GaugeEffect

@@ -257,6 +257,25 @@ namespace CsTests.Gauge
         }
 
         [Fact]
+        public void HiddenAnnotationIsNotDrawn()
+        {
+            Owner owner = new Owner();
+            BoxAnnotation annotation = new BoxAnnotation(owner);
+            annotation.Bounds = new Rectangle(10, 10, 50, 50);
+            annotation.BrushElement = new SolidFillBrushElement(Color.Blue);
+            annotation.Visible = false;
+            owner.Annotations.Add(annotation);
+
+            using (Bitmap bitmap = new Bitmap(100, 100))
+            using (Graphics graphics = Graphics.FromImage(bitmap))
+            {
+                graphics.Clear(Color.White);
+                new UltraGaugeCore(owner).Render(graphics, bitmap.Size, new PrimitiveCollection());
+                Assert.False(IsColor(bitmap, 30, 30, Color.Blue));
+            }
+        }
+
+        [Fact]
         public void CreatingTheLicensedControlIsRefused()
         {
             Assert.Throws<LicenseException>(() => new UltraGauge());
