@@ -574,6 +574,7 @@ Partial Public Class documentoPlaneacion
                 Return PAR_ControlMensajes.RespuestaCorrecta
             End If
         Catch oEx As Exception
+            MessageBox.Show(PAR_ControlMensajes.MensajeErrorenFuncion & vbLf & oEx.Message)
         End Try
     End Function
 

@@ -125,6 +125,20 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub Planeacion_UnaLineaSinAreaNoSeActualizaYDiceLaCausa()
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
+            f.Mensajes()
+            ' A cargo line left without its area, as the manifest gives it, and Grabar again.
+            f.Shell.EnUI(Sub()
+                             d.DS_Aux.CARGASUEXPO.Rows(0)("NIDAREA") = DBNull.Value
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains(f.Mensajes(), Function(m) m IsNot Nothing AndAlso m.StartsWith(VALMELIX.Mod_valmelix.PAR_ControlMensajes.MensajeErrorenFuncion))
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
         Public Sub Planeacion_RechazoPideMotivoYConMotivoQuedaRechazada()
             Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
             f.Shell.EnUI(Sub() d.tlbarBtnGrabar.PerformClick())
