@@ -389,8 +389,10 @@ Public Class DocumentoAduanaContVacios
 
             cmbTipoMovimiento.Value = gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento
 
-            ' Only type 2 carries an entry document; otherwise the field is cleared.
+            ' Only type 2 carries an entry document; otherwise the field is cleared. Its id also goes
+            ' to the hidden box, which the click on the code opens.
             If gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento = 2 Then
+                txtNidDocEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada
                 txtCodigoDocumentoEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada
             Else
                 txtCodigoDocumentoEntrada.Text = ""
