@@ -123,11 +123,11 @@ Public Class DocumentoAduanaContVacios
             gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
 
-            ' Type 1 (Entrada) sends "0" as the entry document.
+            ' Type 1 (Entrada) sends "0" as the entry document; others its id, as CrearDocumento.
             If cmbTipoMovimiento.Value = 1 Then
                 gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
             Else
-                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtCodigoDocumentoEntrada.Text
+                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtNidDocEntrada.Text
             End If
 
             ' The upper bound is Count - 1, so an empty grid gives an empty array. The (0) index
@@ -884,7 +884,7 @@ Public Class DocumentoAduanaContVacios
                 gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
 
                 ' On creation the hidden id from the search goes out. On update,
-                ' actualizacionDeDocumento sends "0" for type 1 and the displayed code otherwise.
+                ' actualizacionDeDocumento sends "0" for type 1 and the same id otherwise.
                 If txtNidDocEntrada.Text = "" Then
                     gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = 0
                 Else
