@@ -48,9 +48,12 @@ Partial Public Class DocumentoMermasDesperdicios
             txtobservacionessupervisor.Text = gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor
 
             txtReferenciaAduana.Text = gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana
-            If cmbTipoMovimiento.Value <> 2 Then
+            ' The loaded movement type decides, as the combo takes it only below. The update sends the
+            ' hidden id.
+            If gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento <> 2 Then
                 gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
             Else
+                txtNidDocEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada
                 txtCodigoDocumentoEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada
             End If
             dtpFechaDeInicio.Value = gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion

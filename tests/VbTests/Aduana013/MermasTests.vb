@@ -143,6 +143,38 @@ Namespace VbTests.Aduana013
             forma.Close()
         End Sub
 
+        ''' <summary>
+        ''' A stored request whose movement is Salida (2), with its entry document, as the service holds it
+        ''' from another screen: opened from the tray it shows the entry document and Grabar keeps it.
+        ''' </summary>
+        <Fact>
+        Public Sub UnaSalidaGuardadaConservaSuDocumentoDeEntrada()
+            Dim entrada As DocumentoMermasDesperdicios = Solicitud()
+            Dim nidEntrada As String = entrada.gobjEJBDocumento.nid
+            entrada.Close()
+            Dim forma As DocumentoMermasDesperdicios = Solicitud()
+            Dim nid As String = forma.gobjEJBDocumento.nid
+            forma.Close()
+            Dim cuerpo As WSEDIV2ControlEJB.ClsAduanaMultiple = f.Consultar(nid).documentoAduanaMultiple(0)
+            cuerpo.tipomovimiento = "2"
+            cuerpo.niddocumentoEntrada = nidEntrada
+            Mod_valmelix.WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(cuerpo, "U", Mod_valmelix.PAR_ClsValidaUsuario, New WSEDIV2ControlEJB.ClsCifrado With {.PCifrado = MdlGeneralesEX.mdlGenerales.Encriptado(Mod_valmelix.PAR_ControlMensajes.CifradoDocumento, nid)})
+            f.Vistos()
+
+            ' The load opens the entry document under the main window; one that another test left behind takes no child.
+            Dim principal As Object = MdlGeneralesEX.mdlGenerales.FPrincipal
+            MdlGeneralesEX.mdlGenerales.FPrincipal = Nothing
+            Dim salida As DocumentoMermasDesperdicios = AbrirDeLaBandeja(nid)
+            MdlGeneralesEX.mdlGenerales.FPrincipal = principal
+            Assert.Equal(nidEntrada, Campo(salida, "txtCodigoDocumentoEntrada").Text)
+            salida.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            Assert.Contains("Documento actualizado, No olvide Firmar", f.Vistos())
+            Assert.Equal(nidEntrada, f.Consultar(nid).documentoAduanaMultiple(0).niddocumentoEntrada)
+            For Each abierta As Form In Application.OpenForms.OfType(Of DocumentoMermasDesperdicios)().ToList()
+                abierta.Close()
+            Next
+        End Sub
+
         <Fact>
         Public Sub LaAduanaLoRechazaYVuelveAlSolicitante()
             Dim forma As DocumentoMermasDesperdicios = Solicitud()
