@@ -470,9 +470,12 @@ Public Class frmActualizador
             ' Get the response stream.
             Dim receiveStream As Stream = response.GetResponseStream()
 
-            Dim dataBytes(response.ContentLength - 1) As Byte
-            Dim bytesLeftToRead As Int32 = dataBytes.Length
-            Dim startLocation As Int32 = 0
+            ' A chunked reply gives no length (-1): it is read whole here, and the loop finds nothing left.
+            Dim completa As New MemoryStream
+            If response.ContentLength < 0 Then receiveStream.CopyTo(completa)
+            Dim dataBytes() As Byte = If(response.ContentLength < 0, completa.ToArray(), New Byte(response.ContentLength - 1) {})
+            Dim bytesLeftToRead As Int32 = dataBytes.Length - completa.Length
+            Dim startLocation As Int32 = completa.Length
             Dim lee As Integer
 
 

@@ -171,6 +171,43 @@ Namespace VbTests.Actualiza
             EsperarInicio()
         End Sub
 
+        ''' <summary>A package that its server sends chunked, with no length, is written and unzipped as well.</summary>
+        <Fact>
+        Public Sub ActualizaAdmin_DescargaUnPaqueteSinLongitud()
+            ServirZip("paquete.zip")
+            Dim paquete As Byte() = File.ReadAllBytes(Path.Combine(datos, "files", "paquete.zip"))
+            Dim l As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+            l.Start()
+            Dim url As String = "http://127.0.0.1:" & CType(l.LocalEndpoint, System.Net.IPEndPoint).Port & "/"
+            l.Stop()
+            Dim servidor As New System.Net.HttpListener
+            servidor.Prefixes.Add(url)
+            servidor.Start()
+            servidor.BeginGetContext(Sub(r)
+                                         Dim respuesta As System.Net.HttpListenerResponse = servidor.EndGetContext(r).Response
+                                         respuesta.SendChunked = True
+                                         respuesta.OutputStream.Write(paquete, 0, paquete.Length)
+                                         respuesta.Close()
+                                     End Sub, Nothing)
+            EscribirValmelix(programa)
+            File.WriteAllText(Path.Combine(programa, "nuevo.txt"), "viejo")
+            For Each f As String In Directory.GetFiles(salida, "*.dll").Select(AddressOf Path.GetFileName).Concat({"actualizaAdmin.exe"})
+                File.Copy(Path.Combine(salida, f), Path.Combine(programa, f))
+            Next
+            EscribirConfiguracion("I",
+                "<wsurl><url>" & base & "Configuracion</url><nombre>CONFIGURACION</nombre><tipo>I</tipo></wsurl>" &
+                "<descargas><url>" & url & "paquete.zip</url></descargas>")
+
+            Try
+                Ejecutar(Path.Combine(programa, "actualizaAdmin.exe"))
+            Finally
+                servidor.Close()
+            End Try
+
+            Assert.Equal("nuevo", File.ReadAllText(Path.Combine(programa, "nuevo.txt")))
+            EsperarInicio()
+        End Sub
+
     End Class
 
 End Namespace
