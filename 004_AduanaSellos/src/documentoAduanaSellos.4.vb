@@ -41,10 +41,10 @@ Partial Public Class documentoAduanaSellos
             gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana = txtReferenciaAduana.Text
             gobjEJBDocumento.documentoAduanaMultiple(0).observacionessupervisor = txtobservacionessupervisor.Text
 
-            ' Only movement type 2 carries the entry document code. Every other type sends "0",
+            ' Only movement type 2 carries the entry document's id. Every other type sends "0",
             ' and obtenerDocumento applies the same rule when it reads the document back.
             If cmbTipoMovimiento.Value = 2 Then
-                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtCodigoDocumentoEntrada.Text
+                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtNidDocEntrada.Text
             Else
                 gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
             End If
@@ -196,7 +196,7 @@ Partial Public Class documentoAduanaSellos
                 ReDim gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0)
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleSellos(0) = New ClsAduanaMultipleSellos
                 If cmbTipoMovimiento.Value = 2 Then
-                    gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtCodigoDocumentoEntrada.Text
+                    gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = txtNidDocEntrada.Text
                 Else
                     gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = "0"
                 End If
@@ -330,6 +330,7 @@ Partial Public Class documentoAduanaSellos
             cmbTipoMovimiento.Value = gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento
 
             If gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento = 2 Then
+                txtNidDocEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada
                 txtCodigoDocumentoEntrada.Text = gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada
             Else
                 txtCodigoDocumentoEntrada.Text = ""
