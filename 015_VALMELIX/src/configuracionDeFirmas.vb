@@ -202,11 +202,11 @@ Public Class configuracionDeFirmas
         Dim filaFirma As DataRow = Nothing
         Dim isValidate As Boolean = False
 
-        ' "A" needs the PKCS12 certificate, while "E" and "F" need both key files. Any other value
-        ' leaves isValidate False and reports missing fields.
-        If Me.cmbtipofirma.Value.Equals("A") Then
+        ' "A" needs the PKCS12 certificate, while "E" and "F" need both key files. Any other value,
+        ' or none, leaves isValidate False and reports missing fields.
+        If "A".Equals(Me.cmbtipofirma.Value) Then
             isValidate = ValidaTipoAPI()
-        ElseIf (Me.cmbtipofirma.Value.Equals("E") = True Or Me.cmbtipofirma.Value.Equals("F") = True) Then
+        ElseIf ("E".Equals(Me.cmbtipofirma.Value) = True Or "F".Equals(Me.cmbtipofirma.Value) = True) Then
             isValidate = ValidaTipoSFP_FIEL()
         End If
 

@@ -231,6 +231,21 @@ Namespace VbTests.Shell
         End Sub
 
         <Fact>
+        Public Sub Firmantes_AgregarSinTipoDeFirmaPideLosCampos()
+            SyncLock f.Mensajes
+                f.Mensajes.Clear()
+            End SyncLock
+            f.EnUI(Sub()
+                       Dim d As New VALMELIX.configuracionDeFirmas
+                       d.Init()
+                       d.Show()
+                       d.btnAgregar.PerformClick()
+                       d.Close()
+                   End Sub)
+            Assert.Contains("Faltan campos, verifique", f.Mensajes)
+        End Sub
+
+        <Fact>
         Public Sub Directorios_SeGuardanEnConfiguracionLocalYSeVuelvenALeer()
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuracionDeDirectorios
