@@ -444,6 +444,10 @@ Partial Public Class BuquesOperacionBuques
     Private Sub BtnBorrarCgaGral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBorrarCgaGral.Click
         ' The delete is only attempted when the loose cargo grid has rows.
         If GridCargaSuelta.Rows.Count > 0 Then
+            If GridCargaSuelta.ActiveRow Is Nothing Then
+                MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             Call Quitar_Detalle(PAR_ControlMensajes.PlaneacionCargaSuelta)
         Else
             MessageBox.Show("No tienes Registro")

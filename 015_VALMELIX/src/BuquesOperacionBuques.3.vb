@@ -17,29 +17,33 @@ Partial Public Class BuquesOperacionBuques
     Private Sub Quitar_Detalle(ByVal pTipoCarga As String)
         Select Case pTipoCarga
             Case PAR_ControlMensajes.PlaneacionCargaContenedor
-                ' The grid's active row index is used as the DataTable position, so the grid and
-                ' the table must list rows in the same order.
-                DS_OperacionBuques.DETCONT.Rows.RemoveAt(GridContenedores.ActiveRow.Index)
+                ' The grid deletes the table row its active row shows, also when the grid is sorted
+                ' and its row index is no longer the DataTable position.
+                GridContenedores.ActiveRow.Delete(False)
                 ' Committing right away leaves the table with no pending changes, the same state
                 ' the rows had when mostrarDatos loaded them.
                 DS_OperacionBuques.DETCONT.AcceptChanges()
             Case PAR_ControlMensajes.PlaneacionCargaSuelta
-                DS_OperacionBuques.DETGRAL.Rows.RemoveAt(GridCargaSuelta.ActiveRow.Index)
+                GridCargaSuelta.ActiveRow.Delete(False)
                 DS_OperacionBuques.DETGRAL.AcceptChanges()
             Case PAR_ControlMensajes.PlaneacionCargaVehiculos
-                DS_OperacionBuques.DETVEHICULOS.Rows.RemoveAt(GridVehiculos.ActiveRow.Index)
+                GridVehiculos.ActiveRow.Delete(False)
                 DS_OperacionBuques.DETVEHICULOS.AcceptChanges()
             Case PAR_ControlMensajes.PlaneacionEquipos
-                DS_OperacionBuques.TIEMPO.Rows.RemoveAt(GridInterrupciones.ActiveRow.Index)
+                GridInterrupciones.ActiveRow.Delete(False)
                 DS_OperacionBuques.TIEMPO.AcceptChanges()
         End Select
     End Sub
     ''' <summary>
     ''' Checking the grid row count first means an empty grid shows a message instead of reaching
-    ''' RemoveAt.
+    ''' the delete.
     ''' </summary>
     Private Sub BtnBorrarCont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBorrarCont.Click
         If GridContenedores.Rows.Count > 0 Then
+            If GridContenedores.ActiveRow Is Nothing Then
+                System.Windows.Forms.MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             Quitar_Detalle(PAR_ControlMensajes.PlaneacionCargaContenedor)
         Else
             System.Windows.Forms.MessageBox.Show("No tienes Registro")
@@ -49,6 +53,10 @@ Partial Public Class BuquesOperacionBuques
 
     Private Sub BtnBorrarVeh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBorrarVeh.Click
         If GridVehiculos.Rows.Count > 0 Then
+            If GridVehiculos.ActiveRow Is Nothing Then
+                System.Windows.Forms.MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             Quitar_Detalle(PAR_ControlMensajes.PlaneacionCargaVehiculos)
         Else
             System.Windows.Forms.MessageBox.Show("No tienes Registro")
@@ -57,6 +65,10 @@ Partial Public Class BuquesOperacionBuques
 
     Private Sub BtnBorrarInt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBorrarInt.Click
         If GridInterrupciones.Rows.Count > 0 Then
+            If GridInterrupciones.ActiveRow Is Nothing Then
+                System.Windows.Forms.MessageBox.Show("Seleccione el renglón a borrar")
+                Exit Sub
+            End If
             Quitar_Detalle(PAR_ControlMensajes.PlaneacionEquipos)
         Else
             System.Windows.Forms.MessageBox.Show("No tienes Registro")

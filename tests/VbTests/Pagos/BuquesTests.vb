@@ -85,6 +85,37 @@ Namespace VbTests.Pagos
         End Sub
 
         <Fact>
+        Public Sub Operacion_BorrarQuitaElRenglonActivoDeLaRejillaOrdenada()
+            f.Herramienta("EstadisticaBuquesCaptura")
+            Dim b As VALMELIX.BuquesOperacionBuques = f.Principal.gfrmEstadisticaBuquesCaptura
+            f.Mensajes()
+            f.Shell.EnUI(Sub()
+                             b.tlbarBtnNuevo.PerformClick()
+                             b.UltraTabControl1.SelectedTab = b.UltraTabControl1.Tabs(3)
+                             b.DS_OperacionBuques.TIEMPO.AddTIEMPORow(0, 2, 1, 1, "Clima", "Lluvia", 0)
+                             b.DS_OperacionBuques.TIEMPO.AddTIEMPORow(0, 1, 2, 1, "Equipo", "Avería", 0)
+                             b.DS_OperacionBuques.TIEMPO.AcceptChanges()
+                         End Sub)
+            ' With rows but none active the delete asks for one.
+            f.Shell.EnUI(Sub()
+                             b.GridInterrupciones.ActiveRow = Nothing
+                             b.BtnBorrarInt.PerformClick()
+                         End Sub)
+            Assert.Contains("Seleccione el renglón a borrar", f.Mensajes())
+            Assert.Equal(2, b.DS_OperacionBuques.TIEMPO.Rows.Count)
+            ' Sorted by name, as a click on the header does, the grid's first row is the table's second.
+            f.Shell.EnUI(Sub()
+                             Dim g As DataGridView = b.GridInterrupciones
+                             g.Sort(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "NOMSUCESO"), System.ComponentModel.ListSortDirection.Ascending)
+                             b.GridInterrupciones.ActiveRow = b.GridInterrupciones.Rows(0)
+                             Assert.Equal("Avería", b.GridInterrupciones.ActiveRow.Cells("NOMSUCESO").Value.ToString)
+                             b.BtnBorrarInt.PerformClick()
+                         End Sub)
+            Assert.Equal("Lluvia", b.DS_OperacionBuques.TIEMPO.Rows.Cast(Of DataRow)().Single()("NOMSUCESO").ToString)
+            f.Shell.EnUI(Sub() b.Close())
+        End Sub
+
+        <Fact>
         Public Sub Programacion_ListaLosBuquesProgramadosDelServidor()
             f.Herramienta("ConsultasProgrmacionBuques")
             Dim p As VALMELIX.BuquesProgramacion = f.Principal.gfrmBuquesProgramacion
