@@ -143,7 +143,7 @@ Public Class configuracionDeFirmas
 
             ' The row leaves the list as soon as it is opened for editing and returns only through
             ' Agregar, so saving in between writes the file without this signer.
-            Me.dsConfig.firmas.Rows.RemoveAt(Me.gridFirmantes.ActiveRow.Index)
+            Me.gridFirmantes.ActiveRow.Delete(False)
             Me.dsConfig.firmas.AcceptChanges()
             gblnHuboCambios = True
 
@@ -359,9 +359,9 @@ Public Class configuracionDeFirmas
             If gridFirmantes.Rows.Count >= 0 Then
 
 
-                ' This relies on the grid row index matching the row's position in firmas. With no
-                ' active row, the error is swallowed and nothing changes.
-                Me.dsConfig.firmas.Rows.RemoveAt(Me.gridFirmantes.ActiveRow.Index)
+                ' The grid deletes the firmas row its active row shows, also when it is sorted. With
+                ' no active row, the error is swallowed and nothing changes.
+                Me.gridFirmantes.ActiveRow.Delete(False)
                 Me.dsConfig.firmas.AcceptChanges()
                 gblnHuboCambios = True
 

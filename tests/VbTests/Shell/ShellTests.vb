@@ -246,6 +246,35 @@ Namespace VbTests.Shell
         End Sub
 
         <Fact>
+        Public Sub Firmantes_EliminarQuitaElRenglonActivoDeLaRejillaOrdenada()
+            Dim quedan As New List(Of String)
+            f.EnUI(Sub()
+                       Dim d As New VALMELIX.configuracionDeFirmas
+                       d.Init()
+                       d.Show()
+                       For Each usuario As String In {"firmante5", "firmante4"}
+                           d.cmbtipofirma.Value = "A"
+                           d.txtUsuario.Text = usuario
+                           d.txtCertificado.Text = Path.Combine(Path.GetTempPath(), usuario & ".p12")
+                           d.btnAgregar.PerformClick()
+                       Next
+                       ' Sorted by user, as a click on the header does, the last signer added comes before the other.
+                       Dim g As DataGridView = d.gridFirmantes
+                       g.Sort(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "usuario"), System.ComponentModel.ListSortDirection.Ascending)
+                       For i As Integer = 0 To d.gridFirmantes.Rows.Count - 1
+                           If d.gridFirmantes.Rows(i).Cells("usuario").Value.ToString = "firmante4" Then d.gridFirmantes.ActiveRow = d.gridFirmantes.Rows(i)
+                       Next
+                       d.btnEliminar.PerformClick()
+                       For i As Integer = 0 To d.gridFirmantes.Rows.Count - 1
+                           quedan.Add(d.gridFirmantes.Rows(i).Cells("usuario").Value.ToString)
+                       Next
+                       d.Close()
+                   End Sub)
+            Assert.Contains("firmante5", quedan)
+            Assert.DoesNotContain("firmante4", quedan)
+        End Sub
+
+        <Fact>
         Public Sub Directorios_SeGuardanEnConfiguracionLocalYSeVuelvenALeer()
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuracionDeDirectorios
