@@ -83,8 +83,8 @@ Public Class desktopAltaUsuario
     Private Sub guardar()
         Dim i As Integer = 0
         dsConfig = New DS_configuracionLocal
-        dsConfig.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
         Try
+            dsConfig.ReadXml(Application.StartupPath & "\configuracionLocal.xml")
             Dim rows As DataRow() = dsConfig.firmas.Select()
             ' Every signer in the file is dropped and rebuilt from the grid. Other tables read
             ' from the file are written back.

@@ -275,6 +275,28 @@ Namespace VbTests.Shell
         End Sub
 
         <Fact>
+        Public Sub AltaUsuario_SinConfiguracionLocalAlGuardarLaCrea()
+            Dim archivo As String = Path.Combine(Application.StartupPath, "configuracionLocal.xml")
+            File.Move(archivo, archivo & ".respaldo")
+            Try
+                SyncLock f.Mensajes
+                    f.Mensajes.Clear()
+                End SyncLock
+                f.EnUI(Sub()
+                           Dim d As New VALMELIX.desktopAltaUsuario
+                           d.Show()
+                           d.tlbarBtnGrabar.PerformClick()
+                           d.Close()
+                       End Sub)
+                Assert.True(File.Exists(archivo))
+                Assert.Contains(f.Mensajes, Function(m) m.EndsWith(" se creará nuevo"))
+            Finally
+                File.Delete(archivo)
+                File.Move(archivo & ".respaldo", archivo)
+            End Try
+        End Sub
+
+        <Fact>
         Public Sub Directorios_SeGuardanEnConfiguracionLocalYSeVuelvenALeer()
             f.EnUI(Sub()
                        Dim d As New VALMELIX.configuracionDeDirectorios
