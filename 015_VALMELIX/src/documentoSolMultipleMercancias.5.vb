@@ -190,8 +190,8 @@ Partial Public Class documentoSolMultipleMercancias
                 Me.txtFolioDeposito.Text = CStr(Mercancia(25))
                 Me.cmbEmbalaje.Value = Mercancia(14)
                 Me.cmbEmbalaje.Text = CStr(Mercancia(13))
-                Me.txtCS_Marca.Text = CStr(Mercancia(13))
-                Me.txtDescripcionDeLaMercancia.Text = CStr(Mercancia(13))
+                Me.txtCS_Marca.Text = CStr(Mercancia(16))
+                Me.txtDescripcionDeLaMercancia.Text = CStr(Mercancia(15))
                 Me.txtCS_Cantidad.Value = Mercancia(11)
                 Me.txtCS_Peso.Value = Mercancia(10)
                 ' Rows loaded by folio start as not IMO, not bulky and with UN number 0.

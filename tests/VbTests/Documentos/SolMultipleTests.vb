@@ -268,6 +268,30 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub SolMultiple_LaBusquedaPorFolioLlenaMarcaYDescripcionDeLaMercancia()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            Dim marca As String = Nothing, descripcion As String = Nothing
+            ' Article 4: the seed's export goods of voyage 5001 found by their folio and customs agent (the search that
+            ' Buscar Folio runs, given the voyage, which the stand-in does not take as 0).
+            f.Dialogo = Sub(x)
+                            Dim editor As VALMELIX.documentoSolMultipleMercancias = CType(x, VALMELIX.documentoSolMultipleMercancias)
+                            editor.consultaMercancia("5001", "E", "BK-5001-001", "3456")
+                            marca = editor.txtCS_Marca.Text
+                            descripcion = editor.txtDescripcionDeLaMercancia.Text
+                            editor.tlbarBtnCerrar.PerformClick()
+                        End Sub
+            f.Shell.EnUI(Sub()
+                             d.txtTipoDeArticulo.Value = "4"
+                             d.grpCuerpoMercancia.SelectedTab = d.utabMercancia.Tab
+                             d.btnEditarCarga.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            Assert.Equal("CAFE", marca)
+            Assert.Equal("Café verde en sacos", descripcion)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
         Public Sub SolMultiple_UnaSolicitudFrecuenteLlenaLaNueva()
             Dim primera As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
             f.Shell.EnUI(Sub() primera.tlbarBtnGrabar.PerformClick())
