@@ -194,7 +194,7 @@ Partial Public Class documentoSolMultiple
                 ' added.
                 DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Clear()
 
-                DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AddSOLMULTIPLECARGARow("", "", collAux(14), collAux(13), collAux(13), collAux(13), collAux(11), collAux(10), "0", "N", "0", "0")
+                DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AddSOLMULTIPLECARGARow("", "", collAux(14), collAux(13), collAux(16), collAux(15), collAux(11), collAux(10), "0", "N", "0", "0")
                 DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.AcceptChanges()
                 txtPuertoDestino.Text = collAux(26)
                 lblNombrePuertoDestino.Text = obtenerNombrePorNid("PUERTOS", txtPuertoDestino.Text)

@@ -292,6 +292,24 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub SolMultiple_LaBusquedaPorConocimientoLlenaMarcaYDescripcionDeLaCarga()
+            Dim d As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", False)
+            ' Import, article 4: the seed's bill of lading BL-5002-001 of voyage 5002 found by Buscar Conocimientos.
+            f.Shell.EnUI(Sub()
+                             d.txtTipoDeArticulo.Value = "4"
+                             d.cmbTipoDeManiobra.Value = "I"
+                             d.txtViaje.Text = "5002"
+                             d.txtConocimiento.Text = "BL-5002-001"
+                             d.btnBuscarConocimientos.PerformClick()
+                         End Sub)
+            f.Mensajes()
+            Dim fila As DataRow = d.DS_AuxDoctoSolicitudMultiple.SOLMULTIPLECARGA.Rows(0)
+            Assert.Equal("SIN MARCA", CStr(fila("Marcas")))
+            Assert.Equal("Acero en rollos", CStr(fila("DescMercancia")))
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
         Public Sub SolMultiple_UnaSolicitudFrecuenteLlenaLaNueva()
             Dim primera As VALMELIX.documentoSolMultiple = NuevaSolicitud(f, "Exportadora del Golfo", True)
             f.Shell.EnUI(Sub() primera.tlbarBtnGrabar.PerformClick())
