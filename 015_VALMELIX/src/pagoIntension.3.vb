@@ -379,13 +379,14 @@ Partial Public Class pagoIntension
 
             Next
 
-            ' This loop runs exactly once. Any exception from the service becomes Nothing, so the
-            ' failure is only seen as an empty result.
+            ' This loop runs exactly once. An exception from the service goes on to the outer
+            ' Catch, which shows it while the grid and the totals keep their previous values.
             For lngCounter = 1 To 1
                 Try
                     objEdoCta = WS_WSEDIV2Control.ObtieneEstadoDeCuenta(objUsuario, objMercancia, cmbTipoDeServicio.Value)
                 Catch ex As Exception
                     objEdoCta = Nothing
+                    Throw
 
                 End Try
                 If Not objEdoCta Is Nothing Then Exit For

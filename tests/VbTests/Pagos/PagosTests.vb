@@ -193,6 +193,29 @@ Namespace VbTests.Pagos
         End Sub
 
         <Fact>
+        Public Sub Intencion_SiElServicioFallaAlCalcular_LoAvisaYConservaLasLineasConSusTotales()
+            Dim p As VALMELIX.pagoIntension = IntencionDe("5002", "BL-5002-002")
+            Dim total As Decimal = CDec(p.txtTotal.Value)
+
+            ' Calcular with the account-statement service out of reach.
+            f.Mensajes()
+            Dim url As String = VALMELIX.Mod_valmelix.WS_WSEDIV2Control.Url
+            f.Shell.EnUI(Sub()
+                             VALMELIX.Mod_valmelix.WS_WSEDIV2Control.Url = "http://127.0.0.1:1/EdiControl"
+                             Try
+                                 p.tlbarBtnCalcular.PerformClick()
+                             Finally
+                                 VALMELIX.Mod_valmelix.WS_WSEDIV2Control.Url = url
+                             End Try
+                         End Sub)
+            Assert.Contains(f.Mensajes(), Function(m) Not m.StartsWith("Desea calcular nuevamente"))
+            Assert.Equal(2, p.gridMercancia.Rows.Count)
+            Assert.Equal(total, CDec(p.txtTotal.Value))
+            Assert.Equal(Suma(p, "total"), CDec(p.txtTotal.Value))
+            f.Shell.EnUI(Sub() p.Close())
+        End Sub
+
+        <Fact>
         Public Sub Consulta_UnaFilaFacturadaNoDescartaLasPendientesElegidas()
             ' The first of the two lines picked shows as invoiced: the other one still makes the intention.
             f.Herramienta("PagoMuellaje")
