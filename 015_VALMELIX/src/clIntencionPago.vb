@@ -1,8 +1,8 @@
 Option Explicit On
 ''' <summary>
-''' Each property keeps its value as text in a String field; the numeric ones expose it as Integer, and VB
-''' converts on every get and set. The fields are private and only these setters write them,
-''' so a numeric field holds either Nothing or the decimal text of an Integer, and every read converts back.
+''' Each property keeps its value as text in a String field; the numeric ones expose it as Integer, or the
+''' amounts as Decimal, and VB converts on every get and set. The fields are private and only these setters write
+''' them, so a numeric field holds either Nothing or the decimal text of its number, and every read converts back.
 ''' </summary>
 Public Class clIntencionPago
     Private _nid As String
@@ -118,61 +118,59 @@ Public Class clIntencionPago
         End Set
     End Property
     ''' <summary>
-    ''' Amounts are Integer here, so cents cannot be kept. Assigning a Decimal or Double rounds it
-    ''' to the nearest whole number, with halves going to the even one: 12.5 becomes 12 and 13.5
-    ''' becomes 14.
+    ''' Amounts are Decimal, so cents are kept: an assigned 116.5 reads back as 116.5.
     ''' </summary>
     Private _neto As String
-    Public Property neto() As Integer
+    Public Property neto() As Decimal
         Get
             Return _neto
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _neto = Value
         End Set
     End Property
     Private _descuento As String
-    Public Property descuento() As Integer
+    Public Property descuento() As Decimal
         Get
             Return _descuento
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _descuento = Value
         End Set
     End Property
      Private _interes As String
-    Public Property interes() As Integer
+    Public Property interes() As Decimal
         Get
             Return _interes
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _interes = Value
         End Set
     End Property
     Private _subtotal As String
-    Public Property subtotal() As Integer
+    Public Property subtotal() As Decimal
         Get
             Return _subtotal
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _subtotal = Value
         End Set
     End Property
     Private _iva As String
-    Public Property iva() As Integer
+    Public Property iva() As Decimal
         Get
             Return _iva
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _iva = Value
         End Set
     End Property
     Private _total As String
-    Public Property total() As Integer
+    Public Property total() As Decimal
         Get
             Return _total
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _total = Value
         End Set
     End Property
