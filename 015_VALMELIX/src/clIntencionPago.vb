@@ -327,14 +327,13 @@ Public Class clIntencionPagoMercancia
     End Property
     Private _peso As String
     ''' <summary>
-    ''' Weight is Integer as well, so a fractional value is rounded on assignment, for example 7.5
-    ''' to 8 and 6.5 to 6.
+    ''' Weight is Decimal, like the amounts, so a fractional value is kept: 980.5 reads back as 980.5.
     ''' </summary>
-    Public Property peso() As Integer
+    Public Property peso() As Decimal
         Get
             Return _peso
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Decimal)
             _peso = Value
         End Set
     End Property
