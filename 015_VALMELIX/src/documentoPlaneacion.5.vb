@@ -481,7 +481,7 @@ Partial Public Class documentoPlaneacion
                                     gobjPlaneacionContenedorImos(indiceImo).nidimodivision = drImo("NIDIMODIVISION").ToString
                                     gobjPlaneacionContenedorImos(indiceImo).nidpcontenedor = 0
                                     gobjPlaneacionContenedorImos(indiceImo).nidplaneacion = 0
-                                    gobjPlaneacionContenedorImos(indiceImo).nid = indice
+                                    gobjPlaneacionContenedorImos(indiceImo).nid = indice + 1
                                     indiceImo += 1
                                 Next
                                 gobjPlaneacionContenedores(indice).imos = gobjPlaneacionContenedorImos

@@ -449,6 +449,34 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub Planeacion_LaClaseIMODeUnContenedorDeImportacionSeLigaASuContenedor()
+            ' The manifest's export plan, plus an import container with a hazardous class and the import side's
+            ' equipment, stevedore, bonded site, shipping line, window, hooks and cargo term; then Grabar.
+            Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
+            f.Shell.EnUI(Sub()
+                             d.utabTipoDeManiobra.SelectedTab = d.utabTipoDeManiobra.Tabs("Importación")
+                             Dim contenedor As VALMELIX.DS_Auxiliar.CONTENEDORESIMPORow = d.DS_Aux.CONTENEDORESIMPO.AddCONTENEDORESIMPORow("1", "4", "5", "20", "40", "1", "L", "1", "", "", "", "", 1, 3, "")
+                             d.DS_Aux.CONTENEDORESIMPOIMO.AddCONTENEDORESIMPOIMORow(1, 1, "", "1", contenedor)
+                             d.DS_Aux.EQUIPOSIMPO.AddEQUIPOSIMPORow("1", "1", "", "Grúa de muelle")
+                             d.DS_Aux.MANIOBRISTASIMPO.AddMANIOBRISTASIMPORow("3", "")
+                             d.DS_Aux.RECINTOSIMPO.AddRECINTOSIMPORow("8", "")
+                             d.DS_Aux.NAVIERAIMPO.AddNAVIERAIMPORow("2", "")
+                             d.DS_Aux.AcceptChanges()
+                             d.dtpFechaDeIniOperacionImpo.Value = d.dtpFechaArribo.Value
+                             d.dtpFechaFinOperacionImpo.Value = d.dtpFechaZarpe.Value
+                             d.txtNumericGanchosTotalesImpo.Value = 1
+                             d.cmbTerminoCargaIMPO.Value = VALMELIX.Mod_valmelix.FPrincipal.DS_CATALOGOS.TERMINO_CARGA.Rows(0)(0)
+                             d.tlbarBtnGrabar.PerformClick()
+                         End Sub)
+            Assert.Contains("Documento creado con éxito, No olvide Firmar", f.Mensajes())
+            ' As for loose cargo and export containers, the link is the container's 1-based place in the plan's list.
+            Dim contenedores As VALMELIX.WSEDIV2ControlEJB.ClsPlaneacionContenedores() = CType(DocumentosFixture.Campo(d, "gobjPlaneacion"), VALMELIX.WSEDIV2ControlEJB.ClsPlaneacion).contenedores
+            Dim lugar As Integer = Array.FindIndex(contenedores, Function(c) c.tipoManiobra = "I")
+            Assert.Equal(CLng(lugar + 1), contenedores(lugar).imos(0).nid.Value)
+            f.Shell.EnUI(Sub() d.Close())
+        End Sub
+
+        <Fact>
         Public Sub Planeacion_BorrarSinRenglonActivoLoPide()
             Dim d As VALMELIX.documentoPlaneacion = PlaneacionCompleta(f)
             f.Shell.EnUI(Sub()
