@@ -42,6 +42,9 @@ Partial Public Class documentoPlaneacion
         Dim vclFechaFin As String = ""
         Dim vclSesiones As String = ""
         Dim vclEquiposImpo As String = ""
+        ' Quantity per equipment name, in the order the names are first met.
+        Dim dicEquipos As New System.Collections.Specialized.OrderedDictionary
+        Dim vclEquipo As String = ""
         Dim vclProductosImpo As String = ""
         Dim vclterminoImpofarvia As String = ""
         Dim vclTerminoExpoFarvia As String = ""
@@ -125,7 +128,8 @@ Partial Public Class documentoPlaneacion
                         ' InStr matches substrings, so a name already contained in the list, even
                         ' as part of a longer name, is not added again. The same substring test
                         ' applies to every list built below, except the stevedore lists, which
-                        ' compare whole comma-separated names.
+                        ' compare whole comma-separated names, and the equipment list, which is
+                        ' keyed by whole name.
                         If InStr("," & vclManiobristas, "," & Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString & ",") = 0 Then
                             vclManiobristas = vclManiobristas + Me.GridManiobristasImpo.Rows(I).Cells("NOMBRE").Value.ToString + ","
                         End If
@@ -149,15 +153,15 @@ Partial Public Class documentoPlaneacion
                 ''''''''''''''''''''''''''''''''''''''''''''
                 If GridEquiposImpo.Rows.Count > 0 Then
                     For I = 0 To Me.GridEquiposImpo.Rows.Count - 1
-                        ' Duplicates are detected by equipment name only, but quantity and name
-                        ' are both appended. So a second row for an equipment already listed is
-                        ' skipped and its quantity is not added, e.g. "2 X," stays "2 X," when
-                        ' another X row follows.
-                        If InStr(vclEquiposImpo, Me.GridEquiposImpo.Rows(I).Cells("NEQUIPO").Value.ToString) = 0 Then
-                            vclEquiposImpo = vclEquiposImpo + Me.GridEquiposImpo.Rows(I).Cells("CANTIDAD").Value.ToString + " " + Me.GridEquiposImpo.Rows(I).Cells("NEQUIPO").Value.ToString + ","
-                        End If
+                        ' Rows of one equipment add up their quantities, e.g. "2 X" and "3 X" give
+                        ' "5 X".
+                        vclEquipo = Me.GridEquiposImpo.Rows(I).Cells("NEQUIPO").Value.ToString
+                        dicEquipos(vclEquipo) = CDbl(dicEquipos(vclEquipo)) + Val(Me.GridEquiposImpo.Rows(I).Cells("CANTIDAD").Value.ToString)
                     Next
                 End If
+                For Each vclEquipo In dicEquipos.Keys
+                    vclEquiposImpo = vclEquiposImpo + dicEquipos(vclEquipo).ToString + " " + vclEquipo + ","
+                Next
                 ''''''''''''''''''''''''''''''''''''''''''''
                 '            AGENCIA ADUANAL IMPO
                 ''''''''''''''''''''''''''''''''''''''''''''

@@ -448,6 +448,34 @@ Namespace VbTests.Documentos
                          End Sub)
         End Sub
 
+        ' The acta printed from the toolbar of a finished plan once filas has put rows in its equipment grids: the
+        ' acta's equipment field.
+        Private Function EquipoDelActa(ByVal filas As Action(Of VALMELIX.DS_Auxiliar)) As String
+            Dim d As VALMELIX.documentoPlaneacion = Abrir(PlaneacionTerminada())
+            f.Shell.EnUI(Sub()
+                             filas(d.DS_Aux)
+                             d.tlbarBtnImpresion.PerformClick()
+                         End Sub)
+            Assert.Empty(f.Mensajes())
+            Dim equipo As String = CStr(d.DS_Aux.ACTAPLANEACION.Rows(0)("EQUIPO_UTILIZAR"))
+            f.Shell.EnUI(Sub()
+                             Application.OpenForms.OfType(Of VALMELIX.DialogImpresion)().Last().Close()
+                             d.Close()
+                         End Sub)
+            Return equipo
+        End Function
+
+        <Fact>
+        Public Sub Planeacion_ElActaSumaLosEquiposDeImportacionRepetidosYNoOmiteUnNombreContenidoEnOtro()
+            ' Two import rows of one equipment, and one whose name is part of the first one's.
+            Dim equipo As String = EquipoDelActa(Sub(ds)
+                                                     ds.EQUIPOSIMPO.AddEQUIPOSIMPORow("2", "1", "", "Grúa de muelle")
+                                                     ds.EQUIPOSIMPO.AddEQUIPOSIMPORow("3", "1", "Turno nocturno", "Grúa de muelle")
+                                                     ds.EQUIPOSIMPO.AddEQUIPOSIMPORow("1", "4", "", "Grúa")
+                                                 End Sub)
+            Assert.Equal("5 Grúa de muelle,1 Grúa", equipo)
+        End Sub
+
         <Fact>
         Public Sub Planeacion_LaClaseIMODeUnContenedorDeImportacionSeLigaASuContenedor()
             ' The manifest's export plan, plus an import container with a hazardous class and the import side's
