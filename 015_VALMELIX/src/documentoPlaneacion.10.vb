@@ -159,9 +159,6 @@ Partial Public Class documentoPlaneacion
                         dicEquipos(vclEquipo) = CDbl(dicEquipos(vclEquipo)) + Val(Me.GridEquiposImpo.Rows(I).Cells("CANTIDAD").Value.ToString)
                     Next
                 End If
-                For Each vclEquipo In dicEquipos.Keys
-                    vclEquiposImpo = vclEquiposImpo + dicEquipos(vclEquipo).ToString + " " + vclEquipo + ","
-                Next
                 ''''''''''''''''''''''''''''''''''''''''''''
                 '            AGENCIA ADUANAL IMPO
                 ''''''''''''''''''''''''''''''''''''''''''''
@@ -339,13 +336,15 @@ Partial Public Class documentoPlaneacion
                 ''''''''''''''''''''''''''''''''''''''''''''
                 If GridEquiposExpo.Rows.Count > 0 Then
                     For I = 0 To Me.GridEquiposExpo.Rows.Count - 1
-                        ' Export equipment shares the import list and its name-only duplicate
-                        ' test.
-                        If InStr(vclEquiposImpo, Me.GridEquiposExpo.Rows(I).Cells("NEQUIPO").Value.ToString) = 0 Then
-                            vclEquiposImpo = vclEquiposImpo + Me.GridEquiposExpo.Rows(I).Cells("CANTIDAD").Value.ToString + " " + Me.GridEquiposExpo.Rows(I).Cells("NEQUIPO").Value.ToString + ","
-                        End If
+                        ' Export equipment shares the import list, so its quantities add to
+                        ' those of the same equipment on import.
+                        vclEquipo = Me.GridEquiposExpo.Rows(I).Cells("NEQUIPO").Value.ToString
+                        dicEquipos(vclEquipo) = CDbl(dicEquipos(vclEquipo)) + Val(Me.GridEquiposExpo.Rows(I).Cells("CANTIDAD").Value.ToString)
                     Next
                 End If
+                For Each vclEquipo In dicEquipos.Keys
+                    vclEquiposImpo = vclEquiposImpo + dicEquipos(vclEquipo).ToString + " " + vclEquipo + ","
+                Next
                 ''''''''''''''''''''''''''''''''''''''''''''
                 '            AGENCIA ADUANAL EXPO
                 ''''''''''''''''''''''''''''''''''''''''''''

@@ -477,6 +477,17 @@ Namespace VbTests.Documentos
         End Sub
 
         <Fact>
+        Public Sub Planeacion_ElActaSumaAlEquipoDeImportacionElMismoEquipoDeExportacion()
+            ' The export side plans more of the import side's equipment, and one whose name is part of it.
+            Dim equipo As String = EquipoDelActa(Sub(ds)
+                                                     ds.EQUIPOSIMPO.AddEQUIPOSIMPORow("2", "1", "", "Grúa de muelle")
+                                                     ds.EQUIPOSEXPO.AddEQUIPOSEXPORow("3", "1", "", "Grúa de muelle")
+                                                     ds.EQUIPOSEXPO.AddEQUIPOSEXPORow("1", "4", "", "Grúa")
+                                                 End Sub)
+            Assert.Equal("5 Grúa de muelle,1 Grúa", equipo)
+        End Sub
+
+        <Fact>
         Public Sub Planeacion_LaClaseIMODeUnContenedorDeImportacionSeLigaASuContenedor()
             ' The manifest's export plan, plus an import container with a hazardous class and the import side's
             ' equipment, stevedore, bonded site, shipping line, window, hooks and cargo term; then Grabar.
