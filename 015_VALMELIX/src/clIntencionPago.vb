@@ -91,29 +91,29 @@ Public Class clIntencionPago
         End Set
     End Property
     Private _fecha_calculo As String
-    Public Property fecha_calculo() As Integer
+    Public Property fecha_calculo() As String
         Get
             Return _fecha_calculo
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _fecha_calculo = Value
         End Set
     End Property
     Private _fecha_vigencia As String
-    Public Property fecha_vigencia() As Integer
+    Public Property fecha_vigencia() As String
         Get
             Return _fecha_vigencia
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _fecha_vigencia = Value
         End Set
     End Property
     Private _ref_bancaria As String
-    Public Property ref_bancaria() As Integer
+    Public Property ref_bancaria() As String
         Get
             Return _ref_bancaria
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _ref_bancaria = Value
         End Set
     End Property
@@ -263,11 +263,11 @@ Public Class clIntencionPagoMercancia
         End Set
     End Property
     Private _tipo_maniobra As String
-    Public Property tipo_maniobra() As Integer
+    Public Property tipo_maniobra() As String
         Get
             Return _tipo_maniobra
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _tipo_maniobra = Value
         End Set
     End Property
@@ -281,11 +281,11 @@ Public Class clIntencionPagoMercancia
         End Set
     End Property
     Private _id_mcia As String
-    Public Property id_mcia() As Integer
+    Public Property id_mcia() As String
         Get
             Return _id_mcia
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _id_mcia = Value
         End Set
     End Property
@@ -347,29 +347,29 @@ Public Class clIntencionPagoMercancia
         End Set
     End Property
     Private _num_cont As String
-    Public Property num_cont() As Integer
+    Public Property num_cont() As String
         Get
             Return _num_cont
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _num_cont = Value
         End Set
     End Property
     Private _sello As String
-    Public Property sello() As Integer
+    Public Property sello() As String
         Get
             Return _sello
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _sello = Value
         End Set
     End Property
     Private _estado As String
-    Public Property estado() As Integer
+    Public Property estado() As String
         Get
             Return _estado
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             _estado = Value
         End Set
     End Property
